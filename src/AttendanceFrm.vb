@@ -1,0 +1,6 @@
+''' <summary>
+''' Controls and layout come from InitializeComponent; this class adds no handlers.
+''' </summary>
+Public Class AttendanceFrm
+
+End Class

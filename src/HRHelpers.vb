@@ -1,0 +1,53 @@
+Imports LORSAZO.Model.Utility
+
+Module HRHelpers
+
+#Region "Print"
+    ''' <summary>
+    ''' Fills the chosen contract template and opens it in print preview.
+    ''' </summary>
+    Public Sub EmployeeContractPrint(ContractTemplateId As Integer, EmployeeId As Integer, JobOfferId As Integer, CandidateId As Integer)
+        Try
+            Dim CConstent As String = ""
+            Dim CBasicSalaryEn As String = ""
+            Dim CBasicSalaryAr As String = ""
+            Dim CGrossBasicSalaryEn As String = ""
+            Dim CGrossBasicSalaryAr As String = ""
+
+            Using proxy As New WCFReference.WCFServiceProvider
+                ' This file name is the report FReport.Show opens.
+                CConstent = proxy.channel.ContractTemplateRow(ContractTemplateId).FileName
+                Dim mini As LORSAZO.Model.HR.EmployeeMini = proxy.channel.EmployeeContractPrint(EmployeeId, JobOfferId, CandidateId)
+                ' Format gives three decimals with the culture's thousands separator, e.g. 1234.5
+                ' becomes "1,234.500", and zero becomes ".000" because # drops the leading zero.
+                ' The service converts this string, not the number, into words.
+                CBasicSalaryEn = proxy.channel.CurrencyNumToWordsByCurrencyId(PublicMdl.CurrentUser.CurrentCompany.LCCurrencyId, Format(mini.BasicSalary, "###,###.000"), LanguageEnum.En)
+                CBasicSalaryAr = proxy.channel.CurrencyNumToWordsByCurrencyId(PublicMdl.CurrentUser.CurrentCompany.LCCurrencyId, Format(mini.BasicSalary, "###,###.000"), LanguageEnum.Ar)
+                CGrossBasicSalaryEn = proxy.channel.CurrencyNumToWordsByCurrencyId(PublicMdl.CurrentUser.CurrentCompany.LCCurrencyId, Format(mini.GrossBasicSalary, "###,###.000"), LanguageEnum.En)
+                CGrossBasicSalaryAr = proxy.channel.CurrencyNumToWordsByCurrencyId(PublicMdl.CurrentUser.CurrentCompany.LCCurrencyId, Format(mini.GrossBasicSalary, "###,###.000"), LanguageEnum.Ar)
+            End Using
+
+
+            Dim rpt_par_list As New List(Of Model.Common.ReportParameter)
+
+            ' Parameter names must match those declared in the template, and every value is passed
+            ' as a string.
+            rpt_par_list.Add(New Model.Common.ReportParameter With {.ParameterName = "EmployeeId", .ParameterValue = EmployeeId.ToString})
+            rpt_par_list.Add(New Model.Common.ReportParameter With {.ParameterName = "JobOfferId", .ParameterValue = JobOfferId.ToString})
+            rpt_par_list.Add(New Model.Common.ReportParameter With {.ParameterName = "CandidateId", .ParameterValue = CandidateId.ToString})
+            rpt_par_list.Add(New Model.Common.ReportParameter With {.ParameterName = "PrintedBy", .ParameterValue = PublicMdl.CurrentUser.DisplayName})
+            rpt_par_list.Add(New Model.Common.ReportParameter With {.ParameterName = "BasicSalaryEn", .ParameterValue = CBasicSalaryEn})
+            rpt_par_list.Add(New Model.Common.ReportParameter With {.ParameterName = "BasicSalaryAr", .ParameterValue = CBasicSalaryAr})
+            rpt_par_list.Add(New Model.Common.ReportParameter With {.ParameterName = "GrossBasicSalaryEn", .ParameterValue = CGrossBasicSalaryEn})
+            rpt_par_list.Add(New Model.Common.ReportParameter With {.ParameterName = "GrossBasicSalaryAr", .ParameterValue = CGrossBasicSalaryAr})
+            FReport.Show("Employment Contract", CConstent, rpt_par_list, FReport.ReportDestination.PrintPreview, "")
+        Catch ex As Exception
+            ' Any failure, including a Nothing result from the service, is shown to the user and
+            ' no preview opens.
+            SMessage.Show(ex, "")
+        End Try
+    End Sub
+
+#End Region
+
+End Module

@@ -1,0 +1,3 @@
+Partial Public Class Helper
+    Inherits BaseHelper
+End Class

@@ -1,0 +1,107 @@
+Imports DevExpress.Utils
+Imports DevExpress.XtraCharts
+Imports DevExpress.XtraGrid
+Imports LORSAZO.Model.Common
+
+
+''' <summary>
+''' Builds a chart or a grid at run time from DashItem.WidgetTypeId and binds it to the cached
+''' Datasource.
+''' </summary>
+Public Class LORSAZOWidget
+
+    Private _DashItem As DashboardItem
+    Public Property DashItem As DashboardItem
+        Get
+            Return _DashItem
+        End Get
+        Set(ByVal value As DashboardItem)
+            _DashItem = value
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' Datasource is used to hold the recently loaded data table. It will be used when rebinding the current chart
+    ''' on property change without querying the database
+    ''' </summary>
+    Public Datasource As Object
+
+#Region "Controls"
+    Dim myChart As ChartControl
+    Private ReadOnly Property Chart As ChartControl
+        Get
+            Return myChart
+        End Get
+    End Property
+
+    Dim myGrid As GridControl
+    Private ReadOnly Property Grid As GridControl
+        Get
+            Return myGrid
+        End Get
+    End Property
+#End Region
+
+#Region "Form Control Methods"
+
+    Public Sub LoadControl()
+        Try
+            ' The old controls are removed from the panel and disposed before a new one is made,
+            ' so repeated loads do not stack controls.
+            Controls.Clear()
+            If myChart IsNot Nothing Then myChart.Dispose()
+            If myGrid IsNot Nothing Then myGrid.Dispose()
+
+            ' Any widget type other than Chart or Grid leaves the panel empty.
+            Select Case DashItem.WidgetTypeId
+                Case WidgetType.Chart
+                    LoadChart()
+                Case WidgetType.Grid
+                    LoadGrid()
+
+            End Select
+            ' Binds from Datasource without querying, so Datasource must be assigned before
+            ' LoadControl. If it is Nothing, the control shows empty.
+            BindData()
+
+        Catch ex As Exception
+            SMessage.Show(ex, "")
+        End Try
+    End Sub
+
+    Private Sub BindData()
+        Select Case DashItem.WidgetTypeId
+            Case WidgetType.Chart
+                myChart.DataSource = Datasource
+            Case WidgetType.Grid
+                myGrid.DataSource = Datasource
+        End Select
+    End Sub
+
+    Private Sub LoadGrid()
+        myGrid = New DevExpress.XtraGrid.GridControl()
+        myGrid.Dock = DockStyle.Fill
+        Controls.Add(myGrid)
+        Dim view = TryCast(myGrid.DefaultView, Views.Grid.GridView)
+
+        view.OptionsBehavior.Editable = False
+        view.OptionsView.ShowGroupPanel = False
+        view.OptionsFind.AlwaysVisible = False
+
+    End Sub
+
+
+    ''' <summary>
+    ''' Reads palette and legend from DashItem. It needs myChart to exist.
+    ''' </summary>
+    Private Sub SetControlProperties()
+        myChart.PaletteName = DashItem.PaletteName
+        If DashItem.ShowLegend Then
+            myChart.Legend.Visibility = DefaultBoolean.True
+        Else
+            myChart.Legend.Visibility = DefaultBoolean.False
+        End If
+    End Sub
+#End Region
+
+End Class

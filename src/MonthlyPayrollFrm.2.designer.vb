@@ -1,0 +1,56 @@
+Partial Class MonthlyPayrollFrm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents grdPayroll As DevExpress.XtraGrid.GridControl
+    Friend WithEvents grdvPayroll As DevExpress.XtraGrid.Views.BandedGrid.BandedGridView
+    Friend WithEvents colEmployeeName As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colPositionName As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colOUName As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents lblMonth As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents dtpWKMonth As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents colTotalEarning As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colTotalDeduction As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colNetSalary As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colPaidAmount As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colBalance As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colPrimaryProject As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colPrimaryJobRole As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents prg As DevExpress.XtraEditors.ProgressBarControl
+    Friend WithEvents lblProgressStatus As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents colContractTypeId As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents ddlContractType As DevExpress.XtraEditors.Repository.RepositoryItemImageComboBox
+    Friend WithEvents colWorkingDays As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colIsAbscent As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents ddlIsAbscent As DevExpress.XtraEditors.Repository.RepositoryItemImageComboBox
+    Friend WithEvents imgIsAbscent As DevExpress.Utils.ImageCollection
+    Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
+    Friend WithEvents BarButtonItem2 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem1 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem3 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem4 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem5 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem6 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents BarButtonItem7 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Bar1 As DevExpress.XtraBars.Bar
+    Friend WithEvents btnRefresh As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnGeneratePayroll As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnSave As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnLock As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnExport As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnPostToGL As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnUnLock As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents colRefundAmount As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents btnPostToOutstanding As DevExpress.XtraBars.BarButtonItem
+    Private WithEvents colIdNumber As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colIsHold As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents btnStop As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents colTag As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents btnUnPostAll As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents colEmployeeNo As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents btnPrintPreview As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents colStatusId As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+End Class

@@ -1,0 +1,49 @@
+Partial Class SMARTMDIFrm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents chkMediumIcons As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents navBarTransactions As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents navBarReports As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents navBarDefinitions As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents btnAddToReports As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnAddToDefinitions As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents lblSelectedItem As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents btnVersion As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnLogout As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnForms As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnFormsDrawer As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents TableLayoutPanel2 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents btnExpandAll As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnCollapseAll As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents tmrNewVersion As Timer
+    Friend WithEvents lblNewVersion As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents btnSystem As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents btnLanguage As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents btnEnglish As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnArabic As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnFrench As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnCache As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnClearCache As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnCloseAllForms As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnHibernate As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnConnectionInfo As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents itmddlSearchType As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents ddlSearchType As DevExpress.XtraEditors.Repository.RepositoryItemImageComboBox
+    Friend WithEvents BarWorkspaceMenuItem2 As DevExpress.XtraBars.BarWorkspaceMenuItem
+    Friend WithEvents txtTest As DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit
+    Friend WithEvents BarEditItem1 As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents RepositoryItemSearchControl1 As DevExpress.XtraEditors.Repository.RepositoryItemSearchControl
+    Friend WithEvents RepositoryItemTextEdit2 As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents RepositoryItemTextEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents RepositoryItemSearchLookUpEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemSearchLookUpEdit
+    Friend WithEvents RepositoryItemSearchLookUpEdit1View As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents btnNotifications As DevExpress.XtraBars.BarLargeButtonItem
+    Friend WithEvents tmrNotifications As System.Windows.Forms.Timer
+    Friend WithEvents btnAddtoAddNew As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnAddNew As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents BarButtonItem1 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem2 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnAddtoQuickSearch As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SplashScreenManager1 As DevExpress.XtraSplashScreen.SplashScreenManager
+    Friend WithEvents btnRefresh2 As DevExpress.XtraEditors.SimpleButton
+End Class

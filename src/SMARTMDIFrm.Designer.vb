@@ -1,0 +1,50 @@
+Partial Class SMARTMDIFrm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents XtraTabbedMdiManager1 As DevExpress.XtraTabbedMdi.XtraTabbedMdiManager
+    Friend WithEvents tmrTime As System.Windows.Forms.Timer
+    Friend WithEvents BarWorkspaceMenuItem1 As DevExpress.XtraBars.BarWorkspaceMenuItem
+    Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
+    Friend WithEvents btnRefreshMenu As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents NavBarControl1 As DevExpress.XtraNavBar.NavBarControl
+    Friend WithEvents grpDrawer As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents SplitterControl1 As DevExpress.XtraEditors.SplitterControl
+    Friend WithEvents NavBarGroupControlContainer1 As DevExpress.XtraNavBar.NavBarGroupControlContainer
+    Friend WithEvents trvDrawer As DevExpress.XtraTreeList.TreeList
+    Friend WithEvents colFormName As DevExpress.XtraTreeList.Columns.TreeListColumn
+    Friend WithEvents btnAddToTransactions As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents mnuDrawer As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents btnRemove As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnMoveUp As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnMoveDown As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnAddSeparator As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents mnuFavorite As DevExpress.XtraBars.PopupMenu
+    Friend WithEvents colFormCode As DevExpress.XtraTreeList.Columns.TreeListColumn
+    Friend WithEvents btnRefreshDrawer As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnSmallIcons As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents chkSmallIcons As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents chkLargeIcons As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents barMenu As DevExpress.XtraBars.Bar
+    Friend WithEvents itmddlSearch As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents ddlSearch1 As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+    Friend WithEvents itmtxtSearch As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents txtSearch1 As DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit
+    Friend WithEvents btnUsername As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents btnMyProfile As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnChangePassword As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnAbout As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnExit As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnCompany As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barStatus As DevExpress.XtraBars.Bar
+    Friend WithEvents lblDate As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents lblTime As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents btnSkin As DevExpress.XtraBars.SkinBarSubItem
+    Friend WithEvents lblMessage As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents btnChat As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents txtFindDrawer As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents imgLogo As DevExpress.Utils.ImageCollection
+End Class

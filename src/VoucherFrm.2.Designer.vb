@@ -1,0 +1,59 @@
+Partial Class VoucherFrm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Private WithEvents err As DevExpress.XtraEditors.DXErrorProvider.DXErrorProvider
+    Friend WithEvents lblDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents dtpVhrDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
+    Friend WithEvents Bar1 As DevExpress.XtraBars.Bar
+    Friend WithEvents Bar3 As DevExpress.XtraBars.Bar
+    Friend WithEvents btnNew As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Bar2 As DevExpress.XtraBars.Bar
+    Friend WithEvents grdVhrItem As DevExpress.XtraGrid.GridControl
+    Friend WithEvents grdView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents ddlCurrency As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+    Friend WithEvents colDescription As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnDelete As DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit
+    Friend WithEvents BarStaticItem1 As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents BarStaticItem2 As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents lblRecordInfo As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarStaticItem3 As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents btnPost As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem5 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents imgVoucher As DevExpress.Utils.ImageCollection
+    Friend WithEvents btnFirst As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnPrevious As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarStaticItem4 As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents btnNext As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnLast As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarStaticItem5 As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents BarButtonItem10 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents lblType As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ddlVhrType As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents BarStaticItem7 As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents lblNote As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents BarStaticItem8 As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents BarStaticItem9 As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents colAccountTypeId As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRefName As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCurrencyId As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDebit As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCredit As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colLCDebit As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colLCCredit As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colLCRateTrns As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents lblBalance As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblCredit As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblDebit As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtAccountName As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblAccountName As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblVhrName As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents BarEditItem1 As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents RepositoryItemTextEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents BarHeaderItem1 As DevExpress.XtraBars.BarHeaderItem
+
+End Class
