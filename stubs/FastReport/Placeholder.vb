@@ -1,0 +1,3 @@
+' Stand-in for FastReport, which no registry here serves.
+Namespace FastReport
+End Namespace
