@@ -143,14 +143,17 @@ Module ThemeColorsMdl
     ''' The back colour is set only under the "Light" theme. Otherwise the control keeps its current
     ''' background and only the fore colour changes.
     ''' </summary>
+    <Runtime.CompilerServices.Extension>
     Public Sub SetColor(ByVal ctrl As DevExpress.XtraEditors.TextEdit, ByVal ColorType As Model.Common.ThemeColorType)
         If ThemeColors() = "Light" Then ctrl.BackColor = ThemeBackColor(ColorType)
         ctrl.ForeColor = ThemeForeColor(ColorType)
     End Sub
+    <Runtime.CompilerServices.Extension>
     Public Sub SetColor(ByVal ctrl As DevExpress.XtraEditors.CheckEdit, ByVal ColorType As Model.Common.ThemeColorType)
         If ThemeColors() = "Light" Then ctrl.BackColor = ThemeBackColor(ColorType)
         ctrl.ForeColor = ThemeForeColor(ColorType)
     End Sub
+    <Runtime.CompilerServices.Extension>
     Public Sub SetColor(ByVal ctrl As DevExpress.XtraEditors.LabelControl, ByVal ColorType As Model.Common.ThemeColorType)
         If ThemeColors() = "Light" Then ctrl.BackColor = ThemeBackColor(ColorType)
         ctrl.ForeColor = ThemeForeColor(ColorType)
@@ -158,18 +161,22 @@ Module ThemeColorsMdl
     ''' <summary>
     ''' The colours go on the inner txtQBField, not on the container.
     ''' </summary>
+    <Runtime.CompilerServices.Extension>
     Public Sub SetColor(ByVal ctrl As QBrowseFieldCtrl, ByVal ColorType As Model.Common.ThemeColorType)
         If ThemeColors() = "Light" Then ctrl.txtQBField.BackColor = ThemeBackColor(ColorType)
         ctrl.txtQBField.ForeColor = ThemeForeColor(ColorType)
     End Sub
+    <Runtime.CompilerServices.Extension>
     Public Sub SetColor(ByVal ctrl As DevExpress.XtraEditors.CalcEdit, ByVal ColorType As Model.Common.ThemeColorType)
         If ThemeColors() = "Light" Then ctrl.BackColor = ThemeBackColor(ColorType)
         ctrl.ForeColor = ThemeForeColor(ColorType)
     End Sub
+    <Runtime.CompilerServices.Extension>
     Public Sub SetColor(ByVal ctrl As DevExpress.XtraEditors.LookUpEdit, ByVal ColorType As Model.Common.ThemeColorType)
         If ThemeColors() = "Light" Then ctrl.BackColor = ThemeBackColor(ColorType)
         ctrl.ForeColor = ThemeForeColor(ColorType)
     End Sub
+    <Runtime.CompilerServices.Extension>
     Public Sub SetColor(ByVal ctrl As DevExpress.XtraEditors.ImageComboBoxEdit, ByVal ColorType As Model.Common.ThemeColorType)
         If ThemeColors() = "Light" Then ctrl.BackColor = ThemeBackColor(ColorType)
         ctrl.ForeColor = ThemeForeColor(ColorType)
@@ -177,6 +184,7 @@ Module ThemeColorsMdl
 #End Region
 
 #Region "DevExpress Grid"
+    <Runtime.CompilerServices.Extension>
     Public Sub SetColor(ByVal ctrl As DevExpress.XtraGrid.Columns.GridColumn, ByVal ColorType As Model.Common.ThemeColorType)
         If ThemeColors() = "Light" Then
             ctrl.AppearanceCell.BackColor = ThemeBackColor(ColorType)
@@ -188,6 +196,7 @@ Module ThemeColorsMdl
         ctrl.AppearanceCell.Options.UseForeColor = True
     End Sub
 
+    <Runtime.CompilerServices.Extension>
     Public Sub SetColor(ByVal ctrl As DevExpress.XtraTreeList.Columns.TreeListColumn, ByVal ColorType As Model.Common.ThemeColorType)
         If ThemeColors() = "Light" Then
             ctrl.AppearanceCell.BackColor = ThemeBackColor(ColorType)
@@ -197,6 +206,7 @@ Module ThemeColorsMdl
         ctrl.AppearanceCell.Options.UseForeColor = True
     End Sub
 
+    <Runtime.CompilerServices.Extension>
     Public Sub SetColor(ByVal ctrl As DevExpress.XtraGrid.GridFormatRule, ByVal ColorType As Model.Common.ThemeColorType)
         ' The rule must be a FormatConditionRuleValue. Otherwise the cast result has no Appearance
         ' to set.
@@ -212,6 +222,7 @@ Module ThemeColorsMdl
         ruleColor.Appearance.Options.UseForeColor = True
     End Sub
 
+    <Runtime.CompilerServices.Extension>
     Public Sub SetColor(ByVal ctrl As DevExpress.Utils.AppearanceObject, ByVal ColorType As Model.Common.ThemeColorType)
         ' Cleared first for the same reason as the format rules.
         ctrl.Options.UseBackColor = False
@@ -223,6 +234,7 @@ Module ThemeColorsMdl
         ctrl.Options.UseForeColor = True
     End Sub
 
+    <Runtime.CompilerServices.Extension>
     Public Sub SetColor(ByVal ctrl As DevExpress.XtraTreeList.StyleFormatConditions.TreeListFormatRule, ByVal ColorType As Model.Common.ThemeColorType)
         Dim ruleColor = ctrl.RuleCast(Of DevExpress.XtraEditors.FormatConditionRuleValue)()
         ruleColor.Appearance.Options.UseBackColor = False

@@ -1,0 +1,8 @@
+Namespace Model.CRM
+
+    Public Enum crTransType
+        SalesOrder
+        SalesReturn
+    End Enum
+
+End Namespace

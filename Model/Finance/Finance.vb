@@ -1,0 +1,477 @@
+Namespace Model.Finance
+
+    <DataContract>
+    Public Class Schedule
+        <DataMember> Public Property Amount As Decimal
+        <DataMember> Public Property DueAmount As Decimal
+        <DataMember> Public Property DueDate As Date
+        <DataMember> Public Property IsDeleted As Boolean
+        <DataMember> Public Property LCAmount As Decimal
+        <DataMember> Public Property PaymentTypeId As Integer
+        <DataMember> Public Property RefId As Integer
+        <DataMember> Public Property RefName As String
+        <DataMember> Public Property ScheduleId As Integer
+        <DataMember> Public Property SettledAmount As Decimal
+        <DataMember> Public Property VhrItemId As Integer
+    End Class
+
+    <DataContract>
+    Public Class AccountMini
+        <DataMember> Public Property HasChanged As Boolean
+        <DataMember> Public Property AccountId As Integer
+        <DataMember> Public Property ImageIndex As Integer
+        <DataMember> Public Property ParentId As Integer
+    End Class
+
+    <DataContract>
+    Public Class FAItemDeprc
+        <DataMember> Public Property CumulDeprc As Decimal
+        <DataMember> Public Property DeprcExpense As Decimal
+        <DataMember> Public Property DeprcMonth As Integer
+        <DataMember> Public Property DeprcStartValue As Decimal
+        <DataMember> Public Property DeprcYear As Integer
+        <DataMember> Public Property IsTaken As Boolean
+        <DataMember> Public Property NetBookValue As Decimal
+        <DataMember> Public Property BarcodeNo As String
+        <DataMember> Public Property CategoryName As String
+        <DataMember> Public Property ItemName As String
+        <DataMember> Public Property LocationName As String
+    End Class
+
+    <DataContract>
+    Public Class FAPostProfile
+        <DataMember> Public Property CompanyId As Integer
+        <DataMember> Public Property PostProfileId As Integer
+        <DataMember> Public Property PostProfileItems As List(Of FAPostProfileItem)
+        <DataMember> Public Property PostProfileLevelId As Integer
+        <DataMember> Public Property PostProfileName As String
+        <DataMember> Public Property RecordInfo As Common.RecordInfo
+    End Class
+
+    <DataContract>
+    Public Class FAPostProfileItem
+        <DataMember> Public Property AssetsAccountId As Integer
+        <DataMember> Public Property AssetsAccountName As String
+        <DataMember> Public Property CrAccountId As Integer
+        <DataMember> Public Property CrAccountName As String
+        <DataMember> Public Property DbAccountId As Integer
+        <DataMember> Public Property DbAccountName As String
+        <DataMember> Public Property IsDeleted As Boolean
+        <DataMember> Public Property RefId As Integer
+        <DataMember> Public Property RefName As String
+        <DataMember> Public Property ItemId As Integer
+    End Class
+
+    <DataContract>
+    Public Class PaymentPostSetup
+        <DataMember> Public Property AccountName As String
+        <DataMember> Public Property AccountTypeId As Integer
+        <DataMember> Public Property CompanyId As Integer
+        <DataMember> Public Property IsDeleted As Boolean
+        <DataMember> Public Property RefId As Integer
+        <DataMember> Public Property CurrencyId As Integer
+        <DataMember> Public Property MachineId As Integer
+        <DataMember> Public Property PaymentMethodId As Integer
+        <DataMember> Public Property TransTypeId As Integer
+    End Class
+
+    <DataContract>
+    Public Class PRTransItem
+        <DataMember> Public Property RemQuantity As Decimal
+        <DataMember> Public Property AltTransNo As String
+        <DataMember> Public Property CurrencyCode As String
+        <DataMember> Public Property Description As String
+        <DataMember> Public Property ItemTypeName As String
+        <DataMember> Public Property LCUnitPrice As Decimal
+        <DataMember> Public Property LineTotal As Decimal
+        <DataMember> Public Property ProductName As String
+        <DataMember> Public Property Quantity As Decimal
+        <DataMember> Public Property RefName As String
+        <DataMember> Public Property ReqQuantity As Decimal
+        <DataMember> Public Property StatusId As Integer
+        <DataMember> Public Property TransDate As Date
+        <DataMember> Public Property TransNo As String
+        <DataMember> Public Property UnitDiscount As Decimal
+        <DataMember> Public Property UnitPrice As Decimal
+    End Class
+
+    <DataContract>
+    Public Class SettlementInvoice
+        <DataMember> Public Property DueAmount As Decimal
+        <DataMember> Public Property InvoiceNo As String
+        <DataMember> Public Property LCAmount As Decimal
+        <DataMember> Public Property VhrId As Integer
+        <DataMember> Public Property Amount As Decimal
+        <DataMember> Public Property CurrencyCode As String
+        <DataMember> Public Property DueDate As Date
+        <DataMember> Public Property FullName As String
+        <DataMember> Public Property LCDueAmount As Decimal
+        <DataMember> Public Property Note As String
+        <DataMember> Public Property SettledAmount As Decimal
+        <DataMember> Public Property VhrNo As String
+    End Class
+
+    <DataContract>
+    Public Class VhrType
+        <DataMember> Public Property IsSecured As Boolean
+        <DataMember> Public Property RecordInfo As Common.RecordInfo
+        <DataMember> Public Property SortNo As Integer
+        <DataMember> Public Property VhrTypeCategoryId As Integer
+        <DataMember> Public Property VhrTypeCode As String
+        <DataMember> Public Property VhrTypeId As Integer
+        <DataMember> Public Property VhrTypeName As String
+    End Class
+
+    <DataContract>
+    Public Class Account
+        <DataMember> Public Property AccountId As Integer
+        <DataMember> Public Property AccountName As String
+        <DataMember> Public Property AccountNo As String
+        <DataMember> Public Property ADConditionId As Integer
+    End Class
+
+    <DataContract>
+    Public Class AccountBalance
+        <DataMember> Public Property AccountCategoryId As Integer
+        <DataMember> Public Property AccountId As Integer
+        <DataMember> Public Property AccountName As String
+        <DataMember> Public Property AccountNo As String
+        <DataMember> Public Property DimensionValue As String
+        <DataMember> Public Property DimensionValueId As Integer
+        <DataMember> Public Property DimensionValueTypeId As Integer
+        <DataMember> Public Property IsRoot As Boolean
+        <DataMember> Public Property LCBalance As Decimal
+        <DataMember> Public Property ParentId As Integer
+        <DataMember> Public Property Ratio As Decimal
+    End Class
+
+    <DataContract>
+    Public Class BusinessPlan
+        <DataMember> Public Property CompanyId As Integer
+        <DataMember> Public Property FromMonth As Date
+        <DataMember> Public Property Items As List(Of BusinessPlanItem)
+        <DataMember> Public Property PlanId As Integer
+        <DataMember> Public Property PlanName As String
+        <DataMember> Public Property RecordInfo As Common.RecordInfo
+        <DataMember> Public Property ToMonth As Date
+    End Class
+
+    <DataContract>
+    Public Class BusinessPlanItem
+        <DataMember> Public Property AccountId As Integer
+        <DataMember> Public Property DimensionId As Integer
+        <DataMember> Public Property DimensionValueId As Integer
+        <DataMember> Public Property ItemName As String
+        <DataMember> Public Property OriginalPlanItemId As Integer
+        <DataMember> Public Property PlanId As Integer
+        <DataMember> Public Property PlanItemId As Integer
+        <DataMember> Public Property RowTotal As Decimal
+        <DataMember> Public Property RowType As BusinessPlanItemRowType
+        <DataMember> Public Property RowTypeId As Integer
+        <DataMember> Public Property SubItems As List(Of BusinessPlanItemMonth)
+        <DataMember> Public Property TypeId As Integer
+        <DataMember> Public Property ValueTypeName As String
+    End Class
+
+    <DataContract>
+    Public Class BusinessPlanItemCompare
+    End Class
+
+    <DataContract>
+    Public Class BusinessPlanItemMonth
+        <DataMember> Public Property Cost As Decimal
+        <DataMember> Public Property ItemMonth As Date
+        <DataMember> Public Property Sales As Decimal
+    End Class
+
+    <DataContract>
+    Public Class ChequeDeposit
+        <DataMember> Public Property AccountName As String
+        <DataMember> Public Property AccountTypeId As Integer
+        <DataMember> Public Property Amount As Decimal
+        <DataMember> Public Property DocBankName As String
+        <DataMember> Public Property DocNo As String
+        <DataMember> Public Property IsDeposited As Boolean
+        <DataMember> Public Property LCAmount As Decimal
+        <DataMember> Public Property PaymentId As Integer
+        <DataMember> Public Property PaymentNote As String
+        <DataMember> Public Property RefId As Integer
+        <DataMember> Public Property CustomerName As String
+        <DataMember> Public Property DocDate As Date
+        <DataMember> Public Property IsPosted As Boolean
+        <DataMember> Public Property PaymentDate As Date
+        <DataMember> Public Property PaymentNo As String
+    End Class
+
+    <DataContract>
+    Public Class FACategory
+        <DataMember> Public Property CategoryId As Integer
+        <DataMember> Public Property CategoryName As String
+        <DataMember> Public Property CompanyId As Integer
+        <DataMember> Public Property IsActive As Boolean
+        <DataMember> Public Property ParentId As Integer
+        <DataMember> Public Property RecordInfo As Common.RecordInfo
+    End Class
+
+    <DataContract>
+    Public Class FACustodian
+        <DataMember> Public Property Address As String
+        <DataMember> Public Property AltCustodianName As String
+        <DataMember> Public Property AltMobileNo As String
+        <DataMember> Public Property CompanyId As Integer
+        <DataMember> Public Property ContractEndDate As Date
+        <DataMember> Public Property ContractStartDate As Date
+        <DataMember> Public Property CustodianId As Integer
+        <DataMember> Public Property CustodianName As String
+        <DataMember> Public Property DOB As Date
+        <DataMember> Public Property Email As String
+        <DataMember> Public Property GenderId As Integer
+        <DataMember> Public Property IdExpiryDate As Date
+        <DataMember> Public Property IdNumber As String
+        <DataMember> Public Property IdTypeId As Integer
+        <DataMember> Public Property MobileNo As String
+        <DataMember> Public Property NationalityId As Integer
+        <DataMember> Public Property Note As String
+        <DataMember> Public Property PassportExpiryDate As Date
+        <DataMember> Public Property PassportIssueDate As Date
+        <DataMember> Public Property PassportNo As String
+        <DataMember> Public Property PassportTypeId As Integer
+        <DataMember> Public Property POB As String
+        <DataMember> Public Property RecordInfo As Common.RecordInfo
+        <DataMember> Public Property StatusId As Integer
+        <DataMember> Public Property Tag As String
+        <DataMember> Public Property VendorId As Integer
+    End Class
+
+    <DataContract>
+    Public Class FAItem
+        <DataMember> Public Property AcquisitionVhrId As Integer
+        <DataMember> Public Property AssetConditionId As Integer
+        <DataMember> Public Property BarcodeNo As String
+        <DataMember> Public Property CategoryId As Integer
+        <DataMember> Public Property CompanyId As Integer
+        <DataMember> Public Property CountStatusId As Integer
+        <DataMember> Public Property Custodies As List(Of FAItemCustody)
+        <DataMember> Public Property DeprcMethodId As Integer
+        <DataMember> Public Property DeprcStartDate As Date
+        <DataMember> Public Property DeprcStartValue As Decimal
+        <DataMember> Public Property DeprcTermId As Integer
+        <DataMember> Public Property DisposeSaleDate As Date
+        <DataMember> Public Property DisposeSalePrice As Decimal
+        <DataMember> Public Property DisposeSaleVhrId As Integer
+        <DataMember> Public Property FullyDeprcDate As Date
+        <DataMember> Public Property HasChanged As Boolean
+        <DataMember> Public Property InsAgentName As String
+        <DataMember> Public Property InsPolicyExpiryDate As Date
+        <DataMember> Public Property InsPolicyNo As String
+        <DataMember> Public Property InsVendorId As Integer
+        <DataMember> Public Property ItemDeprc As List(Of FAItemDeprc)
+        <DataMember> Public Property ItemDescription As String
+        <DataMember> Public Property ItemId As Integer
+        <DataMember> Public Property ItemName As String
+        <DataMember> Public Property ItemNo As String
+        <DataMember> Public Property ItemTypeId As Integer
+        <DataMember> Public Property LastMaintenanceDate As Date
+        <DataMember> Public Property Lifespan As Decimal
+        <DataMember> Public Property LocationId As Integer
+        <DataMember> Public Property NextMaintenanceDate As Date
+        <DataMember> Public Property PurchaseDate As Date
+        <DataMember> Public Property Quantity As Decimal
+        <DataMember> Public Property RecordInfo As Common.RecordInfo
+        <DataMember> Public Property SalvageValue As Decimal
+        <DataMember> Public Property SerialNo As String
+        <DataMember> Public Property StatusId As Integer
+        <DataMember> Public Property UnitCost As Decimal
+        <DataMember> Public Property UOMId As Integer
+        <DataMember> Public Property VendorId As Integer
+        <DataMember> Public Property VendorName As String
+        <DataMember> Public Property VendorRefNo As String
+        <DataMember> Public Property AdjustmentAccumulated As Decimal
+        <DataMember> Public Property CategoryName As String
+        <DataMember> Public Property CurrentAssets As Decimal
+        <DataMember> Public Property CurrentDeprcExpense As Decimal
+        <DataMember> Public Property LocationName As String
+        <DataMember> Public Property NBV As Decimal
+        <DataMember> Public Property PreviousAssets As Decimal
+        <DataMember> Public Property PreviousDeprcExpense As Decimal
+        <DataMember> Public Property SoldDisposedValue As Decimal
+        <DataMember> Public Property TrueValue As Decimal
+    End Class
+
+    <DataContract>
+    Public Class FAItemCustody
+        <DataMember> Public Property ToDate As Date?
+        <DataMember> Public Property BarcodeNo As String
+        <DataMember> Public Property FromDate As Date
+        <DataMember> Public Property ItemName As String
+        <DataMember> Public Property Note As String
+        <DataMember> Public Property SerialNo As String
+        <DataMember> Public Property IsDeleted As Boolean
+    End Class
+
+    <DataContract>
+    Public Class FDimension
+        <DataMember> Public Property CompanyId As Integer
+        <DataMember> Public Property DimensionId As Integer
+        <DataMember> Public Property DimensionName As String
+        <DataMember> Public Property DimensionValues As List(Of FDimensionValue)
+        <DataMember> Public Property IsActive As Boolean
+        <DataMember> Public Property RecordInfo As Common.RecordInfo
+        <DataMember> Public Property SortNo As Integer
+    End Class
+
+    <DataContract>
+    Public Class FDimensionValue
+        <DataMember> Public Property AccountId As Integer
+        <DataMember> Public Property AccountTypeId As Integer
+        <DataMember> Public Property CompanyId As Integer
+        <DataMember> Public Property DimensionValueId As Integer
+        <DataMember> Public Property Expenses As Decimal
+        <DataMember> Public Property GSortNo As Integer
+        <DataMember> Public Property ImageIndex As Integer
+        <DataMember> Public Property IsActive As Boolean
+        <DataMember> Public Property IsDeleted As Boolean
+        <DataMember> Public Property ParentId As Integer
+        <DataMember> Public Property Profit As Decimal
+        <DataMember> Public Property Ratio As Decimal
+        <DataMember> Public Property Sales As Decimal
+        <DataMember> Public Property SortNo As Integer
+        <DataMember> Public Property Value As String
+        <DataMember> Public Property TypeId As Integer
+    End Class
+
+    <DataContract>
+    Public Class fnLabel
+        <DataMember> Public Property CompanyId As Integer
+        <DataMember> Public Property LabelId As Integer
+        <DataMember> Public Property LabelName As String
+        <DataMember> Public Property RecordInfo As Common.RecordInfo
+    End Class
+
+    <DataContract>
+    Public Class Invoice
+        <DataMember> Public Property InvoiceId As Integer
+        <DataMember> Public Property InvoiceItems As List(Of InvoiceItem)
+        <DataMember> Public Property IsPosted As Boolean
+        <DataMember> Public Property ItemPickList As List(Of Inventory.ItemPick)
+        <DataMember> Public Property RefFullName As String
+    End Class
+
+    <DataContract>
+    Public Class InvoiceItem
+        <DataMember> Public Property EligibleToReturn As String
+        <DataMember> Public Property ReturnQuantity As Decimal
+        <DataMember> Public Property InvoiceItemId As Integer
+    End Class
+
+    <DataContract>
+    Public Class ObjectDimension
+        <DataMember> Public Property DimensionId As Integer
+        <DataMember> Public Property DimensionName As String
+        <DataMember> Public Property DimId As Integer
+        <DataMember> Public Property IsDeleted As Boolean
+        <DataMember> Public Property PercValue As Decimal
+        <DataMember> Public Property RefId As Integer
+        <DataMember> Public Property ValueId As Integer
+        <DataMember> Public Property ValueText As String
+    End Class
+
+    <DataContract>
+    Public Class PRStatus
+        <DataMember> Public Property ImageIndex As Integer
+        <DataMember> Public Property IsExposed As Boolean
+        <DataMember> Public Property RecordInfo As Common.RecordInfo
+        <DataMember> Public Property SortNo As Integer
+        <DataMember> Public Property StatusCode As String
+        <DataMember> Public Property StatusId As Integer
+        <DataMember> Public Property StatusName As String
+        <DataMember> Public Property TransTypeId As Integer
+    End Class
+
+    <DataContract>
+    Public Class SPAccount
+        <DataMember> Public Property AccountId As Integer
+        <DataMember> Public Property AccountName As String
+        <DataMember> Public Property CompanyId As Integer
+        <DataMember> Public Property SPAccountTypeCode As String
+        <DataMember> Public Property SPAccountTypeName As String
+    End Class
+
+    <DataContract>
+    Public Class SubAccount
+        <DataMember> Public Property AccountId As Integer
+        <DataMember> Public Property AltSubAccountNo As String
+        <DataMember> Public Property CompanyId As Integer
+        <DataMember> Public Property IsActive As Boolean
+        <DataMember> Public Property RecordInfo As Common.RecordInfo
+        <DataMember> Public Property SubAccountId As Integer
+        <DataMember> Public Property SubAccountName As String
+        <DataMember> Public Property SubAccountNo As String
+    End Class
+
+    <DataContract>
+    Public Class Tax
+        <DataMember> Public Property AccountId As Integer
+        <DataMember> Public Property CompanyId As Integer
+        <DataMember> Public Property Dimensions As List(Of Finance.ObjectDimension)
+        <DataMember> Public Property IsActive As Boolean
+        <DataMember> Public Property RecordInfo As Common.RecordInfo
+        <DataMember> Public Property TaxCode As String
+        <DataMember> Public Property TaxId As Integer
+        <DataMember> Public Property TaxName As String
+        <DataMember> Public Property TaxTypeId As Integer
+    End Class
+
+    <DataContract>
+    Public Class Voucher
+        <DataMember> Public Property CompanyId As Integer
+        <DataMember> Public Property FiscalPeriodName As String
+        <DataMember> Public Property IsPosted As Boolean
+        <DataMember> Public Property IsSecured As Boolean
+        <DataMember> Public Property Note As String
+        <DataMember> Public Property PostDate As Date
+        <DataMember> Public Property RecordInfo As Common.RecordInfo
+        <DataMember> Public Property ReverseOfVhrId As Integer
+        <DataMember> Public Property SourceDate As Date
+        <DataMember> Public Property SourceId As Integer
+        <DataMember> Public Property SourceName As String
+        <DataMember> Public Property SourceNo As String
+        <DataMember> Public Property SourceTransTypeId As Integer
+        <DataMember> Public Property UserHasAccess As Boolean
+        <DataMember> Public Property VhrDate As Date
+        <DataMember> Public Property VhrId As Integer
+        <DataMember> Public Property VhrItems As ComponentModel.BindingList(Of VoucherItem)
+        <DataMember> Public Property VhrNo As String
+        <DataMember> Public Property VhrTypeId As Integer
+    End Class
+
+    <DataContract>
+    Public Class VoucherItem
+        <DataMember> Public Property AccountId As Integer
+        <DataMember> Public Property AccountName As String
+        <DataMember> Public Property AccountNo As String
+        <DataMember> Public Property AccountTypeId As Integer
+        <DataMember> Public Property ADConditionId As Integer
+        <DataMember> Public Property Credit As Decimal
+        <DataMember> Public Property CurrencyId As Integer
+        <DataMember> Public Property Debit As Integer
+        <DataMember> Public Property Description As String
+        <DataMember> Public Property Dimensions As List(Of Finance.ObjectDimension)
+        <DataMember> Public Property DocNo As Integer
+        <DataMember> Public Property ExchangeId As Integer
+        <DataMember> Public Property ExchDate As Date
+        <DataMember> Public Property GLAccountName As String
+        <DataMember> Public Property GLAccountNameFull As String
+        <DataMember> Public Property IsDeleted As Boolean
+        <DataMember> Public Property LabelId As Integer
+        <DataMember> Public Property LCCredit As Decimal
+        <DataMember> Public Property LCDebit As Integer
+        <DataMember> Public Property LCRate As Decimal
+        <DataMember> Public Property LCRateTrns As Decimal
+        <DataMember> Public Property RefId As Integer
+        <DataMember> Public Property VhrId As Integer
+        <DataMember> Public Property VhrItemId As Integer
+        <DataMember> Public Property IsBankReconciled As Boolean
+    End Class
+
+End Namespace

@@ -1,0 +1,140 @@
+Namespace Model.Utility
+
+    <DataContract>
+    Public Class NotfPlan
+        <DataMember> Public Property Color As String
+        <DataMember> Public Property IsActive As Boolean
+        <DataMember> Public Property PlanId As Integer
+        <DataMember> Public Property PlanItems As List(Of NotfPlanItem)
+        <DataMember> Public Property PlanName As String
+        <DataMember> Public Property RecordInfo As Common.RecordInfo
+        <DataMember> Public Property SendToReportingTo As Boolean
+    End Class
+
+    <DataContract>
+    Public Class NotfPlanItem
+        <DataMember> Public Property IsDeleted As Boolean
+    End Class
+
+    <DataContract>
+    Public Class PermissionCache
+        <DataMember> Public Property IsAllowed As Boolean
+        <DataMember> Public Property PermissionCode As String
+    End Class
+
+    <DataContract>
+    Public Class FormDrawer
+        <DataMember> Public Property DrawerName As String
+        <DataMember> Public Property DrawerNameSingular As String
+        <DataMember> Public Property FormDrawerId As Integer
+        <DataMember> Public Property FormId As Integer
+        <DataMember> Public Property FormURL As String
+        <DataMember> Public Property IsActive As Boolean
+        <DataMember> Public Property ParentId As Integer
+        <DataMember> Public Property RecordInfo As Common.RecordInfo
+        <DataMember> Public Property SmallImageColor As String
+        <DataMember> Public Property SmallImageName As String
+        <DataMember> Public Property SortNo As Integer
+        <DataMember> Public Property TypeId As Integer
+    End Class
+
+    <DataContract>
+    Public Class FormFavorite
+        <DataMember> Public Property FavoriteTypeId As Integer
+        <DataMember> Public Property FormCode As String
+        <DataMember> Public Property FormFavoriteId As Integer
+        <DataMember> Public Property FormName As String
+        <DataMember> Public Property FormNameSingular As String
+        <DataMember> Public Property ImageIndex As Integer
+        <DataMember> Public Property IsDeleted As Boolean
+        <DataMember> Public Property SVGImage As Byte()
+        <DataMember> Public Property UserId As Integer
+        <DataMember> Public Property FormDescription As String
+    End Class
+
+    <DataContract>
+    Public Class Job
+        <DataMember> Public Property Description As String
+        <DataMember> Public Property ForAdhoc As Boolean
+        <DataMember> Public Property FreqTypeId As Integer
+        <DataMember> Public Property IsEnabled As Boolean
+        <DataMember> Public Property JobCode As String
+        <DataMember> Public Property JobId As Integer
+        <DataMember> Public Property JobName As String
+        <DataMember> Public Property LastSuccessfullRun As Date
+        <DataMember> Public Property MonthDay As Integer
+        <DataMember> Public Property NextRun As Date
+        <DataMember> Public Property NextScheduleDateTime As Date
+        <DataMember> Public Property OccursAt As Date
+        <DataMember> Public Property RecordInfo As Common.RecordInfo
+        <DataMember> Public Property RecursEvery As String
+        <DataMember> Public Property SortNo As Decimal
+        <DataMember> Public Property WeekDayId As Integer
+    End Class
+
+    <DataContract>
+    Public Class Notification
+        <DataMember> Public Property PlanId As Integer
+        <DataMember> Public Property RefId As Integer
+        <DataMember> Public Property RefName As String
+        <DataMember> Public Property Description As String
+        <DataMember> Public Property ExpiryPeriod As String
+        <DataMember> Public Property ImageIndex As Integer
+        <DataMember> Public Property TransDate As Date
+        <DataMember> Public Property TransName As String
+        <DataMember> Public Property TransNo As String
+        <DataMember> Public Property TransNo2 As String
+        <DataMember> Public Property TransTypeName As String
+    End Class
+
+    <DataContract>
+    Public Class Permission
+        <DataMember> Public Property Description As String
+        <DataMember> Public Property GroupName As String
+        <DataMember> Public Property ModuleId As Integer
+        <DataMember> Public Property PermissionCode As String
+        <DataMember> Public Property PermissionId As Integer
+        <DataMember> Public Property PermissionName As String
+        <DataMember> Public Property RecordInfo As Common.RecordInfo
+    End Class
+
+    <DataContract>
+    Public Class Resource
+        <DataMember> Public Property HasChanged As Boolean
+        <DataMember> Public Property ResId As Integer
+        <DataMember> Public Property ResKey As String
+        <DataMember> Public Property ResValue As String
+    End Class
+
+    <DataContract>
+    Public Class Translation
+        <DataMember> Public Property RecordId As Integer
+        <DataMember> Public Property RecordName As String
+        <DataMember> Public Property TranslationText As String
+    End Class
+
+    <DataContract>
+    Public Class utException
+        <DataMember> Public Property ExceptionMessage As String
+        <DataMember> Public Property ExceptionTime As Date
+        <DataMember> Public Property ExceptionTrace As String
+        <DataMember> Public Property UserId As Integer
+        <DataMember> Public Property VersionNo As String
+        <DataMember> Public Property ExceptionId As Integer
+        <DataMember> Public Property UserName As String
+    End Class
+
+    <DataContract>
+    Public Class utForm
+        <DataMember> Public Property FormCode As String
+        <DataMember> Public Property FormDescription As String
+        <DataMember> Public Property FormId As Integer
+        <DataMember> Public Property FormName As String
+        <DataMember> Public Property HasAddNew As Boolean
+        <DataMember> Public Property HasQuickSearch As Boolean
+        <DataMember> Public Property ModuleId As Integer
+        <DataMember> Public Property RecordInfo As Common.RecordInfo
+        <DataMember> Public Property SVGImage As Byte()
+    End Class
+
+End Namespace

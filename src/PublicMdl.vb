@@ -1,0 +1,76 @@
+Imports System.Net.Sockets
+Imports LORSAZO.Model.Common
+Imports LORSAZO.Model.Utility
+Imports LORSAZO.WCFReference
+
+''' <summary>
+''' Values shared by the whole client once the user has logged in.
+''' </summary>
+Module PublicMdl
+
+#Region "Session"
+
+    ''' <summary>
+    ''' The code by which the server knows this desktop client.
+    ''' </summary>
+    Public Const ClientAppCode As String = "DESKTOP"
+
+    Public CurrentUser As User
+    Public Res As SResources
+    Public CurrentLanguage As Language
+    Public CachedPermissions As New List(Of PermissionCache)
+    Public MDIForm As SMARTMDIFrm
+    Public LORSAZOLicense As LORSAZOLicenseInfo
+
+    ''' <summary>
+    ''' Hours between the server's clock and this machine's.
+    ''' </summary>
+    Public ServerTimeOffset As Integer = 0
+
+#End Region
+
+#Region "Service"
+
+    Public ReadOnly Property WCFServiceURL As String
+        Get
+            Return ClientSettings.GetValue("WCFServiceURL")
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Checks that the service URL (the given one, or the one in Settings.xml when empty) is a
+    ''' well-formed http address and that something listens there.
+    ''' </summary>
+    Public Function IsValidWCFURL(ByRef Err As String, URL As String) As Boolean
+        Err = ""
+        If URL = "" Then URL = ClientSettings.GetValue("WCFServiceURL")
+        Dim uri As Uri = Nothing
+        If URL = "" OrElse Not Uri.TryCreate(URL, UriKind.Absolute, uri) OrElse (uri.Scheme <> Uri.UriSchemeHttp AndAlso uri.Scheme <> Uri.UriSchemeHttps) Then
+            Err = String.Format("The service URL ""{0}"" is not a valid http address.", URL)
+            Return False
+        End If
+        Try
+            Using client As New TcpClient
+                If Not client.ConnectAsync(uri.Host, uri.Port).Wait(5000) Then
+                    Err = String.Format("The service at {0} does not answer.", URL)
+                    Return False
+                End If
+            End Using
+        Catch ex As Exception
+            Err = String.Format("The service at {0} does not answer: {1}", URL, If(ex.InnerException, ex).Message)
+            Return False
+        End Try
+        Return True
+    End Function
+
+    Public Sub GetServerTimeOffset()
+        Dim ServerTime As SystemDateTime
+        Using wcf As New WCFServiceProvider
+            ServerTime = wcf.channel.GetServerTime()
+        End Using
+        ServerTimeOffset = CInt(Math.Round((ServerTime.ServerTime - Now).TotalHours))
+    End Sub
+
+#End Region
+
+End Module
