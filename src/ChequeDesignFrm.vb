@@ -1,6 +1,8 @@
 Imports DevExpress.XtraEditors
 Imports LORSAZO.Model.Common
 Imports LORSAZO.WCFReference
+Imports LORSAZO.DrawingHelper
+Imports LORSAZO.FilesHelper
 Public Class ChequeDesignFrm
     Public _RecordId As Integer = -1
     Public lControl As ListCtl

@@ -309,6 +309,13 @@ Public Class DetailsBarCtl
     Private Sub btnCancelTrans_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnCancelTrans.ItemClick
         RaiseEvent CancelTrans()
     End Sub
+    ''' <summary>
+    ''' The SetStatus values of a posting document.
+    ''' </summary>
+    Enum DocStatus
+        UnPosted = 1
+        Posted = 2
+    End Enum
     Enum DocMode
         Changed
         Saved

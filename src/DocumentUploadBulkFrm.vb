@@ -3,6 +3,8 @@ Imports DevExpress.XtraEditors
 Imports DevExpress.XtraGrid.Views.Grid
 Imports LORSAZO.Model.DMS
 Imports LORSAZO.WCFReference
+Imports LORSAZO.DrawingHelper
+Imports LORSAZO.FilesHelper
 
 Public Class DocumentUploadBulkFrm
 

@@ -2,6 +2,7 @@ Imports DevExpress.XtraGrid.Views.Base
 Imports DevExpress.XtraGrid.Views.Grid
 Imports LORSAZO.Model.Common
 Imports LORSAZO.WCFReference
+Imports LORSAZO.ListHelper
 
 Public Class LeavesAffectingDifferentMonthFrm
     ''' <summary>

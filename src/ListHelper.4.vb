@@ -25,9 +25,9 @@ Partial Class ListHelper
         End If
         Dim DeleteOrRestoreMsg As String = ""
         If IsDeleted Then
-            DeleteOrRestoreMsg = Res.GetRes("DeleteAlert", AppGlobal.CurrentLanguage)
+            DeleteOrRestoreMsg = Res.GetRes("DeleteAlert")
         Else
-            DeleteOrRestoreMsg = Res.GetRes("RestoreAlert", AppGlobal.CurrentLanguage)
+            DeleteOrRestoreMsg = Res.GetRes("RestoreAlert")
         End If
         Dim DeleteOrRestoreMsgDisplay As String
         ' For a batch the count is put into the resource text, so three ids show "(3) Records". A
@@ -55,9 +55,9 @@ Partial Class ListHelper
 
                             Dim DeleteMsgCount As String = ""
                             If IsDeleted Then
-                                DeleteMsgCount = Res.GetRes("DeleteCount", AppGlobal.CurrentLanguage)
+                                DeleteMsgCount = Res.GetRes("DeleteCount")
                             Else
-                                DeleteMsgCount = Res.GetRes("RestoreCount", AppGlobal.CurrentLanguage)
+                                DeleteMsgCount = Res.GetRes("RestoreCount")
                             End If
                             XtraMessageBox.Show(String.Format(DeleteMsgCount, RecordIndex), Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Warning)
 
@@ -91,13 +91,13 @@ Partial Class ListHelper
     ''' Omitted arguments give width -1, Text format, enum value 0 for lookup and colour, visible,
     ''' and "LookupName" as the display member.
     ''' </summary>
-    Private Shared Sub AddCol(ByRef lstColumns As List(Of GridColumn), FieldName As String, FieldCaption As String, _
+    Private Shared Sub AddCol(ByRef lstColumns As List(Of ListGridColumn), FieldName As String, FieldCaption As String, _
                       Optional ByVal IsSearchable As Boolean = False, _
                       Optional ByVal ColWidth As Integer = -1, Optional ByVal FixedWidth As Boolean = False, Optional ByVal ColumnFormat As Model.Common.ColumnFormat = Model.Common.ColumnFormat.Text, _
                       Optional ByVal CustomFormat As String = "", Optional ByVal LookupTyp As LORSAZO.Model.Common.LookupTypeEnum = 0, Optional ByVal ColColor As LORSAZO.Model.Common.ThemeColorType = 0, _
                         Optional ByVal GroupBy As Boolean = False, Optional ByVal ImageListLookup As Boolean = True, Optional ByVal IsVisible As Boolean = True, Optional ByVal LookupDisplayMember As String = "LookupName")
 
-        lstColumns.Add(New GridColumn With {.FieldName = FieldName, .FieldCaption = FieldCaption, .IsSearchable = IsSearchable, _
+        lstColumns.Add(New ListGridColumn With {.FieldName = FieldName, .FieldCaption = FieldCaption, .IsSearchable = IsSearchable, _
                                             .ColumnWidth = ColWidth, .ColumnFormat = ColumnFormat, .CustomFormat = CustomFormat, .FixedWidth = FixedWidth, _
                                             .LookupTyp = LookupTyp, .ColColor = ColColor, .GroupBy = GroupBy, .ImageListLookup = ImageListLookup, _
                                             .IsVisible = IsVisible, .LookupDisplayMember = LookupDisplayMember})
@@ -108,7 +108,7 @@ End Class
 ''' Column definition for the list grid. Built directly, ColumnWidth defaults to 0, whereas AddCol
 ''' passes -1.
 ''' </summary>
-Public Class GridColumn
+Public Class ListGridColumn
     Public Property FieldName As String
     Public Property FieldCaption As String
     Public Property IsSearchable As Boolean = False

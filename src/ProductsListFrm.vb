@@ -7,6 +7,7 @@ Imports DevExpress.Utils.Svg
 Imports DevExpress.XtraEditors
 Imports DevExpress.XtraEditors.Controls
 Imports DevExpress.XtraBars
+Imports LORSAZO.ListHelper
 
 Public Class ProductsListFrm
     Public TargetId As ProductListTargetEnum = -1
@@ -226,6 +227,10 @@ Public Class ProductsListFrm
     Private Sub grdView_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles grdView.DoubleClick
         If grdView.GetFocusedRow IsNot Nothing Then ProductsSelection()
 
+    End Sub
+
+    Private Sub grdList_KeyDown(sender As Object, e As KeyEventArgs)
+        If e.KeyCode = Keys.Enter AndAlso grdView.GetFocusedRow IsNot Nothing Then ProductsSelection()
     End Sub
 
     Private Sub btnRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRefresh.ItemClick

@@ -1,3 +1,4 @@
+Imports LORSAZO.DrawingHelper
 Public Class SignatureCtrl
     Public Property RefName As String
     Public Property RefId As Integer = -1

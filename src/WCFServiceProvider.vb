@@ -1,4 +1,7 @@
 Imports System.ServiceModel
+Imports System.ServiceModel.Channels
+Imports System.ServiceModel.Description
+Imports System.ServiceModel.Dispatcher
 Imports LORSAZO.WCFInterface
 
 Namespace WCFReference
@@ -33,6 +36,7 @@ Namespace WCFReference
                     binding.ReaderQuotas.MaxStringContentLength = Integer.MaxValue
                     binding.ReaderQuotas.MaxArrayLength = Integer.MaxValue
                     _Factory = New ChannelFactory(Of ISCOBALService)(binding, New EndpointAddress(URL))
+                    _Factory.Endpoint.Behaviors.Add(New UserHeaderBehavior)
                     _FactoryURL = URL
                 End If
                 _channel = _Factory.CreateChannel()
@@ -49,6 +53,34 @@ Namespace WCFReference
             End Try
         End Sub
 
+    End Class
+
+    ''' <summary>
+    ''' Sends the logged-in user's id with every call, so that the server knows who asks.
+    ''' </summary>
+    Friend Class UserHeaderBehavior
+        Implements IEndpointBehavior, IClientMessageInspector
+
+        Public Sub ApplyClientBehavior(endpoint As ServiceEndpoint, clientRuntime As ClientRuntime) Implements IEndpointBehavior.ApplyClientBehavior
+            clientRuntime.MessageInspectors.Add(Me)
+        End Sub
+
+        Public Function BeforeSendRequest(ByRef request As Message, channel As IClientChannel) As Object Implements IClientMessageInspector.BeforeSendRequest
+            If CurrentUser IsNot Nothing Then request.Headers.Add(MessageHeader.CreateHeader("UserId", "urn:LORSAZO", CurrentUser.UserId))
+            Return Nothing
+        End Function
+
+        Public Sub AfterReceiveReply(ByRef reply As Message, correlationState As Object) Implements IClientMessageInspector.AfterReceiveReply
+        End Sub
+
+        Public Sub AddBindingParameters(endpoint As ServiceEndpoint, bindingParameters As BindingParameterCollection) Implements IEndpointBehavior.AddBindingParameters
+        End Sub
+
+        Public Sub ApplyDispatchBehavior(endpoint As ServiceEndpoint, endpointDispatcher As EndpointDispatcher) Implements IEndpointBehavior.ApplyDispatchBehavior
+        End Sub
+
+        Public Sub Validate(endpoint As ServiceEndpoint) Implements IEndpointBehavior.Validate
+        End Sub
     End Class
 
 End Namespace

@@ -508,6 +508,8 @@ Namespace WCFInterface
         <OperationContract>
         Function LookupList(ByVal LookupTypeId As Integer, ByVal WithDeleted As Boolean) As List(Of LORSAZO.Model.Common.Lookup)
         <OperationContract>
+        Function LookupDataList(ByVal LookupTypeId As Integer, ByVal Param1 As Integer, ByVal Param2 As Integer, ByVal Param3 As String) As List(Of LORSAZO.Model.Common.Lookup)
+        <OperationContract>
         Function LookupRow(ByVal LookupTypeId As Integer, ByVal Id As Integer) As LORSAZO.Model.Common.Lookup
         <OperationContract>
         Function LookupSave(ByVal LookupTypeId As Integer, ByVal Lookup As LORSAZO.Model.Common.Lookup) As Integer

@@ -4,7 +4,7 @@ Imports System.Xml.Linq
 ''' <summary>
 ''' Reads seed.xml into an empty store. Elements, one record each:
 ''' &lt;Record Type="Common.User" UserId="1" .../&gt; a record of a Model class (or of the server's own, by its plain name),
-''' its scalar members from the attributes;
+''' its scalar members from the attributes (a LookupTypeId may be a LookupTypeEnum name);
 ''' &lt;Form Id Parent Code Name Singular Module Image/&gt; a form (when it has a Code) and its drawer entry;
 ''' &lt;Permissions RoleId Lists Actions Codes/&gt; the permissions Lists x Actions and Codes, each granted to the role.
 ''' </summary>
@@ -13,13 +13,17 @@ Public Class Seed
     Public Shared Sub Load(FileName As String)
         If Not IO.File.Exists(FileName) Then Return
         Dim sortNo As Integer = 0
+        Store.Execute("BEGIN")
         For Each el In XDocument.Load(FileName).Root.Elements()
             Select Case el.Name.LocalName
                 Case "Record"
                     Dim t = Service.RecordType(el.Attribute("Type").Value)
                     Dim rec = Activator.CreateInstance(t)
                     For Each a In el.Attributes().Where(Function(x) x.Name.LocalName <> "Type")
-                        Service.SetMember(rec, a.Name.LocalName, a.Value)
+                        Dim value As Object = a.Value
+                        If a.Name.LocalName = "LookupTypeId" AndAlso Not IsNumeric(a.Value) Then value = CInt([Enum].Parse(GetType(Common.LookupTypeEnum), a.Value))
+                        If t.GetProperty(a.Name.LocalName) Is Nothing Then Console.Error.WriteLine("seed.xml: {0} has no member {1}", t.Name, a.Name.LocalName)
+                        Service.SetMember(rec, a.Name.LocalName, value)
                     Next
                     Store.Save(rec)
                 Case "Form"
@@ -51,6 +55,7 @@ Public Class Seed
                     Next
             End Select
         Next
+        Store.Execute("COMMIT")
     End Sub
 
     Private Shared Function Split(Value As String) As String()

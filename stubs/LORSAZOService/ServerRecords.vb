@@ -36,6 +36,7 @@ Public Class LookupValue
     <DataMember> Public Property ParentId As Integer
     <DataMember> Public Property ImageIndex As Integer
     <DataMember> Public Property SortNo As Integer
+    <DataMember> Public Property RefName As String
 End Class
 
 ''' <summary>Where a lookup type takes its values from: a list operation and the members that give id, name and parent.</summary>

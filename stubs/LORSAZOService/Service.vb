@@ -5,7 +5,6 @@ Imports System.Globalization
 Imports System.Reflection
 Imports System.Runtime.Serialization
 Imports System.ServiceModel
-Imports System.ServiceModel.Channels
 
 <ServiceBehavior(InstanceContextMode:=InstanceContextMode.Single, ConcurrencyMode:=ConcurrencyMode.Multiple, IncludeExceptionDetailInFaults:=True)>
 Partial Public Class Service

@@ -155,6 +155,13 @@ Partial Public Class Service
         Return values.Select(Function(v) ToLookup(v, values)).ToList()
     End Function
 
+    ''' <summary>The values of a lookup type under a parent (Param1) and for a reference name (Param3), when given.</summary>
+    Public Function LookupDataList(LookupTypeId As Integer, Param1 As Integer, Param2 As Integer, Param3 As String) As List(Of Lookup) Implements ISCOBALService.LookupDataList
+        Dim values = LookupValues(LookupTypeId, False)
+        Return values.Where(Function(v) (Param1 <= 0 OrElse v.ParentId = Param1) AndAlso (String.IsNullOrEmpty(Param3) OrElse String.IsNullOrEmpty(v.RefName) OrElse v.RefName = Param3)).
+            Select(Function(v) ToLookup(v, values)).ToList()
+    End Function
+
     Public Function LookupRow(LookupTypeId As Integer, Id As Integer) As Lookup Implements ISCOBALService.LookupRow
         Dim values = LookupValues(LookupTypeId, True)
         Dim v = values.FirstOrDefault(Function(x) x.LookupId = Id)

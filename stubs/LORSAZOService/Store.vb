@@ -182,10 +182,6 @@ Public Class Store
         Execute(String.Format("DELETE FROM [{0}] WHERE RecordKey = @k", TableName(t)), "@k", id)
     End Sub
 
-    Public Shared Function IsEmpty() As Boolean
-        Return CLng(Scalar("SELECT COUNT(*) FROM sqlite_master WHERE type = 'table'")) = 0
-    End Function
-
 #End Region
 
 #Region "SQL"

@@ -936,7 +936,6 @@ Namespace DevExpress.XtraBars
         Private _menu As ContextMenuStrip
 
         Public Event Popup As EventHandler
-        Public Event CloseUp As EventHandler
 
         Public Sub New()
         End Sub
@@ -958,17 +957,12 @@ Namespace DevExpress.XtraBars
         Public Sub ShowPopup(screenPoint As Point)
             If _menu Is Nothing Then
                 _menu = New ContextMenuStrip()
-                AddHandler _menu.Closed, Sub(s, e) RaiseEvent CloseUp(Me, EventArgs.Empty)
             Else
                 BarViews.Release(_menu.Items)
             End If
             BarViews.Fill(_menu.Items, LinksPersistInfo, LinkPlace.Menu, 0)
             RaiseEvent Popup(Me, EventArgs.Empty)
             _menu.Show(screenPoint)
-        End Sub
-
-        Public Sub HidePopup()
-            If _menu IsNot Nothing Then _menu.Close()
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit

@@ -53,9 +53,6 @@ Namespace DevExpress.XtraBars.Navigation
         Private _selected As NavigationPageBase
         Private _state As NavigationPaneState = NavigationPaneState.Default
 
-        Public Event SelectedPageChanged As EventHandler
-        Public Event StateChanged As EventHandler
-
         Public Sub New()
             Pages = New PageCollection(Me)
             Controls.Add(_buttons)
@@ -73,7 +70,6 @@ Namespace DevExpress.XtraBars.Navigation
                 If _selected Is value Then Return
                 _selected = value
                 ShowSelected()
-                RaiseEvent SelectedPageChanged(Me, EventArgs.Empty)
             End Set
         End Property
 
@@ -86,7 +82,6 @@ Namespace DevExpress.XtraBars.Navigation
                 _state = value
                 Width = If(value = NavigationPaneState.Collapsed, _buttons.Width, Math.Max(RegularSize.Width, _buttons.Width + 50))
                 ShowSelected()
-                RaiseEvent StateChanged(Me, EventArgs.Empty)
             End Set
         End Property
 

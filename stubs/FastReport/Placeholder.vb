@@ -1,3 +1,0 @@
-' Stand-in for FastReport, which no registry here serves.
-Namespace FastReport
-End Namespace

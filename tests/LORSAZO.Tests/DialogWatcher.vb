@@ -1,0 +1,34 @@
+Imports System.Windows.Forms
+
+''' <summary>
+''' Closes every modal window (message boxes, dialogs) that opens while it watches, and keeps their
+''' captions, so that code which asks the user something can run in a test.
+''' </summary>
+Public Class DialogWatcher
+    Implements IDisposable
+
+    Public ReadOnly Closed As New List(Of String)
+    Private WithEvents tmr As New Timer With {.Interval = 100}
+    Private ReadOnly _Before As New HashSet(Of Form)
+
+    Public Sub New()
+        For Each f As Form In Application.OpenForms
+            _Before.Add(f)
+        Next
+        tmr.Start()
+    End Sub
+
+    Private Sub tmr_Tick(sender As Object, e As EventArgs) Handles tmr.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If f.Modal AndAlso Not _Before.Contains(f) Then
+                Closed.Add(f.Text)
+                f.Close()
+            End If
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        tmr.Stop()
+        tmr.Dispose()
+    End Sub
+End Class
