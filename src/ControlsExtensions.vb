@@ -37,6 +37,26 @@ Module ControlsExtensions
     End Sub
 
     ''' <summary>
+    ''' Inside a form or user control an unqualified SetRes(x, key) binds as Me.SetRes(x, key), so
+    ''' these take the calling control first and caption the second.
+    ''' </summary>
+    <Extension> Public Sub SetRes(owner As Control, ctrl As Control, ResKey As String, Optional Concat As String = "")
+        ctrl.SetRes(ResKey, Concat)
+    End Sub
+    <Extension> Public Sub SetRes(owner As Control, col As DevExpress.XtraGrid.Columns.GridColumn, ResKey As String, Optional Concat As String = "")
+        col.SetRes(ResKey, Concat)
+    End Sub
+    <Extension> Public Sub SetRes(owner As Control, band As DevExpress.XtraGrid.Views.BandedGrid.GridBand, ResKey As String, Optional Concat As String = "")
+        band.SetRes(ResKey, Concat)
+    End Sub
+    <Extension> Public Sub SetRes(owner As Control, col As DevExpress.XtraTreeList.Columns.TreeListColumn, ResKey As String, Optional Concat As String = "")
+        col.SetRes(ResKey, Concat)
+    End Sub
+    <Extension> Public Sub SetRes(owner As Control, itm As DevExpress.XtraBars.BarItem, ResKey As String, Optional Concat As String = "")
+        itm.SetRes(ResKey, Concat)
+    End Sub
+
+    ''' <summary>
     ''' The session language decides; before login it is the language picked on the login screen.
     ''' </summary>
     Private Function IsRTL() As Boolean
@@ -46,10 +66,11 @@ Module ControlsExtensions
 
     ''' <summary>
     ''' A form mirrors itself through RightToLeftLayout. Any other container mirrors its undocked
-    ''' children across its width and swaps their left and right anchors, once per container.
+    ''' children across its width and swaps their left and right anchors; each container is
+    ''' mirrored by one call.
     ''' </summary>
     <Extension> Public Sub SetRTL(ctrl As Control)
-        If Not IsRTL() OrElse ctrl.RightToLeft = RightToLeft.Yes Then Exit Sub
+        If Not IsRTL() Then Exit Sub
         ctrl.RightToLeft = RightToLeft.Yes
         If TypeOf ctrl Is Form Then
             CType(ctrl, Form).RightToLeftLayout = True
@@ -68,6 +89,13 @@ Module ControlsExtensions
                 c.Dock = DockStyle.Left
             End If
         Next
+    End Sub
+
+    ''' <summary>
+    ''' The unqualified SetRTL(x) of a form or user control (see SetRes).
+    ''' </summary>
+    <Extension> Public Sub SetRTL(owner As Control, ctrl As Control)
+        ctrl.SetRTL()
     End Sub
 
     <Extension> Public Sub SetReqField(ctrl As TextEdit)
@@ -117,6 +145,13 @@ Module ControlsExtensions
         Dim FullPath As String = ExcelFileName(FileName)
         If FullPath = "" Then Exit Sub
         view.ExportToXlsx(FullPath)
+        AskToOpen(FullPath)
+    End Sub
+
+    <Extension> Public Sub ExportToExcel(trv As TreeList, Optional FileName As String = "")
+        Dim FullPath As String = ExcelFileName(FileName)
+        If FullPath = "" Then Exit Sub
+        trv.ExportToXlsx(FullPath)
         AskToOpen(FullPath)
     End Sub
 

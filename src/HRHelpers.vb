@@ -50,4 +50,26 @@ Module HRHelpers
 
 #End Region
 
+#Region "Payroll month"
+    ''' <summary>
+    ''' Whether the month picked in dtp is locked for the employee's payroll.
+    ''' </summary>
+    <System.Runtime.CompilerServices.Extension>
+    Public Function IsPayrollMonthLocked(dtp As DevExpress.XtraEditors.DateEdit, EmployeeId As Integer) As Boolean
+        Using wcf As New WCFReference.WCFServiceProvider
+            Return wcf.channel.PayrollMonthRow(-1, EmployeeId, dtp.DateTime.Year, dtp.DateTime.Month).IsLocked
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' Whether the month picked in dtp is locked for the company's payroll.
+    ''' </summary>
+    <System.Runtime.CompilerServices.Extension>
+    Public Function IsPayrollMonthLockedByCompany(dtp As DevExpress.XtraEditors.DateEdit, CompanyId As Integer) As Boolean
+        Using wcf As New WCFReference.WCFServiceProvider
+            Return wcf.channel.PayrollMonthRow(CompanyId, -1, dtp.DateTime.Year, dtp.DateTime.Month).IsLocked
+        End Using
+    End Function
+#End Region
+
 End Module

@@ -73,4 +73,34 @@ Module PublicMdl
 
 #End Region
 
+#Region "Caches and helpers"
+
+    Public CachedConfigurations As New List(Of Config)
+    Public CachedDSMConfigurations As New List(Of LORSAZO.Model.DMS.DMSIntgConfig)
+    Public CurrentPOSUser As UserMini
+
+    ''' <summary>
+    ''' The web portal's address, from the company's PortalURL setting, without a trailing slash.
+    ''' </summary>
+    Public Function GetPortalURL() As String
+        Return LORSAZOConfig("PortalURL", "").TrimEnd("/"c)
+    End Function
+
+    ''' <summary>
+    ''' The database server as the company's DBServer setting names it.
+    ''' </summary>
+    Public Function GetDBServer() As String
+        Return LORSAZOConfig("DBServer", "")
+    End Function
+
+    ''' <summary>
+    ''' 0 for Nothing, DBNull, an empty or non-numeric value.
+    ''' </summary>
+    Public Function CIntSafe(Value As Object) As Integer
+        If Value Is Nothing OrElse IsDBNull(Value) OrElse Not IsNumeric(Value) Then Return 0
+        Return CInt(Value)
+    End Function
+
+#End Region
+
 End Module

@@ -664,6 +664,9 @@ Namespace Model.Common
 
     <DataContract>
     Public Class Currency
+        <DataMember> Public Property CurrencyId As Integer
+        <DataMember> Public Property CurrencyName As String
+        <DataMember> Public Property DecimalPlaces As Integer
     End Class
 
     <CollectionDataContract>

@@ -295,7 +295,7 @@ Namespace Model.HR
     <DataContract>
     Public Class ContractTemplate
         <DataMember> Public Property CompanyId As Integer
-        <DataMember> Public Property ContractTypeIds As List(Of Integer)
+        <DataMember> Public Property ContractTypeIds As String
         <DataMember> Public Property FileName As String
         <DataMember> Public Property RecordInfo As Common.RecordInfo
         <DataMember> Public Property TemplateId As Integer

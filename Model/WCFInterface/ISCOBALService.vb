@@ -506,6 +506,14 @@ Namespace WCFInterface
         <OperationContract>
         Function LogTableSave(ByVal Obj As LORSAZO.Model.Common.LogTable, ByVal UserId As Integer) As Integer
         <OperationContract>
+        Function AccessRoleIds(ByVal RefName As String, ByVal RefId As Integer) As String
+        <OperationContract>
+        Sub AccessSave(ByVal RefName As String, ByVal RefId As Integer, ByVal RoleIds As String, ByVal UserId As Integer)
+        <OperationContract>
+        Function AssociateList(ByVal SType As LORSAZO.Model.Common.AssociateType, ByVal RefId As Integer, ByVal Associated As Boolean) As List(Of LORSAZO.Model.Common.Lookup)
+        <OperationContract>
+        Sub AssociateSave(ByVal SType As LORSAZO.Model.Common.AssociateType, ByVal RefId As Integer, ByVal Ids As String, ByVal UserId As Integer)
+        <OperationContract>
         Function LookupList(ByVal LookupTypeId As Integer, ByVal WithDeleted As Boolean) As List(Of LORSAZO.Model.Common.Lookup)
         <OperationContract>
         Function LookupDataList(ByVal LookupTypeId As Integer, ByVal Param1 As Integer, ByVal Param2 As Integer, ByVal Param3 As String) As List(Of LORSAZO.Model.Common.Lookup)

@@ -8,7 +8,7 @@ Imports DevExpress.XtraEditors
 Namespace DevExpress.XtraTreeList
     ' Nodes are built from DataSource rows by KeyFieldName/ParentFieldName; the visible nodes are
     ' shown as rows of a DataGridView, indented by level, with a +/- glyph to expand and collapse.
-    Public Class TreeList
+    Partial Public Class TreeList
         Inherits UserControl
         Implements ISupportInitialize
 

@@ -282,4 +282,14 @@ Namespace DevExpress.XtraPrinting.Drawing
         End Sub
         Public ReadOnly Property Image As Image
     End Class
+
+    ' A file that imports DevExpress.XtraPrinting and writes Drawing.FontStyle.Bold or Drawing.Color.Black reaches this
+    ' namespace; these hand on System.Drawing's values.
+    Public NotInheritable Class FontStyle
+        Public Const Bold As System.Drawing.FontStyle = System.Drawing.FontStyle.Bold
+    End Class
+
+    Public NotInheritable Class Color
+        Public Shared ReadOnly Property Black As System.Drawing.Color = System.Drawing.Color.Black
+    End Class
 End Namespace
