@@ -88,6 +88,11 @@ Public Class BaseWdg
     End Sub
 
 
+    Private Sub LoadChart()
+        myChart = NewWidgetChart(Me, DashItem)
+        ControlPropertiesChanged()
+    End Sub
+
     Private Sub LoadGrid()
         myGrid = New DevExpress.XtraGrid.GridControl()
         myGrid.Dock = DockStyle.Fill

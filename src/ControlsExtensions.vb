@@ -102,6 +102,10 @@ Module ControlsExtensions
         ctrl.SetColor(Model.Common.ThemeColorType.Mandatory)
     End Sub
 
+    <Extension> Public Sub SetReqField(ctrl As QBrowseFieldCtrl)
+        ctrl.txtQBField.SetReqField()
+    End Sub
+
 #End Region
 
 #Region "Grids"

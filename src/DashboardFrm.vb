@@ -45,6 +45,7 @@ Public Class DashboardFrm
         End If
         ' Computes FromDate and ToDate from the selected period and sets the range caption.
         ddlPeriodContainer_EditValueChanged(Nothing, Nothing)
+        IsLoaded = True
     End Sub
     Private Sub BindDataOfWidget(c As Control)
         ' Every document control must implement IWidget. Otherwise TryCast returns Nothing and the

@@ -40,7 +40,7 @@ Public Class DocumentFrm
             txtFileSize.FormatAsDecimal(False, False, -1)
             ddlDocType.FillLookup(LookupTypeEnum.Document, True, PublicMdl.Res.GetRes("[Unspecified]", ""), True, False, -1, -1, RefName)
             ddlDocType.SetColor(ThemeColorType.Lookup)
-            txtDocNo.SetColor
+            txtDocNo.SetColor(ThemeColorType.Key)
         Catch exp As Exception
             SMessage.Show(exp, "")
         End Try

@@ -106,7 +106,7 @@ Public Class FACustodianFrm
             If Not _RecordId = -1 Then
                 Using wcf As New WCFReference.WCFServiceProvider
                     obj = wcf.channel.FACustodianRow(_RecordId)
-                    lstFACustody = wcf.channel.FAItemCustodyByRefType(Common.TransactionReferenceType.FACustodian, _RecordId)
+                    lstFACustody = wcf.channel.FAItemCustodyByRefType(Model.Common.TransactionReferenceType.FACustodian, _RecordId)
                 End Using
                 grdFACustody.DataSource = lstFACustody
                 If obj IsNot Nothing Then

@@ -14,7 +14,7 @@ Partial Public Class FAItemFrm
     ''' </summary>
     WithEvents obj As New LORSAZO.Model.Finance.FAItem
 
-    Private _RecordId As Long = -1
+    Friend _RecordId As Long = -1
     Public Sub New()
 
         ' This call is required by the designer.

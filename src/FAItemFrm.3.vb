@@ -505,6 +505,124 @@ Partial Public Class FAItemFrm
         Return row
     End Function
 
+    Private Sub ddlStatus_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ddlStatus.SelectedIndexChanged
+        Dim status = ddlStatus.EditValueInt
+        dtpFullyDeprcDate.Enabled = status = FAItemStatusEnum.Fullydepreciated OrElse status = FAItemStatusEnum.Sold OrElse status = FAItemStatusEnum.Disposed
+        grpSaleDisposal.Enabled = status = FAItemStatusEnum.Sold OrElse status = FAItemStatusEnum.Disposed
+    End Sub
+
+    Private Sub btnBarcodePrint_Click(sender As Object, e As EventArgs) Handles btnBarcodePrint.Click
+        Try
+            If _RecordId = -1 Then Return
+            Dim list As New List(Of ReportParameter)
+            list.Add(New ReportParameter() With {.ParameterName = "ItemIds", .ParameterValue = CStr(_RecordId)})
+            FReport.Show(Me.Text, "fnFAItemBarcodeRpt", list, FReport.ReportDestination.PrintPreview)
+        Catch ex As Exception
+            ex.Show
+        End Try
+    End Sub
+
+    Private Sub btnGenerateAcqVhr_Click(sender As Object, e As EventArgs) Handles btnGenerateAcqVhr.Click
+        ' Debits the assets account with the cost; the credit line names the vendor and waits for its account.
+        Dim cost As Decimal = txtQuantity.Value * txtUnitCost.Value
+        qbAcqVhr.EditValue = GenerateVhr(dtpPurchaseDate.DateTime, "FA Acquisition: " & txtName.Text, {
+            New VoucherItem With {.AccountId = -2, .Debit = cost},
+            New VoucherItem With {.AccountId = -1, .Description = If(qbVendor.QBText <> "", qbVendor.QBText, txtVendorName.Text), .Credit = cost}}, qbAcqVhr.EditValue)
+    End Sub
+
+    Private Sub btnGenerateDisposalVhr_Click(sender As Object, e As EventArgs) Handles btnGenerateDisposalVhr.Click
+        ' Removes the cost and the depreciation taken; the book value less the price is the loss (a gain when negative).
+        Dim taken As Decimal = obj.ItemDeprc.Where(Function(x) x.IsTaken).Sum(Function(x) x.DeprcExpense)
+        Dim price As Decimal = txtDisposeSalePrice.Value
+        Dim loss As Decimal = txtDeprcStartValue.Value - taken - price
+        qbSalesDisposalVhr.EditValue = GenerateVhr(dtpDisposalSaleDate.DateTime, "FA Sale/Disposal: " & txtName.Text, {
+            New VoucherItem With {.AccountId = -4, .Debit = taken},
+            New VoucherItem With {.AccountId = -1, .Description = "Sale price", .Debit = price},
+            New VoucherItem With {.AccountId = -3, .Debit = Math.Max(loss, 0), .Credit = Math.Max(-loss, 0)},
+            New VoucherItem With {.AccountId = -2, .Credit = txtDeprcStartValue.Value}}, qbSalesDisposalVhr.EditValue)
+    End Sub
+
+    ''' <summary>
+    ''' Saves a voucher of the lines that carry an amount and returns its id (VhrId when none is saved). AccountId -2,
+    ''' -3 and -4 stand for the posting profile's assets, debit and credit accounts; -1 is left for the user to choose.
+    ''' </summary>
+    Private Function GenerateVhr(VhrDate As Date, Note As String, Lines As VoucherItem(), VhrId As Integer) As Integer
+        Try
+            If VhrId > 0 Then
+                XtraMessageBox.Show("A voucher is already linked.", Me.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                Return VhrId
+            End If
+            Dim profile = GetPostProfileItem()
+            If profile Is Nothing Then
+                XtraMessageBox.Show("No posting profile covers this item.", Me.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                Return VhrId
+            End If
+            Dim vhr As New Voucher With {.CompanyId = CurrentUser.CurrentCompany.CompanyId, .VhrDate = VhrDate, .Note = Note, .VhrTypeId = 1,
+                                         .SourceName = "fnFAItem", .SourceId = _RecordId, .VhrItems = New System.ComponentModel.BindingList(Of VoucherItem)}
+            For Each l In Lines.Where(Function(x) x.Debit <> 0 OrElse x.Credit <> 0)
+                l.AccountId = Choose(-l.AccountId, -1, profile.AssetsAccountId, profile.DbAccountId, profile.CrAccountId)
+                l.LCDebit = l.Debit : l.LCCredit = l.Credit
+                If l.Description = "" Then l.Description = Note
+                vhr.VhrItems.Add(l)
+            Next
+            Using client = New WCFServiceProvider
+                Return client.Channel.VhrSave(vhr)
+            End Using
+        Catch ex As Exception
+            ex.Show
+            Return VhrId
+        End Try
+    End Function
+
+    Private Sub grdvCustody_FocusedRowChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles grdvCustody.FocusedRowChanged
+        CustodyFocusedRow = CType(grdvCustody.GetFocusedRow, FAItemCustody)
+    End Sub
+
+    Private Sub grdvCustody_InitNewRow(sender As Object, e As DevExpress.XtraGrid.Views.Grid.InitNewRowEventArgs) Handles grdvCustody.InitNewRow
+        CustodyFocusedRow = CType(grdvCustody.GetRow(e.RowHandle), FAItemCustody)
+        CustodyFocusedRow.RefTypeId = TransactionReferenceType.FACustodian
+        CustodyFocusedRow.FromDate = Today
+    End Sub
+
+    Private Sub grdvCustody_CustomRowFilter(sender As Object, e As DevExpress.XtraGrid.Views.Base.RowFilterEventArgs) Handles grdvCustody.CustomRowFilter
+        ' Rows marked deleted stay in the list (the server drops them on save) but are hidden.
+        Dim row As FAItemCustody = CType(sender, DevExpress.XtraGrid.Views.Grid.GridView).GetRow(e.ListSourceRow)
+        If row IsNot Nothing AndAlso row.IsDeleted Then
+            e.Visible = False
+            e.Handled = True
+        End If
+    End Sub
+
+    Private Sub grdvCustody_CustomDrawCell(sender As Object, e As DevExpress.XtraGrid.Views.Base.RowCellCustomDrawEventArgs) Handles grdvCustody.CustomDrawCell
+        ' The open custody (no To date) shows who holds the item now.
+        Dim row As FAItemCustody = CType(grdvCustody.GetRow(e.RowHandle), FAItemCustody)
+        If row IsNot Nothing AndAlso e.Column Is colRefName AndAlso IsNothing(row.ToDate) Then
+            e.Appearance.BackColor = ThemeColorsMdl.ThemeBackColor(ThemeColorType.Green1)
+            e.Appearance.ForeColor = ThemeColorsMdl.ThemeForeColor(ThemeColorType.Green1)
+        End If
+    End Sub
+
+    Private Sub grdvCustody_KeyDown(sender As Object, e As KeyEventArgs) Handles grdvCustody.KeyDown
+        Try
+            If CustodyFocusedRow Is Nothing Then Return
+            If e.KeyCode = Keys.Delete Then
+                ' Delete marks the custody deleted.
+                CustodyFocusedRow.IsDeleted = True
+                grdvCustody.RefreshData()
+            ElseIf (e.KeyCode = Keys.Enter OrElse e.KeyCode = Keys.F2) AndAlso grdvCustody.FocusedColumn Is colRefName Then
+                ' Picks the custodian, or the employee, that the row's reference type names.
+                Dim res = QBrowse.ShowListView(If(CustodyFocusedRow.RefTypeId = TransactionReferenceType.FACustodian, ListType.FACustodian, ListType.Employee))
+                If res IsNot Nothing Then
+                    CustodyFocusedRow.RefId = res.QValue
+                    CustodyFocusedRow.RefName = res.QText
+                    grdvCustody.RefreshData()
+                End If
+            End If
+        Catch ex As Exception
+            ex.Show
+        End Try
+    End Sub
+
 #End Region
 
 #End Region

@@ -78,6 +78,11 @@ Public Class LORSAZOWidget
         End Select
     End Sub
 
+    Private Sub LoadChart()
+        myChart = NewWidgetChart(Me, DashItem)
+        SetControlProperties()
+    End Sub
+
     Private Sub LoadGrid()
         myGrid = New DevExpress.XtraGrid.GridControl()
         myGrid.Dock = DockStyle.Fill

@@ -152,11 +152,7 @@ Partial Class SMARTMDIFrm
     ''' </summary>
     Private Sub OpenByCode(FormCode As String, FormName As String)
         If String.IsNullOrEmpty(FormCode) Then Exit Sub
-        Try
-            FormsHelper.OpenForm(FormCode, FormName)
-        Catch ex As Exception
-            SMessage.Show(ex, "")
-        End Try
+        FormsHelper.OpenForm(FormCode, FormName)
     End Sub
 
     Private Sub OpenDrawerForm()
@@ -290,7 +286,7 @@ Partial Class SMARTMDIFrm
             navItem.Caption = f.FormName
             navItem.Name = "btnForm" & f.FormFavoriteId
             navItem.Tag = f.FormCode
-            navItem.ImageOptions.SvgImage = DrawingHelper.Byte2SVG(f.SVGImage)
+            If f.SVGImage IsNot Nothing Then navItem.ImageOptions.SvgImage = DrawingHelper.Byte2SVG(f.SVGImage)
             navItem.ImageOptions.SmallImageSize = btnSize
             navGrp.ItemLinks.Add(navItem)
         Next
@@ -484,7 +480,7 @@ Partial Class SMARTMDIFrm
         btnAddNew.LinksPersistInfo.Clear()
         For Each f As FormFavorite In lst
             Dim itm As New BarButtonItem With {.Caption = f.FormNameSingular, .Name = "btnForm" & f.FormFavoriteId, .Tag = f.FormCode}
-            itm.ImageOptions.SvgImage = DrawingHelper.Byte2SVG(f.SVGImage)
+            If f.SVGImage IsNot Nothing Then itm.ImageOptions.SvgImage = DrawingHelper.Byte2SVG(f.SVGImage)
             AddHandler itm.ItemClick, AddressOf AddNewItem_ItemClick
             BarManager1.Items.Add(itm)
             btnAddNew.AddItem(itm)

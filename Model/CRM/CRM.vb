@@ -91,11 +91,11 @@ Namespace Model.CRM
     <DataContract>
     Public Class DeliverySlot
         <DataMember> Public Property CompanyId As Integer
-        <DataMember> Public Property FromTime As Date
+        <DataMember> Public Property FromTime As TimeSpan
         <DataMember> Public Property RecordInfo As Common.RecordInfo
         <DataMember> Public Property SlotId As Integer
         <DataMember> Public Property SlotName As String
-        <DataMember> Public Property ToTime As Date
+        <DataMember> Public Property ToTime As TimeSpan
     End Class
 
     <DataContract>
@@ -139,11 +139,11 @@ Namespace Model.CRM
     Public Class AppointmentSlot
         <DataMember> Public Property AppointmentDayId As Integer
         <DataMember> Public Property AppointmentSlotId As Integer
-        <DataMember> Public Property FromTime As Date
+        <DataMember> Public Property FromTime As TimeSpan
         <DataMember> Public Property IsDeleted As Boolean
         <DataMember> Public Property MaxCapacity As Integer
         <DataMember> Public Property SlotName As String
-        <DataMember> Public Property ToTime As Date
+        <DataMember> Public Property ToTime As TimeSpan
     End Class
 
     <DataContract>

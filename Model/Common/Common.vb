@@ -266,7 +266,7 @@ Namespace Model.Common
         <DataMember> Public Property DashboardId As Integer
         <DataMember> Public Property DashboardName As String
         <DataMember> Public Property FromDate As Date
-        <DataMember> Public Property Items As List(Of DashboardItem)
+        <DataMember> Public Property Items As New List(Of DashboardItem)
         <DataMember> Public Property ItemSpacing As Decimal
         <DataMember> Public Property Layout As Byte()
         <DataMember> Public Property OnStartup As Boolean
@@ -289,6 +289,7 @@ Namespace Model.Common
         <DataMember> Public Property ButtonWidth As Integer
         <DataMember> Public Property ChartTypeId As Integer
         <DataMember> Public Property FormNameBG As String
+        <DataMember> Public Property GaugeLayout As Byte()
         <DataMember> Public Property IconBG As String
         <DataMember> Public Property IconSize As Integer
         <DataMember> Public Property IsDeleted As Boolean

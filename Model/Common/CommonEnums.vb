@@ -666,6 +666,10 @@ Namespace Model.Common
         Weekend
     End Enum
 
+    Public Enum TransactionReferenceType
+        FACustodian = 1
+    End Enum
+
     Public Enum VoucherType
         BankCash
     End Enum

@@ -31,6 +31,7 @@ Namespace Model.Finance
         <DataMember> Public Property DeprcStartValue As Decimal
         <DataMember> Public Property DeprcYear As Integer
         <DataMember> Public Property IsTaken As Boolean
+        <DataMember> Public Property ItemDeprcId As Integer
         <DataMember> Public Property NetBookValue As Decimal
         <DataMember> Public Property BarcodeNo As String
         <DataMember> Public Property CategoryName As String
@@ -251,7 +252,7 @@ Namespace Model.Finance
         <DataMember> Public Property CategoryId As Integer
         <DataMember> Public Property CompanyId As Integer
         <DataMember> Public Property CountStatusId As Integer
-        <DataMember> Public Property Custodies As List(Of FAItemCustody)
+        <DataMember> Public Property Custodies As New List(Of FAItemCustody)
         <DataMember> Public Property DeprcMethodId As Integer
         <DataMember> Public Property DeprcStartDate As Date
         <DataMember> Public Property DeprcStartValue As Decimal
@@ -265,7 +266,7 @@ Namespace Model.Finance
         <DataMember> Public Property InsPolicyExpiryDate As Date
         <DataMember> Public Property InsPolicyNo As String
         <DataMember> Public Property InsVendorId As Integer
-        <DataMember> Public Property ItemDeprc As List(Of FAItemDeprc)
+        <DataMember> Public Property ItemDeprc As New List(Of FAItemDeprc)
         <DataMember> Public Property ItemDescription As String
         <DataMember> Public Property ItemId As Integer
         <DataMember> Public Property ItemName As String
@@ -307,6 +308,9 @@ Namespace Model.Finance
         <DataMember> Public Property Note As String
         <DataMember> Public Property SerialNo As String
         <DataMember> Public Property IsDeleted As Boolean
+        <DataMember> Public Property RefTypeId As Integer
+        <DataMember> Public Property RefId As Integer
+        <DataMember> Public Property RefName As String
     End Class
 
     <DataContract>

@@ -128,11 +128,13 @@ Namespace Model.Utility
     Public Class utForm
         <DataMember> Public Property FormCode As String
         <DataMember> Public Property FormDescription As String
+        <DataMember> Public Property FormDrawerId As Integer
         <DataMember> Public Property FormId As Integer
         <DataMember> Public Property FormName As String
         <DataMember> Public Property HasAddNew As Boolean
         <DataMember> Public Property HasQuickSearch As Boolean
         <DataMember> Public Property ModuleId As Integer
+        <DataMember> Public Property ParentId As Integer
         <DataMember> Public Property RecordInfo As Common.RecordInfo
         <DataMember> Public Property SVGImage As Byte()
     End Class

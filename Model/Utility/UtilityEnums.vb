@@ -8,12 +8,15 @@ Namespace Model.Utility
         QuickSearch
         Scheduler
         Search
+        Transactions
+        Reports
+        Definitions
     End Enum
 
     Public Enum IconSize
-        Large
-        Medium
-        Small
+        Small = 1
+        Medium = 2
+        Large = 3
     End Enum
 
     Public Enum LanguageEnum

@@ -820,7 +820,7 @@ Namespace WCFInterface
         <OperationContract>
         Sub ScheduleSave(ByVal Schedule As System.ComponentModel.BindingList(Of LORSAZO.Model.Finance.Schedule), ByVal UserId As Integer)
         <OperationContract>
-        Sub SendEmail(ByVal Email As LORSAZO.Model.Common.Email, ByVal EmailSetting As LORSAZO.Model.Common.EmailSetting)
+        Sub SendEmail(ByVal Email As LORSAZO.Model.Common.Email, Optional ByVal EmailSetting As LORSAZO.Model.Common.EmailSetting = Nothing)
         <OperationContract>
         Sub SessionEnd(ByVal UserId As Integer, ByVal Arg2 As Boolean, ByVal SessionId As Integer, ByVal Arg4 As Integer)
         <OperationContract>

@@ -416,10 +416,6 @@ Partial Public Class Service
         Return XSave("DashboardSave", Obj, UserId)
     End Function
 
-    Public Function DashboardWidgetExecute(WidgetId As Integer, CompanyId As Integer, UserId As Integer, FromDate As Date, ToDate As Date) As DataTable Implements ISCOBALService.DashboardWidgetExecute
-        Throw NotAvailable("DashboardWidgetExecute")
-    End Function
-
     Public Function DashboardWidgetList(CompanyId As Integer, UserId As Integer, WithDeleted As Boolean) As List(Of Common.DashboardWidget) Implements ISCOBALService.DashboardWidgetList
         Return XList(Of List(Of Common.DashboardWidget))("DashboardWidgetList", CompanyId, UserId, WithDeleted)
     End Function
@@ -536,17 +532,8 @@ Partial Public Class Service
         Return XSave("DocTypeSave", Status, UserId)
     End Function
 
-    Public Function DocumentFile(DocId As Integer, CompanyId As Integer, RefName As String, DMSId As Integer, RepPath As String, DMSFileId As String) As Byte() Implements ISCOBALService.DocumentFile
-        Throw NotAvailable("DocumentFile")
-    End Function
 
-    Public Function DocumentListBulkDownload(CompanyId As Integer, UserId As Integer, RefName As String, RefIds As String, DocTypeId As Integer) As List(Of DMS.Document) Implements ISCOBALService.DocumentListBulkDownload
-        Throw NotAvailable("DocumentListBulkDownload")
-    End Function
 
-    Public Function DocumentListCheckFileExists(CompanyId As Integer) As List(Of DMS.Document) Implements ISCOBALService.DocumentListCheckFileExists
-        Throw NotAvailable("DocumentListCheckFileExists")
-    End Function
 
     Public Function DocumentListGeneral(CompanyId As Integer, UserId As Integer, FromDate As Date, ToDate As Date, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.DocumentListGeneral
         Return XList(Of ObjectList)("DocumentListGeneral", CompanyId, UserId, FromDate, ToDate, WithDeleted)
@@ -556,13 +543,7 @@ Partial Public Class Service
         Return XRow(Of DMS.Document)("DocumentRow", DocId)
     End Function
 
-    Public Function DocumentSaveList(TreeList As List(Of DMS.Document), RepositoryPath As String, DMSId As Integer, CompanyId As Integer, RefName As String, RefId As Integer, ResultStr As String, Tags As List(Of DMS.DMSMetaData), UserId As Integer) As String Implements ISCOBALService.DocumentSaveList
-        Throw NotAvailable("DocumentSaveList")
-    End Function
 
-    Public Function DocumentValidate(DocTypeId As Integer, DocName As String) As DMS.Document Implements ISCOBALService.DocumentValidate
-        Throw NotAvailable("DocumentValidate")
-    End Function
 
     Public Function EmailInfo(RefName As String, RefId As Integer) As Common.Email Implements ISCOBALService.EmailInfo
         Throw NotAvailable("EmailInfo")
@@ -676,48 +657,16 @@ Partial Public Class Service
         Return XSave("FACustodianSave", Obj, UserId)
     End Function
 
-    Public Sub FAItemCountStatusReset(CompanyId As Integer, UserId As Integer) Implements ISCOBALService.FAItemCountStatusReset
-        Throw NotAvailable("FAItemCountStatusReset")
-    End Sub
-
-    Public Sub FAItemCountStatusSave(Lst As List(Of Finance.FAItem), UserId As Integer) Implements ISCOBALService.FAItemCountStatusSave
-        Throw NotAvailable("FAItemCountStatusSave")
-    End Sub
-
-    Public Function FAItemCustodyByRefType(FACustodian As Integer, Id As Integer) As List(Of Finance.FAItemCustody) Implements ISCOBALService.FAItemCustodyByRefType
-        Throw NotAvailable("FAItemCustodyByRefType")
-    End Function
-
     Public Function FAItemList(CompanyId As Integer, WithDeleted As Boolean, Optional Param1 As Integer = -1, Optional Param2 As Integer = -1) As List(Of Finance.FAItem) Implements ISCOBALService.FAItemList
         Return XList(Of List(Of Finance.FAItem))("FAItemList", CompanyId, WithDeleted, Param1, Param2)
-    End Function
-
-    Public Function FAItemReport(CompanyId As Integer, FromDate As Date, ToDate As Date, WithZeroSoldDisposed As Boolean) As List(Of Finance.FAItem) Implements ISCOBALService.FAItemReport
-        Throw NotAvailable("FAItemReport")
     End Function
 
     Public Function FAItemRow(Id As Long) As Finance.FAItem Implements ISCOBALService.FAItemRow
         Return XRow(Of Finance.FAItem)("FAItemRow", Id)
     End Function
 
-    Public Function FAItemSave(Obj As Finance.FAItem, UserId As Integer) As Long Implements ISCOBALService.FAItemSave
-        Return XSave("FAItemSave", Obj, UserId)
-    End Function
-
     Public Function FALocationList(CompanyId As Integer, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.FALocationList
         Return XList(Of ObjectList)("FALocationList", CompanyId, WithDeleted)
-    End Function
-
-    Public Function FAPeriodicDeprc(CompanyId As Integer, Year As Integer, Month As Integer) As List(Of Finance.FAItemDeprc) Implements ISCOBALService.FAPeriodicDeprc
-        Throw NotAvailable("FAPeriodicDeprc")
-    End Function
-
-    Public Sub FAPeriodicDeprcTaken(CompanyId As Integer, PeriodicId As String, Year As Integer, Month As Integer, Year2 As Integer, Month2 As Integer, VhrId As Integer) Implements ISCOBALService.FAPeriodicDeprcTaken
-        Throw NotAvailable("FAPeriodicDeprcTaken")
-    End Sub
-
-    Public Function FAPeriodicDeprcVhr(CompanyId As Integer, PeriodicId As String, Year As Integer, Month As Integer, PostProfile As Integer) As BindingList(Of Finance.VoucherItem) Implements ISCOBALService.FAPeriodicDeprcVhr
-        Throw NotAvailable("FAPeriodicDeprcVhr")
     End Function
 
     Public Function FAPostProfileList(CompanyId As Integer, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.FAPostProfileList
@@ -1008,9 +957,6 @@ Partial Public Class Service
         Return XSave("NotfPlanSave", Obj, UserId)
     End Function
 
-    Public Function NotificationReport(CompanyId As Integer, UserId As Integer, Today As Date) As List(Of Utility.Notification) Implements ISCOBALService.NotificationReport
-        Throw NotAvailable("NotificationReport")
-    End Function
 
     Public Function OpportunityList(CompanyId As Integer, UserId As Integer, FromDate As Date, ToDate As Date, WithDeleted As Boolean, RefTypeId As Integer, RefId As Integer) As ObjectList Implements ISCOBALService.OpportunityList
         Return XList(Of ObjectList)("OpportunityList", CompanyId, UserId, FromDate, ToDate, WithDeleted, RefTypeId, RefId)
@@ -1444,9 +1390,6 @@ Partial Public Class Service
         Return XSave("PublishSave", Obj, UserId)
     End Function
 
-    Public Function PublishSend(Id As Integer, WCFServiceURL As String, UserId As Integer) As Integer Implements ISCOBALService.PublishSend
-        Throw NotAvailable("PublishSend")
-    End Function
 
     Public Function PunchEnrollmentList(CompanyId As Integer, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.PunchEnrollmentList
         Return XList(Of ObjectList)("PunchEnrollmentList", CompanyId, WithDeleted)
@@ -1524,9 +1467,6 @@ Partial Public Class Service
         XSaveList("ScheduleSave", Schedule, UserId)
     End Sub
 
-    Public Sub SendEmail(Email As Common.Email, EmailSetting As Common.EmailSetting) Implements ISCOBALService.SendEmail
-        Throw NotAvailable("SendEmail")
-    End Sub
 
     Public Function SessionList(UserId As Integer, FromDate As Date, ToDate As Date) As List(Of Common.USession) Implements ISCOBALService.SessionList
         Return XList(Of List(Of Common.USession))("SessionList", UserId, FromDate, ToDate)
@@ -1640,9 +1580,6 @@ Partial Public Class Service
         Return XSave("TicketCategorySave", Obj, UserId)
     End Function
 
-    Public Function TicketCategoryUsers(CompanyId As Integer, CategoryId As Integer) As List(Of Common.User) Implements ISCOBALService.TicketCategoryUsers
-        Throw NotAvailable("TicketCategoryUsers")
-    End Function
 
     Public Function TicketList(FromDate As Date, ToDate As Date, Arg3 As Boolean, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.TicketList
         Return XList(Of ObjectList)("TicketList", FromDate, ToDate, Arg3, WithDeleted)

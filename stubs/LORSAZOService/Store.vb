@@ -57,7 +57,7 @@ Public Class Store
         Return "INTEGER"
     End Function
 
-    Private Shared Sub EnsureTable(t As Type)
+    Public Shared Sub EnsureTable(t As Type)
         SyncLock _Lock
             If _Tables.Contains(t.FullName) Then Return
             Dim tbl = TableName(t)
@@ -186,11 +186,14 @@ Public Class Store
 
 #Region "SQL"
 
-    ''' <summary>Runs a query over the stored tables and returns its rows.</summary>
-    Public Shared Function Query(sql As String) As DataTable
+    ''' <summary>Runs a query over the stored tables and returns its rows; args are parameter names and values, in pairs.</summary>
+    Public Shared Function Query(sql As String, ParamArray args() As Object) As DataTable
         Dim dt As New DataTable("Result")
         SyncLock _Lock
-            Using da As New SqliteDataAdapter(sql, _Conn)
+            Using cmd As New SqliteCommand(sql, _Conn), da As New SqliteDataAdapter(cmd)
+                For i As Integer = 0 To args.Length - 2 Step 2
+                    cmd.Parameters.AddWithValue(CStr(args(i)), args(i + 1))
+                Next
                 da.Fill(dt)
             End Using
         End SyncLock

@@ -8,6 +8,14 @@ Public Class DialogWatcher
     Implements IDisposable
 
     Public ReadOnly Closed As New List(Of String)
+    ''' <summary>
+    ''' The answer given to each dialog (Yes to a question, for example); None just closes it.
+    ''' </summary>
+    Public Property Answer As DialogResult = DialogResult.None
+    ''' <summary>
+    ''' Drives a dialog of the program's own (fills it, clicks its buttons); the dialog is left to it.
+    ''' </summary>
+    Public Property Handler As Action(Of Form)
     Private WithEvents tmr As New Timer With {.Interval = 100}
     Private ReadOnly _Before As New HashSet(Of Form)
 
@@ -21,8 +29,15 @@ Public Class DialogWatcher
     Private Sub tmr_Tick(sender As Object, e As EventArgs) Handles tmr.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If f.Modal AndAlso Not _Before.Contains(f) Then
+                _Before.Add(f)
                 Closed.Add(f.Text)
-                f.Close()
+                If Handler IsNot Nothing AndAlso f.GetType().Assembly IsNot GetType(Form).Assembly Then
+                    Handler.Invoke(f)
+                ElseIf Answer <> DialogResult.None Then
+                    f.DialogResult = Answer
+                Else
+                    f.Close()
+                End If
             End If
         Next
     End Sub

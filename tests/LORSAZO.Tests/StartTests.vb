@@ -12,6 +12,7 @@ Public Class StartTests
 
     <Fact>
     Public Sub Login_WrongPasswordIsRefusedWith101_CorrectOneWithTheLicence105()
+        Dim MainWindow As SMARTMDIFrm = PublicMdl.MDIForm
         Using w As New DialogWatcher
             Assert.False(Program.Login("admin", LoginFrm.EncryptPassword("wrong"), False))
             Assert.Equal(101, PublicMdl.CurrentUser.RetInfo.RetNo)
@@ -19,7 +20,7 @@ Public Class StartTests
             Assert.Equal(105, PublicMdl.CurrentUser.RetInfo.RetNo)
             Assert.Equal(2, w.Closed.Count)
         End Using
-        Assert.Null(PublicMdl.MDIForm)
+        Assert.Same(MainWindow, PublicMdl.MDIForm)
         Assert.Null(PublicMdl.LORSAZOLicense)
     End Sub
 

@@ -104,6 +104,15 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
+        ''' Whether the value passes the editor's validation (no Validating handler cancels it).
+        Public ReadOnly Property IsValid As Boolean
+            Get
+                Dim e As New CancelEventArgs()
+                OnValidating(e)
+                Return Not e.Cancel
+            End Get
+        End Property
+
         Public Property MenuManager As Object
         Public Property ToolTipTitle As String
         Public Property ToolTipIconType As DevExpress.Utils.ToolTipIconType

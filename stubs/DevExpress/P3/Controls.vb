@@ -438,6 +438,7 @@ Namespace DevExpress.XtraEditors
         Private _sizeMode As SvgImageSizeMode = SvgImageSizeMode.Zoom
 
         Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True)
             ResizeRedraw = True
             DoubleBuffered = True
         End Sub

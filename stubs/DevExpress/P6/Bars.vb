@@ -649,7 +649,8 @@ Namespace DevExpress.XtraBars
             RaiseEvent EditValueChanged(Me, EventArgs.Empty)
         End Sub
 
-        Friend Sub EditorShown()
+        Friend Sub EditorShown(editor As Control)
+            If Manager IsNot Nothing Then Manager.ActiveEditor = editor
             RaiseEvent ShownEditor(Me, New ItemClickEventArgs(Me, Nothing))
         End Sub
 
@@ -686,7 +687,7 @@ Namespace DevExpress.XtraBars
                 Controls.Add(ed)
                 Dim be = TryCast(ed, DevExpress.XtraEditors.BaseEdit)
                 If be IsNot Nothing Then AddHandler be.EditValueChanged, Sub(s, e) _owner.EditorValueChanged(be.EditValue)
-                AddHandler ed.Enter, Sub(s, e) _owner.EditorShown()
+                AddHandler ed.Enter, Sub(s, e) _owner.EditorShown(ed)
                 FitSize(_owner.EditWidth, _owner.EditHeight)
             End Sub
 
@@ -774,6 +775,8 @@ Namespace DevExpress.XtraBars
         Public Property AllowShowToolbarsPopup As Boolean = True
         Public Property SharedImageCollectionImageSizeMode As SharedImageCollectionImageSizeMode
         Public Property MainMenu As Bar
+        ''' The in-place editor of a bar edit item that was shown last.
+        Public Property ActiveEditor As Control
         Public Property StatusBar As Bar
 
         Public Property Form As Control
