@@ -23,7 +23,6 @@ Partial Class LoginFrm
         Me.txtUsername = New DevExpress.XtraEditors.TextEdit()
         Me.lblPassword = New DevExpress.XtraEditors.LabelControl()
         Me.txtPassword = New DevExpress.XtraEditors.TextEdit()
-        Me.lblLanguage = New DevExpress.XtraEditors.LabelControl()
         Me.ddlLanguage = New DevExpress.XtraEditors.ComboBoxEdit()
         Me.chkRememberMe = New DevExpress.XtraEditors.CheckEdit()
         Me.lnkForgotPassword = New DevExpress.XtraEditors.HyperlinkLabelControl()
@@ -48,7 +47,6 @@ Partial Class LoginFrm
         Me.PanelControl1.Controls.Add(Me.txtUsername)
         Me.PanelControl1.Controls.Add(Me.lblPassword)
         Me.PanelControl1.Controls.Add(Me.txtPassword)
-        Me.PanelControl1.Controls.Add(Me.lblLanguage)
         Me.PanelControl1.Controls.Add(Me.ddlLanguage)
         Me.PanelControl1.Controls.Add(Me.chkRememberMe)
         Me.PanelControl1.Controls.Add(Me.lnkForgotPassword)
@@ -99,14 +97,6 @@ Partial Class LoginFrm
         Me.txtPassword.Properties.PasswordChar = Global.Microsoft.VisualBasic.ChrW(9679)
         Me.txtPassword.Size = New System.Drawing.Size(240, 20)
         Me.txtPassword.TabIndex = 4
-        '
-        'lblLanguage
-        '
-        Me.lblLanguage.Location = New System.Drawing.Point(30, 170)
-        Me.lblLanguage.Name = "lblLanguage"
-        Me.lblLanguage.Size = New System.Drawing.Size(100, 13)
-        Me.lblLanguage.TabIndex = 5
-        Me.lblLanguage.Text = "Language"
         '
         'ddlLanguage
         '
@@ -197,7 +187,6 @@ Partial Class LoginFrm
     Friend WithEvents txtUsername As DevExpress.XtraEditors.TextEdit
     Friend WithEvents lblPassword As DevExpress.XtraEditors.LabelControl
     Friend WithEvents txtPassword As DevExpress.XtraEditors.TextEdit
-    Friend WithEvents lblLanguage As DevExpress.XtraEditors.LabelControl
     Friend WithEvents ddlLanguage As DevExpress.XtraEditors.ComboBoxEdit
     Friend WithEvents chkRememberMe As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents lnkForgotPassword As DevExpress.XtraEditors.HyperlinkLabelControl

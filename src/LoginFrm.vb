@@ -24,7 +24,6 @@ Public Class LoginFrm
         Text = GetLocalRes("ProductTitle")
         lblUsername.Text = GetLocalRes("Username")
         lblPassword.Text = GetLocalRes("Password")
-        lblLanguage.Text = GetLocalRes("Language")
         chkRememberMe.Text = GetLocalRes("RememberMe")
         btnLogin.Text = GetLocalRes("Login")
         btnCancel.Text = GetLocalRes("Cancel")
