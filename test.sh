@@ -7,7 +7,7 @@ dotnet build LORSAZO.sln -c Release -nologo -v q
 runner="$(dotnet nuget locals global-packages -l | sed 's/^[^:]*: *//')/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 rm -f TestResults.xml
 set +e
-xvfb-run -a mono "$runner" tests/LORSAZO.Tests/bin/Release/net48/LORSAZO.Tests.dll -xml TestResults.xml -noshadow
+xvfb-run -a mono "$runner" tests/LORSAZO.Tests/bin/Release/net48/LORSAZO.Tests.dll -xml TestResults.xml -noshadow -noappdomain
 rc=$?
 set -e
 if [ -f TestResults.xml ]; then

@@ -17,6 +17,9 @@ Namespace WCFReference
         Private Shared ReadOnly _Lock As New Object
 
         Private _channel As ISCOBALService
+        ' Mono's WCF client completes a call through the thread's synchronization context, which on a
+        ' WinForms thread is blocked by the waiting call itself; so calls run without it.
+        Private ReadOnly _Context As Threading.SynchronizationContext = Threading.SynchronizationContext.Current
         Public ReadOnly Property channel As ISCOBALService
             Get
                 Return _channel
@@ -24,6 +27,7 @@ Namespace WCFReference
         End Property
 
         Public Sub New()
+            Threading.SynchronizationContext.SetSynchronizationContext(Nothing)
             Dim URL As String = ClientSettings.GetValue("WCFServiceURL") & "/LORSAZOService.svc"
             SyncLock _Lock
                 If _Factory Is Nothing OrElse _FactoryURL <> URL Then
@@ -44,6 +48,7 @@ Namespace WCFReference
         End Sub
 
         Public Sub Dispose() Implements IDisposable.Dispose
+            Threading.SynchronizationContext.SetSynchronizationContext(_Context)
             Dim co As ICommunicationObject = TryCast(_channel, ICommunicationObject)
             If co Is Nothing Then Return
             Try

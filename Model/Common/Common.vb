@@ -314,7 +314,7 @@ Namespace Model.Common
         <DataMember> Public Property GroupName As String
         <DataMember> Public Property WidgetType As String
         <DataMember> Public Property Description As String
-        <DataMember> Public Property GaugeRanges As List(Of DashboardGaugeRange)
+        <DataMember> Public Property GaugeRanges As New List(Of DashboardGaugeRange)
         <DataMember> Public Property SeriesDataMember As String
     End Class
 

@@ -1,4 +1,5 @@
 Imports System.Windows.Forms
+Imports LORSAZO
 
 ''' <summary>
 ''' Closes every modal window (message boxes, dialogs) that opens while it watches, and keeps their
@@ -16,6 +17,10 @@ Public Class DialogWatcher
     ''' Drives a dialog of the program's own (fills it, clicks its buttons); the dialog is left to it.
     ''' </summary>
     Public Property Handler As Action(Of Form)
+    ''' <summary>
+    ''' The errors the program reported (its exception window), which fail the test.
+    ''' </summary>
+    Public ReadOnly Errors As New List(Of String)
     Private WithEvents tmr As New Timer With {.Interval = 100}
     Private ReadOnly _Before As New HashSet(Of Form)
 
@@ -31,7 +36,10 @@ Public Class DialogWatcher
             If f.Modal AndAlso Not _Before.Contains(f) Then
                 _Before.Add(f)
                 Closed.Add(f.Text)
-                If Handler IsNot Nothing AndAlso f.GetType().Assembly IsNot GetType(Form).Assembly Then
+                If TypeOf f Is ExceptionFrm Then
+                    Errors.Add(CType(f, ExceptionFrm).ex.ToString())
+                    f.Close()
+                ElseIf Handler IsNot Nothing AndAlso f.GetType().Assembly IsNot GetType(Form).Assembly Then
                     Handler.Invoke(f)
                 ElseIf Answer <> DialogResult.None Then
                     f.DialogResult = Answer
@@ -45,5 +53,6 @@ Public Class DialogWatcher
     Public Sub Dispose() Implements IDisposable.Dispose
         tmr.Stop()
         tmr.Dispose()
+        Assert.True(Errors.Count = 0, String.Join(Environment.NewLine, Errors))
     End Sub
 End Class
