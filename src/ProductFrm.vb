@@ -42,11 +42,6 @@ Partial Class ProductFrm
     Friend WithEvents txtLength As DevExpress.XtraEditors.SpinEdit
 
     ''' <summary>
-    ''' This is Public, so code outside the form can set it directly. Its value can change without
-    ''' any property logic running.
-    ''' </summary>
-    Public _RecordId    As Integer
-    ''' <summary>
     ''' This is also a Public field, so it can be replaced from outside without the form being told.
     ''' </summary>
     Public lControl     As ListCtl

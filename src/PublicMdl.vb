@@ -101,6 +101,21 @@ Module PublicMdl
         Return CInt(Value)
     End Function
 
+    ''' <summary>
+    ''' The POS counter registered for this machine, which the server knows by the GUID made here on
+    ''' first use and kept in the settings; Nothing when no counter is registered for it.
+    ''' </summary>
+    Public Function GetPOSCounterRowByMachineGUID() As Model.POS.POSCounter
+        Dim MachineGUID As String = Reg.Get("MachineGUID")
+        If MachineGUID = "" Then
+            MachineGUID = Guid.NewGuid().ToString()
+            Reg.Set("MachineGUID", MachineGUID)
+        End If
+        Using wcf As New WCFServiceProvider
+            Return wcf.channel.POSCounterRowByMachineGUID(MachineGUID)
+        End Using
+    End Function
+
 #End Region
 
 End Module

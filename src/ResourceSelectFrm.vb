@@ -23,7 +23,7 @@ Public Class ResourceSelectFrm
             End Using
             Dim seletedGroup As DevExpress.XtraBars.Ribbon.GalleryItem = Nothing
             Dim img As Image = ImageCollection1.Images.Item(0)
-            For Each res In list
+            For Each res As Model.POS.Resource In list
                 Dim grpIt As New DevExpress.XtraBars.Ribbon.GalleryItem With {
                     .Caption = res.ResourceName,
                     .Value = res.ResourceId

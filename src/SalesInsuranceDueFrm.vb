@@ -23,12 +23,12 @@ Public Class SalesInsuranceDueFrm
         colToDate.FormatAsDate()
 
         ThemeColorsMdl.SetColor(colPreviousPeriod, ThemeColorType.Unit)
-        ThemeColorsMdl.SetColor(colEmployeeName)
-        ThemeColorsMdl.SetColor(colIdNumber)
-        ThemeColorsMdl.SetColor(colProjectName)
-        ThemeColorsMdl.SetColor(colJobRole)
-        ThemeColorsMdl.SetColor(colIsDischarged)
-        ThemeColorsMdl.SetColor(colToDate)
+        colEmployeeName.SetColor(ThemeColorType.Unit)
+        colIdNumber.SetColor(ThemeColorType.Unit)
+        colProjectName.SetColor(ThemeColorType.Unit)
+        colJobRole.SetColor(ThemeColorType.Unit)
+        colIsDischarged.SetColor(ThemeColorType.Unit)
+        colToDate.SetColor(ThemeColorType.Unit)
 
         ddlSettlementStatus.FillLookup(LookupTypeEnum.PRSalesInsuranceStatus, , True)
     End Sub

@@ -63,13 +63,6 @@ Partial Public Class VoucherFrm
 
 #Region "Form Methods"
 
-    ''' <summary>
-    ''' When True, a successful save closes the form with DialogResult OK. NewVoucher resets it to
-    ''' False.
-    ''' </summary>
-    Public Property DialogVoucher As Boolean
-    Public Property VhrId As Integer
-
     Private Sub DetailsFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         'Call the initialize form control properties sub to initialize and fill form controls properties
         InitializeControls()

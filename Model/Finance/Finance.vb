@@ -220,21 +220,21 @@ Namespace Model.Finance
         <DataMember> Public Property AltCustodianName As String
         <DataMember> Public Property AltMobileNo As String
         <DataMember> Public Property CompanyId As Integer
-        <DataMember> Public Property ContractEndDate As Date
-        <DataMember> Public Property ContractStartDate As Date
+        <DataMember> Public Property ContractEndDate As Date?
+        <DataMember> Public Property ContractStartDate As Date?
         <DataMember> Public Property CustodianId As Integer
         <DataMember> Public Property CustodianName As String
         <DataMember> Public Property DOB As Date
         <DataMember> Public Property Email As String
         <DataMember> Public Property GenderId As Integer
-        <DataMember> Public Property IdExpiryDate As Date
+        <DataMember> Public Property IdExpiryDate As Date?
         <DataMember> Public Property IdNumber As String
         <DataMember> Public Property IdTypeId As Integer
         <DataMember> Public Property MobileNo As String
         <DataMember> Public Property NationalityId As Integer
         <DataMember> Public Property Note As String
-        <DataMember> Public Property PassportExpiryDate As Date
-        <DataMember> Public Property PassportIssueDate As Date
+        <DataMember> Public Property PassportExpiryDate As Date?
+        <DataMember> Public Property PassportIssueDate As Date?
         <DataMember> Public Property PassportNo As String
         <DataMember> Public Property PassportTypeId As Integer
         <DataMember> Public Property POB As String
@@ -257,13 +257,13 @@ Namespace Model.Finance
         <DataMember> Public Property DeprcStartDate As Date
         <DataMember> Public Property DeprcStartValue As Decimal
         <DataMember> Public Property DeprcTermId As Integer
-        <DataMember> Public Property DisposeSaleDate As Date
+        <DataMember> Public Property DisposeSaleDate As Date?
         <DataMember> Public Property DisposeSalePrice As Decimal
         <DataMember> Public Property DisposeSaleVhrId As Integer
-        <DataMember> Public Property FullyDeprcDate As Date
+        <DataMember> Public Property FullyDeprcDate As Date?
         <DataMember> Public Property HasChanged As Boolean
         <DataMember> Public Property InsAgentName As String
-        <DataMember> Public Property InsPolicyExpiryDate As Date
+        <DataMember> Public Property InsPolicyExpiryDate As Date?
         <DataMember> Public Property InsPolicyNo As String
         <DataMember> Public Property InsVendorId As Integer
         <DataMember> Public Property ItemDeprc As New List(Of FAItemDeprc)
@@ -272,10 +272,10 @@ Namespace Model.Finance
         <DataMember> Public Property ItemName As String
         <DataMember> Public Property ItemNo As String
         <DataMember> Public Property ItemTypeId As Integer
-        <DataMember> Public Property LastMaintenanceDate As Date
+        <DataMember> Public Property LastMaintenanceDate As Date?
         <DataMember> Public Property Lifespan As Decimal
         <DataMember> Public Property LocationId As Integer
-        <DataMember> Public Property NextMaintenanceDate As Date
+        <DataMember> Public Property NextMaintenanceDate As Date?
         <DataMember> Public Property PurchaseDate As Date
         <DataMember> Public Property Quantity As Decimal
         <DataMember> Public Property RecordInfo As Common.RecordInfo
@@ -433,7 +433,7 @@ Namespace Model.Finance
         <DataMember> Public Property IsPosted As Boolean
         <DataMember> Public Property IsSecured As Boolean
         <DataMember> Public Property Note As String
-        <DataMember> Public Property PostDate As Date
+        <DataMember> Public Property PostDate As Date?
         <DataMember> Public Property RecordInfo As Common.RecordInfo
         <DataMember> Public Property ReverseOfVhrId As Integer
         <DataMember> Public Property SourceDate As Date

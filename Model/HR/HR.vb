@@ -318,13 +318,13 @@ Namespace Model.HR
         <DataMember> Public Property ContractTypeId As Integer
         <DataMember> Public Property EmployeeId As Integer
         <DataMember> Public Property EmployeeName As String
-        <DataMember> Public Property EndDate As Date
+        <DataMember> Public Property EndDate As Date?
         <DataMember> Public Property GrossBasicSalary As Decimal
         <DataMember> Public Property IsDischarged As Boolean
         <DataMember> Public Property IsHold As Boolean
         <DataMember> Public Property IsSponsored As Boolean
         <DataMember> Public Property JobRoleName As String
-        <DataMember> Public Property JoiningDate As Date
+        <DataMember> Public Property JoiningDate As Date?
         <DataMember> Public Property LegalNetSalary As Decimal
         <DataMember> Public Property MaxMonthlyDeductionApplied As Boolean
         <DataMember> Public Property NetSalary As Decimal
@@ -648,7 +648,7 @@ Namespace Model.HR
         <DataMember> Public Property RecordInfo As Common.RecordInfo
         <DataMember> Public Property SalesIncentiveId As Integer
         <DataMember> Public Property SalesIncentiveItems As List(Of PRSalesIncentiveItem)
-        <DataMember> Public Property WKDate As Date
+        <DataMember> Public Property WKDate As Date?
     End Class
 
     <DataContract>

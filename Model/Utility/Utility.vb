@@ -64,12 +64,35 @@ Namespace Model.Utility
         <DataMember> Public Property LastSuccessfullRun As Date
         <DataMember> Public Property MonthDay As Integer
         <DataMember> Public Property NextRun As Date
-        <DataMember> Public Property NextScheduleDateTime As Date
-        <DataMember> Public Property OccursAt As Date
+        <DataMember> Public Property OccursAt As TimeSpan
         <DataMember> Public Property RecordInfo As Common.RecordInfo
         <DataMember> Public Property RecursEvery As String
         <DataMember> Public Property SortNo As Decimal
         <DataMember> Public Property WeekDayId As Integer
+
+        ''' <summary>
+        ''' The first run after FromDate: every RecursEvery minutes (FreqTypeId 1) or hours (2), or at OccursAt every
+        ''' RecursEvery days (3), weeks on WeekDayId (4; 1 = Sunday) or months on MonthDay (5).
+        ''' </summary>
+        Public Function NextScheduleDateTime(FromDate As Date) As Date
+            Dim n As Integer
+            If Not Integer.TryParse(RecursEvery, n) OrElse n < 1 Then n = 1
+            Dim onDay = Function(m As Date) New Date(m.Year, m.Month, Math.Min(Math.Max(1, MonthDay), Date.DaysInMonth(m.Year, m.Month))) + OccursAt
+            Dim d As Date
+            Select Case FreqTypeId
+                Case 1 : Return FromDate.AddMinutes(n)
+                Case 2 : Return FromDate.AddHours(n)
+                Case 4
+                    d = FromDate.Date.AddDays((WeekDayId - 1 - FromDate.DayOfWeek + 7) Mod 7) + OccursAt
+                    Return If(d > FromDate, d, d.AddDays(7 * n))
+                Case 5
+                    d = onDay(FromDate)
+                    Return If(d > FromDate, d, onDay(FromDate.AddMonths(n)))
+                Case Else
+                    d = FromDate.Date + OccursAt
+                    Return If(d > FromDate, d, d.AddDays(n))
+            End Select
+        End Function
     End Class
 
     <DataContract>
@@ -108,6 +131,7 @@ Namespace Model.Utility
 
     <DataContract>
     Public Class Translation
+        <DataMember> Public Property HasChanged As Boolean
         <DataMember> Public Property RecordId As Integer
         <DataMember> Public Property RecordName As String
         <DataMember> Public Property TranslationText As String

@@ -586,6 +586,10 @@ Namespace WCFInterface
         <OperationContract>
         Function PayrollListOfEmployee(ByVal ContractTypeId As Integer, ByVal EmployeeId As Integer, ByVal WKYear As Integer, ByVal WKMonth As Integer) As LORSAZO.Model.HR.Payroll
         <OperationContract>
+        Sub PayrollMonthLock(ByVal CompanyId As Integer, ByVal WKYear As Integer, ByVal WKMonth As Integer, ByVal IsLocked As Boolean)
+        <OperationContract>
+        Function PayrollMonthRow(ByVal CompanyId As Integer, ByVal EmployeeId As Integer, ByVal WKYear As Integer, ByVal WKMonth As Integer) As LORSAZO.Model.HR.PayrollMonth
+        <OperationContract>
         Sub PayrollMonthSave(ByVal CompanyId As Integer, ByVal WKYear As Integer, ByVal WKMonth As Integer)
         <OperationContract>
         Function PayrollProjectGenerate(ByVal EmployeeId As Integer, ByVal PayrollYear As Integer, ByVal PayrollMonth As Integer) As List(Of LORSAZO.Model.HR.PayrollProject)
@@ -607,6 +611,8 @@ Namespace WCFInterface
         Function PolicyGeneralRow(ByVal Id As Integer, ByVal Arg2 As Integer) As LORSAZO.Model.HR.PolicyGeneral
         <OperationContract>
         Sub PolicyGeneralSave(ByVal Obj As LORSAZO.Model.HR.PolicyGeneral, ByVal UserId As Integer)
+        <OperationContract>
+        Function POSCounterRowByMachineGUID(ByVal MachineGUID As String) As LORSAZO.Model.POS.POSCounter
         <OperationContract>
         Function POSInvoiceDelete(ByVal InvoiceId As Integer, ByVal UserId As Integer) As Boolean
         <OperationContract>

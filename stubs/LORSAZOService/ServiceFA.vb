@@ -63,13 +63,13 @@ Partial Public Class Service
         Dim res As New List(Of FAItem)
         Dim fromP = FAPeriod(FromDate.Year, FromDate.Month), toP = FAPeriod(ToDate.Year, ToDate.Month)
         For Each i In FAItems(CompanyId).Where(Function(x) x.PurchaseDate.Date <= ToDate.Date)
-            Dim gone = (i.StatusId = FAItemStatusEnum.Sold OrElse i.StatusId = FAItemStatusEnum.Disposed) AndAlso i.DisposeSaleDate <> Date.MinValue
-            If gone AndAlso i.DisposeSaleDate.Date < FromDate.Date AndAlso Not WithZeroSoldDisposed Then Continue For
+            Dim gone = (i.StatusId = FAItemStatusEnum.Sold OrElse i.StatusId = FAItemStatusEnum.Disposed) AndAlso i.DisposeSaleDate.HasValue
+            If gone AndAlso i.DisposeSaleDate.Value.Date < FromDate.Date AndAlso Not WithZeroSoldDisposed Then Continue For
             Dim taken = If(i.ItemDeprc, New List(Of FAItemDeprc)).Where(Function(d) d.IsTaken).ToList()
             If i.PurchaseDate.Date < FromDate.Date Then i.PreviousAssets = i.DeprcStartValue Else i.CurrentAssets = i.DeprcStartValue
             i.PreviousDeprcExpense = taken.Where(Function(d) FAPeriod(d.DeprcYear, d.DeprcMonth) < fromP).Sum(Function(d) d.DeprcExpense)
             i.CurrentDeprcExpense = taken.Where(Function(d) FAPeriod(d.DeprcYear, d.DeprcMonth) >= fromP AndAlso FAPeriod(d.DeprcYear, d.DeprcMonth) <= toP).Sum(Function(d) d.DeprcExpense)
-            If gone AndAlso i.DisposeSaleDate.Date <= ToDate.Date Then
+            If gone AndAlso i.DisposeSaleDate.Value.Date <= ToDate.Date Then
                 i.SoldDisposedValue = i.DeprcStartValue
                 i.AdjustmentAccumulated = i.PreviousDeprcExpense + i.CurrentDeprcExpense
             End If

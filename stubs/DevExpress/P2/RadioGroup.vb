@@ -118,6 +118,7 @@ Namespace DevExpress.XtraEditors
         Private _updating As Boolean
 
         Public Event SelectedIndexChanged As EventHandler
+        Public Property BorderStyle As BorderStyles
 
         Public Sub New()
             Size = New Size(200, 24)

@@ -287,6 +287,7 @@ Namespace DevExpress.XtraPivotGrid
                 Next
             Next
             rowKinds = New List(Of LineKind)
+            If grid.Columns.Count = 0 Then rowLines.Clear()
             For Each rl In rowLines
                 Dim values As New List(Of Object)
                 For i = 0 To rowFields.Count - 1
