@@ -11,12 +11,16 @@ xvfb-run -a mono "$runner" tests/LORSAZO.Tests/bin/Release/net48/LORSAZO.Tests.d
 rc=$?
 set -e
 if [ -f TestResults.xml ]; then
+  set +e
   python3 - <<'PY'
-import xml.etree.ElementTree as E
+import sys, xml.etree.ElementTree as E
 a = E.parse("TestResults.xml").getroot().findall("assembly")
 p = sum(int(x.get("passed", 0)) for x in a); f = sum(int(x.get("failed", 0)) + int(x.get("errors", 0)) for x in a)
 s = sum(int(x.get("skipped", 0)) for x in a)
 print(f"{p} passed, {f} failed, {s} skipped")
+sys.exit(1 if f or not p else 0)
 PY
+  # The verdict is the results file: Mono may still crash while finalizing after the run.
+  exit $?
 fi
 exit $rc

@@ -31,21 +31,38 @@ Namespace WCFReference
             Dim URL As String = ClientSettings.GetValue("WCFServiceURL") & "/LORSAZOService.svc"
             SyncLock _Lock
                 If _Factory Is Nothing OrElse _FactoryURL <> URL Then
-                    Dim binding As New BasicHttpBinding With {
-                        .MaxReceivedMessageSize = Integer.MaxValue,
-                        .MaxBufferSize = Integer.MaxValue,
-                        .SendTimeout = TimeSpan.FromMinutes(10),
-                        .ReceiveTimeout = TimeSpan.FromMinutes(10)
-                    }
-                    binding.ReaderQuotas.MaxStringContentLength = Integer.MaxValue
-                    binding.ReaderQuotas.MaxArrayLength = Integer.MaxValue
-                    _Factory = New ChannelFactory(Of ISCOBALService)(binding, New EndpointAddress(URL))
-                    _Factory.Endpoint.Behaviors.Add(New UserHeaderBehavior)
+                    _Factory = NewFactory(URL)
                     _FactoryURL = URL
                 End If
-                _channel = _Factory.CreateChannel()
+                Try
+                    _channel = _Factory.CreateChannel()
+                Catch ex As ObjectDisposedException
+                    ' Mono disposes the factory's transport when one of its channels is aborted.
+                    _Factory = NewFactory(URL)
+                    _channel = _Factory.CreateChannel()
+                End Try
             End SyncLock
         End Sub
+
+        Private Shared Function NewFactory(URL As String) As ChannelFactory(Of ISCOBALService)
+            ' SOAP 1.1 over HTTP as the server's BasicHttpBinding, but a new connection for every call:
+            ' under Mono a kept-alive connection that the server has dropped can leave a call waiting forever.
+            Dim encoding As New TextMessageEncodingBindingElement(MessageVersion.Soap11, Text.Encoding.UTF8)
+            encoding.ReaderQuotas.MaxStringContentLength = Integer.MaxValue
+            encoding.ReaderQuotas.MaxArrayLength = Integer.MaxValue
+            Dim transport As New HttpTransportBindingElement With {
+                .KeepAliveEnabled = False,
+                .MaxReceivedMessageSize = Integer.MaxValue,
+                .MaxBufferSize = Integer.MaxValue
+            }
+            Dim binding As New CustomBinding(encoding, transport) With {
+                .SendTimeout = TimeSpan.FromMinutes(10),
+                .ReceiveTimeout = TimeSpan.FromMinutes(10)
+            }
+            Dim factory As New ChannelFactory(Of ISCOBALService)(binding, New EndpointAddress(URL))
+            factory.Endpoint.Behaviors.Add(New UserHeaderBehavior)
+            Return factory
+        End Function
 
         Public Sub Dispose() Implements IDisposable.Dispose
             Threading.SynchronizationContext.SetSynchronizationContext(_Context)

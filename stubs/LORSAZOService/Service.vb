@@ -192,7 +192,8 @@ Partial Public Class Service
     ''' <summary>XList: the stored records of the operation's class that its arguments select.</summary>
     Private Shared Function XList(Of R)(Op As String, ParamArray Values() As Object) As R
         Dim t = EntityType(Op)
-        If t Is Nothing Then Throw NotAvailable(Op)
+        ' An entity with no record class has nothing stored, so its list is empty.
+        If t Is Nothing Then Return ToResult(Of R)(Enumerable.Empty(Of Object)())
         Return ToResult(Of R)(Find(t, Args(Op, Values), False).Select(Function(s) s.Rec))
     End Function
 

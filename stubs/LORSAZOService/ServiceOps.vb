@@ -61,7 +61,7 @@ Partial Public Class Service
     End Function
 
     Public Function AgingProfileList(CompanyId As Integer, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.AgingProfileList
-        Throw NotAvailable("AgingProfileList")
+        Return XList(Of ObjectList)("AgingProfileList", CompanyId, WithDeleted)
     End Function
 
     Public Function AppointmentStatusList(WithDeleted As Boolean) As ObjectList Implements ISCOBALService.AppointmentStatusList
@@ -534,7 +534,6 @@ Partial Public Class Service
 
 
 
-
     Public Function DocumentListGeneral(CompanyId As Integer, UserId As Integer, FromDate As Date, ToDate As Date, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.DocumentListGeneral
         Return XList(Of ObjectList)("DocumentListGeneral", CompanyId, UserId, FromDate, ToDate, WithDeleted)
     End Function
@@ -542,7 +541,6 @@ Partial Public Class Service
     Public Function DocumentRow(DocId As Integer) As DMS.Document Implements ISCOBALService.DocumentRow
         Return XRow(Of DMS.Document)("DocumentRow", DocId)
     End Function
-
 
 
     Public Function EmailInfo(RefName As String, RefId As Integer) As Common.Email Implements ISCOBALService.EmailInfo
@@ -957,7 +955,6 @@ Partial Public Class Service
         Return XSave("NotfPlanSave", Obj, UserId)
     End Function
 
-
     Public Function OpportunityList(CompanyId As Integer, UserId As Integer, FromDate As Date, ToDate As Date, WithDeleted As Boolean, RefTypeId As Integer, RefId As Integer) As ObjectList Implements ISCOBALService.OpportunityList
         Return XList(Of ObjectList)("OpportunityList", CompanyId, UserId, FromDate, ToDate, WithDeleted, RefTypeId, RefId)
     End Function
@@ -1029,10 +1026,6 @@ Partial Public Class Service
     Public Function PayrollListOfEmployee(ContractTypeId As Integer, EmployeeId As Integer, WKYear As Integer, WKMonth As Integer) As HR.Payroll Implements ISCOBALService.PayrollListOfEmployee
         Throw NotAvailable("PayrollListOfEmployee")
     End Function
-
-    Public Sub PayrollMonthSave(CompanyId As Integer, WKYear As Integer, WKMonth As Integer) Implements ISCOBALService.PayrollMonthSave
-        Throw NotAvailable("PayrollMonthSave")
-    End Sub
 
     Public Function PayrollProjectGenerate(EmployeeId As Integer, PayrollYear As Integer, PayrollMonth As Integer) As List(Of HR.PayrollProject) Implements ISCOBALService.PayrollProjectGenerate
         Throw NotAvailable("PayrollProjectGenerate")
@@ -1390,7 +1383,6 @@ Partial Public Class Service
         Return XSave("PublishSave", Obj, UserId)
     End Function
 
-
     Public Function PunchEnrollmentList(CompanyId As Integer, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.PunchEnrollmentList
         Return XList(Of ObjectList)("PunchEnrollmentList", CompanyId, WithDeleted)
     End Function
@@ -1440,7 +1432,7 @@ Partial Public Class Service
     End Function
 
     Public Function SalesOrderStatusReport(CompanyId As Integer) As List(Of CRM.SalesOrderItem) Implements ISCOBALService.SalesOrderStatusReport
-        Throw NotAvailable("SalesOrderStatusReport")
+        Return Store.List(Of CRM.SalesOrderItem)()
     End Function
 
     Public Function SalesPurchaseReport(CompanyId As Integer, RefName As String, FromDate As Date, ToDate As Date) As DataTable Implements ISCOBALService.SalesPurchaseReport
@@ -1466,7 +1458,6 @@ Partial Public Class Service
     Public Sub ScheduleSave(Schedule As BindingList(Of Finance.Schedule), UserId As Integer) Implements ISCOBALService.ScheduleSave
         XSaveList("ScheduleSave", Schedule, UserId)
     End Sub
-
 
     Public Function SessionList(UserId As Integer, FromDate As Date, ToDate As Date) As List(Of Common.USession) Implements ISCOBALService.SessionList
         Return XList(Of List(Of Common.USession))("SessionList", UserId, FromDate, ToDate)
@@ -1579,7 +1570,6 @@ Partial Public Class Service
     Public Function TicketCategorySave(Obj As CRM.TicketCategory, UserId As Integer) As Integer Implements ISCOBALService.TicketCategorySave
         Return XSave("TicketCategorySave", Obj, UserId)
     End Function
-
 
     Public Function TicketList(FromDate As Date, ToDate As Date, Arg3 As Boolean, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.TicketList
         Return XList(Of ObjectList)("TicketList", FromDate, ToDate, Arg3, WithDeleted)

@@ -39,8 +39,12 @@ Public Class DialogWatcher
                 If TypeOf f Is ExceptionFrm Then
                     Errors.Add(CType(f, ExceptionFrm).ex.ToString())
                     f.Close()
+                ElseIf TypeOf f Is ThreadExceptionDialog Then
+                    Errors.Add("Unhandled: " & String.Join(" ", AllTexts(f)))
+                    f.DialogResult = DialogResult.Ignore
                 ElseIf Handler IsNot Nothing AndAlso f.GetType().Assembly IsNot GetType(Form).Assembly Then
-                    Handler.Invoke(f)
+                    ' Run after this tick, so that the dialogs the handler itself opens are watched too.
+                    f.BeginInvoke(New Action(Sub() Drive(f)))
                 ElseIf Answer <> DialogResult.None Then
                     f.DialogResult = Answer
                 Else
@@ -50,9 +54,30 @@ Public Class DialogWatcher
         Next
     End Sub
 
+    Private Shared Iterator Function AllTexts(c As Control) As IEnumerable(Of String)
+        For Each child As Control In c.Controls
+            If child.Text <> "" Then Yield child.Text
+            For Each t In AllTexts(child)
+                Yield t
+            Next
+        Next
+    End Function
+
+    Private Sub Drive(f As Form)
+        Try
+            Handler.Invoke(f)
+        Catch ex As Exception
+            Errors.Add(ex.ToString())
+            f.Close()
+        End Try
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         tmr.Stop()
         tmr.Dispose()
-        Assert.True(Errors.Count = 0, String.Join(Environment.NewLine, Errors))
+        Dim reported As String = String.Join(Environment.NewLine, Errors)
+        Dim count As Integer = Errors.Count
+        Errors.Clear()
+        Assert.True(count = 0, reported)
     End Sub
 End Class

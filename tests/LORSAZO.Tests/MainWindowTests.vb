@@ -78,4 +78,33 @@ Public Class MainWindowTests
         Assert.Equal("Picked area", qb.QBText)
     End Sub
 
+    <Fact>
+    Public Sub EveryDrawerEntryInTheBuildOpensItsListOrForm()
+        Dim mdi As SMARTMDIFrm = PublicMdl.MDIForm
+        Dim build = GetType(SMARTMDIFrm).Assembly
+        Dim failed As New List(Of String)
+        For Each node In mdi.trvDrawer.GetNodeList()
+            Dim entry = CType(mdi.trvDrawer.GetDataRecordByNode(node), utForm)
+            If String.IsNullOrEmpty(entry.FormCode) Then Continue For
+            If FormsHelper.GetListType(entry.FormCode) = ListType.enuNone AndAlso build.GetType("LORSAZO." & entry.FormCode, False, True) Is Nothing Then Continue For
+            Dim before = Application.OpenForms.Cast(Of Form).ToList()
+            Using w As New DialogWatcher
+                Try
+                    mdi.trvDrawer.FocusedNode = node
+                    Ui.PressKey(mdi.trvDrawer, Keys.Enter)
+                    Dim opened = Application.OpenForms.Cast(Of Form).Where(Function(f) Not before.Contains(f)).ToList()
+                    If opened.Count = 0 AndAlso w.Closed.Count = 0 Then failed.Add(entry.FormCode & ": nothing opened")
+                    For Each f In opened
+                        f.Close()
+                    Next
+                    w.Dispose()
+                    If mdi.IsDisposed OrElse Not mdi.Visible Then failed.Add(entry.FormCode & ": the main window closed") : Exit For
+                Catch ex As Exception
+                    failed.Add(entry.FormCode & ": " & ex.Message)
+                End Try
+            End Using
+        Next
+        Assert.True(failed.Count = 0, String.Join(Environment.NewLine, failed))
+    End Sub
+
 End Class

@@ -121,6 +121,9 @@ Namespace DevExpress.XtraTab
 
         Public Property SelectedTabPage As XtraTabPage
             Get
+                ' Before the control has a handle Mono selects no page: the first shown page is the selected one,
+                ' or the first page when every page is hidden.
+                If SelectedTab Is Nothing Then Return If(MyBase.TabPages.Count > 0, TryCast(MyBase.TabPages(0), XtraTabPage), TabPages.FirstOrDefault())
                 Return TryCast(SelectedTab, XtraTabPage)
             End Get
             Set(value As XtraTabPage)
