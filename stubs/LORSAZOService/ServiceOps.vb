@@ -280,24 +280,12 @@ Partial Public Class Service
         Throw NotAvailable("ChequePrintSaveStatus")
     End Sub
 
-    Public Sub CompanyClone(QValue As Integer, ToCompanyId As Integer, Ids As String) Implements ISCOBALService.CompanyClone
-        Throw NotAvailable("CompanyClone")
-    End Sub
-
-    Public Function CompanyCloneList(ToCompanyId As Integer) As List(Of Common.CompanyClone) Implements ISCOBALService.CompanyCloneList
-        Return XList(Of List(Of Common.CompanyClone))("CompanyCloneList", ToCompanyId)
-    End Function
-
     Public Function CompanyeSave(Obj As Common.Company, UserId As Integer) As Integer Implements ISCOBALService.CompanyeSave
         Return XSave("CompanyeSave", Obj, UserId)
     End Function
 
     Public Function CompanyLicenseList(CompanyId As Integer, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.CompanyLicenseList
         Return XList(Of ObjectList)("CompanyLicenseList", CompanyId, WithDeleted)
-    End Function
-
-    Public Function CompanyLicenseReport(CompanyId As Integer, FromDate As Date, ToDate As Date, Doctype As Integer) As List(Of HR.CompanyLicense) Implements ISCOBALService.CompanyLicenseReport
-        Throw NotAvailable("CompanyLicenseReport")
     End Function
 
     Public Function CompanyLicenseRow(Id As Integer) As HR.CompanyLicense Implements ISCOBALService.CompanyLicenseRow
