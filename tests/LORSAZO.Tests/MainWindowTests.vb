@@ -25,11 +25,17 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub AreaJob_DrawerListDetailsFormSaveEditDeleteRestore()
+        Dim CountryId As Integer
+        Using s As New WCFReference.WCFServiceProvider
+            CountryId = s.channel.CountrySave(New Country With {.CountryId = -1, .CountryName = "Kuwait"}, PublicMdl.CurrentUser.UserId)
+        End Using
         Dim lst As ListCtl = CType(OpenFromDrawer("Area"), ListFrm).ListCtl1
         Dim name As String = "Area " & Guid.NewGuid().ToString("N").Substring(0, 8)
         Using w As New DialogWatcher With {.Handler = Sub(f)
                                                           Dim frm = CType(f, AreaFrm)
                                                           frm.txtName.Text = name
+                                                          frm.ddlCountry.EditValue = CountryId
+                                                          Assert.Equal("Kuwait", frm.ddlCountry.Text)
                                                           frm.DetailsBarCtl1.btnSaveClose.PerformClick()
                                                       End Sub}
             lst.btnNew.PerformClick()
@@ -37,6 +43,9 @@ Public Class MainWindowTests
         Dim h As Integer = Ui.FocusRow(lst.grdView, "AreaName", name)
         Assert.True(h >= 0)
         Dim id As Integer = CInt(lst.grdView.GetRowCellValue(h, "AreaId"))
+        Using s As New WCFReference.WCFServiceProvider
+            Assert.Equal(CountryId, s.channel.AreaRow(id).CountryId)
+        End Using
 
         Using w As New DialogWatcher With {.Handler = Sub(f)
                                                           Dim frm = CType(f, AreaFrm)
