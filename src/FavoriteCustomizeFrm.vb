@@ -122,7 +122,7 @@ Public Class FavoriteCustomizeFrm
                 navItem.Name = "btnForm" & f.FormFavoriteId
                 navItem.Tag = f.FormCode
                 With navItem
-                    .ImageOptions.SvgImage = DrawingHelper.Byte2SVG(f.SVGImage)
+                    If f.SVGImage IsNot Nothing Then .ImageOptions.SvgImage = DrawingHelper.Byte2SVG(f.SVGImage)
                     .ImageOptions.SmallImageSize = btnSize
                 End With
                 navGrp.ItemLinks.Add(navItem)

@@ -899,22 +899,6 @@ Partial Public Class Service
         Return XList(Of List(Of Common.LookupType))("LookupTypeList", Arg1)
     End Function
 
-    Public Function LORSAZOAgentReStart() As String Implements ISCOBALService.LORSAZOAgentReStart
-        Throw NotAvailable("LORSAZOAgentReStart")
-    End Function
-
-    Public Function LORSAZOAgentStart() As String Implements ISCOBALService.LORSAZOAgentStart
-        Throw NotAvailable("LORSAZOAgentStart")
-    End Function
-
-    Public Function LORSAZOAgentStatus() As String Implements ISCOBALService.LORSAZOAgentStatus
-        Throw NotAvailable("LORSAZOAgentStatus")
-    End Function
-
-    Public Function LORSAZOAgentStop() As String Implements ISCOBALService.LORSAZOAgentStop
-        Throw NotAvailable("LORSAZOAgentStop")
-    End Function
-
     Public Function MGRPAllowanceList(CompanyId As Integer, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.MGRPAllowanceList
         Return XList(Of ObjectList)("MGRPAllowanceList", CompanyId, WithDeleted)
     End Function
@@ -1427,10 +1411,6 @@ Partial Public Class Service
         Throw NotAvailable("SalesPurchaseReport")
     End Function
 
-    Public Function SaveDateTime(DateOnly As Date, DateAndTime As Date, DateAndTimeOff As Date) As String Implements ISCOBALService.SaveDateTime
-        Throw NotAvailable("SaveDateTime")
-    End Function
-
     Public Sub SaveFastReport(ReportFilename As String, ReportFolderName As String, Report As Byte()) Implements ISCOBALService.SaveFastReport
         Throw NotAvailable("SaveFastReport")
     End Sub
@@ -1574,14 +1554,6 @@ Partial Public Class Service
     Public Function TransItemIsAvailable(WrItems As List(Of Inventory.TransItemMini), WarehouseId As Integer) As List(Of Inventory.TransItemMini) Implements ISCOBALService.TransItemIsAvailable
         Throw NotAvailable("TransItemIsAvailable")
     End Function
-
-    Public Function TranslationList(TranslationType As Integer, Language As Integer) As BindingList(Of Utility.Translation) Implements ISCOBALService.TranslationList
-        Return XList(Of BindingList(Of Utility.Translation))("TranslationList", TranslationType, Language)
-    End Function
-
-    Public Sub TranslationSave(Lst As BindingList(Of Utility.Translation), UserId As Integer) Implements ISCOBALService.TranslationSave
-        XSaveList("TranslationSave", Lst, UserId)
-    End Sub
 
     Public Function TransList(CompanyId As Integer, InTransType As Inventory.inTransType, FromDate As Date, ToDate As Date, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.TransList
         Return XList(Of ObjectList)("TransList", CompanyId, InTransType, FromDate, ToDate, WithDeleted)

@@ -143,6 +143,13 @@ Namespace DevExpress.XtraEditors
     ''' Track bar: Value is the Integer EditValue, within Properties.Minimum..Maximum.
     Public Class TrackBarControl
         Inherits BaseEdit
+        Implements ISupportInitialize
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
 
         Friend ReadOnly Bar As New TrackBar() With {.Dock = DockStyle.Fill, .AutoSize = False}
         Private _syncing As Boolean
