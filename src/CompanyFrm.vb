@@ -99,7 +99,7 @@ Public Class CompanyFrm
             obj.SecondaryForeColor = clrSecondaryForeColor.Color.ToArgb
             obj.DefaultBankAccountId = qbDefaultBankAccount.EditValue
             obj.CorporatProfile = CorporateProfileCtrl1.Profile
-            obj.LetterHeadImage = If(phoLetterHead.Image Is Nothing, Nothing, phoLetterHead.Photo)
+            obj.LetterHeadImage = phoLetterHead.Photo
             Using WCFServiceProvider as new WCFReference.WCFServiceProvider
                 ' The service returns the stored id, which replaces -1 for a new company;
                 ' everything after this line relies on the real id.

@@ -211,8 +211,8 @@ Public Class CompanyLicenseFrm
             ' Images are copied only while the custom letterhead is ticked. When it is unticked,
             ' obj keeps the images it was loaded with and sends those back unchanged.
             If obj.DominatesCompanyLH Then
-                obj.Logo = If(phLogo.Image Is Nothing, Nothing, phLogo.Photo)
-                obj.LetterHeadImage = If(phLetterHead.Image Is Nothing, Nothing, phLetterHead.Photo)
+                obj.Logo = phLogo.Photo
+                obj.LetterHeadImage = phLetterHead.Photo
             End If
 
             Using wfs As New WCFReference.WCFServiceProvider

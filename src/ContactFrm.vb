@@ -74,8 +74,8 @@ Public Class ContactFrm
             obj.Extension = txtExtension.Text
             obj.TitleId = CInt(ddlTitle.EditValue)
 
-            obj.BCFront = If(phtBCFront.Image Is Nothing, Nothing, phtBCFront.Photo)
-            obj.BCBack = If(phtBCBack.Image Is Nothing, Nothing, phtBCBack.Photo)
+            obj.BCFront = phtBCFront.Photo
+            obj.BCBack = phtBCBack.Photo
 
             ' btnOK has no DialogResult of its own, so a failed validation leaves the dialog open.
             ' Only this path makes ShowDialog return OK.

@@ -183,7 +183,7 @@ Public Class CorporateProfileCtrl
             _Profile.AltAddressLine2 = txtAltAddressLine2.Text
             _Profile.Note = txtNote.Text
             _Profile.FileBoxNo = txtFileBoxNo.Text
-            _Profile.Logo = If(PhotoCtl1.Image Is Nothing, Nothing, PhotoCtl1.Photo)
+            _Profile.Logo = PhotoCtl1.Photo
         Catch ex As Exception
             SMessage.Show(ex, "")
         End Try

@@ -90,7 +90,7 @@ Public Class SignatoryFrm
             row.IsReversed = Me.chkIsReversed.Checked
             row.IdNumber = Me.txtIdNumber.Text
             row.NationalityId = EditValueInt(ddlNationality)
-            row.SignatureImage = If(Me.imgSignature.Image Is Nothing, Nothing, Me.imgSignature.Photo)
+            row.SignatureImage = Me.imgSignature.Photo
 
             Using prvdr As New WCFServiceProvider
                 ' The returned id is kept, so a second save updates this row rather than inserting

@@ -4,6 +4,12 @@ Imports System.ServiceModel
 
 Partial Public Class Service
 
+    ''' <summary>Stores a company under the name of its corporate profile, which the lists and the company choices show.</summary>
+    Public Function CompanyeSave(Obj As Common.Company, UserId As Integer) As Integer Implements ISCOBALService.CompanyeSave
+        If Obj.CorporatProfile IsNot Nothing AndAlso Not String.IsNullOrEmpty(Obj.CorporatProfile.CorporateName) Then Obj.CompanyName = Obj.CorporatProfile.CorporateName
+        Return XSave("CompanyeSave", Obj, UserId)
+    End Function
+
     ''' <summary>
     ''' The entities a company's records can be copied by: the record classes that a Save operation stores and that carry
     ''' a CompanyId of their own (not as their key), in a fixed order; an entity's code is its place in that order.
@@ -45,6 +51,15 @@ Partial Public Class Service
             Next
         Next
     End Sub
+
+    ''' <summary>The stored numbering of each document type, and a new row (from 1) for each document type that has none yet.</summary>
+    Public Function DocNumList(CompanyId As Integer) As ComponentModel.BindingList(Of Common.DocNum) Implements ISCOBALService.DocNumList
+        Dim res As New ComponentModel.BindingList(Of Common.DocNum)(Store.List(Of Common.DocNum)())
+        For Each v In LookupValues(CInt(Common.LookupTypeEnum.DocNumType), False).Where(Function(x) Not res.Any(Function(d) d.DocNumTypeId = x.LookupId))
+            res.Add(New Common.DocNum With {.DocNumTypeId = v.LookupId, .ModuleId = v.ParentId, .NextNumber = 1})
+        Next
+        Return res
+    End Function
 
     ''' <summary>The company's licences that expire in the period, of the document type when one is given.</summary>
     Public Function CompanyLicenseReport(CompanyId As Integer, FromDate As Date, ToDate As Date, Doctype As Integer) As List(Of HR.CompanyLicense) Implements ISCOBALService.CompanyLicenseReport

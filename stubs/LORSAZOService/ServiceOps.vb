@@ -280,10 +280,6 @@ Partial Public Class Service
         Throw NotAvailable("ChequePrintSaveStatus")
     End Sub
 
-    Public Function CompanyeSave(Obj As Common.Company, UserId As Integer) As Integer Implements ISCOBALService.CompanyeSave
-        Return XSave("CompanyeSave", Obj, UserId)
-    End Function
-
     Public Function CompanyLicenseList(CompanyId As Integer, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.CompanyLicenseList
         Return XList(Of ObjectList)("CompanyLicenseList", CompanyId, WithDeleted)
     End Function
@@ -498,10 +494,6 @@ Partial Public Class Service
 
     Public Function DMSIntgConfig(CompanyId As Integer, RefName As String) As DMS.DMSIntgConfig Implements ISCOBALService.DMSIntgConfig
         Throw NotAvailable("DMSIntgConfig")
-    End Function
-
-    Public Function DocNumList(CompanyId As Integer) As BindingList(Of Common.DocNum) Implements ISCOBALService.DocNumList
-        Return XList(Of BindingList(Of Common.DocNum))("DocNumList", CompanyId)
     End Function
 
     Public Sub DocNumSave(Lst As BindingList(Of Common.DocNum), UserId As Integer) Implements ISCOBALService.DocNumSave
