@@ -25,8 +25,8 @@ Public Class DrawingHelper
     ''' Convert image to byte array
     ''' </summary>
     Public Shared Function Image2Byte(ByVal Img As System.Drawing.Image) As Byte()
-        ' No picture gives no bytes (Mono's ImageConverter throws on Nothing).
-        If Img Is Nothing Then Return Nothing
+        ' No picture gives no bytes, as .NET's ImageConverter does (Mono's throws on Nothing).
+        If Img Is Nothing Then Return New Byte() {}
         Dim ImgConverter As System.Drawing.ImageConverter
 
         ImgConverter = New System.Drawing.ImageConverter()

@@ -35,6 +35,7 @@ Partial Public Class Service
 
     Private Shared Function CompanyMiniOf(c As Company) As CompanyMini
         Dim m = Copy(Of CompanyMini)(c)
+        m.Logo = If(c.CorporatProfile?.Logo, New Byte() {})
         Dim cur = Store.Records(GetType(Currency)).FirstOrDefault(Function(s) s.Key = c.LCCurrencyId)
         If cur IsNot Nothing Then
             m.LCCurrencyCode = CStr(GetMember(cur.Rec, "CurrencyCode"))

@@ -53,7 +53,8 @@ Public Class Store
     Private Shared Function SqlType(t As Type) As String
         t = If(Nullable.GetUnderlyingType(t), t)
         If t Is GetType(String) OrElse t Is GetType(Date) OrElse t Is GetType(Guid) Then Return "TEXT"
-        If t Is GetType(Decimal) OrElse t Is GetType(Double) OrElse t Is GetType(Single) Then Return "REAL"
+        ' DOUBLE, not REAL: Mono.Data.Sqlite reads a column declared REAL as Single, which rounds amounts.
+        If t Is GetType(Decimal) OrElse t Is GetType(Double) OrElse t Is GetType(Single) Then Return "DOUBLE"
         Return "INTEGER"
     End Function
 

@@ -18,6 +18,10 @@ Public Class DialogWatcher
     ''' </summary>
     Public Property Handler As Action(Of Form)
     ''' <summary>
+    ''' The path typed into a save-file dialog, which is then saved.
+    ''' </summary>
+    Public Property SaveAs As String
+    ''' <summary>
     ''' The errors the program reported (its exception window), which fail the test.
     ''' </summary>
     Public ReadOnly Errors As New List(Of String)
@@ -42,6 +46,10 @@ Public Class DialogWatcher
                 ElseIf TypeOf f Is ThreadExceptionDialog Then
                     Errors.Add("Unhandled: " & String.Join(" ", AllTexts(f)))
                     f.DialogResult = DialogResult.Ignore
+                ElseIf SaveAs IsNot Nothing AndAlso AllControls(f).OfType(Of Button).Any(Function(b) b.Text = "Save") Then
+                    ' Mono's own file dialog: its file name box is the editable combo box.
+                    AllControls(f).OfType(Of ComboBox).First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = SaveAs
+                    AllControls(f).OfType(Of Button).First(Function(c) c.Text = "Save").PerformClick()
                 ElseIf Handler IsNot Nothing AndAlso f.GetType().Assembly IsNot GetType(Form).Assembly Then
                     ' Run after this tick, so that the dialogs the handler itself opens are watched too.
                     f.BeginInvoke(New Action(Sub() Drive(f)))
@@ -54,13 +62,17 @@ Public Class DialogWatcher
         Next
     End Sub
 
-    Private Shared Iterator Function AllTexts(c As Control) As IEnumerable(Of String)
+    Private Shared Iterator Function AllControls(c As Control) As IEnumerable(Of Control)
         For Each child As Control In c.Controls
-            If child.Text <> "" Then Yield child.Text
-            For Each t In AllTexts(child)
-                Yield t
+            Yield child
+            For Each x In AllControls(child)
+                Yield x
             Next
         Next
+    End Function
+
+    Private Shared Function AllTexts(c As Control) As IEnumerable(Of String)
+        Return AllControls(c).Where(Function(x) x.Text <> "").Select(Function(x) x.Text)
     End Function
 
     Private Sub Drive(f As Form)

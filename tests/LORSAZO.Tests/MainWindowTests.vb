@@ -14,15 +14,6 @@ Public Class MainWindowTests
         Session.BeginBehindLicence()
     End Sub
 
-    Private Shared Function OpenFromDrawer(FormCode As String) As Form
-        Dim mdi As SMARTMDIFrm = PublicMdl.MDIForm
-        Dim before = Application.OpenForms.Cast(Of Form).ToList()
-        Dim node = mdi.trvDrawer.GetNodeList().First(Function(n) CType(mdi.trvDrawer.GetDataRecordByNode(n), utForm).FormCode = FormCode)
-        mdi.trvDrawer.FocusedNode = node
-        Ui.PressKey(mdi.trvDrawer, Keys.Enter)
-        Return Application.OpenForms.Cast(Of Form).First(Function(f) Not before.Contains(f))
-    End Function
-
     <Fact>
     Public Sub AreaJob_DrawerListDetailsFormSaveEditDeleteRestore()
         Dim CountryId As Integer

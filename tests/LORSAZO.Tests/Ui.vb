@@ -1,6 +1,8 @@
 Imports System.Reflection
 Imports System.Windows.Forms
 Imports DevExpress.XtraGrid.Views.Base
+Imports LORSAZO
+Imports LORSAZO.Model.Utility
 
 ''' <summary>
 ''' What a user does with the keyboard and mouse, for controls that have no public way to do it.
@@ -27,6 +29,18 @@ Public Module Ui
             End If
         Next
         Return -1
+    End Function
+
+    ''' <summary>
+    ''' Opens a drawer entry of the main window as the user does (focus, Enter); returns the window it opened.
+    ''' </summary>
+    Public Function OpenFromDrawer(FormCode As String) As Form
+        Dim mdi As SMARTMDIFrm = PublicMdl.MDIForm
+        Dim before = Application.OpenForms.Cast(Of Form).ToList()
+        Dim node = mdi.trvDrawer.GetNodeList().First(Function(n) CType(mdi.trvDrawer.GetDataRecordByNode(n), utForm).FormCode = FormCode)
+        mdi.trvDrawer.FocusedNode = node
+        Ui.PressKey(mdi.trvDrawer, Keys.Enter)
+        Return Application.OpenForms.Cast(Of Form).First(Function(f) Not before.Contains(f))
     End Function
 
 End Module

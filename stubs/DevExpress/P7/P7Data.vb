@@ -27,17 +27,16 @@ Namespace DevExpress.StandIn
         End Function
     End Class
 
-    ' Reads and writes the parts of an xlsx workbook (a zip of XML parts) that the controls need.
+    ' Reads the parts of an xlsx workbook (a zip of XML parts) that the controls need.
     Friend Module Workbook
         Private ReadOnly NsMain As XNamespace = "http://schemas.openxmlformats.org/spreadsheetml/2006/main"
         Private ReadOnly NsRel As XNamespace = "http://schemas.openxmlformats.org/officeDocument/2006/relationships"
         Private ReadOnly NsPkg As XNamespace = "http://schemas.openxmlformats.org/package/2006/relationships"
 
         ' System.IO.Compression is not among the project's references: the zip archive is reached late-bound.
-        Private Function OpenZip(stream As Stream, create As Boolean) As Object
+        Private Function OpenZip(stream As Stream) As Object
             Dim asm = Reflection.Assembly.Load("System.IO.Compression, Version=4.0.0.0, Culture=neutral, PublicKeyToken=b77a5c561934e089")
-            Dim mode = [Enum].ToObject(asm.GetType("System.IO.Compression.ZipArchiveMode"), If(create, 1, 0))
-            Return Activator.CreateInstance(asm.GetType("System.IO.Compression.ZipArchive"), stream, mode, False)
+            Return Activator.CreateInstance(asm.GetType("System.IO.Compression.ZipArchive"), stream)
         End Function
 
         Private Function ReadPart(zip As Object, name As String) As XDocument
@@ -51,7 +50,7 @@ Namespace DevExpress.StandIn
         ' Cells of one worksheet as rows of values (text, Double, Boolean or Date), first row included.
         Public Function ReadSheet(fileName As String, sheetName As String) As List(Of List(Of Object))
             Using fs As New FileStream(fileName, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
-                Dim zip = OpenZip(fs, False)
+                Dim zip = OpenZip(fs)
                 Try
                     Dim wb = ReadPart(zip, "xl/workbook.xml")
                     Dim sheets = wb.Descendants(NsMain + "sheet").ToList()
@@ -134,84 +133,6 @@ Namespace DevExpress.StandIn
                 n = n * 26 + (AscW(ch) - 64)
             Next
             Return n - 1
-        End Function
-
-        Private Function ColumnName(index As Integer) As String
-            Dim name = ""
-            index += 1
-            While index > 0
-                Dim m = (index - 1) Mod 26
-                name = ChrW(65 + m) & name
-                index = (index - m) \ 26
-            End While
-            Return name
-        End Function
-
-        ' Writes one worksheet; numbers stay numbers, dates get a date style, rows in boldRows are bold.
-        Public Sub WriteSheet(fileName As String, sheetName As String, rows As List(Of Object()), boldRows As ICollection(Of Integer))
-            Dim sheetData As New XElement(NsMain + "sheetData")
-            For r = 0 To rows.Count - 1
-                Dim rowEl As New XElement(NsMain + "row", New XAttribute("r", r + 1))
-                For c = 0 To rows(r).Length - 1
-                    Dim v = rows(r)(c)
-                    If v Is Nothing OrElse v Is DBNull.Value Then Continue For
-                    Dim bold = boldRows.Contains(r)
-                    Dim cell As New XElement(NsMain + "c", New XAttribute("r", ColumnName(c) & (r + 1)))
-                    If TypeOf v Is Date Then
-                        cell.Add(New XAttribute("s", If(bold, 3, 2)), New XElement(NsMain + "v", CDate(v).ToOADate().ToString(Globalization.CultureInfo.InvariantCulture)))
-                    ElseIf TypeOf v Is Boolean Then
-                        cell.Add(New XAttribute("t", "b"), New XElement(NsMain + "v", If(CBool(v), "1", "0")))
-                    ElseIf TypeOf v Is IConvertible AndAlso Not TypeOf v Is String AndAlso Not TypeOf v Is Char Then
-                        If bold Then cell.Add(New XAttribute("s", 1))
-                        cell.Add(New XElement(NsMain + "v", Convert.ToDouble(v).ToString("R", Globalization.CultureInfo.InvariantCulture)))
-                    Else
-                        If bold Then cell.Add(New XAttribute("s", 1))
-                        cell.Add(New XAttribute("t", "inlineStr"), New XElement(NsMain + "is", New XElement(NsMain + "t", New XAttribute(XNamespace.Xml + "space", "preserve"), v.ToString())))
-                    End If
-                    rowEl.Add(cell)
-                Next
-                sheetData.Add(rowEl)
-            Next
-            Dim ct As XNamespace = "http://schemas.openxmlformats.org/package/2006/content-types"
-            Dim parts As New Dictionary(Of String, XDocument) From {
-                {"[Content_Types].xml", New XDocument(New XElement(ct + "Types",
-                    New XElement(ct + "Default", New XAttribute("Extension", "rels"), New XAttribute("ContentType", "application/vnd.openxmlformats-package.relationships+xml")),
-                    New XElement(ct + "Default", New XAttribute("Extension", "xml"), New XAttribute("ContentType", "application/xml")),
-                    New XElement(ct + "Override", New XAttribute("PartName", "/xl/workbook.xml"), New XAttribute("ContentType", "application/vnd.openxmlformats-officedocument.spreadsheetml.sheet.main+xml")),
-                    New XElement(ct + "Override", New XAttribute("PartName", "/xl/worksheets/sheet1.xml"), New XAttribute("ContentType", "application/vnd.openxmlformats-officedocument.spreadsheetml.worksheet+xml")),
-                    New XElement(ct + "Override", New XAttribute("PartName", "/xl/styles.xml"), New XAttribute("ContentType", "application/vnd.openxmlformats-officedocument.spreadsheetml.styles+xml"))))},
-                {"_rels/.rels", New XDocument(New XElement(NsPkg + "Relationships", Relationship("rId1", "http://schemas.openxmlformats.org/officeDocument/2006/relationships/officeDocument", "xl/workbook.xml")))},
-                {"xl/_rels/workbook.xml.rels", New XDocument(New XElement(NsPkg + "Relationships",
-                    Relationship("rId1", "http://schemas.openxmlformats.org/officeDocument/2006/relationships/worksheet", "worksheets/sheet1.xml"),
-                    Relationship("rId2", "http://schemas.openxmlformats.org/officeDocument/2006/relationships/styles", "styles.xml")))},
-                {"xl/workbook.xml", New XDocument(New XElement(NsMain + "workbook", New XAttribute(XNamespace.Xmlns + "r", NsRel.NamespaceName),
-                    New XElement(NsMain + "sheets", New XElement(NsMain + "sheet", New XAttribute("name", sheetName), New XAttribute("sheetId", 1), New XAttribute(NsRel + "id", "rId1")))))},
-                {"xl/styles.xml", New XDocument(New XElement(NsMain + "styleSheet",
-                    New XElement(NsMain + "fonts", New XElement(NsMain + "font", New XElement(NsMain + "sz", New XAttribute("val", 11))), New XElement(NsMain + "font", New XElement(NsMain + "b"), New XElement(NsMain + "sz", New XAttribute("val", 11)))),
-                    New XElement(NsMain + "fills", New XElement(NsMain + "fill", New XElement(NsMain + "patternFill", New XAttribute("patternType", "none"))), New XElement(NsMain + "fill", New XElement(NsMain + "patternFill", New XAttribute("patternType", "gray125")))),
-                    New XElement(NsMain + "borders", New XElement(NsMain + "border")),
-                    New XElement(NsMain + "cellXfs", CellStyle(0, 0), CellStyle(0, 1), CellStyle(14, 0), CellStyle(14, 1))))},
-                {"xl/worksheets/sheet1.xml", New XDocument(New XElement(NsMain + "worksheet", sheetData))}}
-            Using fs As New FileStream(fileName, FileMode.Create, FileAccess.Write)
-                Dim zip = OpenZip(fs, True)
-                Try
-                    For Each p In parts
-                        Using st As Stream = zip.CreateEntry(p.Key).Open()
-                            p.Value.Save(st)
-                        End Using
-                    Next
-                Finally
-                    zip.Dispose()
-                End Try
-            End Using
-        End Sub
-
-        Private Function Relationship(id As String, type As String, target As String) As XElement
-            Return New XElement(NsPkg + "Relationship", New XAttribute("Id", id), New XAttribute("Type", type), New XAttribute("Target", target))
-        End Function
-
-        Private Function CellStyle(numFmt As Integer, font As Integer) As XElement
-            Return New XElement(NsMain + "xf", New XAttribute("numFmtId", numFmt), New XAttribute("fontId", font), New XAttribute("applyNumberFormat", 1), New XAttribute("applyFont", 1))
         End Function
     End Module
 End Namespace

@@ -1,4 +1,5 @@
-' Stand-in for DevExpress XtraPivotGrid (not served by any registry here), on System.Windows.Forms.
+' Stand-in for DevExpress XtraPivotGrid (not served by any registry here), on System.Windows.Forms; export through ClosedXML.
+Imports ClosedXML.Excel
 Imports DevExpress.StandIn
 Imports DevExpress.Utils
 
@@ -232,16 +233,31 @@ Namespace DevExpress.XtraPivotGrid
             Next
         End Sub
 
-        ' Writes the cells as shown (labels and summed values) to an xlsx workbook.
+        ' Writes the cells as shown (labels and summed values) to an xlsx workbook; header and total lines are bold.
         Public Sub ExportToXlsx(filePath As String)
-            Dim rows As New List(Of Object())
-            rows.Add(grid.Columns.Cast(Of DataGridViewColumn)().Select(Function(c) CObj(c.HeaderText)).ToArray())
-            Dim bold As New HashSet(Of Integer) From {0}
-            For r = 0 To grid.Rows.Count - 1
-                rows.Add(grid.Rows(r).Cells.Cast(Of DataGridViewCell)().Select(Function(c) c.Value).ToArray())
-                If rowKinds(r) <> LineKind.Normal Then bold.Add(r + 1)
-            Next
-            Workbook.WriteSheet(filePath, "Sheet", rows, bold)
+            Using wb As New XLWorkbook()
+                Dim ws = wb.Worksheets.Add("Sheet1")
+                ws.Row(1).Style.Font.Bold = True
+                For c = 0 To grid.Columns.Count - 1
+                    ws.Cell(1, c + 1).Value = grid.Columns(c).HeaderText
+                    For r = 0 To grid.Rows.Count - 1
+                        Dim v = grid.Rows(r).Cells(c).Value
+                        If v Is Nothing Then Continue For
+                        If TypeOf v Is String Then
+                            ws.Cell(r + 2, c + 1).Value = CStr(v)
+                        ElseIf TypeOf v Is Date Then
+                            ws.Cell(r + 2, c + 1).Value = CDate(v)
+                        Else
+                            ws.Cell(r + 2, c + 1).Value = Convert.ToDouble(v)
+                        End If
+                    Next
+                Next
+                For r = 0 To grid.Rows.Count - 1
+                    If rowKinds(r) <> LineKind.Normal Then ws.Row(r + 2).Style.Font.Bold = True
+                Next
+                ws.Columns().AdjustToContents()
+                wb.SaveAs(filePath)
+            End Using
         End Sub
 
         Friend Sub LayoutChanged()
