@@ -190,6 +190,8 @@ Namespace FastReport
             If pages.Count = 0 Then Return
             Using doc As New PrintDocument()
                 doc.DocumentName = If(docName = "", "Report", docName)
+                ' No "printing page..." window: with ShowDialog off nothing but the printer is asked.
+                doc.PrintController = New StandardPrintController()
                 If showDialog Then
                     Using dlg As New PrintDialog With {.Document = doc, .UseEXDialog = True}
                         If dlg.ShowDialog() <> DialogResult.OK Then Return

@@ -699,18 +699,6 @@ Partial Public Class Service
         Return XSave("FormSave", Form, UserId)
     End Function
 
-    Public Function GetFastReportBytes(ReportFilename As String, ReportFolderName As String, CompanyId As Integer, DisplayName As String, Params As List(Of Common.ReportParameter)) As Byte() Implements ISCOBALService.GetFastReportBytes
-        Throw NotAvailable("GetFastReportBytes")
-    End Function
-
-    Public Function GetFastReportBytesForDesign(ReportFilename As String, ReportFolderName As String) As Byte() Implements ISCOBALService.GetFastReportBytesForDesign
-        Throw NotAvailable("GetFastReportBytesForDesign")
-    End Function
-
-    Public Function GetFastReportPDFBytes(ReportFilename As String, ReportFolderName As String, CompanyId As Integer, DisplayName As String, Params As List(Of Common.ReportParameter)) As Byte() Implements ISCOBALService.GetFastReportPDFBytes
-        Throw NotAvailable("GetFastReportPDFBytes")
-    End Function
-
     Public Function GFormList(CompanyId As Integer, UserId As Integer, FromDate As Date, ToDate As Date, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.GFormList
         Return XList(Of ObjectList)("GFormList", CompanyId, UserId, FromDate, ToDate, WithDeleted)
     End Function
@@ -1402,10 +1390,6 @@ Partial Public Class Service
     Public Function SalesPurchaseReport(CompanyId As Integer, RefName As String, FromDate As Date, ToDate As Date) As DataTable Implements ISCOBALService.SalesPurchaseReport
         Throw NotAvailable("SalesPurchaseReport")
     End Function
-
-    Public Sub SaveFastReport(ReportFilename As String, ReportFolderName As String, Report As Byte()) Implements ISCOBALService.SaveFastReport
-        Throw NotAvailable("SaveFastReport")
-    End Sub
 
     Public Function ScheduleDuePayments(CompanyId As Integer) As List(Of CRM.Schedule) Implements ISCOBALService.ScheduleDuePayments
         Throw NotAvailable("ScheduleDuePayments")
