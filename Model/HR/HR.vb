@@ -456,6 +456,10 @@ Namespace Model.HR
     <DataContract>
     Public Class OrgChart
         <DataMember> Public Property EmployeeId As Integer
+        <DataMember> Public Property EmployeeName As String
+        <DataMember> Public Property Photo As Byte()
+        <DataMember> Public Property PositionName As String
+        <DataMember> Public Property ReportingTo As Integer
         <DataMember> Public Property UserId As Integer
     End Class
 

@@ -911,10 +911,6 @@ Partial Public Class Service
         Return XList(Of ObjectList)("OpportunityList", CompanyId, UserId, FromDate, ToDate, WithDeleted, RefTypeId, RefId)
     End Function
 
-    Public Function OrgChartList(CompanyId As Integer, Today As Date) As List(Of HR.OrgChart) Implements ISCOBALService.OrgChartList
-        Throw NotAvailable("OrgChartList")
-    End Function
-
     Public Function OUCosting(CompanyId As Integer, OUIds As String, Year As Integer, Month As Integer) As List(Of HR.Employee) Implements ISCOBALService.OUCosting
         Throw NotAvailable("OUCosting")
     End Function
@@ -1566,14 +1562,6 @@ Partial Public Class Service
     Public Function UserList(WithDeleted As Boolean) As ObjectList Implements ISCOBALService.UserList
         Return XList(Of ObjectList)("UserList", WithDeleted)
     End Function
-
-    Public Function UserRoleOUList(UserId As Integer, RoleId As Integer, OUId As Integer) As BindingList(Of Common.UserRoleOU) Implements ISCOBALService.UserRoleOUList
-        Return XList(Of BindingList(Of Common.UserRoleOU))("UserRoleOUList", UserId, RoleId, OUId)
-    End Function
-
-    Public Sub UserRoleOUSave(Lst As BindingList(Of Common.UserRoleOU), UserId As Integer) Implements ISCOBALService.UserRoleOUSave
-        XSaveList("UserRoleOUSave", Lst, UserId)
-    End Sub
 
     Public Function VendorList(CompanyId As Integer, ActiveOnly As Boolean, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.VendorList
         Return XList(Of ObjectList)("VendorList", CompanyId, ActiveOnly, WithDeleted)

@@ -99,4 +99,29 @@ Partial Public Class Service
         Return String.Join(" | ", {t.DateOnly, t.DateAndTime, t.DateAndTimeOff}.Select(Function(d) d.ToString("yyyy-MM-dd HH:mm:ss")))
     End Function
 
+    ''' <summary>The user, role and unit whose assignments each user last read: the rows of its save replace them.</summary>
+    Private Shared ReadOnly _UserRoleOUScope As New ConcurrentDictionary(Of Integer, Integer())
+
+    Public Function UserRoleOUList(UserId As Integer, RoleId As Integer, OUId As Integer) As BindingList(Of Common.UserRoleOU) Implements ISCOBALService.UserRoleOUList
+        _UserRoleOUScope(CallerUserId()) = {UserId, RoleId, OUId}
+        Return XList(Of BindingList(Of Common.UserRoleOU))("UserRoleOUList", UserId, RoleId, OUId)
+    End Function
+
+    ''' <summary>
+    ''' Replaces the assignments the caller last read (or, unread, those joining the same user, role and unit as a row);
+    ''' rows marked deleted are left out.
+    ''' </summary>
+    Public Sub UserRoleOUSave(Lst As BindingList(Of Common.UserRoleOU), UserId As Integer) Implements ISCOBALService.UserRoleOUSave
+        Dim scope As Integer() = Nothing
+        Dim Fits = Function(x As Common.UserRoleOU, ids As Integer()) (ids(0) <= 0 OrElse x.UserId = ids(0)) AndAlso (ids(1) <= 0 OrElse x.RoleId = ids(1)) AndAlso (ids(2) <= 0 OrElse x.OUId = ids(2))
+        Dim read = _UserRoleOUScope.TryRemove(CallerUserId(), scope)
+        For Each s In Store.Records(GetType(Common.UserRoleOU))
+            Dim x = CType(s.Rec, Common.UserRoleOU)
+            If If(read, Fits(x, scope), Lst.Any(Function(r) r.UserId = x.UserId AndAlso r.RoleId = x.RoleId AndAlso r.OUId = x.OUId)) Then Store.Delete(GetType(Common.UserRoleOU), s.Key)
+        Next
+        For Each row In Lst.Where(Function(r) Not r.IsDeleted)
+            Store.Save(row)
+        Next
+    End Sub
+
 End Class
