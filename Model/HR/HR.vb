@@ -125,6 +125,7 @@ Namespace Model.HR
         <DataMember> Public Property ElectronicAddress As String
         <DataMember> Public Property Email As String
         <DataMember> Public Property EmployeeHolds As List(Of EmployeeHold)
+        <DataMember> Public Property EmployeeId As Integer
         <DataMember> Public Property EmployeeName As String
         <DataMember> Public Property EmployeeNo As String
         <DataMember> Public Property EmploymentDate As Date
@@ -441,6 +442,14 @@ Namespace Model.HR
 
     <DataContract>
     Public Class LeavePlan
+        <DataMember> Public Property CompanyId As Integer
+        <DataMember> Public Property EmployeeId As Integer
+        <DataMember> Public Property EmployeeName As String
+        <DataMember> Public Property FromDate As Date
+        <DataMember> Public Property LeavePlanId As Integer
+        <DataMember> Public Property RecordInfo As Common.RecordInfo
+        <DataMember> Public Property StatusId As Integer
+        <DataMember> Public Property ToDate As Date
     End Class
 
     <DataContract>

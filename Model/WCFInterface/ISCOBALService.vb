@@ -484,6 +484,10 @@ Namespace WCFInterface
         <OperationContract>
         Function LeavePlanList(ByVal CompanyId As Integer, ByVal UserId As Integer, ByVal OU As Integer, ByVal Project As Integer, ByVal JobRole As Integer, ByVal FromDate As Date, ByVal ToDate As Date) As List(Of LORSAZO.Model.HR.LeavePlan)
         <OperationContract>
+        Function LeavePlanRow(ByVal Id As Integer) As LORSAZO.Model.HR.LeavePlan
+        <OperationContract>
+        Function LeavePlanSave(ByVal Obj As LORSAZO.Model.HR.LeavePlan, ByVal UserId As Integer) As Integer
+        <OperationContract>
         Function LeavesAffectingDifferentMonth(ByVal CompanyId As Integer, ByVal UserId As Integer, ByVal Year As Integer, ByVal Month As Integer) As List(Of LORSAZO.Model.HR.Leave)
         <OperationContract>
         Function LetterHeadIdByReportName(ByVal ReportFileName As String, ByVal CompanyId As Integer) As Integer

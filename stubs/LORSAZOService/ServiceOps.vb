@@ -827,10 +827,6 @@ Partial Public Class Service
         Throw NotAvailable("LeaveNonResumed")
     End Function
 
-    Public Function LeavePlanList(CompanyId As Integer, UserId As Integer, OU As Integer, Project As Integer, JobRole As Integer, FromDate As Date, ToDate As Date) As List(Of HR.LeavePlan) Implements ISCOBALService.LeavePlanList
-        Return XList(Of List(Of HR.LeavePlan))("LeavePlanList", CompanyId, UserId, OU, Project, JobRole, FromDate, ToDate)
-    End Function
-
     Public Function LeavesAffectingDifferentMonth(CompanyId As Integer, UserId As Integer, Year As Integer, Month As Integer) As List(Of HR.Leave) Implements ISCOBALService.LeavesAffectingDifferentMonth
         Throw NotAvailable("LeavesAffectingDifferentMonth")
     End Function

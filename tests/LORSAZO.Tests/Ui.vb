@@ -21,6 +21,10 @@ Public Module Ui
         GetType(ColumnView).GetMethod("RaiseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(view, Nothing)
     End Sub
 
+    Public Sub DoubleClickAt(ctrl As Control, x As Integer, y As Integer)
+        GetType(Control).GetMethod("OnMouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ctrl, {New MouseEventArgs(MouseButtons.Left, 2, x, y, 0)})
+    End Sub
+
     Public Function FocusRow(view As ColumnView, FieldName As String, Value As Object) As Integer
         For h As Integer = 0 To view.DataRowCount - 1
             If Object.Equals(view.GetRowCellValue(h, FieldName), Value) Then
