@@ -47,82 +47,7 @@ Namespace FastReport
 
 #Region " Drawing "
         ' Where the page is drawn: world units are pixels at 96 dpi.
-        Friend MustInherit Class Canvas
-            Public MustOverride Sub Fill(c As Color, r As RectangleF)
-            Public MustOverride Sub Line(c As Color, width As Single, x1 As Single, y1 As Single, x2 As Single, y2 As Single)
-            Public MustOverride Function Measure(s As String, f As Font) As Single
-            Public MustOverride Sub Text(s As String, f As Font, c As Color, x As Single, y As Single)
-            Public MustOverride Sub Picture(img As Image, r As RectangleF)
-        End Class
-
-        Private Class GdiCanvas
-            Inherits Canvas
-            Private ReadOnly _g As Graphics
-            Private ReadOnly _fmt As StringFormat = CType(StringFormat.GenericTypographic.Clone(), StringFormat)
-            Public Sub New(g As Graphics)
-                _g = g
-                _fmt.FormatFlags = _fmt.FormatFlags Or StringFormatFlags.MeasureTrailingSpaces
-                _g.TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias
-            End Sub
-            Private Shared Function Px(f As Font) As Font
-                Return New Font(f.FontFamily, f.SizeInPoints * 96 / 72, f.Style, GraphicsUnit.World)
-            End Function
-            Public Overrides Sub Fill(c As Color, r As RectangleF)
-                Using b As New SolidBrush(c)
-                    _g.FillRectangle(b, r)
-                End Using
-            End Sub
-            Public Overrides Sub Line(c As Color, width As Single, x1 As Single, y1 As Single, x2 As Single, y2 As Single)
-                Using p As New Pen(c, width)
-                    _g.DrawLine(p, x1, y1, x2, y2)
-                End Using
-            End Sub
-            Public Overrides Function Measure(s As String, f As Font) As Single
-                Using pf = Px(f)
-                    Return _g.MeasureString(s, pf, PointF.Empty, _fmt).Width
-                End Using
-            End Function
-            Public Overrides Sub Text(s As String, f As Font, c As Color, x As Single, y As Single)
-                Using pf = Px(f), b As New SolidBrush(c)
-                    _g.DrawString(s, pf, b, x, y, _fmt)
-                End Using
-            End Sub
-            Public Overrides Sub Picture(img As Image, r As RectangleF)
-                _g.DrawImage(img, r)
-            End Sub
-        End Class
-
-        Private Class PdfCanvas
-            Inherits Canvas
-            Private ReadOnly _g As XGraphics
-            Public Sub New(g As XGraphics)
-                _g = g
-                _g.ScaleTransform(72 / 96)
-            End Sub
-            Private Shared Function Px(f As Font) As XFont
-                Return New XFont(f.FontFamily.Name, f.SizeInPoints * 96 / 72, CType(CInt(f.Style) And 3, XFontStyleEx))
-            End Function
-            Public Overrides Sub Fill(c As Color, r As RectangleF)
-                _g.DrawRectangle(New XSolidBrush(XColor.FromArgb(c.ToArgb())), r.X, r.Y, r.Width, r.Height)
-            End Sub
-            Public Overrides Sub Line(c As Color, width As Single, x1 As Single, y1 As Single, x2 As Single, y2 As Single)
-                _g.DrawLine(New XPen(XColor.FromArgb(c.ToArgb()), width), x1, y1, x2, y2)
-            End Sub
-            Public Overrides Function Measure(s As String, f As Font) As Single
-                Return CSng(_g.MeasureString(s, Px(f)).Width)
-            End Function
-            Public Overrides Sub Text(s As String, f As Font, c As Color, x As Single, y As Single)
-                _g.DrawString(s, Px(f), New XSolidBrush(XColor.FromArgb(c.ToArgb())), x, y, XStringFormats.TopLeft)
-            End Sub
-            Public Overrides Sub Picture(img As Image, r As RectangleF)
-                Dim ms As New System.IO.MemoryStream()
-                img.Save(ms, Imaging.ImageFormat.Png)
-                ms.Position = 0
-                _g.DrawImage(XImage.FromStream(ms), r.X, r.Y, r.Width, r.Height)
-            End Sub
-        End Class
-
-        Friend Sub Paint(cv As Canvas)
+        Friend Sub Paint(cv As PageCanvas)
             For Each o In Objects
                 Dim r As New RectangleF(o.Left, o.Top, o.Width, o.Height)
                 If TypeOf o Is PictureObject Then
@@ -135,7 +60,7 @@ Namespace FastReport
                 End If
                 Dim t = CType(o, TextObject)
                 If t.FillColor.A > 0 Then cv.Fill(t.FillColor, r)
-                Dim lines = WrapLines(t.Text, r.Width - 4, Function(s) cv.Measure(s, t.Font))
+                Dim lines = PageCanvas.WrapLines(t.Text, r.Width - 4, Function(s) cv.Measure(s, t.Font))
                 Dim lh = If(t.LineHeight > 0, t.LineHeight, t.Font.GetHeight(96))
                 Dim y = r.Y
                 If t.VertAlign = VertAlign.Center Then y += (r.Height - lines.Count * lh) / 2
@@ -156,30 +81,12 @@ Namespace FastReport
         End Sub
 
         ' Splits a text into the lines that fit a width, breaking at spaces and at line breaks.
-        Private Shared Function WrapLines(s As String, width As Single, measure As Func(Of String, Single)) As List(Of String)
-            Dim lines As New List(Of String)
-            For Each para In If(s, "").Replace(vbCrLf, vbLf).Split(CChar(vbLf))
-                Dim line = ""
-                For Each w In para.Split(" "c)
-                    Dim candidate = If(line = "", w, line & " " & w)
-                    If line <> "" AndAlso measure(candidate) > width Then
-                        lines.Add(line)
-                        line = w
-                    Else
-                        line = candidate
-                    End If
-                Next
-                lines.Add(line)
-            Next
-            Return lines
-        End Function
-
         Friend Function Render(zoom As Single) As Bitmap
             Dim bmp As New Bitmap(Math.Max(1, CInt(PaperWidth * Utils.Units.Millimeters * zoom)), Math.Max(1, CInt(PaperHeight * Utils.Units.Millimeters * zoom)))
             Using g = Graphics.FromImage(bmp)
                 g.Clear(Color.White)
                 g.ScaleTransform(zoom, zoom)
-                Paint(New GdiCanvas(g))
+                Paint(New GdiPageCanvas(g, 96))
             End Using
             Return bmp
         End Function
@@ -208,7 +115,7 @@ Namespace FastReport
                         ' Page units are hundredths of an inch, measured from the printable area: objects land where placed on the paper.
                         e.Graphics.TranslateTransform(-e.PageSettings.HardMarginX, -e.PageSettings.HardMarginY)
                         e.Graphics.ScaleTransform(100 / 96.0F, 100 / 96.0F)
-                        pages(i).Paint(New GdiCanvas(e.Graphics))
+                        pages(i).Paint(New GdiPageCanvas(e.Graphics, 96))
                         i += 1
                         e.HasMorePages = i < pages.Count
                     End Sub
@@ -217,14 +124,13 @@ Namespace FastReport
         End Sub
 
         Public Shared Sub WritePdf(pages As List(Of PreparedPage), stream As System.IO.Stream)
-            If PdfSharp.Fonts.GlobalFontSettings.FontResolver Is Nothing Then PdfSharp.Fonts.GlobalFontSettings.FontResolver = New FontFiles()
             Using doc As New PdfDocument()
                 For Each p In pages
                     Dim pg = doc.AddPage()
                     pg.Width = XUnit.FromMillimeter(p.PaperWidth)
                     pg.Height = XUnit.FromMillimeter(p.PaperHeight)
                     Using g = XGraphics.FromPdfPage(pg)
-                        p.Paint(New PdfCanvas(g))
+                        p.Paint(New PdfPageCanvas(g, 96))
                     End Using
                 Next
                 If doc.PageCount = 0 Then doc.AddPage()
@@ -232,38 +138,6 @@ Namespace FastReport
             End Using
         End Sub
 
-        ' Finds the TrueType file of a font family among the system's fonts (file name = family, plus "bd"/"bold" for bold).
-        Private Class FontFiles
-            Implements PdfSharp.Fonts.IFontResolver
-            Private Shared ReadOnly _files As New Dictionary(Of String, String)
-
-            Public Sub New()
-                For Each folder In {Environment.GetFolderPath(Environment.SpecialFolder.Fonts), "/usr/share/fonts", "/usr/local/share/fonts"}
-                    If folder = "" OrElse Not System.IO.Directory.Exists(folder) Then Continue For
-                    For Each f In System.IO.Directory.GetFiles(folder, "*.ttf", System.IO.SearchOption.AllDirectories)
-                        _files(Key(System.IO.Path.GetFileNameWithoutExtension(f))) = f
-                    Next
-                Next
-            End Sub
-
-            Private Shared Function Key(s As String) As String
-                Return s.ToLowerInvariant().Replace(" ", "").Replace("-", "").Replace("_", "")
-            End Function
-
-            Public Function ResolveTypeface(familyName As String, isBold As Boolean, isItalic As Boolean) As PdfSharp.Fonts.FontResolverInfo Implements PdfSharp.Fonts.IFontResolver.ResolveTypeface
-                Dim path As String = Nothing
-                For Each fam In {Key(familyName), "dejavusans", "arial", "liberationsans"}
-                    If isBold AndAlso (_files.TryGetValue(fam & "bd", path) OrElse _files.TryGetValue(fam & "bold", path)) Then Return New PdfSharp.Fonts.FontResolverInfo(path, False, isItalic)
-                    If _files.TryGetValue(fam, path) OrElse _files.TryGetValue(fam & "regular", path) Then Return New PdfSharp.Fonts.FontResolverInfo(path, isBold, isItalic)
-                Next
-                If _files.Count = 0 Then Throw New InvalidOperationException("No TrueType font found for the PDF export.")
-                Return New PdfSharp.Fonts.FontResolverInfo(_files.Values.First(), isBold, isItalic)
-            End Function
-
-            Public Function GetFont(faceName As String) As Byte() Implements PdfSharp.Fonts.IFontResolver.GetFont
-                Return System.IO.File.ReadAllBytes(faceName)
-            End Function
-        End Class
 #End Region
     End Class
 End Namespace

@@ -54,8 +54,8 @@ Namespace DevExpress.XtraPrinting
         ' Text width and height in hundredths of an inch, wrapped at maxWidth when it is above 0.
         Public Shared Function MeasureText(s As String, f As Font, maxWidth As Single) As SizeF
             Using bmp As New Bitmap(1, 1), g = Graphics.FromImage(bmp)
-                Dim cv As New GdiCanvas(g)
-                Dim lines = WrapLines(s, If(maxWidth > 0, maxWidth, Single.MaxValue), Function(x) cv.Measure(x, f))
+                Dim cv As New GdiPageCanvas(g, 100)
+                Dim lines = PageCanvas.WrapLines(s, If(maxWidth > 0, maxWidth, Single.MaxValue), Function(x) cv.Measure(x, f))
                 Return New SizeF(lines.Max(Function(x) cv.Measure(x, f)) + 4, lines.Count * LineHeight(f))
             End Using
         End Function
@@ -64,100 +64,7 @@ Namespace DevExpress.XtraPrinting
             Return f.GetHeight(100)
         End Function
 
-        Private Shared Function WrapLines(s As String, width As Single, measure As Func(Of String, Single)) As List(Of String)
-            Dim lines As New List(Of String)
-            For Each para In If(s, "").Replace(vbCrLf, vbLf).Split(CChar(vbLf))
-                Dim line = ""
-                For Each w In para.Split(" "c)
-                    Dim candidate = If(line = "", w, line & " " & w)
-                    If line <> "" AndAlso measure(candidate) > width Then
-                        lines.Add(line)
-                        line = w
-                    Else
-                        line = candidate
-                    End If
-                Next
-                lines.Add(line)
-            Next
-            Return lines
-        End Function
-
-        Friend MustInherit Class Canvas
-            Public MustOverride Sub Fill(c As Color, r As RectangleF)
-            Public MustOverride Sub Frame(c As Color, r As RectangleF)
-            Public MustOverride Function Measure(s As String, f As Font) As Single
-            Public MustOverride Sub Text(s As String, f As Font, c As Color, x As Single, y As Single)
-            Public MustOverride Sub Picture(img As Image, r As RectangleF)
-        End Class
-
-        Private Class GdiCanvas
-            Inherits Canvas
-            Private ReadOnly _g As Graphics
-            Private ReadOnly _fmt As StringFormat = CType(StringFormat.GenericTypographic.Clone(), StringFormat)
-            Public Sub New(g As Graphics)
-                _g = g
-                _fmt.FormatFlags = _fmt.FormatFlags Or StringFormatFlags.MeasureTrailingSpaces
-                _g.TextRenderingHint = System.Drawing.Text.TextRenderingHint.AntiAlias
-            End Sub
-            Private Shared Function Units(f As Font) As Font
-                Return New Font(f.FontFamily, f.SizeInPoints * 100 / 72, f.Style, GraphicsUnit.World)
-            End Function
-            Public Overrides Sub Fill(c As Color, r As RectangleF)
-                Using b As New SolidBrush(c)
-                    _g.FillRectangle(b, r)
-                End Using
-            End Sub
-            Public Overrides Sub Frame(c As Color, r As RectangleF)
-                Using p As New Pen(c, 1)
-                    _g.DrawRectangle(p, r.X, r.Y, r.Width, r.Height)
-                End Using
-            End Sub
-            Public Overrides Function Measure(s As String, f As Font) As Single
-                Using uf = Units(f)
-                    Return _g.MeasureString(s, uf, PointF.Empty, _fmt).Width
-                End Using
-            End Function
-            Public Overrides Sub Text(s As String, f As Font, c As Color, x As Single, y As Single)
-                Using uf = Units(f), b As New SolidBrush(c)
-                    _g.DrawString(s, uf, b, x, y, _fmt)
-                End Using
-            End Sub
-            Public Overrides Sub Picture(img As Image, r As RectangleF)
-                _g.DrawImage(img, r)
-            End Sub
-        End Class
-
-        Private Class PdfCanvas
-            Inherits Canvas
-            Private ReadOnly _g As XGraphics
-            Public Sub New(g As XGraphics)
-                _g = g
-                _g.ScaleTransform(0.72)
-            End Sub
-            Private Shared Function Units(f As Font) As XFont
-                Return New XFont(f.FontFamily.Name, f.SizeInPoints * 100 / 72, CType(CInt(f.Style) And 3, XFontStyleEx))
-            End Function
-            Public Overrides Sub Fill(c As Color, r As RectangleF)
-                _g.DrawRectangle(New XSolidBrush(XColor.FromArgb(c.ToArgb())), r.X, r.Y, r.Width, r.Height)
-            End Sub
-            Public Overrides Sub Frame(c As Color, r As RectangleF)
-                _g.DrawRectangle(New XPen(XColor.FromArgb(c.ToArgb()), 1), r.X, r.Y, r.Width, r.Height)
-            End Sub
-            Public Overrides Function Measure(s As String, f As Font) As Single
-                Return CSng(_g.MeasureString(s, Units(f)).Width)
-            End Function
-            Public Overrides Sub Text(s As String, f As Font, c As Color, x As Single, y As Single)
-                _g.DrawString(s, Units(f), New XSolidBrush(XColor.FromArgb(c.ToArgb())), x, y, XStringFormats.TopLeft)
-            End Sub
-            Public Overrides Sub Picture(img As Image, r As RectangleF)
-                Dim ms As New System.IO.MemoryStream()
-                img.Save(ms, System.Drawing.Imaging.ImageFormat.Png)
-                ms.Position = 0
-                _g.DrawImage(XImage.FromStream(ms), r.X, r.Y, r.Width, r.Height)
-            End Sub
-        End Class
-
-        Friend Sub Paint(cv As Canvas)
+        Friend Sub Paint(cv As PageCanvas)
             For Each it In Items
                 Dim r = it.Rect
                 If it.Image IsNot Nothing Then
@@ -174,7 +81,7 @@ Namespace DevExpress.XtraPrinting
                 If it.Border Then cv.Frame(Color.Gray, r)
                 If it.Text = "" Then Continue For
                 Dim f = it.Font
-                Dim lines = If(it.WordWrap, WrapLines(it.Text, r.Width - 4, Function(x) cv.Measure(x, f)), it.Text.Replace(vbCrLf, vbLf).Split(CChar(vbLf)).ToList())
+                Dim lines = If(it.WordWrap, PageCanvas.WrapLines(it.Text, r.Width - 4, Function(x) cv.Measure(x, f)), it.Text.Replace(vbCrLf, vbLf).Split(CChar(vbLf)).ToList())
                 Dim lh = LineHeight(f)
                 Dim col = CInt(it.Align) Mod 3, row = CInt(it.Align) \ 3
                 Dim y = r.Y + If(row = 0, 0, If(row = 1, (r.Height - lines.Count * lh) / 2, r.Height - lines.Count * lh))
@@ -194,7 +101,7 @@ Namespace DevExpress.XtraPrinting
                 g.Clear(Color.White)
                 g.ScaleTransform(k, k)
                 g.SetClip(New RectangleF(0, 0, Size.Width, Size.Height))
-                Paint(New GdiCanvas(g))
+                Paint(New GdiPageCanvas(g, 100))
             End Using
             Return bmp
         End Function
@@ -216,7 +123,7 @@ Namespace DevExpress.XtraPrinting
                 AddHandler doc.PrintPage,
                     Sub(s, e)
                         e.Graphics.TranslateTransform(-e.PageSettings.HardMarginX, -e.PageSettings.HardMarginY)
-                        pages(i).Paint(New GdiCanvas(e.Graphics))
+                        pages(i).Paint(New GdiPageCanvas(e.Graphics, 100))
                         i += 1
                         e.HasMorePages = i < pages.Count
                     End Sub
@@ -225,14 +132,13 @@ Namespace DevExpress.XtraPrinting
         End Sub
 
         Public Shared Sub WritePdf(pages As List(Of PrintPage), stream As System.IO.Stream)
-            If PdfSharp.Fonts.GlobalFontSettings.FontResolver Is Nothing Then PdfSharp.Fonts.GlobalFontSettings.FontResolver = New FontFiles()
             Using doc As New PdfDocument()
                 For Each p In pages
                     Dim pg = doc.AddPage()
                     pg.Width = XUnit.FromInch(p.Size.Width / 100)
                     pg.Height = XUnit.FromInch(p.Size.Height / 100)
                     Using g = XGraphics.FromPdfPage(pg)
-                        p.Paint(New PdfCanvas(g))
+                        p.Paint(New PdfPageCanvas(g, 100))
                     End Using
                 Next
                 If doc.PageCount = 0 Then doc.AddPage()
@@ -240,38 +146,6 @@ Namespace DevExpress.XtraPrinting
             End Using
         End Sub
 
-        ' Finds the TrueType file of a font family among the system's fonts (file name = family, plus "bd"/"bold" for bold).
-        Private Class FontFiles
-            Implements PdfSharp.Fonts.IFontResolver
-            Private Shared ReadOnly _files As New Dictionary(Of String, String)
-
-            Public Sub New()
-                For Each folder In {Environment.GetFolderPath(Environment.SpecialFolder.Fonts), "/usr/share/fonts", "/usr/local/share/fonts"}
-                    If folder = "" OrElse Not System.IO.Directory.Exists(folder) Then Continue For
-                    For Each f In System.IO.Directory.GetFiles(folder, "*.ttf", System.IO.SearchOption.AllDirectories)
-                        _files(Key(System.IO.Path.GetFileNameWithoutExtension(f))) = f
-                    Next
-                Next
-            End Sub
-
-            Private Shared Function Key(s As String) As String
-                Return s.ToLowerInvariant().Replace(" ", "").Replace("-", "").Replace("_", "")
-            End Function
-
-            Public Function ResolveTypeface(familyName As String, isBold As Boolean, isItalic As Boolean) As PdfSharp.Fonts.FontResolverInfo Implements PdfSharp.Fonts.IFontResolver.ResolveTypeface
-                Dim path As String = Nothing
-                For Each fam In {Key(familyName), "dejavusans", "arial", "liberationsans"}
-                    If isBold AndAlso (_files.TryGetValue(fam & "bd", path) OrElse _files.TryGetValue(fam & "bold", path)) Then Return New PdfSharp.Fonts.FontResolverInfo(path, False, isItalic)
-                    If _files.TryGetValue(fam, path) OrElse _files.TryGetValue(fam & "regular", path) Then Return New PdfSharp.Fonts.FontResolverInfo(path, isBold, isItalic)
-                Next
-                If _files.Count = 0 Then Throw New InvalidOperationException("No TrueType font found for the PDF export.")
-                Return New PdfSharp.Fonts.FontResolverInfo(_files.Values.First(), isBold, isItalic)
-            End Function
-
-            Public Function GetFont(faceName As String) As Byte() Implements PdfSharp.Fonts.IFontResolver.GetFont
-                Return System.IO.File.ReadAllBytes(faceName)
-            End Function
-        End Class
     End Class
 End Namespace
 
