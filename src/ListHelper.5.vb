@@ -37,7 +37,7 @@ Partial Friend Class ListHelper
                 If e.LookupTypeId > 0 Then FormName = "LookupDetailsFrm" : FormMembers("_LookupTypeId") = e.LookupTypeId
             Case ListType.Default : FormName = "DefaultValueFrm"
             Case ListType.Label : FormName = "LabelFrm"
-            Case ListType.LetterHead : FormName = "LetterHeadFrm"
+            Case ListType.LetterHead, ListType.coLetterHead : FormName = "LetterHeadFrm"
             Case ListType.Signatory : FormName = "SignatoryFrm"
             Case ListType.Extension : FormName = "ExtensionFrm"
             Case ListType.Employee, ListType.EmployeeReport, ListType.EmployeeReportEditableOnly : FormName = "EmployeeFrm"

@@ -668,6 +668,7 @@ Namespace Model.Common
         <DataMember> Public Property CurrencyId As Integer
         <DataMember> Public Property CurrencyName As String
         <DataMember> Public Property DecimalPlaces As Integer
+        <DataMember> Public Property AltCurrencyName As String
     End Class
 
     <CollectionDataContract>

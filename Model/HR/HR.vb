@@ -788,6 +788,8 @@ Namespace Model.HR
     <DataContract>
     Public Class EmployeeContract
         <DataMember> Public Property EmployeeId As Integer
+        <DataMember> Public Property TransTypeId As Integer
+        <DataMember> Public Property Amount As Decimal
     End Class
 
     <DataContract>

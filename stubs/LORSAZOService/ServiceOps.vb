@@ -376,10 +376,6 @@ Partial Public Class Service
         Return XList(Of ObjectList)("CurrencyList", WithDeleted)
     End Function
 
-    Public Function CurrencyNumToWordsByCurrencyId(LCCurrencyId As Integer, BasicSalary As Decimal, En As Integer) As String Implements ISCOBALService.CurrencyNumToWordsByCurrencyId
-        Throw NotAvailable("CurrencyNumToWordsByCurrencyId")
-    End Function
-
     Public Function CurrencyRow(LCCurrencyId As Integer) As Common.Currency Implements ISCOBALService.CurrencyRow
         Return XRow(Of Common.Currency)("CurrencyRow", LCCurrencyId)
     End Function
@@ -492,10 +488,6 @@ Partial Public Class Service
         Return XList(Of BindingList(Of Finance.FDimensionValue))("DimensionValueList", DimensionId, Arg2)
     End Function
 
-    Public Function DMSIntgConfig(CompanyId As Integer, RefName As String) As DMS.DMSIntgConfig Implements ISCOBALService.DMSIntgConfig
-        Throw NotAvailable("DMSIntgConfig")
-    End Function
-
     Public Sub DocNumSave(Lst As BindingList(Of Common.DocNum), UserId As Integer) Implements ISCOBALService.DocNumSave
         XSaveList("DocNumSave", Lst, UserId)
     End Sub
@@ -542,10 +534,6 @@ Partial Public Class Service
     Public Sub EmployeeChangeCompany(EmployeeId As Integer, CompanyId As Integer, PositionId As Integer, OUId As Integer, UserId As Integer) Implements ISCOBALService.EmployeeChangeCompany
         Throw NotAvailable("EmployeeChangeCompany")
     End Sub
-
-    Public Function EmployeeContractPrint(EmployeeId As Integer, JobOfferId As Integer, CandidateId As Integer) As HR.EmployeeMini Implements ISCOBALService.EmployeeContractPrint
-        Throw NotAvailable("EmployeeContractPrint")
-    End Function
 
     Public Function EmployeeEvalList(CompanyId As Integer, UserId As Integer, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.EmployeeEvalList
         Return XList(Of ObjectList)("EmployeeEvalList", CompanyId, UserId, WithDeleted)
@@ -829,10 +817,6 @@ Partial Public Class Service
 
     Public Function LeavesAffectingDifferentMonth(CompanyId As Integer, UserId As Integer, Year As Integer, Month As Integer) As List(Of HR.Leave) Implements ISCOBALService.LeavesAffectingDifferentMonth
         Throw NotAvailable("LeavesAffectingDifferentMonth")
-    End Function
-
-    Public Function LetterHeadIdByReportName(ReportFileName As String, CompanyId As Integer) As Integer Implements ISCOBALService.LetterHeadIdByReportName
-        Throw NotAvailable("LetterHeadIdByReportName")
     End Function
 
     Public Function LetterHeadList(CompanyId As Integer, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.LetterHeadList
