@@ -55,7 +55,7 @@ Partial Friend Class ListHelper
             Case ListType.PaternalLeave : FormName = "LeaveFrm" : FormMembers("LeaveTypeId") = hrLeaveType.PaternalLeave
             Case ListType.MaternalLeave : FormName = "LeaveFrm" : FormMembers("LeaveTypeId") = hrLeaveType.MaternalLeave
             Case ListType.UnPaidLeave : FormName = "LeaveFrm" : FormMembers("LeaveTypeId") = hrLeaveType.UnpaidLeave
-            Case ListType.AllLeave : FormName = "LeaveFrm" : FormMembers("LeaveTypeId") = hrLeaveType.None
+            Case ListType.AllLeave, ListType.HRLeave : FormName = "LeaveFrm" : FormMembers("LeaveTypeId") = hrLeaveType.None
             Case ListType.AttendanceStatus : FormName = "AttendanceStatusFrm"
             Case ListType.PunchEnrollment : FormName = "PunchEnrollmentFrm"
             Case ListType.PRProject : FormName = "PRProjectFrm"

@@ -432,12 +432,50 @@ Namespace Model.HR
         <DataMember> Public Property OUName As String
         <DataMember> Public Property ResumeDutyStatusId As Integer
         <DataMember> Public Property ResumeNote As String
+        <DataMember> Public Property CompanyId As Integer
+        <DataMember> Public Property LeaveStatusId As Integer
+        <DataMember> Public Property IssueDate As Date
+        <DataMember> Public Property ReliefEmployeeId As Integer
+        <DataMember> Public Property ContactInfo As String
+        <DataMember> Public Property Note As String
+        <DataMember> Public Property IsPaid As Boolean
+        <DataMember> Public Property IsExtension As Boolean
+        <DataMember> Public Property ExtensionToLeaveId As Integer
+        <DataMember> Public Property IncludePrevWorkingDays As Boolean
+        <DataMember> Public Property IsResumed As Boolean
+        <DataMember> Public Property PayASAP As Boolean
+        <DataMember> Public Property IsUnPaidLeave As Boolean
+        <DataMember> Public Property ADMethodId As Integer
+        <DataMember> Public Property TotalAmount As Decimal
+        <DataMember> Public Property Weekends As Integer
+        <DataMember> Public Property RestDays As Integer
+        <DataMember> Public Property Holidays As Integer
+        <DataMember> Public Property PaidDays As Integer
+        <DataMember> Public Property UnPaidDays As Integer
+        <DataMember> Public Property Balance As Decimal
+        <DataMember> Public Property LostBalance As Decimal
+        <DataMember> Public Property NetBalance As Decimal
+        <DataMember> Public Property NewBalance As Decimal
+        <DataMember> Public Property ToCity As String
+        <DataMember> Public Property BTLeaveDays As Decimal
+        <DataMember> Public Property BTPerDiem As Decimal
+        <DataMember> Public Property BTTotalPerDiem As Decimal
+        <DataMember> Public Property BTTicket As Decimal
+        <DataMember> Public Property BTHotel As Decimal
+        <DataMember> Public Property BTVISA As Decimal
+        <DataMember> Public Property BTAdvancedPayment As Decimal
+        <DataMember> Public Property TotalExpenses As Decimal
+        <DataMember> Public Property BTDue As Decimal
+        <DataMember> Public Property LeaveDays As List(Of LeaveDay)
+        <DataMember> Public Property RecordInfo As Common.RecordInfo
     End Class
 
     <DataContract>
     Public Class LeaveDay
         <DataMember> Public Property StatusId As Integer
         <DataMember> Public Property WKDate As Date
+        <DataMember> Public Property RBLeaveType As String
+        <DataMember> Public Property IsNonWorkingDay As Boolean
     End Class
 
     <DataContract>

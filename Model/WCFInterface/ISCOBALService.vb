@@ -480,6 +480,12 @@ Namespace WCFInterface
         <OperationContract>
         Function LeaveList(ByVal CompanyId As Integer, ByVal UserId As Integer, ByVal HrLeaveType As LORSAZO.Model.HR.hrLeaveType, ByVal FromDate As Date, ByVal ToDate As Date, ByVal WithDeleted As Boolean) As ObjectList
         <OperationContract>
+        Function LeaveRow(ByVal Id As Integer) As LORSAZO.Model.HR.Leave
+        <OperationContract>
+        Function LeaveSave(ByVal Obj As LORSAZO.Model.HR.Leave, ByVal UserId As Integer) As Integer
+        <OperationContract>
+        Function LeaveCalculate(ByVal Obj As LORSAZO.Model.HR.Leave) As LORSAZO.Model.HR.Leave
+        <OperationContract>
         Function LeaveNonResumed(ByVal CompanyId As Integer, ByVal UserId As Integer, ByVal Arg3 As Integer, ByVal Arg4 As Integer, ByVal IncludeDischarged As Boolean) As List(Of LORSAZO.Model.HR.Leave)
         <OperationContract>
         Function LeavePlanList(ByVal CompanyId As Integer, ByVal UserId As Integer, ByVal OU As Integer, ByVal Project As Integer, ByVal JobRole As Integer, ByVal FromDate As Date, ByVal ToDate As Date) As List(Of LORSAZO.Model.HR.LeavePlan)

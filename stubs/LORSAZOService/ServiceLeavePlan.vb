@@ -13,12 +13,15 @@ Partial Public Class Service
 
     ''' <summary>
     ''' The company's plans that overlap the period, of the employees in the unit (OU), working on the project and in
-    ''' the job role (their job-role assignments), each filter only when above 0; each with its employee's name.
+    ''' the job role (their job-role assignments), each filter only when above 0; each with its employee's name. The
+    ''' period's leaves (vacations) come with them, as plans of id -LeaveId and the leave's status.
     ''' </summary>
     Public Function LeavePlanList(CompanyId As Integer, UserId As Integer, OU As Integer, Project As Integer, JobRole As Integer, FromDate As Date, ToDate As Date) As List(Of LeavePlan) Implements ISCOBALService.LeavePlanList
         Dim roles = Store.List(Of PREmployeeJobRole)(Function(r) Not r.IsDeleted)
         Dim res As New List(Of LeavePlan)
-        For Each p In Store.List(Of LeavePlan)(Function(x) x.CompanyId = CompanyId AndAlso x.FromDate.Date <= ToDate.Date AndAlso x.ToDate.Date >= FromDate.Date)
+        Dim vacations = Store.List(Of Leave)().Select(Function(l) New LeavePlan With {.LeavePlanId = -l.LeaveId, .CompanyId = l.CompanyId, .EmployeeId = l.EmployeeId,
+                                                                                    .FromDate = l.FromDate, .ToDate = l.ToDate, .StatusId = l.LeaveStatusId})
+        For Each p In Store.List(Of LeavePlan)().Concat(vacations).Where(Function(x) x.CompanyId = CompanyId AndAlso x.FromDate.Date <= ToDate.Date AndAlso x.ToDate.Date >= FromDate.Date)
             Dim emp = PlanEmployee(p.EmployeeId)
             If OU > 0 AndAlso (emp Is Nothing OrElse emp.OUId <> OU) Then Continue For
             If Project > 0 AndAlso Not roles.Any(Function(r) r.EmployeeId = p.EmployeeId AndAlso r.ProjectId = Project) Then Continue For

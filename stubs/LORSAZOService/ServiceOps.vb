@@ -807,10 +807,6 @@ Partial Public Class Service
         Return XList(Of ObjectList)("LeadList", CompanyId, UserId, FromDate, ToDate, WithDeleted)
     End Function
 
-    Public Function LeaveList(CompanyId As Integer, UserId As Integer, HrLeaveType As HR.hrLeaveType, FromDate As Date, ToDate As Date, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.LeaveList
-        Return XList(Of ObjectList)("LeaveList", CompanyId, UserId, HrLeaveType, FromDate, ToDate, WithDeleted)
-    End Function
-
     Public Function LeaveNonResumed(CompanyId As Integer, UserId As Integer, Arg3 As Integer, Arg4 As Integer, IncludeDischarged As Boolean) As List(Of HR.Leave) Implements ISCOBALService.LeaveNonResumed
         Throw NotAvailable("LeaveNonResumed")
     End Function
