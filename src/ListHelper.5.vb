@@ -67,6 +67,7 @@ Partial Friend Class ListHelper
             Case ListType.PRSalesInsurance : FormName = "PRSalesInsuranceFrm"
             Case ListType.SubAccount : FormName = "SubAccountFrm"
             Case ListType.VHR : FormName = "VoucherFrm" : RecordMember = "VhrId"
+            Case ListType.HRPayment : FormName = "HRPaymentFrm"
             Case ListType.VhrType : FormName = "VhrTypeFrm"
             Case ListType.Dimension : FormName = "DimensionFrm"
             Case ListType.BusinessPlan : FormName = "BusinessPlanFrm"

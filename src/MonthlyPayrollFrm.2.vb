@@ -138,9 +138,9 @@ Partial Public Class MonthlyPayrollFrm
             For i = grdvPayroll.Bands.Count - 1 To 2 Step -1
                 grdvPayroll.Bands.RemoveAt(i)
             Next
-            ' Exactly 23 columns are declared above; all later ones are per-type columns from an
+            ' Exactly 25 columns are declared in the designer; all later ones are per-type columns from an
             ' earlier build. Adding or removing a designer column requires changing this bound.
-            For j = grdvPayroll.Columns.Count - 1 To 23 Step -1
+            For j = grdvPayroll.Columns.Count - 1 To 25 Step -1
                 grdvPayroll.Columns.RemoveAt(j)
             Next
 

@@ -113,6 +113,7 @@ Namespace Model.HR
         <DataMember> Public Property Children As List(Of EmployeeChild)
         <DataMember> Public Property ChildrenInFamily As Integer
         <DataMember> Public Property ChildrenOnCharge As Integer
+        <DataMember> Public Property CompanyId As Integer
         <DataMember> Public Property CompanyLicenseId As Integer
         <DataMember> Public Property ContractIsSigned As Boolean
         <DataMember> Public Property Contracts As List(Of EmployeeContract)
@@ -391,6 +392,81 @@ Namespace Model.HR
         <DataMember> Public Property TypeName As String
         <DataMember> Public Property WithLanguage As Boolean
         <DataMember> Public Property WithSalary As Boolean
+    End Class
+
+    <DataContract>
+    Public Class HRPayment
+        <DataMember> Public Property Amount As Decimal
+        <DataMember> Public Property CategoryId As Integer
+        <DataMember> Public Property CompanyId As Integer
+        <DataMember> Public Property EmployeeId As Integer
+        <DataMember> Public Property EmployeeName As String
+        <DataMember> Public Property HRPaymentId As Integer
+        <DataMember> Public Property Note As String
+        <DataMember> Public Property PaymentDate As Date
+        <DataMember> Public Property PaymentMethodId As Integer
+        <DataMember> Public Property PayrollMonth As Date
+        <DataMember> Public Property RecordInfo As Common.RecordInfo
+        <DataMember> Public Property RefId As Integer
+        <DataMember> Public Property RefName As String
+        <DataMember> Public Property TypeId As Integer
+    End Class
+
+    <DataContract>
+    Public Class HRSettlement
+        <DataMember> Public Property ActualWorkingDays As Decimal
+        <DataMember> Public Property CalendarDays As Integer
+        <DataMember> Public Property CashedIndemnity As Decimal
+        <DataMember> Public Property CompanyId As Integer
+        <DataMember> Public Property DischargeDate As Date
+        <DataMember> Public Property DischargeNote As String
+        <DataMember> Public Property DischargeReasonId As Integer
+        <DataMember> Public Property EmployeeId As Integer
+        <DataMember> Public Property EmployeeName As String
+        <DataMember> Public Property FinalIndemnitySettlement As Decimal
+        <DataMember> Public Property FinalLeavesSettlement As Decimal
+        <DataMember> Public Property ForcedGrossIndemnitySalary As Decimal
+        <DataMember> Public Property FullIndemnitySettlement As Decimal
+        <DataMember> Public Property GrossIndemnitySalary As Decimal
+        <DataMember> Public Property GrossLeavesSalary As Decimal
+        <DataMember> Public Property IncludeIndemnitySettlement As Boolean
+        <DataMember> Public Property IncludeLeavesSettlement As Boolean
+        <DataMember> Public Property IndemnityDays As Decimal
+        <DataMember> Public Property IsFullySettled As Boolean
+        <DataMember> Public Property IssueDate As Date
+        <DataMember> Public Property JoiningDate As Date
+        <DataMember> Public Property LastWorkingDate As Date
+        <DataMember> Public Property LeaveBalanceDays As Decimal
+        <DataMember> Public Property NetCalendarDays As Integer
+        <DataMember> Public Property NetIndemnitySettlement As Decimal
+        <DataMember> Public Property NetToPay As Decimal
+        <DataMember> Public Property NoticeDate As Date
+        <DataMember> Public Property Paid As Decimal
+        <DataMember> Public Property PaidLeaveDays As Decimal
+        <DataMember> Public Property PaymentMethodId As Integer
+        <DataMember> Public Property BankId As Integer
+        <DataMember> Public Property ChequeNo As String
+        <DataMember> Public Property RecordInfo As Common.RecordInfo
+        <DataMember> Public Property Refund As Decimal
+        <DataMember> Public Property SettlementDecisionId As Integer
+        <DataMember> Public Property SettlementId As Integer
+        <DataMember> Public Property SettlementItems As List(Of HRSettlementItem)
+        <DataMember> Public Property SettlementWKMonth As Date
+        <DataMember> Public Property StatusId As Integer
+        <DataMember> Public Property TotalLeaveDays As Decimal
+        <DataMember> Public Property UnpaidLeaveDays As Integer
+    End Class
+
+    <DataContract>
+    Public Class HRSettlementItem
+        <DataMember> Public Property Amount As Decimal
+        <DataMember> Public Property EffectId As Integer
+        <DataMember> Public Property FromDate As Date
+        <DataMember> Public Property ToDate As Date
+        <DataMember> Public Property TransTypeId As Integer
+        <DataMember> Public Property TransTypeName As String
+        <DataMember> Public Property WKMonth As Date
+        <DataMember> Public Property WorkingDays As Integer
     End Class
 
     <DataContract>
@@ -736,6 +812,16 @@ Namespace Model.HR
         <DataMember> Public Property PreviousPeriod As String
         <DataMember> Public Property ProjectName As String
         <DataMember> Public Property SettlementStatusId As Integer
+        <DataMember> Public Property CurrentMonthDeduction As Decimal
+        <DataMember> Public Property CurrentMonthIncentive As Decimal
+        <DataMember> Public Property CurrentMonthPayment As Decimal
+        <DataMember> Public Property CurrentMonthSalary As Decimal
+        <DataMember> Public Property CurrentMonthSalaryDeduction As Decimal
+        <DataMember> Public Property EndDate As Date
+        <DataMember> Public Property JoiningDate As Date
+        <DataMember> Public Property Remaining As Decimal
+        <DataMember> Public Property Required As Decimal
+        <DataMember> Public Property SalaryDeductionPerc As Decimal
     End Class
 
     <DataContract>
@@ -825,9 +911,9 @@ Namespace Model.HR
 
     <DataContract>
     Public Class EmployeeContract
+        <DataMember> Public Property Amount As Decimal
         <DataMember> Public Property EmployeeId As Integer
         <DataMember> Public Property TransTypeId As Integer
-        <DataMember> Public Property Amount As Decimal
     End Class
 
     <DataContract>

@@ -308,6 +308,10 @@ Namespace WCFInterface
         <OperationContract>
         Function EmployeeRow(ByVal Id As Integer) As LORSAZO.Model.HR.Employee
         <OperationContract>
+        Function EmployeeSave(ByVal Obj As LORSAZO.Model.HR.Employee, ByVal UserId As Integer) As Integer
+        <OperationContract>
+        Function EmployeeStatement(ByVal EmployeeId As Integer) As List(Of LORSAZO.Model.HR.Payroll)
+        <OperationContract>
         Function EmployeeSettlementReport(ByVal CompanyId As Integer, ByVal AtDate As Date, ByVal AtDate2 As Date, ByVal IsDischarged As Integer) As List(Of LORSAZO.Model.HR.EmployeeMini)
         <OperationContract>
         Function EvalTemplateList(ByVal CompanyId As Integer, ByVal WithDeleted As Boolean) As ObjectList
@@ -434,7 +438,19 @@ Namespace WCFInterface
         <OperationContract>
         Function HRPaymentList(ByVal CompanyId As Integer, ByVal UserId As Integer, ByVal FromDate As Date, ByVal ToDate As Date, ByVal ShowAll As Boolean, ByVal WithDeleted As Boolean) As ObjectList
         <OperationContract>
+        Function HRPaymentRow(ByVal Id As Integer) As LORSAZO.Model.HR.HRPayment
+        <OperationContract>
+        Function HRPaymentSave(ByVal Obj As LORSAZO.Model.HR.HRPayment, ByVal UserId As Integer) As Integer
+        <OperationContract>
         Function HRSettlementList(ByVal CompanyId As Integer, ByVal UserId As Integer, ByVal FromDate As Date, ByVal ToDate As Date, ByVal ShowAll As Boolean, ByVal WithDeleted As Boolean) As ObjectList
+        <OperationContract>
+        Function HRSettlementRow(ByVal Id As Integer) As LORSAZO.Model.HR.HRSettlement
+        <OperationContract>
+        Function HRSettlementSave(ByVal Obj As LORSAZO.Model.HR.HRSettlement, ByVal UserId As Integer) As Integer
+        <OperationContract>
+        Function HRSettlementCalculate(ByVal Obj As LORSAZO.Model.HR.HRSettlement) As LORSAZO.Model.HR.HRSettlement
+        <OperationContract>
+        Sub HRSettlementStatusSave(ByVal Id As Integer, ByVal StatusId As Integer, ByVal UserId As Integer)
         <OperationContract>
         Function ImageList(ByVal Arg1 As Boolean) As List(Of LORSAZO.Model.Common.IImage)
         <OperationContract>
@@ -602,11 +618,15 @@ Namespace WCFInterface
         <OperationContract>
         Sub PayrollMonthSave(ByVal CompanyId As Integer, ByVal WKYear As Integer, ByVal WKMonth As Integer)
         <OperationContract>
+        Function PayrollPostToHRPayments(ByVal CompanyId As Integer, ByVal WKYear As Integer, ByVal WKMonth As Integer, ByVal UserId As Integer) As Integer
+        <OperationContract>
         Function PayrollProjectGenerate(ByVal EmployeeId As Integer, ByVal PayrollYear As Integer, ByVal PayrollMonth As Integer) As List(Of LORSAZO.Model.HR.PayrollProject)
         <OperationContract>
         Sub PayrollSave(ByVal Payroll As LORSAZO.Model.HR.Payroll, ByVal CompanyId As Integer, ByVal WKYear As Integer, ByVal WKMonth As Integer, ByVal CurrentUserId As Integer)
         <OperationContract>
         Function PayrollStatistics(ByVal CompanyId As Integer, ByVal WKYear As Integer, ByVal WKMonth As Integer) As List(Of LORSAZO.Model.HR.PayrollStatistics)
+        <OperationContract>
+        Function PayrollUnPostAll(ByVal CompanyId As Integer, ByVal WKYear As Integer, ByVal WKMonth As Integer, ByVal UserId As Integer) As Integer
         <OperationContract>
         Function PermissionList(ByVal Arg1 As Integer, ByVal WithDeleted As Boolean) As List(Of LORSAZO.Model.Utility.Permission)
         <OperationContract>

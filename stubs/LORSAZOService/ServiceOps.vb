@@ -172,14 +172,6 @@ Partial Public Class Service
         Return XList(Of ObjectList)("BankAccountList", CompanyId, Arg2, Arg3, ActiveOnly, WithDeleted)
     End Function
 
-    Public Function BankLetter(CompanyId As Integer, UserId As Integer, Year As Integer, Month As Integer, Sponsored As Integer, ContractTypeIds As String) As List(Of HR.EmployeeMini) Implements ISCOBALService.BankLetter
-        Throw NotAvailable("BankLetter")
-    End Function
-
-    Public Function BankLetterFromPayroll(CompanyId As Integer, UserId As Integer, Year As Integer, Month As Integer) As List(Of HR.EmployeeMini) Implements ISCOBALService.BankLetterFromPayroll
-        Throw NotAvailable("BankLetterFromPayroll")
-    End Function
-
     Public Function BusinessPlanItemCompare(CompanyId As Integer, FromMonth As Date, ToMonth As Date) As List(Of Finance.BusinessPlanItemCompare) Implements ISCOBALService.BusinessPlanItemCompare
         Throw NotAvailable("BusinessPlanItemCompare")
     End Function
@@ -551,10 +543,6 @@ Partial Public Class Service
         Return XRow(Of HR.Employee)("EmployeeRow", Id)
     End Function
 
-    Public Function EmployeeSettlementReport(CompanyId As Integer, AtDate As Date, AtDate2 As Date, IsDischarged As Integer) As List(Of HR.EmployeeMini) Implements ISCOBALService.EmployeeSettlementReport
-        Throw NotAvailable("EmployeeSettlementReport")
-    End Function
-
     Public Function EvalTemplateList(CompanyId As Integer, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.EvalTemplateList
         Return XList(Of ObjectList)("EvalTemplateList", CompanyId, WithDeleted)
     End Function
@@ -739,10 +727,6 @@ Partial Public Class Service
         Return XSave("ImageSave", O, UserId)
     End Function
 
-    Public Function InAdvancePayments(CompanyId As Integer, UserId As Integer, FromDate As Date, ToDate As Date) As List(Of HR.AdditionDeduction) Implements ISCOBALService.InAdvancePayments
-        Throw NotAvailable("InAdvancePayments")
-    End Function
-
     Public Function IncomeStatement(CompanyIds As String, MasterCOACompanyId As Integer, LCExchRate As Decimal, FromDate As Date, ToDate As Date, DimensionValue As Integer, NonPosted As Boolean) As List(Of Finance.AccountBalance) Implements ISCOBALService.IncomeStatement
         Throw NotAvailable("IncomeStatement")
     End Function
@@ -809,10 +793,6 @@ Partial Public Class Service
 
     Public Function LeaveNonResumed(CompanyId As Integer, UserId As Integer, Arg3 As Integer, Arg4 As Integer, IncludeDischarged As Boolean) As List(Of HR.Leave) Implements ISCOBALService.LeaveNonResumed
         Throw NotAvailable("LeaveNonResumed")
-    End Function
-
-    Public Function LeavesAffectingDifferentMonth(CompanyId As Integer, UserId As Integer, Year As Integer, Month As Integer) As List(Of HR.Leave) Implements ISCOBALService.LeavesAffectingDifferentMonth
-        Throw NotAvailable("LeavesAffectingDifferentMonth")
     End Function
 
     Public Function LetterHeadList(CompanyId As Integer, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.LetterHeadList
@@ -923,44 +903,12 @@ Partial Public Class Service
         XSaveList("PaymentPostSetupSaveList", PP, UserId)
     End Sub
 
-    Public Sub PayrollDelete(CompanyId As Integer, WKYear As Integer, WKMonth As Integer, EmployeeId As Integer, CurrentUserId As Integer) Implements ISCOBALService.PayrollDelete
-        Throw NotAvailable("PayrollDelete")
-    End Sub
-
-    Public Function PayrollEmployees(CompanyId As Integer) As List(Of HR.EmployeeMini) Implements ISCOBALService.PayrollEmployees
-        Throw NotAvailable("PayrollEmployees")
-    End Function
-
-    Public Function PayrollGenerate(CompanyId As Integer, CurrentUserId As Integer, WKYear As Integer, WKMonth As Integer, EmployeeId As Integer) As List(Of HR.Payroll) Implements ISCOBALService.PayrollGenerate
-        Throw NotAvailable("PayrollGenerate")
-    End Function
-
     Public Function PayrollGenerateByProject(ProjectId As Integer, UserId As Integer, PayrollYear As Integer, IntPayrollMonth As Integer) As List(Of HR.Payroll) Implements ISCOBALService.PayrollGenerateByProject
         Throw NotAvailable("PayrollGenerateByProject")
     End Function
 
-    Public Function PayrollGenerateOfEmployee(EmployeeId As Integer, WKYear As Integer, WKMonth As Integer, GrossLeavesSalary As Decimal, GrossANDSalary As Decimal, WorkingDays As Integer, MonthWorkingDays As Integer, ADWorkingDays As Integer, NonWorkingDays As Integer, StatusId As Integer, IncludeInAdvanceInPayroll As Boolean, CCTypeId As Integer) As HR.Payroll Implements ISCOBALService.PayrollGenerateOfEmployee
-        Throw NotAvailable("PayrollGenerateOfEmployee")
-    End Function
-
-    Public Function PayrollList(CompanyId As Integer, CurrentUserId As Integer, WKYear As Integer, WKMonth As Integer) As List(Of HR.Payroll) Implements ISCOBALService.PayrollList
-        Return XList(Of List(Of HR.Payroll))("PayrollList", CompanyId, CurrentUserId, WKYear, WKMonth)
-    End Function
-
-    Public Function PayrollListOfEmployee(ContractTypeId As Integer, EmployeeId As Integer, WKYear As Integer, WKMonth As Integer) As HR.Payroll Implements ISCOBALService.PayrollListOfEmployee
-        Throw NotAvailable("PayrollListOfEmployee")
-    End Function
-
     Public Function PayrollProjectGenerate(EmployeeId As Integer, PayrollYear As Integer, PayrollMonth As Integer) As List(Of HR.PayrollProject) Implements ISCOBALService.PayrollProjectGenerate
         Throw NotAvailable("PayrollProjectGenerate")
-    End Function
-
-    Public Sub PayrollSave(Payroll As HR.Payroll, CompanyId As Integer, WKYear As Integer, WKMonth As Integer, CurrentUserId As Integer) Implements ISCOBALService.PayrollSave
-        Throw NotAvailable("PayrollSave")
-    End Sub
-
-    Public Function PayrollStatistics(CompanyId As Integer, WKYear As Integer, WKMonth As Integer) As List(Of HR.PayrollStatistics) Implements ISCOBALService.PayrollStatistics
-        Throw NotAvailable("PayrollStatistics")
     End Function
 
     Public Function PermissionList(Arg1 As Integer, WithDeleted As Boolean) As List(Of Utility.Permission) Implements ISCOBALService.PermissionList
@@ -1215,20 +1163,8 @@ Partial Public Class Service
         Return XSave("PRProjectSave", Obj, UserId)
     End Function
 
-    Public Function PRSalesIncentiveItemByEmployee(CompanyId As Integer, EmployeeId As Integer) As List(Of HR.PRSalesIncentiveItem) Implements ISCOBALService.PRSalesIncentiveItemByEmployee
-        Throw NotAvailable("PRSalesIncentiveItemByEmployee")
-    End Function
-
-    Public Function PRSalesIncentiveItemValidate(IdNumber As String, ProjectId As Integer) As HR.EmployeeMini Implements ISCOBALService.PRSalesIncentiveItemValidate
-        Throw NotAvailable("PRSalesIncentiveItemValidate")
-    End Function
-
     Public Function PRSalesIncentiveList(CompanyId As Integer, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.PRSalesIncentiveList
         Return XList(Of ObjectList)("PRSalesIncentiveList", CompanyId, WithDeleted)
-    End Function
-
-    Public Function PRSalesIncentiveListPending(CompanyId As Integer, SalesInsuranceId As Integer) As List(Of HR.PRSalesIncentive) Implements ISCOBALService.PRSalesIncentiveListPending
-        Throw NotAvailable("PRSalesIncentiveListPending")
     End Function
 
     Public Function PRSalesIncentiveRow(Id As Integer) As HR.PRSalesIncentive Implements ISCOBALService.PRSalesIncentiveRow
@@ -1237,14 +1173,6 @@ Partial Public Class Service
 
     Public Function PRSalesIncentiveSave(Obj As HR.PRSalesIncentive, UserId As Integer) As Integer Implements ISCOBALService.PRSalesIncentiveSave
         Return XSave("PRSalesIncentiveSave", Obj, UserId)
-    End Function
-
-    Public Function PRSalesInsuranceIsExists(SalesInsuranceId As Integer, Year As Integer, Month As Integer) As Boolean Implements ISCOBALService.PRSalesInsuranceIsExists
-        Throw NotAvailable("PRSalesInsuranceIsExists")
-    End Function
-
-    Public Function PRSalesInsuranceItemCalculate(CompanyId As Integer, SalesIncentiveIds As String, Year As Integer, Month As Integer) As List(Of HR.PRSalesInsuranceItem) Implements ISCOBALService.PRSalesInsuranceItemCalculate
-        Throw NotAvailable("PRSalesInsuranceItemCalculate")
     End Function
 
     Public Function PRSalesInsuranceItemDue(CompanyId As Integer, AtDate As Date, WithPosted As Boolean) As List(Of HR.PRSalesInsuranceItem) Implements ISCOBALService.PRSalesInsuranceItemDue
@@ -1270,10 +1198,6 @@ Partial Public Class Service
     Public Function PRSalesInsuranceSave(Obj As HR.PRSalesInsurance, UserId As Integer) As Integer Implements ISCOBALService.PRSalesInsuranceSave
         Return XSave("PRSalesInsuranceSave", Obj, UserId)
     End Function
-
-    Public Sub PRSalesInsuranceUnPost(Id As Integer, UserId As Integer) Implements ISCOBALService.PRSalesInsuranceUnPost
-        Throw NotAvailable("PRSalesInsuranceUnPost")
-    End Sub
 
     Public Function PRStatusList(WithDeleted As Boolean) As ObjectList Implements ISCOBALService.PRStatusList
         Return XList(Of ObjectList)("PRStatusList", WithDeleted)

@@ -24,7 +24,7 @@ Partial Public Class Service
     ''' </summary>
     Public Function PayrollMonthRow(CompanyId As Integer, EmployeeId As Integer, WKYear As Integer, WKMonth As Integer) As HR.PayrollMonth Implements ISCOBALService.PayrollMonthRow
         If CompanyId = -1 Then
-            Dim p = Store.List(Of HR.Payroll)(Function(x) x.EmployeeId = EmployeeId).
+            Dim p = Store.List(Of EmployeePayroll)(Function(x) x.EmployeeId = EmployeeId).
                 OrderByDescending(Function(x) x.WKYear = WKYear AndAlso x.WKMonth = WKMonth).ThenByDescending(Function(x) x.WKYear * 12 + x.WKMonth).FirstOrDefault()
             If p Is Nothing Then Return Nothing
             CompanyId = p.CompanyId

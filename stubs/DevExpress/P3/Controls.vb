@@ -408,9 +408,16 @@ Namespace DevExpress.XtraEditors
 
     Public Class SeparatorControl
         Inherits Control
+        Implements ISupportInitialize
 
         Public Sub New()
             ResizeRedraw = True
+        End Sub
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
         End Sub
 
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
