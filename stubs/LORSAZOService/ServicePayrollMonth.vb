@@ -20,17 +20,17 @@ Partial Public Class Service
 
     ''' <summary>
     ''' The stored month of the company, or with CompanyId -1 of the employee's company (that of the employee's payroll
-    ''' of the month, else of the latest one); Nothing when none is stored.
+    ''' of the month, else of the latest one); an open month when none is stored.
     ''' </summary>
     Public Function PayrollMonthRow(CompanyId As Integer, EmployeeId As Integer, WKYear As Integer, WKMonth As Integer) As HR.PayrollMonth Implements ISCOBALService.PayrollMonthRow
         If CompanyId = -1 Then
             Dim p = Store.List(Of EmployeePayroll)(Function(x) x.EmployeeId = EmployeeId).
                 OrderByDescending(Function(x) x.WKYear = WKYear AndAlso x.WKMonth = WKMonth).ThenByDescending(Function(x) x.WKYear * 12 + x.WKMonth).FirstOrDefault()
-            If p Is Nothing Then Return Nothing
-            CompanyId = p.CompanyId
+            If p IsNot Nothing Then CompanyId = p.CompanyId
         End If
         Dim m = FindPayrollMonth(CompanyId, WKYear, WKMonth)
-        Return If(m Is Nothing, Nothing, New HR.PayrollMonth With {.WKYear = m.WKYear, .WKMonth = m.WKMonth, .IsLocked = m.IsLocked})
+        ' A month with nothing stored is open (the callers read IsLocked straight away).
+        Return New HR.PayrollMonth With {.WKYear = WKYear, .WKMonth = WKMonth, .IsLocked = m IsNot Nothing AndAlso m.IsLocked}
     End Function
 
     ''' <summary>Records the company's month as saved; a month recorded already keeps its lock.</summary>
