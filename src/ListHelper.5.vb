@@ -58,6 +58,7 @@ Partial Friend Class ListHelper
             Case ListType.AllLeave, ListType.HRLeave : FormName = "LeaveFrm" : FormMembers("LeaveTypeId") = hrLeaveType.None
             Case ListType.AttendanceStatus : FormName = "AttendanceStatusFrm"
             Case ListType.PunchEnrollment : FormName = "PunchEnrollmentFrm"
+            Case ListType.ResumeDuty : FormName = "ResumeDutyFrm"
             Case ListType.PRProject : FormName = "PRProjectFrm"
             Case ListType.PRJobRole : FormName = "PRJobRoleFrm"
             Case ListType.ViolationType : FormName = "ViolationTypeFrm"

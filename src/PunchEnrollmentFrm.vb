@@ -71,6 +71,7 @@ Public Class PunchEnrollmentFrm
             End If
 
             obj.EnrollmentId = _RecordId
+            obj.EmployeeId = qbEmployee.EditValue
 
             Using client As New WCFReference.WCFServiceProvider
 

@@ -834,6 +834,12 @@ Namespace WCFInterface
         <OperationContract>
         Function ResumeDutyList(ByVal CompanyId As Integer, ByVal UserId As Integer, ByVal FromDate As Date, ByVal ToDate As Date, ByVal WithDeleted As Boolean) As ObjectList
         <OperationContract>
+        Function ResumeDutyRow(ByVal Id As Integer) As LORSAZO.Model.HR.ResumeDuty
+        <OperationContract>
+        Function ResumeDutySave(ByVal Obj As LORSAZO.Model.HR.ResumeDuty, ByVal UserId As Integer) As Integer
+        <OperationContract>
+        Sub ResumeNoteSave(ByVal LeaveId As Integer, ByVal ResumeNote As String, ByVal UserId As Integer)
+        <OperationContract>
         Function RoleList(ByVal WithDeleted As Boolean) As ObjectList
         <OperationContract>
         Function RoleRow(ByVal Id As Integer) As LORSAZO.Model.Common.Role

@@ -791,10 +791,6 @@ Partial Public Class Service
         Return XList(Of ObjectList)("LeadList", CompanyId, UserId, FromDate, ToDate, WithDeleted)
     End Function
 
-    Public Function LeaveNonResumed(CompanyId As Integer, UserId As Integer, Arg3 As Integer, Arg4 As Integer, IncludeDischarged As Boolean) As List(Of HR.Leave) Implements ISCOBALService.LeaveNonResumed
-        Throw NotAvailable("LeaveNonResumed")
-    End Function
-
     Public Function LetterHeadList(CompanyId As Integer, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.LetterHeadList
         Return XList(Of ObjectList)("LetterHeadList", CompanyId, WithDeleted)
     End Function
@@ -845,10 +841,6 @@ Partial Public Class Service
 
     Public Function MGRPAllowanceSave(ORow As HR.MGRPAllowance, UserId As Integer) As Integer Implements ISCOBALService.MGRPAllowanceSave
         Return XSave("MGRPAllowanceSave", ORow, UserId)
-    End Function
-
-    Public Function MigratePunches(ByRef ErrMsg As String) As Integer Implements ISCOBALService.MigratePunches
-        Throw NotAvailable("MigratePunches")
     End Function
 
     Public Function NotfPlanList(WithDeleted As Boolean) As ObjectList Implements ISCOBALService.NotfPlanList
@@ -1026,34 +1018,6 @@ Partial Public Class Service
     Public Function POSSessionRow(Id As Integer) As POS.Session Implements ISCOBALService.POSSessionRow
         Return XRow(Of POS.Session)("POSSessionRow", Id)
     End Function
-
-    Public Function PRCalDayList(ProjectId As Integer, Year As Integer, Month As Integer, EmployeeId As Integer) As List(Of HR.PRCalDay) Implements ISCOBALService.PRCalDayList
-        Return XList(Of List(Of HR.PRCalDay))("PRCalDayList", ProjectId, Year, Month, EmployeeId)
-    End Function
-
-    Public Sub PRCalDaySave(Project_id As Integer, Year As Integer, Month As Integer, AttStatusId As List(Of HR.PRCalDay), UserId As Integer) Implements ISCOBALService.PRCalDaySave
-        XSaveList("PRCalDaySave", Project_id, Year, Month, AttStatusId, UserId)
-    End Sub
-
-    Public Sub PRCalDayTempDelete(ProjectId As Integer, Year As Integer, Month As Integer) Implements ISCOBALService.PRCalDayTempDelete
-        Throw NotAvailable("PRCalDayTempDelete")
-    End Sub
-
-    Public Function PRCalDayTempList(ProjectId As Integer, Year As Integer, Month As Integer, EmployeeId As Integer) As List(Of HR.PRCalDayTemp) Implements ISCOBALService.PRCalDayTempList
-        Return XList(Of List(Of HR.PRCalDayTemp))("PRCalDayTempList", ProjectId, Year, Month, EmployeeId)
-    End Function
-
-    Public Sub PRCalDayTempSave(ProjectId As Integer, FiscalYear As Integer, FiscalMonth As Integer, AttStatusId As List(Of HR.PRCalDayTemp), UserId As Integer) Implements ISCOBALService.PRCalDayTempSave
-        XSaveList("PRCalDayTempSave", ProjectId, FiscalYear, FiscalMonth, AttStatusId, UserId)
-    End Sub
-
-    Public Function PRCalMonthList(ProjectId As Integer, Year As Integer, Month As Integer, EmployeeId As Integer) As List(Of HR.PRCalMonth) Implements ISCOBALService.PRCalMonthList
-        Return XList(Of List(Of HR.PRCalMonth))("PRCalMonthList", ProjectId, Year, Month, EmployeeId)
-    End Function
-
-    Public Sub PRCalMonthSave(Project_id As Integer, Year As Integer, Month As Integer, CalMonths As List(Of HR.PRCalMonth), UserId As Integer) Implements ISCOBALService.PRCalMonthSave
-        XSaveList("PRCalMonthSave", Project_id, Year, Month, CalMonths, UserId)
-    End Sub
 
     Public Function PREmployeeJobRoleList(EmployeeId As Integer, JobRoleId As Integer, ProjectId As Integer) As BindingList(Of HR.PREmployeeJobRole) Implements ISCOBALService.PREmployeeJobRoleList
         Return XList(Of BindingList(Of HR.PREmployeeJobRole))("PREmployeeJobRoleList", EmployeeId, JobRoleId, ProjectId)

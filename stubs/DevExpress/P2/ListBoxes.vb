@@ -17,6 +17,8 @@ Namespace DevExpress.XtraEditors
         End Sub
 
         Public Property HotTrackItems As Boolean
+        ' Kept only: the WinForms CheckedListBox allows no multiple selection (the checks carry the choice).
+        Public Shadows Property SelectionMode As SelectionMode = SelectionMode.One
 
         Public ReadOnly Property ItemCount As Integer
             Get
