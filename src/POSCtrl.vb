@@ -650,7 +650,7 @@ Public Class POSCtrl
             ' guard.
             If chkIsReturn.Checked Then
                 Dim rif As New ReturnItemsFrm
-                rif.TransType = Model.Finance.fnTransType.SalesInvoice
+                rif.TransType = Model.Finance.fnTransType.POSSalesInvoice
                 If rif.ShowDialog() = Windows.Forms.DialogResult.OK Then
                     qbCustomer.EditValue = rif.objPOSInvoice.CustomerId
 

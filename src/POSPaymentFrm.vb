@@ -105,11 +105,12 @@ Public Class POSPaymentFrm
                 ' rows with a positive amount become payment items.
                 If posCartPayments.Count > 0 Then
                     pym = New Model.POS.Payment
+                    ' A sale is paid by a sales payment, a return by a refund.
                     Select Case TransTypeId
-                        Case psTransType.Sale
-                            pym.TransTypeId = psTransType.Refund
-                        Case psTransType.Refund
+                        Case psTransType.Invoice, psTransType.Sale
                             pym.TransTypeId = psTransType.Sale
+                        Case psTransType.SalesReturn, psTransType.Refund
+                            pym.TransTypeId = psTransType.Refund
                     End Select
                     pym.CompanyId = CurrentUser.CurrentCompany.CompanyId
                     pym.PaymentDate = Now

@@ -601,6 +601,7 @@ Namespace Model.Common
         <DataMember> Public Property CompanyId As Integer
         <DataMember> Public Property DisplayName As String
         <DataMember> Public Property MaxDiscountPerc As Decimal
+        <DataMember> Public Property UserId As Integer
     End Class
 
     <DataContract>

@@ -120,7 +120,7 @@ Namespace Model.Inventory
         <DataMember> Public Property IsActive As Boolean
         <DataMember> Public Property ParentId As Integer
         <DataMember> Public Property Photo As Byte()
-        <DataMember> Public Property Products As List(Of Product)
+        <DataMember> Public Property Products As New List(Of Product)
         <DataMember> Public Property RecordInfo As Common.RecordInfo
         <DataMember> Public Property SortNo As Integer
         <DataMember> Public Property ImageIndex As Integer

@@ -15,7 +15,7 @@ Namespace Model.POS
         <DataMember> Public Property InvoiceDate As Date
         <DataMember> Public Property InvoiceId As Integer
         <DataMember> Public Property InvoiceNo As String
-        <DataMember> Public Property Paid As Boolean
+        <DataMember> Public Property Paid As Decimal
         <DataMember> Public Property PaidByOtherPayments As Decimal
         <DataMember> Public Property PaymentId As Integer
         <DataMember> Public Property Remaining As Decimal
@@ -71,7 +71,14 @@ Namespace Model.POS
         <DataMember> Public Property InvoiceItemId As Integer
         <DataMember> Public Property IsDeleted As Boolean
         <DataMember> Public Property ItemTypeId As Integer
+        ''' <summary>Quantity times unit price; the value sent is ignored.</summary>
         <DataMember> Public Property LineTotal As Decimal
+            Get
+                Return Quantity * UnitPrice
+            End Get
+            Set(value As Decimal)
+            End Set
+        End Property
         <DataMember> Public Property Notes As String
         <DataMember> Public Property ProductId As Integer
         <DataMember> Public Property ProductName As String
@@ -94,7 +101,7 @@ Namespace Model.POS
         <DataMember> Public Property CustomerId As Integer
         <DataMember> Public Property PaymentDate As Date
         <DataMember> Public Property PaymentId As Integer
-        <DataMember> Public Property PaymentItems As List(Of PaymentItem)
+        <DataMember> Public Property PaymentItems As New List(Of PaymentItem)
         <DataMember> Public Property PaymentNo As String
         <DataMember> Public Property RecordInfo As Common.RecordInfo
         <DataMember> Public Property SessionId As Integer

@@ -160,10 +160,6 @@ Partial Public Class Service
         XSaveList("AttributeValueSave", ProductId, Attributes)
     End Sub
 
-    Public Function AuthenticatePinCode(PinCode As String, CompanyId As Integer) As Common.UserMini Implements ISCOBALService.AuthenticatePinCode
-        Throw NotAvailable("AuthenticatePinCode")
-    End Function
-
     Public Function AvailableStockValue(CompanyId As Integer, AsOfDate As Date, ByWarehouse As Boolean) As List(Of Inventory.Item) Implements ISCOBALService.AvailableStockValue
         Throw NotAvailable("AvailableStockValue")
     End Function
@@ -927,26 +923,6 @@ Partial Public Class Service
         XSave("PolicyGeneralSave", Obj, UserId)
     End Sub
 
-    Public Function POSInvoiceDelete(InvoiceId As Integer, UserId As Integer) As Boolean Implements ISCOBALService.POSInvoiceDelete
-        Throw NotAvailable("POSInvoiceDelete")
-    End Function
-
-    Public Function POSInvoiceList(CompanyId As Integer, Arg2 As Integer, FromDate As Date, ToDate As Date, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.POSInvoiceList
-        Return XList(Of ObjectList)("POSInvoiceList", CompanyId, Arg2, FromDate, ToDate, WithDeleted)
-    End Function
-
-    Public Function POSInvoiceRow(Arg1 As Integer, InvoiceId As Integer) As POS.Invoice Implements ISCOBALService.POSInvoiceRow
-        Return XRow(Of POS.Invoice)("POSInvoiceRow", Arg1, InvoiceId)
-    End Function
-
-    Public Function POSInvoiceSave(Inv As POS.Invoice, UserId As Integer) As Integer Implements ISCOBALService.POSInvoiceSave
-        Return XSave("POSInvoiceSave", Inv, UserId)
-    End Function
-
-    Public Function POSInvoicesPending(POSId As Integer, CounterId As Integer, SessionId As Integer) As List(Of POS.Invoice) Implements ISCOBALService.POSInvoicesPending
-        Throw NotAvailable("POSInvoicesPending")
-    End Function
-
     Public Function PositionList(CompanyId As Integer, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.PositionList
         Return XList(Of ObjectList)("PositionList", CompanyId, WithDeleted)
     End Function
@@ -967,52 +943,16 @@ Partial Public Class Service
         Return XRow(Of POS.POSLocation)("POSLocationRow", Id)
     End Function
 
-    Public Function POSLocationSave(Obj As POS.POSLocation, UserId As Integer) As Integer Implements ISCOBALService.POSLocationSave
-        Return XSave("POSLocationSave", Obj, UserId)
-    End Function
-
-    Public Function POSPaymentAllocationList(Arg1 As Integer, InvoiceId As Integer, CustomerId As Integer) As List(Of POS.PaymentAllocation) Implements ISCOBALService.POSPaymentAllocationList
-        Return XList(Of List(Of POS.PaymentAllocation))("POSPaymentAllocationList", Arg1, InvoiceId, CustomerId)
-    End Function
-
-    Public Sub POSPaymentAllocationSave(PaymentId As Integer, InvoiceId As Integer, Allocated As Decimal) Implements ISCOBALService.POSPaymentAllocationSave
-        XSave("POSPaymentAllocationSave", PaymentId, InvoiceId, Allocated)
-    End Sub
-
-    Public Function POSPaymentList(CompanyId As Integer, Arg2 As Integer, FromDate As Date, ToDate As Date, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.POSPaymentList
-        Return XList(Of ObjectList)("POSPaymentList", CompanyId, Arg2, FromDate, ToDate, WithDeleted)
-    End Function
-
     Public Function POSPaymentRow(Id As Integer) As POS.Payment Implements ISCOBALService.POSPaymentRow
         Return XRow(Of POS.Payment)("POSPaymentRow", Id)
-    End Function
-
-    Public Function POSPaymentSave(Pym As POS.Payment, UserId As Integer) As Integer Implements ISCOBALService.POSPaymentSave
-        Return XSave("POSPaymentSave", Pym, UserId)
     End Function
 
     Public Function POSResourceList(CompanyId As Integer, Arg2 As Boolean) As List(Of POS.Resource) Implements ISCOBALService.POSResourceList
         Return XList(Of List(Of POS.Resource))("POSResourceList", CompanyId, Arg2)
     End Function
 
-    Public Function POSSessionByUser(CounterId As Integer) As POS.Session Implements ISCOBALService.POSSessionByUser
-        Throw NotAvailable("POSSessionByUser")
-    End Function
-
-    Public Sub POSSessionClose(PosSession As POS.Session) Implements ISCOBALService.POSSessionClose
-        Throw NotAvailable("POSSessionClose")
-    End Sub
-
-    Public Function POSSessionInfo(SessionId As Integer) As List(Of POS.PaymentMethod) Implements ISCOBALService.POSSessionInfo
-        Throw NotAvailable("POSSessionInfo")
-    End Function
-
     Public Function POSSessionList(CompanyId As Integer, FromDate As Date, ToDate As Date, Arg4 As Integer, Arg5 As Boolean, WithDeleted As Boolean, Arg7 As Boolean) As ObjectList Implements ISCOBALService.POSSessionList
         Return XList(Of ObjectList)("POSSessionList", CompanyId, FromDate, ToDate, Arg4, Arg5, WithDeleted, Arg7)
-    End Function
-
-    Public Function POSSessionOpen(POSId As Integer, CounterId As Integer, OpenAmount As Decimal, OpenNote As String) As POS.Session Implements ISCOBALService.POSSessionOpen
-        Throw NotAvailable("POSSessionOpen")
     End Function
 
     Public Function POSSessionRow(Id As Integer) As POS.Session Implements ISCOBALService.POSSessionRow
@@ -1067,20 +1007,12 @@ Partial Public Class Service
         Throw NotAvailable("ProductGenerateSave")
     End Sub
 
-    Public Function ProductInfo(CompanyId As Integer, ProductId As Integer, VariationId As Integer, WarehouseId As Integer, BarcodeNo As String, UPC As String, SerialNo As String, LanguageId As Integer) As Inventory.Product Implements ISCOBALService.ProductInfo
-        Throw NotAvailable("ProductInfo")
-    End Function
-
     Public Function ProductList(CompanyId As Integer, Param1 As Integer, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.ProductList
         Return XList(Of ObjectList)("ProductList", CompanyId, Param1, WithDeleted)
     End Function
 
     Public Function ProductListByCategory(WarehouseId As Integer, CategoryId As Integer) As List(Of Inventory.Product) Implements ISCOBALService.ProductListByCategory
         Return XList(Of List(Of Inventory.Product))("ProductListByCategory", WarehouseId, CategoryId)
-    End Function
-
-    Public Function ProductListQBrowse(TargetId As Inventory.ProductListTargetEnum, WarehouseId As Integer, SelectedCategoryId As Integer, VendorId As Integer) As List(Of Inventory.Product) Implements ISCOBALService.ProductListQBrowse
-        Return XList(Of List(Of Inventory.Product))("ProductListQBrowse", TargetId, WarehouseId, SelectedCategoryId, VendorId)
     End Function
 
     Public Function ProductMovement(Id As Integer) As List(Of Inventory.ProductMovement) Implements ISCOBALService.ProductMovement
@@ -1387,10 +1319,6 @@ Partial Public Class Service
         Return XSave("TicketSave", Obj, Arg2)
     End Function
 
-    Public Function TransItemIsAvailable(WrItems As List(Of Inventory.TransItemMini), WarehouseId As Integer) As List(Of Inventory.TransItemMini) Implements ISCOBALService.TransItemIsAvailable
-        Throw NotAvailable("TransItemIsAvailable")
-    End Function
-
     Public Function TransList(CompanyId As Integer, InTransType As Inventory.inTransType, FromDate As Date, ToDate As Date, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.TransList
         Return XList(Of ObjectList)("TransList", CompanyId, InTransType, FromDate, ToDate, WithDeleted)
     End Function
@@ -1414,14 +1342,6 @@ Partial Public Class Service
     Public Function UOMSave(UOM As Common.UOM, UserId As Integer) As Integer Implements ISCOBALService.UOMSave
         Return XSave("UOMSave", UOM, UserId)
     End Function
-
-    Public Function UserDiscountPolicyList(CompanyId As Integer) As List(Of Common.UserDiscountPolicy) Implements ISCOBALService.UserDiscountPolicyList
-        Return XList(Of List(Of Common.UserDiscountPolicy))("UserDiscountPolicyList", CompanyId)
-    End Function
-
-    Public Sub UserDiscountPolicySave(PolicyDiscount As List(Of Common.UserDiscountPolicy), UserId As Integer) Implements ISCOBALService.UserDiscountPolicySave
-        XSaveList("UserDiscountPolicySave", PolicyDiscount, UserId)
-    End Sub
 
     Public Function UserList(WithDeleted As Boolean) As ObjectList Implements ISCOBALService.UserList
         Return XList(Of ObjectList)("UserList", WithDeleted)

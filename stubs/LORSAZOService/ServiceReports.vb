@@ -84,6 +84,7 @@ Partial Public Class Service
         Dim param = Function(Name As String) If(Params.Where(Function(p) p.ParameterName = Name).Select(Function(p) p.ParameterValue).FirstOrDefault(), "")
         Select Case ReportFilename.ToLowerInvariant()
             Case "fnfaitembarcoderpt" : rpt.RegisterData(FAItemLabels(CompanyId, param("ItemIds")), "FAItems")
+            Case "pscashinvoicerpt" : CashInvoice(rpt, CInt(Val(param("InvoiceId"))), CInt(Val(param("PaymentId"))), CInt(Val(param("SessionId"))))
         End Select
         If Store.List(Of HR.ContractTemplate)(Function(t) String.Equals(t.FileName, ReportFilename, StringComparison.OrdinalIgnoreCase)).Any() Then rpt.RegisterData(ContractEmployee(param("EmployeeId")), "Employee")
         rpt.Prepare()
@@ -103,6 +104,41 @@ Partial Public Class Service
         Next
         Return dt
     End Function
+
+    ''' <summary>
+    ''' The POS receipt: the lines of the invoice (or, with no invoice, of every invoice of the session) as "Items", and
+    ''' one row of "Totals": the invoice's or session's number, date and customer, the total, what the payment (or the
+    ''' session's payments) paid and the change given.
+    ''' </summary>
+    Private Shared Sub CashInvoice(rpt As FastReport.Report, InvoiceId As Integer, PaymentId As Integer, SessionId As Integer)
+        Dim invoices = Store.List(Of POS.Invoice)(Function(x) If(InvoiceId > 0, x.InvoiceId = InvoiceId, x.SessionId = SessionId))
+        Dim payments = Store.List(Of POS.Payment)(Function(x) If(InvoiceId > 0, x.PaymentId = PaymentId, x.SessionId = SessionId))
+        Dim items As New DataTable("Items")
+        For Each c In {"InvoiceNo", "ProductName"}
+            items.Columns.Add(c, GetType(String))
+        Next
+        For Each c In {"Quantity", "UnitPrice", "LineTotal"}
+            items.Columns.Add(c, GetType(Decimal))
+        Next
+        For Each inv In invoices
+            For Each it In If(inv.InvoiceItems, New List(Of POS.InvoiceItem)).Where(Function(x) Not x.IsDeleted)
+                items.Rows.Add(inv.InvoiceNo, it.ProductName, it.Quantity, it.UnitPrice, it.LineTotal)
+            Next
+        Next
+        Dim totals As New DataTable("Totals")
+        totals.Columns.Add("Number", GetType(String))
+        totals.Columns.Add("Date", GetType(Date))
+        totals.Columns.Add("CustomerName", GetType(String))
+        For Each c In {"DiscountAmount", "TotalAmount", "Paid", "ChangeAmount"}
+            totals.Columns.Add(c, GetType(Decimal))
+        Next
+        Dim first = invoices.FirstOrDefault()
+        totals.Rows.Add(If(InvoiceId > 0, If(first?.InvoiceNo, ""), "Session " & SessionId), If(first Is Nothing, Today, first.InvoiceDate),
+                        If(InvoiceId > 0, If(first?.CustomerName, ""), ""), invoices.Sum(Function(x) x.DiscountAmount), invoices.Sum(Function(x) x.TotalAmount),
+                        payments.Sum(Function(x) x.PaymentItems.Sum(Function(i) i.Amount)), payments.Sum(Function(x) x.ChangeAmount))
+        rpt.RegisterData(items, "Items")
+        rpt.RegisterData(totals, "Totals")
+    End Sub
 
     ''' <summary>The company's items of the ids (comma-separated), in that order, with their label's code and its barcode.</summary>
     Private Shared Function FAItemLabels(CompanyId As Integer, ItemIds As String) As DataTable

@@ -14,6 +14,10 @@ Public Class DialogWatcher
     ''' </summary>
     Public Property Answer As DialogResult = DialogResult.None
     ''' <summary>
+    ''' Answers given instead of Answer to the dialogs whose texts hold the key.
+    ''' </summary>
+    Public ReadOnly Replies As New Dictionary(Of String, DialogResult)
+    ''' <summary>
     ''' Drives a dialog of the program's own (fills it, clicks its buttons); the dialog is left to it.
     ''' </summary>
     Public Property Handler As Action(Of Form)
@@ -53,6 +57,8 @@ Public Class DialogWatcher
                 ElseIf Handler IsNot Nothing AndAlso f.GetType().Assembly IsNot GetType(Form).Assembly Then
                     ' Run after this tick, so that the dialogs the handler itself opens are watched too.
                     f.BeginInvoke(New Action(Sub() Drive(f)))
+                ElseIf Replies.Keys.Any(Function(k) AllTexts(f).Any(Function(t) t.Contains(k))) Then
+                    f.DialogResult = Replies.First(Function(r) AllTexts(f).Any(Function(t) t.Contains(r.Key))).Value
                 ElseIf Answer <> DialogResult.None Then
                     f.DialogResult = Answer
                 Else
@@ -71,8 +77,11 @@ Public Class DialogWatcher
         Next
     End Function
 
+    ''' <summary>The texts of the controls, and the message of Mono's message box (which draws it itself).</summary>
     Private Shared Function AllTexts(c As Control) As IEnumerable(Of String)
-        Return AllControls(c).Where(Function(x) x.Text <> "").Select(Function(x) x.Text)
+        Dim message = c.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Return AllControls(c).Where(Function(x) x.Text <> "").Select(Function(x) x.Text).
+            Concat(If(message Is Nothing, {}, {CStr(message.GetValue(c))}))
     End Function
 
     Private Sub Drive(f As Form)

@@ -16,6 +16,7 @@ Namespace DevExpress.XtraEditors
 
         Public Sub New()
             SetStyle(ControlStyles.Selectable, False)
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True)
             SetProperties(CreateProperties())
         End Sub
 
@@ -151,7 +152,8 @@ Namespace DevExpress.XtraEditors
 
         Protected Overrides Sub OnBackColorChanged(e As EventArgs)
             MyBase.OnBackColorChanged(e)
-            If InnerControl IsNot Nothing Then InnerControl.BackColor = BackColor
+            ' A transparent back colour (the theme's default) leaves the inner control its own.
+            If InnerControl IsNot Nothing Then InnerControl.BackColor = If(BackColor.A = 255, BackColor, Color.Empty)
         End Sub
 
         Protected Overrides Sub OnForeColorChanged(e As EventArgs)
