@@ -62,7 +62,7 @@ Partial Class AttributeSetFrm
         Me.AssociateCtrl1.Location = New System.Drawing.Point(1, 64)
         Me.AssociateCtrl1.Name = "AssociateCtrl1"
         Me.AssociateCtrl1.Size = New System.Drawing.Size(525, 258)
-        Me.AssociateCtrl1.SType = LORSAZO.Model.Common.AssociateType.Accounts
+        Me.AssociateCtrl1.SType = LORSAZO.Model.Common.AssociateType.Attribute
         Me.AssociateCtrl1.SView = LORSAZO.AssociateCtrl.AssociateView.Move
         Me.AssociateCtrl1.TabIndex = 19
         '

@@ -86,7 +86,7 @@ Partial Class CategoryFrm
         Me.qbParent.QBParam1 = -1
         Me.qbParent.QBParam2 = -1
         Me.qbParent.QBText = ""
-        Me.qbParent.QBType = LORSAZO.Model.Common.ListType.ArticleCategory
+        Me.qbParent.QBType = LORSAZO.Model.Common.ListType.Category
         Me.qbParent.QBView = LORSAZO.QuickBrowseView.TreeView
         Me.qbParent.Size = New System.Drawing.Size(253, 20)
         Me.qbParent.TabIndex = 18

@@ -86,6 +86,13 @@ Public Class DetailedStockReportFrm
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The report covers every warehouse (each row names its own), so no warehouse narrows it.
+    ''' </summary>
+    Private Function GetWarehouseId() As Integer
+        Return -1
+    End Function
+
     Private Sub trvCategory_FocusedNodeChanged(sender As Object, e As DevExpress.XtraTreeList.FocusedNodeChangedEventArgs) Handles trvCategory.FocusedNodeChanged
         FillProducts(CInt(e.Node.GetValue("CategoryId")), False)
     End Sub

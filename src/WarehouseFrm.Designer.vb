@@ -177,7 +177,7 @@ Partial Class WarehouseFrm
         Me.qbParent.QBParam1 = -1
         Me.qbParent.QBParam2 = -1
         Me.qbParent.QBText = ""
-        Me.qbParent.QBType = LORSAZO.Model.Common.ListType.inWarehouse
+        Me.qbParent.QBType = LORSAZO.Model.Common.ListType.Warehouse
         Me.qbParent.QBView = LORSAZO.QuickBrowseView.TreeView
         Me.qbParent.Size = New System.Drawing.Size(249, 20)
         Me.qbParent.TabIndex = 0

@@ -666,6 +666,7 @@ Namespace Model.Common
 
     <DataContract>
     Public Class Currency
+        <DataMember> Public Property CurrencyCode As String
         <DataMember> Public Property CurrencyId As Integer
         <DataMember> Public Property CurrencyName As String
         <DataMember> Public Property DecimalPlaces As Integer

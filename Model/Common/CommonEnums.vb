@@ -20,14 +20,17 @@ Namespace Model.Common
     Public Enum AssociateType
         Accounts
         Areas
+        Attribute
+        Category
         Customer
+        Vendor
     End Enum
 
     Public Enum AttributeTypeEnum
-        Lookup
-        Numeric
-        Text
-        TextOnly
+        Text = 1
+        Numeric = 2
+        Lookup = 6
+        TextOnly = 7
     End Enum
 
     Public Enum ChequeStatus

@@ -2,8 +2,13 @@ Namespace Model.Inventory
 
     <DataContract>
     Public Class ProductMovement
+        <DataMember> Public Property LineTotal As Decimal
+        <DataMember> Public Property Quantity As Decimal
+        <DataMember> Public Property TransDate As Date
         <DataMember> Public Property TransId As Integer
+        <DataMember> Public Property TransNo As String
         <DataMember> Public Property TransTypeId As Integer
+        <DataMember> Public Property TransTypeName As String
     End Class
 
     <DataContract>
@@ -13,7 +18,7 @@ Namespace Model.Inventory
         <DataMember> Public Property FromDate As Date
         <DataMember> Public Property IsActive As Boolean
         <DataMember> Public Property PriceListId As Integer
-        <DataMember> Public Property PriceListItems As List(Of PriceListItem)
+        <DataMember> Public Property PriceListItems As New System.ComponentModel.BindingList(Of PriceListItem)
         <DataMember> Public Property PriceListName As String
         <DataMember> Public Property RecordInfo As Common.RecordInfo
         <DataMember> Public Property ToDate As Date
@@ -75,11 +80,11 @@ Namespace Model.Inventory
         <DataMember> Public Property AttributeId As Integer
         <DataMember> Public Property AttributeName As String
         <DataMember> Public Property AttributeTypeId As Integer
-        <DataMember> Public Property AttributeValue As String
+        <DataMember> Public Property AttributeValue As Object
         <DataMember> Public Property CompanyId As Integer
         <DataMember> Public Property DecimalPlaces As Integer
         <DataMember> Public Property IsFeature As Boolean
-        <DataMember> Public Property lstAttributeLookup As List(Of AttributeLookup)
+        <DataMember> Public Property lstAttributeLookup As New System.ComponentModel.BindingList(Of AttributeLookup)
         <DataMember> Public Property lstAttributeLookupValues As List(Of AttributeLookup)
         <DataMember> Public Property NumberMax As Integer
         <DataMember> Public Property NumberMin As Integer
@@ -87,22 +92,22 @@ Namespace Model.Inventory
         <DataMember> Public Property TextLength As Integer
 
         Public Enum attributeDisplayType
-            checkbox
-            comboBox
-            listBox
-            radioList
-            textArea
-            textBox
-            YesNo
+            textBox = 1
+            textArea = 2
+            checkbox = 3
+            YesNo = 4
+            comboBox = 5
+            radioList = 6
+            listBox = 7
         End Enum
 
         Public Enum attributeType
-            [boolean]
-            [date]
-            datetime
-            numeric
-            predifine
-            text
+            text = 1
+            numeric = 2
+            [date] = 3
+            datetime = 4
+            [boolean] = 5
+            predifine = 6
         End Enum
     End Class
 
@@ -110,6 +115,9 @@ Namespace Model.Inventory
     Public Class AttributeLookup
         <DataMember> Public Property HasChanged As Boolean
         <DataMember> Public Property IsDeleted As Boolean
+        <DataMember> Public Property LookupId As Integer
+        <DataMember> Public Property LookupName As String
+        <DataMember> Public Property SortNo As Integer
     End Class
 
     <DataContract>
@@ -132,7 +140,7 @@ Namespace Model.Inventory
         <DataMember> Public Property CountBy As Integer
         <DataMember> Public Property CountDate As Date
         <DataMember> Public Property CountSheetId As Integer
-        <DataMember> Public Property CountSheetItems As List(Of CountSheetItem)
+        <DataMember> Public Property CountSheetItems As New List(Of CountSheetItem)
         <DataMember> Public Property CountSheetName As String
         <DataMember> Public Property Note As String
         <DataMember> Public Property RecordInfo As Common.RecordInfo
@@ -162,6 +170,8 @@ Namespace Model.Inventory
         <DataMember> Public Property ProductNo As String
         <DataMember> Public Property SerialNo As String
         <DataMember> Public Property StatusId As Integer
+        <DataMember> Public Property TransId As Integer
+        <DataMember> Public Property TransTypeId As Integer
         <DataMember> Public Property UPC As String
         <DataMember> Public Property WarehouseId As Integer
         <DataMember> Public Property CNTFromCOG As Decimal
@@ -183,9 +193,11 @@ Namespace Model.Inventory
 
     <DataContract>
     Public Class PriceListItem
+        <DataMember> Public Property Cost As Decimal
         <DataMember> Public Property HasChanged As Boolean
         <DataMember> Public Property IsDeleted As Boolean
         <DataMember> Public Property ProductId As Integer
+        <DataMember> Public Property Price As Decimal
         <DataMember> Public Property ProductName As String
         <DataMember> Public Property UPC As String
     End Class
@@ -208,13 +220,13 @@ Namespace Model.Inventory
         <DataMember> Public Property Photo As Byte()
         <DataMember> Public Property PLength As Decimal
         <DataMember> Public Property PriceMethodId As Integer
-        <DataMember> Public Property ProductChildren As List(Of ProductChild)
+        <DataMember> Public Property ProductChildren As New System.ComponentModel.BindingList(Of ProductChild)
         <DataMember> Public Property ProductId As Integer
         <DataMember> Public Property ProductName As String
         <DataMember> Public Property ProductNo As String
         <DataMember> Public Property ProductTypeId As Integer
         <DataMember> Public Property ProductTypeName As String
-        <DataMember> Public Property ProductVariations As List(Of ProductVariation)
+        <DataMember> Public Property ProductVariations As New System.ComponentModel.BindingList(Of ProductVariation)
         <DataMember> Public Property PWeight As Decimal
         <DataMember> Public Property PWidth As Decimal
         <DataMember> Public Property QtyAvailable As Decimal
@@ -243,6 +255,7 @@ Namespace Model.Inventory
         <DataMember> Public Property TotalCost As Decimal
         <DataMember> Public Property UnitCost As Decimal
         <DataMember> Public Property WarehouseId As Integer
+        <DataMember> Public Property WarehouseName As String
     End Class
 
     <DataContract>

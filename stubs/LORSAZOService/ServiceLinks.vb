@@ -34,10 +34,12 @@ Partial Public Class Service
         Store.Save(a)
     End Sub
 
-    ''' <summary>The records of the kind SType names (Accounts, Areas, Customer): linked to RefId, or not linked to it.</summary>
+    ''' <summary>The records of the kind SType names (Accounts, Areas, Attribute, Category...): linked to RefId, or not linked to it.</summary>
     Public Function AssociateList(SType As AssociateType, RefId As Integer, Associated As Boolean) As List(Of Lookup) Implements ISCOBALService.AssociateList
         Dim linked = New HashSet(Of Integer)(Store.List(Of AssociateLink)(Function(x) x.SType = SType AndAlso x.RefId = RefId).Select(Function(x) x.ItemId))
         Dim t = EntityType(SType.ToString().TrimEnd("s"c) & "List")
+        ' A kind with no stored record class (vendors) has nothing to link yet.
+        If t Is Nothing Then Return New List(Of Lookup)
         Return Store.Records(t).Where(Function(s) Not s.Deleted AndAlso linked.Contains(CInt(s.Key)) = Associated).
             Select(Function(s) New Lookup With {.LookupId = CInt(s.Key), .LookupName = RecordName(s.Rec)}).ToList()
     End Function

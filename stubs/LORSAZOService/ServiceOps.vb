@@ -132,14 +132,6 @@ Partial Public Class Service
         Return XRow(Of Inventory.Attribute)("AttributeRow", Id)
     End Function
 
-    Public Function AttributeSave(Obj As Inventory.Attribute, UserId As Integer) As Integer Implements ISCOBALService.AttributeSave
-        Return XSave("AttributeSave", Obj, UserId)
-    End Function
-
-    Public Function AttributeSetAttributeList(AttributeSetId As Integer) As List(Of Inventory.Attribute) Implements ISCOBALService.AttributeSetAttributeList
-        Return XList(Of List(Of Inventory.Attribute))("AttributeSetAttributeList", AttributeSetId)
-    End Function
-
     Public Function AttributeSetList(CompanyId As Integer, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.AttributeSetList
         Return XList(Of ObjectList)("AttributeSetList", CompanyId, WithDeleted)
     End Function
@@ -150,18 +142,6 @@ Partial Public Class Service
 
     Public Function AttributeSetSave(OAttributeSet As Inventory.AttributeSet, UserId As Integer) As Integer Implements ISCOBALService.AttributeSetSave
         Return XSave("AttributeSetSave", OAttributeSet, UserId)
-    End Function
-
-    Public Function AttributeValueRow(ProductId As Integer) As DataTable Implements ISCOBALService.AttributeValueRow
-        Return XRow(Of DataTable)("AttributeValueRow", ProductId)
-    End Function
-
-    Public Sub AttributeValueSave(ProductId As Integer, Attributes As List(Of Inventory.Attribute)) Implements ISCOBALService.AttributeValueSave
-        XSaveList("AttributeValueSave", ProductId, Attributes)
-    End Sub
-
-    Public Function AvailableStockValue(CompanyId As Integer, AsOfDate As Date, ByWarehouse As Boolean) As List(Of Inventory.Item) Implements ISCOBALService.AvailableStockValue
-        Throw NotAvailable("AvailableStockValue")
     End Function
 
     Public Function BankAccountList(CompanyId As Integer, Arg2 As Integer, Arg3 As Integer, ActiveOnly As Boolean, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.BankAccountList
@@ -735,10 +715,6 @@ Partial Public Class Service
         Return XRow(Of Finance.Invoice)("InvoiceRow", InvoiceId)
     End Function
 
-    Public Function ItemExpiryReport(CompanyId As Integer, SelectedWarehouseId As Integer, FromDate As Date, ToDate As Date) As List(Of Inventory.Item) Implements ISCOBALService.ItemExpiryReport
-        Throw NotAvailable("ItemExpiryReport")
-    End Function
-
     Public Function ItemIsValidSN(ProductId As Integer, SerialNo As String) As Boolean Implements ISCOBALService.ItemIsValidSN
         Throw NotAvailable("ItemIsValidSN")
     End Function
@@ -999,32 +975,8 @@ Partial Public Class Service
         Throw NotAvailable("ProductBreakdown")
     End Function
 
-    Public Function ProductGenerate(AttributeSetId As Integer, ProductId As Integer, ProductName As String) As DataTable Implements ISCOBALService.ProductGenerate
-        Throw NotAvailable("ProductGenerate")
-    End Function
-
-    Public Sub ProductGenerateSave(Category As String, Product As Inventory.Product) Implements ISCOBALService.ProductGenerateSave
-        Throw NotAvailable("ProductGenerateSave")
-    End Sub
-
     Public Function ProductList(CompanyId As Integer, Param1 As Integer, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.ProductList
         Return XList(Of ObjectList)("ProductList", CompanyId, Param1, WithDeleted)
-    End Function
-
-    Public Function ProductListByCategory(WarehouseId As Integer, CategoryId As Integer) As List(Of Inventory.Product) Implements ISCOBALService.ProductListByCategory
-        Return XList(Of List(Of Inventory.Product))("ProductListByCategory", WarehouseId, CategoryId)
-    End Function
-
-    Public Function ProductMovement(Id As Integer) As List(Of Inventory.ProductMovement) Implements ISCOBALService.ProductMovement
-        Throw NotAvailable("ProductMovement")
-    End Function
-
-    Public Function ProductRow(ProductId As Integer) As Inventory.Product Implements ISCOBALService.ProductRow
-        Return XRow(Of Inventory.Product)("ProductRow", ProductId)
-    End Function
-
-    Public Function ProductSave(Item As Inventory.Product, UserId As Integer) As Integer Implements ISCOBALService.ProductSave
-        Return XSave("ProductSave", Item, UserId)
     End Function
 
     Public Function ProjectCosting(CompanyId As Integer, Projects As String, Year As Integer, Month As Integer, IncludeContractSalary As Boolean) As List(Of HR.PREmployeeJobRole) Implements ISCOBALService.ProjectCosting
@@ -1251,26 +1203,6 @@ Partial Public Class Service
         Throw NotAvailable("StockItemLocation")
     End Function
 
-    Public Function StockItemsList(TransId As Integer) As List(Of Inventory.Item) Implements ISCOBALService.StockItemsList
-        Throw NotAvailable("StockItemsList")
-    End Function
-
-    Public Function StockItemsReport(Warehouse As Integer, IncludeChildren As Boolean, ProductId As Integer) As List(Of Inventory.Product) Implements ISCOBALService.StockItemsReport
-        Throw NotAvailable("StockItemsReport")
-    End Function
-
-    Public Sub StockItemsSave(HasChanged As List(Of Inventory.Item), UserId As Integer) Implements ISCOBALService.StockItemsSave
-        Throw NotAvailable("StockItemsSave")
-    End Sub
-
-    Public Function StockItemTrackList(ItemId As Integer) As List(Of Inventory.ItemTrack) Implements ISCOBALService.StockItemTrackList
-        Throw NotAvailable("StockItemTrackList")
-    End Function
-
-    Public Function StockReport(CompanyId As Integer) As List(Of Inventory.Item) Implements ISCOBALService.StockReport
-        Throw NotAvailable("StockReport")
-    End Function
-
     Public Function SubAccountList(CompanyId As Integer, ActiveOnly As Boolean, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.SubAccountList
         Return XList(Of ObjectList)("SubAccountList", CompanyId, ActiveOnly, WithDeleted)
     End Function
@@ -1405,10 +1337,6 @@ Partial Public Class Service
 
     Public Function WarehouseRow(Id As Integer) As Inventory.Warehouse Implements ISCOBALService.WarehouseRow
         Return XRow(Of Inventory.Warehouse)("WarehouseRow", Id)
-    End Function
-
-    Public Function WarehouseSave(ByRef Warehouse As Inventory.Warehouse, UserId As Integer) As Integer Implements ISCOBALService.WarehouseSave
-        Return XSave("WarehouseSave", Warehouse, UserId)
     End Function
 
     Public Function WarningList(CompanyId As Integer, UserId As Integer, FromDate As Date, ToDate As Date, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.WarningList

@@ -223,35 +223,16 @@ Partial Public Class Service
     End Function
 
     ''' <summary>
-    ''' A product's quantity at a warehouse: its stock there (the product's stock locations) less what paid POS sales took
-    ''' from that warehouse, plus what paid POS returns brought back.
+    ''' A product's quantity at a warehouse (all for -1): its stock there (the product's stock locations) less what paid
+    ''' POS sales took from that warehouse, plus what paid POS returns brought back.
     ''' </summary>
     Private Shared Function QtyAvailable(p As Inventory.Product, WarehouseId As Integer) As Decimal
-        Dim qty = If(p.StockLocation, New List(Of Inventory.ItemLocation)).Where(Function(l) l.WarehouseId = WarehouseId).Sum(Function(l) l.Quantity)
-        For Each inv In Store.List(Of POS.Invoice)(Function(x) x.WarehouseId = WarehouseId AndAlso x.PaymentId > 0)
+        Dim qty = If(p.StockLocation, New List(Of Inventory.ItemLocation)).Where(Function(l) WarehouseId <= 0 OrElse l.WarehouseId = WarehouseId).Sum(Function(l) l.Quantity)
+        For Each inv In Store.List(Of POS.Invoice)(Function(x) (WarehouseId <= 0 OrElse x.WarehouseId = WarehouseId) AndAlso x.PaymentId > 0)
             Dim moved = inv.InvoiceItems.Where(Function(i) i.ProductId = p.ProductId AndAlso i.VariationId = p.VariationId).Sum(Function(i) i.Quantity)
             qty += If(inv.TransTypeId = POS.psTransType.SalesReturn, moved, -moved)
         Next
         Return qty
-    End Function
-
-    Private Shared Function AtWarehouse(p As Inventory.Product, WarehouseId As Integer) As Inventory.Product
-        p.WarehouseId = WarehouseId
-        p.QtyAvailable = QtyAvailable(p, WarehouseId)
-        Return p
-    End Function
-
-    ''' <summary>A product by its id, else by its number or UPC (the scanned code), with its quantity at the warehouse.</summary>
-    Public Function ProductInfo(CompanyId As Integer, ProductId As Integer, VariationId As Integer, WarehouseId As Integer, BarcodeNo As String, UPC As String, SerialNo As String, LanguageId As Integer) As Inventory.Product Implements ISCOBALService.ProductInfo
-        Dim p = Store.List(Of Inventory.Product)(Function(x) (CompanyId <= 0 OrElse x.CompanyId <= 0 OrElse x.CompanyId = CompanyId) AndAlso
-                     If(ProductId > 0, x.ProductId = ProductId,
-                        (Not String.IsNullOrEmpty(BarcodeNo) AndAlso (x.ProductNo = BarcodeNo OrElse x.BarcodeNo = BarcodeNo)) OrElse (Not String.IsNullOrEmpty(UPC) AndAlso x.UPC = UPC))).FirstOrDefault()
-        Return If(p Is Nothing, Nothing, AtWarehouse(p, WarehouseId))
-    End Function
-
-    ''' <summary>The active products with their quantities at the warehouse.</summary>
-    Public Function ProductListQBrowse(TargetId As Inventory.ProductListTargetEnum, WarehouseId As Integer, SelectedCategoryId As Integer, VendorId As Integer) As List(Of Inventory.Product) Implements ISCOBALService.ProductListQBrowse
-        Return Store.List(Of Inventory.Product)(Function(x) x.IsActive).Select(Function(p) AtWarehouse(p, WarehouseId)).ToList()
     End Function
 
     ''' <summary>The stock-controlled items of a cart that the warehouse can't supply, with what it has and what they need.</summary>

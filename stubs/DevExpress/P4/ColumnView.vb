@@ -421,6 +421,12 @@ Namespace DevExpress.XtraGrid.Views.Base
             RaiseEvent RowUpdated(Me, New RowObjectEventArgs(rowHandle, GetRow(rowHandle)))
         End Sub
 
+        Private _addingRow As Boolean
+
+        Friend Sub OnSourceListChanged()
+            If Not _addingRow AndAlso ListData.Rows(Source).Count <> _rows.Count Then RefreshData()
+        End Sub
+
         ' A new row added at the end of the data source (the grid's new-item row); InitNewRow fills it.
         Friend Function AddNewRow() As Integer
             Dim src = Source
@@ -429,6 +435,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             If TypeOf src Is IListSource Then src = CType(src, IListSource).GetList()
             Dim item As Object = Nothing
             If TypeOf src Is IBindingList AndAlso CType(src, IBindingList).AllowNew Then
+                _addingRow = True
                 item = CType(src, IBindingList).AddNew()
                 If TypeOf item Is DataRowView Then CType(item, DataRowView).EndEdit()
                 If TypeOf item Is IEditableObject Then CType(item, IEditableObject).EndEdit()
@@ -436,10 +443,12 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Dim t = ListBindingHelper.GetListItemType(src)
                 If t Is Nothing OrElse t.IsAbstract OrElse t.GetConstructor(Type.EmptyTypes) Is Nothing Then Return GridControl.InvalidRowHandle
                 item = Activator.CreateInstance(t)
+                _addingRow = True
                 CType(src, IList).Add(item)
             Else
                 Return GridControl.InvalidRowHandle
             End If
+            _addingRow = False
             _rows = ListData.Rows(Source)
             Dim li = _rows.IndexOf(item)
             If li < 0 Then li = _rows.Count - 1

@@ -58,10 +58,19 @@ Namespace DevExpress.XtraGrid
                 Return _dataSource
             End Get
             Set(value As Object)
+                If TypeOf _dataSource Is IBindingList Then RemoveHandler CType(_dataSource, IBindingList).ListChanged, AddressOf SourceListChanged
                 _dataSource = value
+                If TypeOf value Is IBindingList Then AddHandler CType(value, IBindingList).ListChanged, AddressOf SourceListChanged
                 If _initCount = 0 AndAlso _mainView IsNot Nothing Then _mainView.OnDataSourceChanged()
             End Set
         End Property
+
+        ' Rows added to or removed from a binding list by code show at once, as on the real grid.
+        Private Sub SourceListChanged(sender As Object, e As ListChangedEventArgs)
+            If _initCount = 0 AndAlso (e.ListChangedType = ListChangedType.ItemAdded OrElse e.ListChangedType = ListChangedType.ItemDeleted OrElse e.ListChangedType = ListChangedType.Reset) Then
+                TryCast(_mainView, ColumnView)?.OnSourceListChanged()
+            End If
+        End Sub
 
         Public Sub RefreshDataSource()
             If _mainView IsNot Nothing Then _mainView.RefreshData()
