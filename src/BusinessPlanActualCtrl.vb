@@ -1,11 +1,13 @@
 Imports DevExpress.XtraTreeList.Columns
 Imports DevExpress.XtraTreeList.Data
 
-Public Class BusinessPlanActualCtrl
+Public Class BusinessPlanActualCtrl2
 
     Public _RecordId As Integer = -1
     Public FromDate As DateTime
     Public ToDate As DateTime
+    ''' <summary>Whether the grand totals (sales, cost, revenue, profit %) are shown.</summary>
+    Public WithPL As Boolean
     Public ActualTillMonth As DateTime
     Private obj As New Model.Finance.BusinessPlan
     Private lst As New List(Of Model.Finance.BusinessPlanItem)
@@ -113,11 +115,13 @@ Public Class BusinessPlanActualCtrl
         'Calcuating SubTotal for Cell
         CalculateSubTotals()
 
-        'Adding GrandTotal Sales, GrandTotal Costs, GrandTotal Profit
-        AddGrandTotals()
+        'Adding GrandTotal Sales, GrandTotal Costs, GrandTotal Profit (the profit and loss rows, when asked for)
+        If WithPL Then
+            AddGrandTotals()
 
-        'Calcuating GrandTotal for Cell
-        CalculateGrandTotals()
+            'Calcuating GrandTotal for Cell
+            CalculateGrandTotals()
+        End If
 
         'Binding Data to Grid
         With trvData

@@ -212,8 +212,8 @@ Partial Public Class VoucherFrm
             ' ListSourceRowIndex indexes Vhr.VhrItems directly, which holds only while the grid's
             ' DataSource is Vhr.VhrItems.
             Dim VhrItm As VoucherItem = Vhr.VhrItems(e.ListSourceRowIndex)
-            If (Not VhrItm.Dimensions Is Nothing AndAlso VhrItm.Dimensions.Exists(Function(d) d.DimId = dimId)) Then
-                e.Value = VhrItm.Dimensions.Find(Function(d) d.DimId = dimId).ValueText
+            If (Not VhrItm.Dimensions Is Nothing AndAlso VhrItm.Dimensions.Exists(Function(d) d.DimensionId = dimId)) Then
+                e.Value = VhrItm.Dimensions.Find(Function(d) d.DimensionId = dimId).ValueText
             End If
         End If
     End Sub

@@ -67,7 +67,7 @@ Namespace Model.Common
     Public Class ChequeBook
         <DataMember> Public Property BankAccountId As Integer
         <DataMember> Public Property BookId As Integer
-        <DataMember> Public Property BookItems As List(Of ChequeBookItem)
+        <DataMember> Public Property BookItems As New List(Of ChequeBookItem)
         <DataMember> Public Property CompanyId As Integer
         <DataMember> Public Property DesignId As Integer
         <DataMember> Public Property NoOfCheques As Integer

@@ -318,7 +318,7 @@ Namespace Model.Finance
         <DataMember> Public Property CompanyId As Integer
         <DataMember> Public Property DimensionId As Integer
         <DataMember> Public Property DimensionName As String
-        <DataMember> Public Property DimensionValues As List(Of FDimensionValue)
+        <DataMember> Public Property DimensionValues As New List(Of FDimensionValue)
         <DataMember> Public Property IsActive As Boolean
         <DataMember> Public Property RecordInfo As Common.RecordInfo
         <DataMember> Public Property SortNo As Integer
@@ -342,6 +342,17 @@ Namespace Model.Finance
         <DataMember> Public Property SortNo As Integer
         <DataMember> Public Property Value As String
         <DataMember> Public Property TypeId As Integer
+    End Class
+
+    <DataContract>
+    Public Class FiscalPeriod
+        <DataMember> Public Property FiscalPeriodId As Integer
+        <DataMember> Public Property CompanyId As Integer
+        <DataMember> Public Property FiscalYearName As String
+        <DataMember> Public Property FiscalPeriodName As String
+        <DataMember> Public Property FromDate As Date
+        <DataMember> Public Property ToDate As Date
+        <DataMember> Public Property StatusId As FiscalPeriodStatusEnum
     End Class
 
     <DataContract>
@@ -372,11 +383,10 @@ Namespace Model.Finance
     Public Class ObjectDimension
         <DataMember> Public Property DimensionId As Integer
         <DataMember> Public Property DimensionName As String
-        <DataMember> Public Property DimId As Integer
         <DataMember> Public Property IsDeleted As Boolean
         <DataMember> Public Property PercValue As Decimal
         <DataMember> Public Property RefId As Integer
-        <DataMember> Public Property ValueId As Integer
+        <DataMember> Public Property ValueId As Integer = -1
         <DataMember> Public Property ValueText As String
     End Class
 
@@ -417,7 +427,7 @@ Namespace Model.Finance
     Public Class Tax
         <DataMember> Public Property AccountId As Integer
         <DataMember> Public Property CompanyId As Integer
-        <DataMember> Public Property Dimensions As List(Of Finance.ObjectDimension)
+        <DataMember> Public Property Dimensions As New List(Of Finance.ObjectDimension)
         <DataMember> Public Property IsActive As Boolean
         <DataMember> Public Property RecordInfo As Common.RecordInfo
         <DataMember> Public Property TaxCode As String
@@ -428,6 +438,8 @@ Namespace Model.Finance
 
     <DataContract>
     Public Class Voucher
+        ' First: the store keys a record by its first id member when no id member ends its class name.
+        <DataMember> Public Property VhrId As Integer
         <DataMember> Public Property CompanyId As Integer
         <DataMember> Public Property FiscalPeriodName As String
         <DataMember> Public Property IsPosted As Boolean
@@ -441,10 +453,9 @@ Namespace Model.Finance
         <DataMember> Public Property SourceName As String
         <DataMember> Public Property SourceNo As String
         <DataMember> Public Property SourceTransTypeId As Integer
-        <DataMember> Public Property UserHasAccess As Boolean
+        <DataMember> Public Property UserHasAccess As Boolean = True
         <DataMember> Public Property VhrDate As Date
-        <DataMember> Public Property VhrId As Integer
-        <DataMember> Public Property VhrItems As ComponentModel.BindingList(Of VoucherItem)
+        <DataMember> Public Property VhrItems As New ComponentModel.BindingList(Of VoucherItem)
         <DataMember> Public Property VhrNo As String
         <DataMember> Public Property VhrTypeId As Integer
     End Class
@@ -457,11 +468,11 @@ Namespace Model.Finance
         <DataMember> Public Property AccountTypeId As Integer
         <DataMember> Public Property ADConditionId As Integer
         <DataMember> Public Property Credit As Decimal
-        <DataMember> Public Property CurrencyId As Integer
-        <DataMember> Public Property Debit As Integer
+        <DataMember> Public Property CurrencyId As Integer = -1
+        <DataMember> Public Property Debit As Decimal
         <DataMember> Public Property Description As String
-        <DataMember> Public Property Dimensions As List(Of Finance.ObjectDimension)
-        <DataMember> Public Property DocNo As Integer
+        <DataMember> Public Property Dimensions As New List(Of Finance.ObjectDimension)
+        <DataMember> Public Property DocNo As String
         <DataMember> Public Property ExchangeId As Integer
         <DataMember> Public Property ExchDate As Date
         <DataMember> Public Property GLAccountName As String
@@ -469,12 +480,12 @@ Namespace Model.Finance
         <DataMember> Public Property IsDeleted As Boolean
         <DataMember> Public Property LabelId As Integer
         <DataMember> Public Property LCCredit As Decimal
-        <DataMember> Public Property LCDebit As Integer
-        <DataMember> Public Property LCRate As Decimal
-        <DataMember> Public Property LCRateTrns As Decimal
-        <DataMember> Public Property RefId As Integer
+        <DataMember> Public Property LCDebit As Decimal
+        <DataMember> Public Property LCRate As Decimal = 1
+        <DataMember> Public Property LCRateTrns As Decimal = 1
+        <DataMember> Public Property RefId As Integer = -1
         <DataMember> Public Property VhrId As Integer
-        <DataMember> Public Property VhrItemId As Integer
+        <DataMember> Public Property VhrItemId As Integer = -1
         <DataMember> Public Property IsBankReconciled As Boolean
     End Class
 

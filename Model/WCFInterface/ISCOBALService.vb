@@ -970,7 +970,7 @@ Namespace WCFInterface
         <OperationContract>
         Function VhrRow(ByVal VhrId As Integer, ByVal UserId As Integer) As LORSAZO.Model.Finance.Voucher
         <OperationContract>
-        Function VhrSave(ByVal Vhr As LORSAZO.Model.Finance.Voucher) As Integer
+        Function VhrSave(ByRef Vhr As LORSAZO.Model.Finance.Voucher) As Integer
         <OperationContract>
         Function VhrTypeList(ByVal CompanyId As Integer, ByVal SecuredOnly As Boolean, ByVal UserId As Integer, ByVal WithDeleted As Boolean) As ObjectList
         <OperationContract>

@@ -36,10 +36,6 @@ Partial Public Class Service
         XSaveList("AccountConsolidationSave", MappingList)
     End Sub
 
-    Public Function AccountInfo(AccountTypeId As Integer, QValue As Decimal) As Finance.Account Implements ISCOBALService.AccountInfo
-        Throw NotAvailable("AccountInfo")
-    End Function
-
     Public Function AccountList(CompanyId As Integer, Arg2 As Integer, Arg3 As Integer, Arg4 As Integer, ActiveOnly As Boolean, SecuredOnly As Boolean, UserId As Integer, LanguageId As Integer, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.AccountList
         Return XList(Of ObjectList)("AccountList", CompanyId, Arg2, Arg3, Arg4, ActiveOnly, SecuredOnly, UserId, LanguageId, WithDeleted)
     End Function
@@ -436,24 +432,12 @@ Partial Public Class Service
         Return XList(Of List(Of Finance.FDimension))("DimensionList", CompanyId, WithDeleted)
     End Function
 
-    Public Function DimensionListEntry(CompanyId As Integer) As BindingList(Of Finance.ObjectDimension) Implements ISCOBALService.DimensionListEntry
-        Return XList(Of BindingList(Of Finance.ObjectDimension))("DimensionListEntry", CompanyId)
-    End Function
-
     Public Function DimensionRow(Id As Integer) As Finance.FDimension Implements ISCOBALService.DimensionRow
         Return XRow(Of Finance.FDimension)("DimensionRow", Id)
     End Function
 
-    Public Function DimensionSave(Obj As Finance.FDimension, UserId As Integer) As Integer Implements ISCOBALService.DimensionSave
-        Return XSave("DimensionSave", Obj, UserId)
-    End Function
-
     Public Function DimensionSummary(CompanyId As Integer, Dimension As Integer, Currency As Integer, LCExchRate As Decimal, FromDate As Date, ToDate As Date, GLLevel As Finance.GLLevelEnum, NonPosted As Boolean) As List(Of Finance.AccountBalance) Implements ISCOBALService.DimensionSummary
         Throw NotAvailable("DimensionSummary")
-    End Function
-
-    Public Function DimensionValueList(DimensionId As Integer, Arg2 As Boolean) As BindingList(Of Finance.FDimensionValue) Implements ISCOBALService.DimensionValueList
-        Return XList(Of BindingList(Of Finance.FDimensionValue))("DimensionValueList", DimensionId, Arg2)
     End Function
 
     Public Sub DocNumSave(Lst As BindingList(Of Common.DocNum), UserId As Integer) Implements ISCOBALService.DocNumSave
@@ -535,10 +519,6 @@ Partial Public Class Service
         XSave("ExceptionSave", UtException)
     End Sub
 
-    Public Function Exchange(CompanyId As Integer, CurrencyId As Integer, LCCurrencyId As Integer, VhrDate As Date) As Common.Exchange Implements ISCOBALService.Exchange
-        Throw NotAvailable("Exchange")
-    End Function
-
     Public Function ExchangeList(CompanyId As Integer, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.ExchangeList
         Return XList(Of ObjectList)("ExchangeList", CompanyId, WithDeleted)
     End Function
@@ -617,14 +597,6 @@ Partial Public Class Service
 
     Public Function FATransList(CompanyId As Integer, FromDate As Date, ToDate As Date, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.FATransList
         Return XList(Of ObjectList)("FATransList", CompanyId, FromDate, ToDate, WithDeleted)
-    End Function
-
-    Public Function FiscalPeriodStatus(CompanyId As Integer, VhrDate As Date) As Integer Implements ISCOBALService.FiscalPeriodStatus
-        Throw NotAvailable("FiscalPeriodStatus")
-    End Function
-
-    Public Function FiscalYearList(CompanyId As Integer, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.FiscalYearList
-        Return XList(Of ObjectList)("FiscalYearList", CompanyId, WithDeleted)
     End Function
 
     Public Function FormDrawerList(WithDeleted As Boolean) As ObjectList Implements ISCOBALService.FormDrawerList
@@ -1135,10 +1107,6 @@ Partial Public Class Service
         Throw NotAvailable("SalesPurchaseReport")
     End Function
 
-    Public Function ScheduleDuePayments(CompanyId As Integer) As List(Of CRM.Schedule) Implements ISCOBALService.ScheduleDuePayments
-        Throw NotAvailable("ScheduleDuePayments")
-    End Function
-
     Public Function ScheduleList(RefName As String, RefId As Integer, VhrItemId As Integer) As BindingList(Of Finance.Schedule) Implements ISCOBALService.ScheduleList
         Return XList(Of BindingList(Of Finance.Schedule))("ScheduleList", RefName, RefId, VhrItemId)
     End Function
@@ -1149,10 +1117,6 @@ Partial Public Class Service
 
     Public Function SessionList(UserId As Integer, FromDate As Date, ToDate As Date) As List(Of Common.USession) Implements ISCOBALService.SessionList
         Return XList(Of List(Of Common.USession))("SessionList", UserId, FromDate, ToDate)
-    End Function
-
-    Public Function SettlementInvoice(RefName As String, RefId As Integer, Arg3 As Boolean) As BindingList(Of Finance.SettlementInvoice) Implements ISCOBALService.SettlementInvoice
-        Throw NotAvailable("SettlementInvoice")
     End Function
 
     Public Function ShiftEmployeeList(CompanyId As Integer, FromDate As Date, ToDate As Date, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.ShiftEmployeeList
@@ -1283,22 +1247,6 @@ Partial Public Class Service
         Return XList(Of ObjectList)("VendorList", CompanyId, ActiveOnly, WithDeleted)
     End Function
 
-    Public Function VhrList(CompanyId As Integer, UserId As Integer, FromDate As Date, ToDate As Date, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.VhrList
-        Return XList(Of ObjectList)("VhrList", CompanyId, UserId, FromDate, ToDate, WithDeleted)
-    End Function
-
-    Public Function VhrNavigate(CompanyId As Integer, VhrId As Integer, Direction As Common.NavigateEnum) As Integer Implements ISCOBALService.VhrNavigate
-        Throw NotAvailable("VhrNavigate")
-    End Function
-
-    Public Function VhrRow(VhrId As Integer, UserId As Integer) As Finance.Voucher Implements ISCOBALService.VhrRow
-        Return XRow(Of Finance.Voucher)("VhrRow", VhrId, UserId)
-    End Function
-
-    Public Function VhrSave(Vhr As Finance.Voucher) As Integer Implements ISCOBALService.VhrSave
-        Return XSave("VhrSave", Vhr)
-    End Function
-
     Public Function VhrTypeList(CompanyId As Integer, SecuredOnly As Boolean, UserId As Integer, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.VhrTypeList
         Return XList(Of ObjectList)("VhrTypeList", CompanyId, SecuredOnly, UserId, WithDeleted)
     End Function
@@ -1310,10 +1258,6 @@ Partial Public Class Service
     Public Function VhrTypeSave(VhrTyperow As Finance.VhrType, UserId As Integer) As Integer Implements ISCOBALService.VhrTypeSave
         Return XSave("VhrTypeSave", VhrTyperow, UserId)
     End Function
-
-    Public Sub VhrUnPost(VhrId As Integer) Implements ISCOBALService.VhrUnPost
-        Throw NotAvailable("VhrUnPost")
-    End Sub
 
     Public Function ViolationList(CompanyId As Integer, UserId As Integer, FromDate As Date, ToDate As Date, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.ViolationList
         Return XList(Of ObjectList)("ViolationList", CompanyId, UserId, FromDate, ToDate, WithDeleted)

@@ -38,9 +38,10 @@ Partial Public Class Service
     ''' <summary>The ListType of a form code (a list's code is its ListType's name).</summary>
     Private Shared Function ListTypeOf(FormCode As String) As ListType
         Dim lt As ListType
-        ' The point-of-sale codes begin "ps" (psSalesInvoice), their lists "POS".
+        ' The point-of-sale codes begin "ps" (psSalesInvoice), their lists "POS"; another table's code (fnVhr) names the
+        ' list of its name after the module's prefix.
         If FormCode.StartsWith("ps") AndAlso [Enum].TryParse("POS" & FormCode.Substring(2), True, lt) Then Return lt
-        If Not [Enum].TryParse(FormCode, True, lt) Then Throw New FaultException(FormCode & " has no list to search")
+        If Not [Enum].TryParse(FormCode, True, lt) AndAlso Not (FormCode.Length > 2 AndAlso [Enum].TryParse(FormCode.Substring(2), True, lt)) Then Throw New FaultException(FormCode & " has no list to search")
         Return lt
     End Function
 
