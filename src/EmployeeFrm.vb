@@ -1,6 +1,7 @@
 Imports LORSAZO.Model.Enums
 Imports DevExpress.XtraRichEdit.API.Native
 Imports LORSAZO.Model
+Imports LORSAZO.Model.HR
 Imports System.ComponentModel
 Imports LORSAZO.util
 Imports LORSAZO.WCFInterface

@@ -63,7 +63,7 @@ Partial Friend Class ListHelper
                 Using svModel As New WCFReference.WCFServiceProvider
                     List = svModel.channel.VendorList(e.CompanyId, e.ActiveOnly, e.WithDeleted)
                 End Using
-            Case Model.Common.ListType.OU
+            Case Model.Common.ListType.OU, Model.Common.ListType.OrgUnit
                 Using svModel As New WCFReference.WCFServiceProvider
                     List = svModel.channel.OUList(e.CompanyId, PublicMdl.CurrentUser.UserId, e.ActiveOnly, e.WithDeleted)
                 End Using
@@ -180,7 +180,7 @@ Partial Friend Class ListHelper
                 Using svModel As New WCFReference.WCFServiceProvider
                     List = svModel.channel.WarningList(e.CompanyId, PublicMdl.CurrentUser.UserId, e.FromDate, e.ToDate, e.WithDeleted)
                 End Using
-            Case Model.Common.ListType.Position
+            Case Model.Common.ListType.Position, Model.Common.ListType.EmpPosition
                 Using svModel As New WCFReference.WCFServiceProvider
                     List = svModel.channel.PositionList(e.CompanyId, e.WithDeleted)
                 End Using

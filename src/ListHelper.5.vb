@@ -206,12 +206,14 @@ Partial Friend Class ListHelper
 
     ''' <summary>
     ''' The key of a row type: the integer member named after the type ("Area" -> "AreaId", the
-    ''' longest such ending), else its first integer "...Id" member.
+    ''' longest such ending), else the one whose stem begins the type's name ("PolicyGeneral" ->
+    ''' "PolicyId"), else its first integer "...Id" member.
     ''' </summary>
     Public Shared Function GetValueMember(ByVal RowType As Type) As String
         Dim ids = RowType.GetProperties(BindingFlags.Public Or BindingFlags.Instance).
             Where(Function(p) p.Name.Length > 2 AndAlso p.Name.EndsWith("Id") AndAlso (p.PropertyType Is GetType(Integer) OrElse p.PropertyType Is GetType(Long))).ToList()
         Dim k = ids.Where(Function(p) (RowType.Name & "Id").EndsWith(p.Name, StringComparison.OrdinalIgnoreCase)).OrderByDescending(Function(p) p.Name.Length).FirstOrDefault()
+        If k Is Nothing Then k = ids.Where(Function(p) RowType.Name.StartsWith(p.Name.Substring(0, p.Name.Length - 2), StringComparison.OrdinalIgnoreCase)).OrderByDescending(Function(p) p.Name.Length).FirstOrDefault()
         If k Is Nothing Then k = ids.FirstOrDefault()
         Return If(k Is Nothing, "", k.Name)
     End Function

@@ -7,6 +7,7 @@ Partial Public Class PolicyGeneralFrm
     Inherits DevExpress.XtraEditors.XtraForm
 
     Public _RecordId As Integer
+    Public lControl As ListCtl
     Private obj As Model.HR.PolicyGeneral
 
     Private Function Save() As Boolean

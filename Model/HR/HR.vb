@@ -9,6 +9,64 @@ Namespace Model.HR
 
     <DataContract>
     Public Class Candidate
+        <DataMember> Public Property CandidateId As Integer
+        <DataMember> Public Property CompanyId As Integer
+        <DataMember> Public Property CandidateName As String
+        <DataMember> Public Property AltCandidateName As String
+        <DataMember> Public Property TitleId As Integer
+        <DataMember> Public Property GenderId As Integer
+        <DataMember> Public Property NationalityId As Integer
+        <DataMember> Public Property DOB As Date
+        <DataMember> Public Property IdTypeId As Integer
+        <DataMember> Public Property IdNumber As String
+        <DataMember> Public Property MobileNo As String
+        <DataMember> Public Property AltMobileNo As String
+        <DataMember> Public Property Email As String
+        <DataMember> Public Property Address As String
+        <DataMember> Public Property HasCar As Boolean
+        <DataMember> Public Property HasDrivingLicense As Boolean
+        <DataMember> Public Property Tags As String
+        <DataMember> Public Property Skills As String
+        <DataMember> Public Property Source As String
+        <DataMember> Public Property ScheduledOn As Date
+        <DataMember> Public Property InterviewedOn As Date
+        <DataMember> Public Property InterviewedBy As String
+        <DataMember> Public Property IsWorking As Boolean
+        <DataMember> Public Property AppliedFor As String
+        <DataMember> Public Property LastSalary As Decimal
+        <DataMember> Public Property StatusId As Integer
+        <DataMember> Public Property RateId As Integer
+        <DataMember> Public Property Assessment As String
+        <DataMember> Public Property BatchNo As String
+        <DataMember> Public Property FileBoxNo As Integer
+        <DataMember> Public Property JobPostId As Integer
+        <DataMember> Public Property CountryId As Integer
+        <DataMember> Public Property OfferCompanyId As Integer
+        <DataMember> Public Property SignatoryId As Integer
+        <DataMember> Public Property OfferPosition As String
+        <DataMember> Public Property LanguageId As Integer
+        <DataMember> Public Property OfferDate As Date
+        <DataMember> Public Property JobOfferStatusId As Integer
+        <DataMember> Public Property JoiningDate As Date
+        <DataMember> Public Property BasicSalary As Decimal
+        <DataMember> Public Property Allowances As Decimal
+        <DataMember> Public Property Bonus As Decimal
+        <DataMember> Public Property OfferValidity As Integer
+        <DataMember> Public Property MedicalInsuranceId As Integer
+        <DataMember> Public Property AnnualLeaveDays As Integer
+        <DataMember> Public Property InheritAnnualLeaveDays As Boolean
+        <DataMember> Public Property Note As String
+        <DataMember> Public Property ContractTypeId As Integer
+        <DataMember> Public Property ContractTemplateId As Integer
+        <DataMember> Public Property ShiftId As Integer
+        <DataMember> Public Property PolicyId As Integer
+        <DataMember> Public Property OUId As Integer
+        <DataMember> Public Property PositionId As Integer
+        <DataMember> Public Property JobRoleId As Integer
+        <DataMember> Public Property AttSalary As Decimal
+        <DataMember> Public Property AchSalary As Decimal
+        <DataMember> Public Property EmployeeId As Integer
+        <DataMember> Public Property RecordInfo As Common.RecordInfo
     End Class
 
     <DataContract>
@@ -714,6 +772,7 @@ Namespace Model.HR
 
     <DataContract>
     Public Class PREmployeeJobRole
+        <DataMember> Public Property EmployeeJobRoleId As Integer
         <DataMember> Public Property CCPerc As Decimal
         <DataMember> Public Property EmployeeId As Integer
         <DataMember> Public Property EmployeeName As String
@@ -907,6 +966,15 @@ Namespace Model.HR
     <DataContract>
     Public Class EmployeeChild
         <DataMember> Public Property EmployeeId As Integer
+        <DataMember> Public Property ChildName As String
+        <DataMember> Public Property AltChildName As String
+        <DataMember> Public Property GenderId As Integer
+        <DataMember> Public Property DOB As Date
+        <DataMember> Public Property IdTypeId As Integer
+        <DataMember> Public Property IdNumber As String
+        <DataMember> Public Property NationalityId As Integer
+        <DataMember> Public Property MedicalInsuranceCoverageId As Integer
+        <DataMember> Public Property Note As String
     End Class
 
     <DataContract>
@@ -936,18 +1004,37 @@ Namespace Model.HR
     Public Class PolicyIndemnity
         <DataMember> Public Property PolicyId As Integer
         <DataMember> Public Property PolicyIndemnityId As Integer
+        <DataMember> Public Property FromYear As Integer
+        <DataMember> Public Property ToYear As Integer
+        <DataMember> Public Property DaysPerYear As Decimal
     End Class
 
     <DataContract>
     Public Class PolicyResignation
         <DataMember> Public Property PolicyId As Integer
         <DataMember> Public Property PolicyResignationId As Integer
+        <DataMember> Public Property FromYear As Integer
+        <DataMember> Public Property ToYear As Integer
+        <DataMember> Public Property IndemnityPerc As Decimal
     End Class
 
     <DataContract>
     Public Class PolicyLeave
         <DataMember> Public Property PolicyId As Integer
         <DataMember> Public Property PolicyLeaveId As Integer
+        <DataMember> Public Property LeaveTypeId As Integer
+        <DataMember> Public Property NeedsResume As Boolean
+        <DataMember> Public Property ResumeDays As Integer
+        <DataMember> Public Property ResumeOutOfCountry As Boolean
+        <DataMember> Public Property IncludesWeekEnd As Boolean
+        <DataMember> Public Property PayWeekEnd As Boolean
+        <DataMember> Public Property NWDWeekEnd As Boolean
+        <DataMember> Public Property IncludesRestDay As Boolean
+        <DataMember> Public Property PayRestDay As Boolean
+        <DataMember> Public Property NWDRestDay As Boolean
+        <DataMember> Public Property IncludesHoliday As Boolean
+        <DataMember> Public Property PayHoliday As Boolean
+        <DataMember> Public Property NWDHoliday As Boolean
     End Class
 
 End Namespace

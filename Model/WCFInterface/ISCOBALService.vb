@@ -100,6 +100,10 @@ Namespace WCFInterface
         <OperationContract>
         Function CandidateList(ByVal CompanyId As Integer, ByVal UserId As Integer, ByVal FromDate As Date, ByVal ToDate As Date, ByVal WithDeleted As Boolean) As ObjectList
         <OperationContract>
+        Function CandidateRow(ByVal Id As Integer) As LORSAZO.Model.HR.Candidate
+        <OperationContract>
+        Function CandidateSave(ByVal Obj As LORSAZO.Model.HR.Candidate, ByVal UserId As Integer) As Integer
+        <OperationContract>
         Function CashFlowList(ByVal CompanyId As Integer, ByVal WithDeleted As Boolean) As ObjectList
         <OperationContract>
         Function CategoryList(ByVal CompanyId As Integer, ByVal WithDeleted As Boolean) As List(Of LORSAZO.Model.Inventory.Category)

@@ -8,10 +8,10 @@ Partial Public Class Service
     ''' <summary>The list operation that ListHelper.GetListData calls for each ListType.</summary>
     Private Const ListOperations As String =
         "User=UserList;BankAccount=BankAccountList;BankAccountByCurrency=BankAccountList;Company=CompanyList;Country=CountryList;Currency=CurrencyList;ExchangeRate=ExchangeList;Customer=CustomerList" & ";" &
-        "Lookup=LookupList;Vendor=VendorList;OU=OUList;Role=RoleList;DashboardWidget=DashboardWidgetList;Image=ImageList;LogTable=LogTableList;Report=PublishList" & ";" &
+        "Lookup=LookupList;Vendor=VendorList;OU=OUList;OrgUnit=OUList;Role=RoleList;DashboardWidget=DashboardWidgetList;Image=ImageList;LogTable=LogTableList;Report=PublishList" & ";" &
         "Design=PublishList;Workflow=PublishList;Webform=PublishList;Dashboard=PublishList;UOM=UOMList;ChequeBook=ChequeBookList;ChequeDesign=ChequeDesignList;ChequePrint=ChequePrintList" & ";" &
         "LetterHead=LetterHeadList;Area=AreaList;AreaGroup=AreaGroupList;Default=DefaultValueList;EmailSetting=EmailSettingList;Document=DocumentListGeneral;DocType=DocTypeList;JobPost=JobPostList" & ";" &
-        "Candidate=CandidateList;Holiday=HolidayList;AdditionDeduction=AdditionDeductionList;Warning=WarningList;Position=PositionList;AnnualLeave=LeaveList;SickLeave=LeaveList;LifeInsuranceLeave=LeaveList" & ";" &
+        "Candidate=CandidateList;Holiday=HolidayList;AdditionDeduction=AdditionDeductionList;Warning=WarningList;Position=PositionList;EmpPosition=PositionList;AnnualLeave=LeaveList;SickLeave=LeaveList;LifeInsuranceLeave=LeaveList" & ";" &
         "PaternalLeave=LeaveList;MaternalLeave=LeaveList;AllLeave=LeaveList;UnPaidLeave=LeaveList;ResumeDuty=ResumeDutyList;HRPayment=HRPaymentList;GForm=GFormList;MgrpAllowance=MGRPAllowanceList" & ";" &
         "PRSalesIncentive=PRSalesIncentiveList;PRSalesInsurance=PRSalesInsuranceList;Employee=EmployeeList;EmployeeReport=EmployeeList;EmployeeReportEditableOnly=EmployeeList;Loan=LoanList;AttendanceStatus=AttendanceStatusList;PunchEnrollment=PunchEnrollmentList" & ";" &
         "Shift=ShiftList;ShiftEmployee=ShiftEmployeeList;PRTransType=TransTypeList;HRForm=HRFormList;Signatory=SignatoryList;JobOffer=JobOfferList;PRProject=PRProjectList;PRJobRole=PRJobRoleList" & ";" &
@@ -170,10 +170,6 @@ Partial Public Class Service
 
     Public Function CampaignSave(VCampaign As CRM.Campaign, UserId As Integer) As Integer Implements ISCOBALService.CampaignSave
         Return XSave("CampaignSave", VCampaign, UserId)
-    End Function
-
-    Public Function CandidateList(CompanyId As Integer, UserId As Integer, FromDate As Date, ToDate As Date, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.CandidateList
-        Return XList(Of ObjectList)("CandidateList", CompanyId, UserId, FromDate, ToDate, WithDeleted)
     End Function
 
     Public Function CashFlowList(CompanyId As Integer, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.CashFlowList
@@ -483,20 +479,8 @@ Partial Public Class Service
         XSaveList("EmailValidationSave", CompanyId, Arg2, IsValidated)
     End Sub
 
-    Public Sub EmployeeChangeCompany(EmployeeId As Integer, CompanyId As Integer, PositionId As Integer, OUId As Integer, UserId As Integer) Implements ISCOBALService.EmployeeChangeCompany
-        Throw NotAvailable("EmployeeChangeCompany")
-    End Sub
-
     Public Function EmployeeEvalList(CompanyId As Integer, UserId As Integer, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.EmployeeEvalList
         Return XList(Of ObjectList)("EmployeeEvalList", CompanyId, UserId, WithDeleted)
-    End Function
-
-    Public Function EmployeeList(CompanyId As Integer, UserId As Integer, Arg3 As Integer, Param1 As Boolean, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.EmployeeList
-        Return XList(Of ObjectList)("EmployeeList", CompanyId, UserId, Arg3, Param1, WithDeleted)
-    End Function
-
-    Public Function EmployeePortalRegister(Email As String, IdNumber As String) As Common.ReturnInfo Implements ISCOBALService.EmployeePortalRegister
-        Throw NotAvailable("EmployeePortalRegister")
     End Function
 
     Public Function EmployeeRow(Id As Integer) As HR.Employee Implements ISCOBALService.EmployeeRow
@@ -807,10 +791,6 @@ Partial Public Class Service
         Throw NotAvailable("OUCosting")
     End Function
 
-    Public Function OUList(CompanyId As Integer, UserId As Integer, ActiveOnly As Boolean, WithDeleted As Boolean) As List(Of Common.OU) Implements ISCOBALService.OUList
-        Return XList(Of List(Of Common.OU))("OUList", CompanyId, UserId, ActiveOnly, WithDeleted)
-    End Function
-
     Public Function OUListByUser(CompanyId As Integer, UserId As Integer, OUTypeId As Integer, RoleTypeId As Integer) As List(Of Common.OU) Implements ISCOBALService.OUListByUser
         Return XList(Of List(Of Common.OU))("OUListByUser", CompanyId, UserId, OUTypeId, RoleTypeId)
     End Function
@@ -905,10 +885,6 @@ Partial Public Class Service
 
     Public Function POSSessionRow(Id As Integer) As POS.Session Implements ISCOBALService.POSSessionRow
         Return XRow(Of POS.Session)("POSSessionRow", Id)
-    End Function
-
-    Public Function PREmployeeJobRoleList(EmployeeId As Integer, JobRoleId As Integer, ProjectId As Integer) As BindingList(Of HR.PREmployeeJobRole) Implements ISCOBALService.PREmployeeJobRoleList
-        Return XList(Of BindingList(Of HR.PREmployeeJobRole))("PREmployeeJobRoleList", EmployeeId, JobRoleId, ProjectId)
     End Function
 
     Public Function PREmployeeJobRoleSave(Lst As BindingList(Of HR.PREmployeeJobRole), UserId As Integer) As Integer Implements ISCOBALService.PREmployeeJobRoleSave

@@ -18,10 +18,6 @@ End Class
 
 Partial Public Class Service
 
-    Public Function EmployeeSave(Obj As HR.Employee, UserId As Integer) As Integer Implements ISCOBALService.EmployeeSave
-        Return XSave("EmployeeSave", Obj, UserId)
-    End Function
-
     Private Shared Function SavedPayrolls(CompanyId As Integer, WKYear As Integer, WKMonth As Integer) As List(Of EmployeePayroll)
         Return Store.List(Of EmployeePayroll)(Function(x) x.CompanyId = CompanyId AndAlso x.WKYear = WKYear AndAlso x.WKMonth = WKMonth)
     End Function

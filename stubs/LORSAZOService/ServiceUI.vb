@@ -128,7 +128,9 @@ Partial Public Class Service
         Dim src = Store.List(Of LookupSource)(Function(x) x.LookupTypeId = LookupTypeId).FirstOrDefault()
         Dim values As List(Of LookupValue)
         If src IsNot Nothing Then
-            values = Store.Records(EntityType(src.ListOperation)).Where(Function(s) WithDeleted OrElse Not s.Deleted).
+            ' A list whose entity has no record class has nothing stored, so no values.
+            Dim t = EntityType(src.ListOperation)
+            values = If(t Is Nothing, New List(Of Store.Stored), Store.Records(t)).Where(Function(s) WithDeleted OrElse Not s.Deleted).
                 Select(Function(s) New LookupValue With {.LookupTypeId = LookupTypeId, .LookupId = Convert.ToInt32(If(src.IdMember Is Nothing, s.Key, GetMember(s.Rec, src.IdMember))),
                                                          .LookupName = CStr(If(src.NameMember Is Nothing, RecordName(s.Rec), GetMember(s.Rec, src.NameMember))),
                                                          .ParentId = If(src.ParentMember Is Nothing, 0, Convert.ToInt32(GetMember(s.Rec, src.ParentMember)))}).ToList()

@@ -34,18 +34,17 @@ Public Class Store
 
     ''' <summary>Link records: each of their ids names a record they join (a user, a role, a unit); none is their own key.</summary>
     Private Shared ReadOnly LinkClasses As New HashSet(Of String) From {"UserRoleOU"}
-    ''' <summary>Classes whose key is named short of the class (DocId of Document).</summary>
-    Private Shared ReadOnly ShortKeys As New Dictionary(Of String, String) From {{"Document", "DocId"}}
 
     ''' <summary>
     ''' The key of a class: the whole-number "...Id" member whose name ends the class name and "Id" (AreaId of Area,
-    ''' GroupId of AreaGroup, FormId of utForm), the longest such; none for link classes; else its first "...Id" member.
+    ''' GroupId of AreaGroup, FormId of utForm), the longest such; none for link classes; else the one whose stem begins
+    ''' the class name (PolicyId of PolicyGeneral, DocId of Document); else its first "...Id" member.
     ''' </summary>
     Public Shared Function KeyMember(t As Type) As PropertyInfo
         If LinkClasses.Contains(t.Name) Then Return Nothing
-        If ShortKeys.ContainsKey(t.Name) Then Return t.GetProperty(ShortKeys(t.Name))
         Dim ids = ScalarMembers(t).Where(Function(p) p.Name.Length > 2 AndAlso p.Name.EndsWith("Id") AndAlso (p.PropertyType Is GetType(Integer) OrElse p.PropertyType Is GetType(Long))).ToList()
         Dim k = ids.Where(Function(p) (t.Name & "Id").EndsWith(p.Name, StringComparison.OrdinalIgnoreCase)).OrderByDescending(Function(p) p.Name.Length).FirstOrDefault()
+        If k Is Nothing Then k = ids.Where(Function(p) t.Name.StartsWith(p.Name.Substring(0, p.Name.Length - 2), StringComparison.OrdinalIgnoreCase)).OrderByDescending(Function(p) p.Name.Length).FirstOrDefault()
         Return If(k, ids.FirstOrDefault())
     End Function
 
