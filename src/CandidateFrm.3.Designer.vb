@@ -574,6 +574,7 @@ Partial Class CandidateFrm
         Me.DetailsBarCtl1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DetailsBarCtl1.Size = New System.Drawing.Size(945, 800)
         Me.DetailsBarCtl1.ListName = "Candidate"
+        Me.DetailsBarCtl1.PrintButton = True
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(945, 800)

@@ -224,6 +224,8 @@ Partial Public Class CandidateFrm
         If Not Save() Then Return
         Using frm As New EmployeeFrm
             frm.ConvertFrom(obj)
+            ' Opened from no list, the bar takes its permissions from the employees' list.
+            frm.DetailsBarCtl1.ListName = ListType.Employee.ToString()
             frm.ShowDialog()
         End Using
         If obj.EmployeeId > 0 Then
@@ -232,6 +234,36 @@ Partial Public Class CandidateFrm
             End Using
             btnConvertToEmployee.Enabled = False
         End If
+    End Sub
+
+    Private Sub ddlContractType_EditValueChanged(sender As Object, e As EventArgs) Handles ddlContractType.EditValueChanged
+        ddlContractTemplate.FillContractTemplates(ddlContractType.EditValueInt)
+    End Sub
+
+    ''' <summary>The draft contract: the stored candidate's offer in the chosen template.</summary>
+    Private Sub btnContractPrint_Click(sender As Object, e As EventArgs) Handles btnContractPrint.Click
+        If RecordId = -1 Then Exit Sub
+        If ddlContractTemplate.EditValueInt <= 0 Then err.SetError(ddlContractTemplate, Res.GetRes("RequiredField")) : Exit Sub
+        HRHelpers.EmployeeContractPrint(ddlContractTemplate.EditValueInt, -1, -1, RecordId)
+    End Sub
+
+    Private Sub btnPrintJobOffer_Click(sender As Object, e As EventArgs) Handles btnPrintJobOffer.Click
+        JobOfferPrint(FReport.ReportDestination.PrintPreview)
+    End Sub
+
+    Private Sub DetailsBarCtl1_Print() Handles DetailsBarCtl1.Print
+        JobOfferPrint(FReport.ReportDestination.PrintToPrinter)
+    End Sub
+
+    Private Sub DetailsBarCtl1_PrintPreview() Handles DetailsBarCtl1.PrintPreview
+        JobOfferPrint(FReport.ReportDestination.PrintPreview)
+    End Sub
+
+    ''' <summary>The stored candidate's job offer letter.</summary>
+    Private Sub JobOfferPrint(dest As FReport.ReportDestination)
+        If RecordId = -1 Then Exit Sub
+        Dim Para As New List(Of ReportParameter) From {New ReportParameter With {.ParameterName = "CandidateId", .ParameterValue = RecordId.ToString}}
+        FReport.Show(Text, "hrJobOfferRpt", Para, dest, "")
     End Sub
 #End Region
 

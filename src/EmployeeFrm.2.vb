@@ -302,9 +302,10 @@ Partial Public Class EmployeeFrm
             ' For a new record the job role control receives -1.
             PREmployeeJobRoleCtl1.ReferId = _RecordId
             PREmployeeJobRoleCtl1.BindData()
-            ' The flag is cleared after every editor is filled, so it reflects only changes made
+            ' The flags are cleared after every editor is filled, so they reflect only changes made
             ' after loading.
             JoiningDateChanged = False
+            ContractChanged = False
         Catch ex As Exception
             ' Any failure is shown to the user and not rethrown. This includes a service error and
             ' one raised partway through filling. Editors filled before the failure keep their

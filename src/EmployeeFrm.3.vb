@@ -44,11 +44,7 @@ Partial Public Class EmployeeFrm
     End Sub
 
     Private Sub ContractTemplates()
-        Dim lst As ObjectList
-        Using s As New WCFReference.WCFServiceProvider
-            lst = s.channel.ContractTemplateList(PublicMdl.CurrentUser.CurrentCompany.CompanyId, False)
-        End Using
-        ddlContractTemplate.FillLookupManual(lst.Cast(Of ContractTemplate).ToList(), "TemplateId", "TemplateName")
+        ddlContractTemplate.FillContractTemplates(ddlContractType.EditValueInt)
     End Sub
 
     Private Function IsValidForm() As Boolean
@@ -195,6 +191,9 @@ Partial Public Class EmployeeFrm
             c.MGRPAllowances = obj.MGRPAllowances
             c.EmployeeHolds = obj.EmployeeHolds
             c.HasPayroll = obj.HasPayroll
+            c.BankAccounts = obj.BankAccounts
+            AddHistoryRow(c)
+            c.History = obj.History
 
             Using s As New WCFReference.WCFServiceProvider
                 _RecordId = s.channel.EmployeeSave(c, PublicMdl.CurrentUser.UserId)
@@ -203,6 +202,7 @@ Partial Public Class EmployeeFrm
             If Not PREmployeeJobRoleCtl1.SaveData() Then Return False
             DocumentsCtrl1.SaveDocs(_RecordId)
             If objCandidate IsNot Nothing Then objCandidate.EmployeeId = _RecordId
+            ContractChanged = False
             Return True
         Catch ex As Exception
             SMessage.Show(ex, "")
@@ -274,7 +274,7 @@ Partial Public Class EmployeeFrm
     Private Sub NewRecordLists()
         obj.Children = New List(Of EmployeeChild)
         obj.Contracts = New List(Of EmployeeContract)
-        obj.Custodies = New List(Of Model.Finance.FAItemCustody)
+        obj.Custodies = New List(Of EmployeeCustody)
         obj.MGRPAllowances = New List(Of MGRPAllowance)
         obj.EmployeeHolds = New List(Of EmployeeHold)
         grdChildren.DataSource = obj.Children
@@ -383,7 +383,14 @@ Partial Public Class EmployeeFrm
     Private Sub btnBankAccountChange_Click(sender As Object, e As EventArgs) Handles btnBankAccountChange.Click
         Using frm As New EmployeeBankAccountChangeFrm
             frm.BankId = ddlBank.EditValueInt
+            If obj.BankAccounts Is Nothing Then obj.BankAccounts = New List(Of EmployeeBankAccount)
+            frm.lstEmployeeBankAccounts = obj.BankAccounts
             If frm.ShowDialog() = DialogResult.OK Then
+                ' The account typed in the dialog becomes the employee's, and its history keeps it.
+                ddlBank.EditValue = frm.ddlBank.EditValue
+                txtBankIBAN.Text = frm.txtBankIBAN.Text
+                obj.BankAccounts.Add(New EmployeeBankAccount With {.BankName = frm.ddlBank.Text, .BankIBAN = frm.txtBankIBAN.Text, .Note = frm.txtNote.Text,
+                                     .ModifiedAt = Now, .ModifiedByName = PublicMdl.CurrentUser.DisplayName})
                 chkIsBankClearanceNeeded.Checked = False
                 chkIsBankClearanceNeeded.ReadOnly = False
                 ddlBank.ReadOnly = False
@@ -391,6 +398,181 @@ Partial Public Class EmployeeFrm
                 btnBankAccountChange.Enabled = False
             End If
         End Using
+    End Sub
+#End Region
+
+#Region " Duplicate, prints, history and grids "
+    Private FocusedChild As EmployeeChild
+    Private FocusedContract As EmployeeContract
+    Private FocusedCustody As EmployeeCustody
+
+    ''' <summary>
+    ''' A new employee, or a change of the contract (its lines or its type), starts a history row from the joining date
+    ''' (a new employee) or today, with the position and the contract's salaries (the first line the basic, as the
+    ''' payroll takes it); the row before ends the day before.
+    ''' </summary>
+    Private Sub AddHistoryRow(c As Employee)
+        If _RecordId <> -1 AndAlso Not ContractChanged Then Return
+        If obj.History Is Nothing Then obj.History = New List(Of EmployeeHistory)
+        Dim lines = If(c.Contracts, New List(Of EmployeeContract)).Where(Function(x) Not x.IsDeleted).ToList()
+        Dim FromDate As Date = If(_RecordId = -1, c.JoiningDate.Date, Today)
+        Dim last = obj.History.LastOrDefault()
+        If last IsNot Nothing AndAlso last.ToDate Is Nothing Then last.ToDate = FromDate.AddDays(-1)
+        obj.History.Add(New EmployeeHistory With {.FromDate = FromDate, .EffectiveMonth = New Date(FromDate.Year, FromDate.Month, 1),
+                        .PositionName = qbPosition.txtQBField.Text, .BasicSalary = If(lines.Count = 0, 0D, lines(0).Amount),
+                        .Allowances = lines.Skip(1).Sum(Function(x) x.Amount), .NetSalary = lines.Sum(Function(x) x.Amount),
+                        .ModifiedByName = PublicMdl.CurrentUser.DisplayName})
+    End Sub
+
+    ''' <summary>
+    ''' The copy keeps the job, contract and pay terms; the person's own numbers, user, family, custody, holds, bank
+    ''' accounts, history, job roles and documents start empty. It is stored as a new employee by the next save.
+    ''' </summary>
+    Private Sub DetailsBarCtl1_Duplicate() Handles DetailsBarCtl1.Duplicate
+        If obj Is Nothing Then Exit Sub
+        _RecordId = -1
+        obj.EmployeeId = -1
+        obj.HasPayroll = False
+        obj.IsEmailVerified = False
+        txtEmployeeNo.Text = ""
+        txtIdNumber.Text = ""
+        qbUserId.EditValue = -1
+        For Each line In If(obj.Contracts, New List(Of EmployeeContract))
+            line.EmployeeId = -1
+        Next
+        Dim contracts = obj.Contracts, allowances = obj.MGRPAllowances
+        NewRecordLists()
+        obj.Contracts = contracts : obj.MGRPAllowances = allowances
+        grdContract.DataSource = obj.Contracts
+        grdMGRPAllowance.DataSource = obj.MGRPAllowances
+        obj.BankAccounts = Nothing
+        obj.History = Nothing
+        grdHistory.DataSource = Nothing
+        grdFACustody.DataSource = Nothing
+        PREmployeeJobRoleCtl1.ReferId = _RecordId
+        PREmployeeJobRoleCtl1.BindData()
+        DocumentsCtrl1.Clear()
+        DetailsBarCtl1.RecordId = -1
+        Text = Res.GetRes("[New]", "")
+        DetailsBarCtl1.SetMode(DetailsBarCtl.DocMode.Changed)
+        XtraMessageBox.Show("Employee has been duplicated successfully, but not saved yet.", ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Sub
+
+    ''' <summary>The provision of the opening leave balance: its days at the daily rate of the opening gross salary (26 days a month).</summary>
+    Private Sub btnCalculateLeavesProvision_Click(sender As Object, e As EventArgs) Handles btnCalculateLeavesProvision.Click
+        txtLeavesProvision.Value = Math.Round(txtOpeningLeaveBalance.Value * txtOpeningGrossBasicSalary.Value / 26, 3)
+    End Sub
+
+    Private Sub btnContractPrint_Click(sender As Object, e As EventArgs) Handles btnContractPrint.Click
+        If _RecordId = -1 Then Exit Sub
+        If ddlContractTemplate.EditValueInt <= 0 Then err.SetError(ddlContractTemplate, Res.GetRes("RequiredField")) : Exit Sub
+        HRHelpers.EmployeeContractPrint(ddlContractTemplate.EditValueInt, _RecordId, -1, -1)
+    End Sub
+
+    Private Sub btnEmployeeCardPrint_Click(sender As Object, e As EventArgs) Handles btnEmployeeCardPrint.Click
+        If _RecordId = -1 Then Exit Sub
+        Dim Para As New List(Of ReportParameter) From {
+            New ReportParameter With {.ParameterName = "EmployeeId", .ParameterValue = _RecordId.ToString},
+            New ReportParameter With {.ParameterName = "WithSalary", .ParameterValue = chkCardWithSalary.Checked.ToString}}
+        FReport.Show(Text, "hrEmployeeCardRpt", Para, FReport.ReportDestination.PrintPreview, "")
+    End Sub
+
+    ''' <summary>A valid address (its form, and a domain that resolves) counts as verified until it is changed.</summary>
+    Private Sub btnEmailVerify_Click(sender As Object, e As EventArgs) Handles btnEmailVerify.Click
+        Dim result As EmailValidator.EmailValidationResult
+        Call New EmailValidator.EmailValidatorCore().Validate(txtEmail.Text, result)
+        If result = EmailValidator.EmailValidationResult.Valid Then
+            obj.IsEmailVerified = True
+            obj.Email = txtEmail.Text
+            SetEmailStatus(True)
+        Else
+            err.SetError(txtEmail, Res.GetRes(result.ToString()))
+        End If
+    End Sub
+
+    Private Sub txtEmail_DoubleClick(sender As Object, e As EventArgs) Handles txtEmail.DoubleClick
+        If txtEmail.Text.Trim <> "" Then SOutlook.OpenNewMessage(Nothing, "", "", txtEmail.Text.Trim)
+    End Sub
+
+    ''' <summary>Payslips go to the e-mail address: ticking the box with none marks the address as needed.</summary>
+    Private Sub chkSendPayslip_CheckedChanged(sender As Object, e As EventArgs) Handles chkSendPayslip.CheckedChanged
+        If IsLoading Then Exit Sub
+        err.SetError(txtEmail, If(chkSendPayslip.Checked AndAlso txtEmail.Text.Trim = "", Res.GetRes("RequiredField"), ""))
+    End Sub
+
+    ''' <summary>A non-working employee keeps no working shift.</summary>
+    Private Sub chkIsNonWorking_CheckedChanged(sender As Object, e As EventArgs) Handles chkIsNonWorking.CheckedChanged
+        ddlShift.Enabled = Not chkIsNonWorking.Checked
+        chkIsRotatingShift.Enabled = Not chkIsNonWorking.Checked
+    End Sub
+
+    ''' <summary>A change of the contract type is a change of the contract.</summary>
+    Private Sub ddlContractType_EditValueChanging(sender As Object, e As DevExpress.XtraEditors.Controls.ChangingEventArgs) Handles ddlContractType.EditValueChanging
+        If Not IsLoading AndAlso Not Equals(e.OldValue, e.NewValue) Then ContractChanged = True
+    End Sub
+
+    Private Sub ddlContractType_EditValueChanged(sender As Object, e As EventArgs) Handles ddlContractType.EditValueChanged
+        ddlContractTemplate.FillContractTemplates(ddlContractType.EditValueInt)
+    End Sub
+
+    ''' <summary>The history loads when its tab is opened.</summary>
+    Private Sub tabMain_SelectedPageChanged(sender As Object, e As DevExpress.XtraTab.TabPageChangedEventArgs) Handles tabMain.SelectedPageChanged
+        If e.Page Is tabHistory AndAlso obj IsNot Nothing Then
+            grdHistory.DataSource = obj.History
+            grdvHistory.RefreshData()
+        End If
+    End Sub
+
+    ''' <summary>A history row is a change of the record: its log tells what changed, by whom and when.</summary>
+    Private Sub grdHistory_DoubleClick(sender As Object, e As EventArgs) Handles grdHistory.DoubleClick
+        If _RecordId = -1 OrElse grdvHistory.GetFocusedRow Is Nothing Then Exit Sub
+        If Not UserPermissions.HasPermission(CurrentUser, DetailsBarCtl1.ListName & "_ViewLog") Then Exit Sub
+        Using frm As New LogFrm With {.TableName = DetailsBarCtl1.ListName, .RefId = _RecordId}
+            frm.ShowDialog()
+        End Using
+    End Sub
+
+    Private Sub RefreshFocusedRows(sender As Object, e As EventArgs) Handles grdvChildren.FocusedRowChanged, grdvContract.FocusedRowChanged, grdvCustody.FocusedRowChanged
+        FocusedChild = CType(grdvChildren.GetFocusedRow, EmployeeChild)
+        FocusedContract = CType(grdvContract.GetFocusedRow, EmployeeContract)
+        FocusedCustody = CType(grdvCustody.GetFocusedRow, EmployeeCustody)
+    End Sub
+
+    Private Sub grdvChildren_InitNewRow(sender As Object, e As DevExpress.XtraGrid.Views.Grid.InitNewRowEventArgs) Handles grdvChildren.InitNewRow
+        RefreshFocusedRows(sender, e)
+        FocusedChild.EmployeeId = _RecordId
+        FocusedChild.NationalityId = ddlNationality.EditValueInt
+    End Sub
+
+    Private Sub grdvContract_InitNewRow(sender As Object, e As DevExpress.XtraGrid.Views.Grid.InitNewRowEventArgs) Handles grdvContract.InitNewRow
+        RefreshFocusedRows(sender, e)
+        FocusedContract.EmployeeId = _RecordId
+        ContractChanged = True
+    End Sub
+
+    Private Sub grdvCustody_InitNewRow(sender As Object, e As DevExpress.XtraGrid.Views.Grid.InitNewRowEventArgs) Handles grdvCustody.InitNewRow
+        RefreshFocusedRows(sender, e)
+        FocusedCustody.FromDate = Today
+        FocusedCustody.Quantity = 1
+    End Sub
+
+    ''' <summary>Delete marks the focused row deleted (the server drops it on save); a locked contract is left as it is.</summary>
+    Private Sub grdvRows_KeyDown(sender As Object, e As KeyEventArgs) Handles grdvChildren.KeyDown, grdvContract.KeyDown, grdvCustody.KeyDown
+        Dim view = CType(sender, DevExpress.XtraGrid.Views.Grid.GridView)
+        Dim row As Object = If(view Is grdvChildren, FocusedChild, If(view Is grdvContract, CObj(FocusedContract), FocusedCustody))
+        If e.KeyCode <> Keys.Delete OrElse row Is Nothing OrElse Not view.OptionsBehavior.Editable Then Exit Sub
+        row.IsDeleted = True
+        If view Is grdvContract Then ContractChanged = True
+        view.RefreshData()
+    End Sub
+
+    ''' <summary>Rows marked deleted stay in the list until it is saved, hidden.</summary>
+    Private Sub grdvRows_CustomRowFilter(sender As Object, e As DevExpress.XtraGrid.Views.Base.RowFilterEventArgs) Handles grdvChildren.CustomRowFilter, grdvContract.CustomRowFilter, grdvCustody.CustomRowFilter
+        Dim row As Object = CType(sender, DevExpress.XtraGrid.Views.Grid.GridView).GetRow(e.ListSourceRow)
+        If row IsNot Nothing AndAlso row.IsDeleted Then
+            e.Visible = False
+            e.Handled = True
+        End If
     End Sub
 #End Region
 

@@ -584,7 +584,7 @@ Partial Class EmployeeFrm
         Me.DetailsBarCtl1.CurrentListControl = Nothing
         Me.DetailsBarCtl1.CurrentTreeListControl = Nothing
         Me.DetailsBarCtl1.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.DetailsBarCtl1.DuplicateButton = false
+        Me.DetailsBarCtl1.DuplicateButton = True
         Me.DetailsBarCtl1.IsDeleted = false
         Me.DetailsBarCtl1.ListName = Nothing
         Me.DetailsBarCtl1.Location = New System.Drawing.Point(0, 0)

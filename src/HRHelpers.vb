@@ -72,4 +72,23 @@ Module HRHelpers
     End Function
 #End Region
 
+#Region "Contract templates"
+    ''' <summary>
+    ''' Fills the editor with the company's contract templates that serve the contract type: those that name it among
+    ''' their types, or name none; all of them while no type is chosen. A chosen template that doesn't serve is cleared.
+    ''' </summary>
+    <System.Runtime.CompilerServices.Extension>
+    Public Sub FillContractTemplates(ddl As DevExpress.XtraEditors.LookUpEdit, ContractTypeId As Integer)
+        Dim lst As WCFInterface.ObjectList
+        Using wcf As New WCFReference.WCFServiceProvider
+            lst = wcf.channel.ContractTemplateList(PublicMdl.CurrentUser.CurrentCompany.CompanyId, False)
+        End Using
+        Dim fits = lst.Cast(Of Model.HR.ContractTemplate)().Where(Function(t) ContractTypeId <= 0 OrElse String.IsNullOrWhiteSpace(t.ContractTypeIds) OrElse
+                                                                     t.ContractTypeIds.Split(","c).Any(Function(x) x.Trim() = CStr(ContractTypeId))).ToList()
+        Dim chosen = ddl.EditValueInt
+        ddl.FillLookupManual(fits, "TemplateId", "TemplateName")
+        If Not fits.Any(Function(t) t.TemplateId = chosen) Then ddl.EditValue = Nothing
+    End Sub
+#End Region
+
 End Module

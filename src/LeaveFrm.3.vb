@@ -239,6 +239,7 @@ Partial Public Class LeaveFrm
         Try
             If IsValidForm() = False Then Return False
             ReadForm()
+            If Not ConfirmLeave() Then Return False
             Using s As New WCFServiceProvider
                 _RecordId = s.channel.LeaveSave(obj, CurrentUser.UserId)
             End Using
@@ -249,6 +250,25 @@ Partial Public Class LeaveFrm
             SMessage.Show(ex, "")
             Return False
         End Try
+    End Function
+
+    ''' <summary>
+    ''' The leave worked out again for the save: the days that colleagues of the unit are on leave at the same time are
+    ''' shown; the employee's future leaves to be recalculated, or earlier leaves still in progress, are asked about.
+    ''' </summary>
+    Private Function ConfirmLeave() As Boolean
+        Using s As New WCFServiceProvider
+            obj = s.channel.LeaveCalculate(obj)
+        End Using
+        If obj.ConflictDays IsNot Nothing AndAlso obj.ConflictDays.Count > 0 Then
+            Using frm As New LeaveConflictFrm With {.lstConflict = obj.ConflictDays}
+                frm.ShowDialog()
+            End Using
+        End If
+        If (obj.LeavesInFuture Is Nothing OrElse obj.LeavesInFuture.Count = 0) AndAlso (obj.LeavesInPast Is Nothing OrElse obj.LeavesInPast.Count = 0) Then Return True
+        Using frm As New LeavesInFutureOrPastFrm With {.obj = obj, .IsPast = obj.LeavesInPast IsNot Nothing AndAlso obj.LeavesInPast.Count > 0}
+            Return frm.ShowDialog() = DialogResult.Yes
+        End Using
     End Function
 
     ''' <summary>

@@ -66,6 +66,8 @@ Public Class NonResumedLeavesFrm
             Close()
         Else
             Dim frm As New ResumeDutyFrm
+            ' Opened from no list, the bar takes its permissions from the resume duties' list.
+            frm.DetailsBarCtl1.ListName = Model.Common.ListType.ResumeDuty.ToString()
             ' A fresh Leave with only these fields goes to the dialog, so the bound grid row is
             ' not the object it receives.
             Dim lv As New Model.HR.Leave

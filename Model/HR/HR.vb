@@ -177,7 +177,7 @@ Namespace Model.HR
         <DataMember> Public Property Contracts As List(Of EmployeeContract)
         <DataMember> Public Property ContractTemplateId As Integer
         <DataMember> Public Property ContractTypeId As Integer
-        <DataMember> Public Property Custodies As List(Of Finance.FAItemCustody)
+        <DataMember> Public Property Custodies As List(Of EmployeeCustody)
         <DataMember> Public Property DateOfMarriage As Date
         <DataMember> Public Property DOB As Date
         <DataMember> Public Property EducationLevelId As Integer
@@ -282,6 +282,8 @@ Namespace Model.HR
         <DataMember> Public Property WithLeaves As Boolean
         <DataMember> Public Property WithLifeInsurance As Boolean
         <DataMember> Public Property WorkPermitSalary As Decimal
+        <DataMember> Public Property BankAccounts As List(Of EmployeeBankAccount)
+        <DataMember> Public Property History As List(Of EmployeeHistory)
     End Class
 
     <DataContract>
@@ -369,6 +371,31 @@ Namespace Model.HR
         <DataMember> Public Property ModifiedAt As Date
         <DataMember> Public Property ModifiedByName As String
         <DataMember> Public Property Note As String
+    End Class
+
+    <DataContract>
+    Public Class EmployeeCustody
+        <DataMember> Public Property CustodyTypeId As Integer
+        <DataMember> Public Property CustodyName As String
+        <DataMember> Public Property Quantity As Decimal
+        <DataMember> Public Property SerialNo As String
+        <DataMember> Public Property Description As String
+        <DataMember> Public Property FromDate As Date
+        <DataMember> Public Property ToDate As Date?
+        <DataMember> Public Property IsDeleted As Boolean
+    End Class
+
+    <DataContract>
+    Public Class EmployeeHistory
+        <DataMember> Public Property FromDate As Date
+        <DataMember> Public Property ToDate As Date?
+        <DataMember> Public Property EffectiveMonth As Date
+        <DataMember> Public Property PositionName As String
+        <DataMember> Public Property Note As String
+        <DataMember> Public Property BasicSalary As Decimal
+        <DataMember> Public Property Allowances As Decimal
+        <DataMember> Public Property NetSalary As Decimal
+        <DataMember> Public Property ModifiedByName As String
     End Class
 
     <DataContract>
@@ -602,6 +629,7 @@ Namespace Model.HR
         <DataMember> Public Property BTDue As Decimal
         <DataMember> Public Property LeaveDays As List(Of LeaveDay)
         <DataMember> Public Property RecordInfo As Common.RecordInfo
+        <DataMember> Public Property ConflictDays As List(Of LeaveDay)
     End Class
 
     <DataContract>
@@ -975,6 +1003,7 @@ Namespace Model.HR
         <DataMember> Public Property NationalityId As Integer
         <DataMember> Public Property MedicalInsuranceCoverageId As Integer
         <DataMember> Public Property Note As String
+        <DataMember> Public Property IsDeleted As Boolean
     End Class
 
     <DataContract>
@@ -982,6 +1011,7 @@ Namespace Model.HR
         <DataMember> Public Property Amount As Decimal
         <DataMember> Public Property EmployeeId As Integer
         <DataMember> Public Property TransTypeId As Integer
+        <DataMember> Public Property IsDeleted As Boolean
     End Class
 
     <DataContract>

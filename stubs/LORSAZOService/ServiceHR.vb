@@ -5,8 +5,14 @@ Imports System.ServiceModel
 
 Partial Public Class Service
 
-    ''' <summary>Stores an employee, its name composed from its name parts where it has them, and returns its id.</summary>
+    ''' <summary>
+    ''' Stores an employee, its name composed from its name parts where it has them, and returns its id. The children,
+    ''' contract lines and custodies marked deleted are dropped.
+    ''' </summary>
     Public Function EmployeeSave(Obj As HR.Employee, UserId As Integer) As Integer Implements ISCOBALService.EmployeeSave
+        If Obj.Children IsNot Nothing Then Obj.Children.RemoveAll(Function(x) x.IsDeleted)
+        If Obj.Contracts IsNot Nothing Then Obj.Contracts.RemoveAll(Function(x) x.IsDeleted)
+        If Obj.Custodies IsNot Nothing Then Obj.Custodies.RemoveAll(Function(x) x.IsDeleted)
         Dim parts = {Obj.FirstName, Obj.SecondName, Obj.ThirdName, Obj.FourthName, Obj.FifthName}.Where(Function(x) Not String.IsNullOrWhiteSpace(x)).Select(Function(x) x.Trim()).ToList()
         If parts.Count > 0 Then Obj.EmployeeName = String.Join(" ", parts)
         Return CInt(XSave("EmployeeSave", Obj, UserId))

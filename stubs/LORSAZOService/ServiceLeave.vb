@@ -115,6 +115,7 @@ Partial Public Class Service
               holidays.Any(Function(h) h.FromDate.Date <= Obj.SupposedResumeDate AndAlso h.ToDate.Date >= Obj.SupposedResumeDate)
             Obj.SupposedResumeDate = Obj.SupposedResumeDate.AddDays(1)
         End While
+        LeaveChecks(Obj, emp)
         Return Obj
     End Function
 
@@ -126,10 +127,42 @@ Partial Public Class Service
     ''' <summary>Stores the leave with its days and balance worked out again; an employee's leaves may not overlap.</summary>
     Public Function LeaveSave(Obj As Leave, UserId As Integer) As Integer Implements ISCOBALService.LeaveSave
         LeaveCalculate(Obj)
+        ' The checks are the client's to show before it saves; the leave doesn't keep them.
+        Obj.ConflictDays = Nothing : Obj.LeavesInFuture = Nothing : Obj.LeavesInPast = Nothing
         If OtherLeaves(Obj).Any(Function(x) x.FromDate.Date <= Obj.ToDate.Date AndAlso x.ToDate.Date >= Obj.FromDate.Date) Then
             Throw New FaultException("The employee already has a leave in this period.")
         End If
         Return CInt(XSave("LeaveSave", Obj, UserId))
     End Function
+
+    ''' <summary>
+    ''' What saving the leave calls for under the employee's policy (none without one): the working days of colleagues
+    ''' of the unit on leave in the same period, where it shows conflicts with colleagues; the employee's later annual
+    ''' leaves, whose balance an annual leave changes, unless it allows future leaves; the employee's earlier leaves not
+    ''' resumed yet (no resume-duty record), unless it allows past leaves.
+    ''' </summary>
+    Private Shared Sub LeaveChecks(Obj As Leave, emp As Employee)
+        Obj.ConflictDays = New List(Of LeaveDay) : Obj.LeavesInFuture = New List(Of Leave) : Obj.LeavesInPast = New List(Of Leave)
+        Dim policy = EmployeePolicy(emp)
+        If policy Is Nothing Then Return
+        Dim others = OtherLeaves(Obj)
+        If Not policy.AllowFutureLeaves AndAlso Obj.LeaveTypeId = hrLeaveType.AnnualLeave Then
+            Obj.LeavesInFuture = others.Where(Function(x) x.LeaveTypeId = hrLeaveType.AnnualLeave AndAlso x.FromDate.Date > Obj.ToDate.Date).ToList()
+        End If
+        If Not policy.AllowPastLeaves Then
+            Dim resumed = New HashSet(Of Integer)(Store.List(Of ResumeDuty)().Select(Function(r) r.LeaveId))
+            Obj.LeavesInPast = others.Where(Function(x) x.ToDate.Date < Obj.FromDate.Date AndAlso Not resumed.Contains(x.LeaveId)).ToList()
+        End If
+        For Each l In Obj.LeavesInFuture.Concat(Obj.LeavesInPast)
+            l.LeaveDays = Nothing
+        Next
+        If Not policy.ShowConflictWithColleagues OrElse emp.OUId <= 0 Then Return
+        For Each l In Store.List(Of Leave)(Function(x) x.EmployeeId <> Obj.EmployeeId AndAlso x.FromDate.Date <= Obj.ToDate.Date AndAlso x.ToDate.Date >= Obj.FromDate.Date)
+            Dim colleague = PlanEmployee(l.EmployeeId)
+            If colleague Is Nothing OrElse colleague.OUId <> emp.OUId Then Continue For
+            Obj.ConflictDays.AddRange(If(l.LeaveDays, New List(Of LeaveDay)).Where(Function(d) Not d.IsNonWorkingDay AndAlso d.WKDate.Date >= Obj.FromDate.Date AndAlso d.WKDate.Date <= Obj.ToDate.Date))
+        Next
+        Obj.ConflictDays = Obj.ConflictDays.OrderBy(Function(d) d.WKDate).ToList()
+    End Sub
 
 End Class

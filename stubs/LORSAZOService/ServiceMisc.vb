@@ -1,5 +1,6 @@
 ' Part of the replacement for the LORSAZO application server (the real one can't be had here): amounts in words, the
-' salaries an employment contract prints, the letterhead of a report and the DMS integration of a table.
+' salaries an employment contract prints, the employee card and the job offer, the letterhead of a report and the
+' DMS integration of a table.
 Imports LORSAZO.Model.Common
 
 Partial Public Class Service
@@ -73,11 +74,19 @@ Partial Public Class Service
 
     ''' <summary>
     ''' The employee that a contract prints, with the salaries of the contract: the basic (its first line) and the gross
-    ''' (all its lines). Nothing when no such employee is stored (a candidate's job offer keeps none here).
+    ''' (all its lines). With no such employee, the candidate whose draft contract it is, with the offer's basic salary
+    ''' and, with the allowances, its gross. Nothing when neither is stored.
     ''' </summary>
     Public Function EmployeeContractPrint(EmployeeId As Integer, JobOfferId As Integer, CandidateId As Integer) As HR.EmployeeMini Implements ISCOBALService.EmployeeContractPrint
         Dim e = Store.List(Of HR.Employee)(Function(x) x.EmployeeId = EmployeeId).FirstOrDefault()
-        If e Is Nothing Then Return Nothing
+        If e Is Nothing Then
+            Dim c = Store.List(Of HR.Candidate)(Function(x) x.CandidateId = CandidateId).FirstOrDefault()
+            If c Is Nothing Then Return Nothing
+            Dim offer = Copy(Of HR.EmployeeMini)(CandidateAsEmployee(c))
+            offer.BasicSalary = c.BasicSalary
+            offer.GrossBasicSalary = c.BasicSalary + c.Allowances
+            Return offer
+        End If
         Dim lines = If(e.Contracts, New List(Of HR.EmployeeContract))
         Dim mini = Copy(Of HR.EmployeeMini)(e)
         mini.BasicSalary = If(lines.Count = 0, 0D, lines(0).Amount)
@@ -85,9 +94,56 @@ Partial Public Class Service
         Return mini
     End Function
 
-    ''' <summary>The employee that a contract template's report prints (parameter EmployeeId), as its Employee table.</summary>
-    Private Shared Function ContractEmployee(EmployeeId As String) As DataTable
-        Return RecordsTable(Store.List(Of HR.Employee)(Function(x) x.EmployeeId = CInt(Val(EmployeeId))))
+    ''' <summary>The candidate under the employee's member names, its name as the employee's.</summary>
+    Private Shared Function CandidateAsEmployee(c As HR.Candidate) As HR.Employee
+        Dim e = Copy(Of HR.Employee)(c)
+        e.EmployeeName = c.CandidateName
+        Return e
+    End Function
+
+    ''' <summary>
+    ''' The employee that a contract template's report prints (parameter EmployeeId), as its Employee table; with no such
+    ''' employee, the candidate of the draft contract (parameter CandidateId).
+    ''' </summary>
+    Private Shared Function ContractEmployee(EmployeeId As String, CandidateId As String) As DataTable
+        Dim emps = Store.List(Of HR.Employee)(Function(x) x.EmployeeId = CInt(Val(EmployeeId)))
+        If emps.Count = 0 Then emps = Store.List(Of HR.Candidate)(Function(x) x.CandidateId = CInt(Val(CandidateId))).Select(AddressOf CandidateAsEmployee).ToList()
+        Return RecordsTable(emps)
+    End Function
+
+    ''' <summary>
+    ''' The employee's card (parameter EmployeeId): its members, the names of its position and unit, and a line with the
+    ''' contract's gross salary only when WithSalary is "True".
+    ''' </summary>
+    Private Shared Function EmployeeCard(EmployeeId As String, WithSalary As String) As DataTable
+        Dim emps = Store.List(Of HR.Employee)(Function(x) x.EmployeeId = CInt(Val(EmployeeId)))
+        Dim dt = RecordsTable(emps)
+        For Each c In {"PositionName", "OUName", "SalaryLine"}
+            dt.Columns.Add(c, GetType(String))
+        Next
+        For i = 0 To emps.Count - 1
+            Dim e = emps(i)
+            dt.Rows(i)("PositionName") = Store.List(Of HR.Position)(Function(p) p.PositionId = e.PositionId).Select(Function(p) p.PositionName).FirstOrDefault()
+            dt.Rows(i)("OUName") = Store.List(Of OU)(Function(o) o.OUId = e.OUId).Select(Function(o) o.OUName).FirstOrDefault()
+            If String.Equals(WithSalary, "True", StringComparison.OrdinalIgnoreCase) Then
+                dt.Rows(i)("SalaryLine") = "Salary: " & If(e.Contracts, New List(Of HR.EmployeeContract)).Sum(Function(c) c.Amount).ToString("N3")
+            End If
+        Next
+        Return dt
+    End Function
+
+    ''' <summary>The candidate's job offer (parameter CandidateId): its members, with the offering company's and the signatory's names.</summary>
+    Private Shared Function JobOffer(CandidateId As String) As DataTable
+        Dim cands = Store.List(Of HR.Candidate)(Function(x) x.CandidateId = CInt(Val(CandidateId)))
+        Dim dt = RecordsTable(cands)
+        dt.Columns.Add("CompanyName", GetType(String))
+        dt.Columns.Add("SignatoryName", GetType(String))
+        For i = 0 To cands.Count - 1
+            Dim c = cands(i)
+            dt.Rows(i)("CompanyName") = Store.List(Of Company)(Function(x) x.CompanyId = c.OfferCompanyId).Select(Function(x) x.CompanyName).FirstOrDefault()
+            dt.Rows(i)("SignatoryName") = Store.List(Of HR.Signatory)(Function(x) x.SignatoryId = c.SignatoryId).Select(Function(x) x.SignatoryName).FirstOrDefault()
+        Next
+        Return dt
     End Function
 
 #End Region

@@ -85,8 +85,10 @@ Partial Public Class Service
         Select Case ReportFilename.ToLowerInvariant()
             Case "fnfaitembarcoderpt" : rpt.RegisterData(FAItemLabels(CompanyId, param("ItemIds")), "FAItems")
             Case "pscashinvoicerpt" : CashInvoice(rpt, CInt(Val(param("InvoiceId"))), CInt(Val(param("PaymentId"))), CInt(Val(param("SessionId"))))
+            Case "hremployeecardrpt" : rpt.RegisterData(EmployeeCard(param("EmployeeId"), param("WithSalary")), "Card")
+            Case "hrjobofferrpt" : rpt.RegisterData(JobOffer(param("CandidateId")), "Offer")
         End Select
-        If Store.List(Of HR.ContractTemplate)(Function(t) String.Equals(t.FileName, ReportFilename, StringComparison.OrdinalIgnoreCase)).Any() Then rpt.RegisterData(ContractEmployee(param("EmployeeId")), "Employee")
+        If Store.List(Of HR.ContractTemplate)(Function(t) String.Equals(t.FileName, ReportFilename, StringComparison.OrdinalIgnoreCase)).Any() Then rpt.RegisterData(ContractEmployee(param("EmployeeId"), param("CandidateId")), "Employee")
         rpt.Prepare()
         Return rpt
     End Function

@@ -277,6 +277,7 @@ Public Class HRTests
                                                               Assert.Equal("Huda", frm.txtFirst.Text)
                                                               Assert.Equal(idNo, frm.txtIdNumber.Text)
                                                               Assert.Equal(ids(1), frm.qbPosition.EditValue)
+                                                              Assert.Equal(DevExpress.XtraBars.BarItemVisibility.Always, frm.DetailsBarCtl1.btnSaveClose.Visibility)
                                                               frm.DetailsBarCtl1.btnSaveClose.PerformClick()
                                                           Else
                                                               f.Close()
