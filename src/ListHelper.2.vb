@@ -47,7 +47,7 @@ Partial Friend Class ListHelper
                 Using svModel As New WCFReference.WCFServiceProvider
                     List = svModel.channel.ExchangeList(e.CompanyId, e.WithDeleted)
                 End Using
-            Case Model.Common.ListType.Customer
+            Case Model.Common.ListType.Customer, Model.Common.ListType.Customers, Model.Common.ListType.coCustomer
                 Using svModel As New WCFReference.WCFServiceProvider
                     ' Customer, OU and many record lists below send PublicMdl.CurrentUser.UserId
                     ' along with the company. CurrentUser must be set before any of them is

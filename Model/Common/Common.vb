@@ -569,6 +569,7 @@ Namespace Model.Common
 
     <DataContract>
     Public Class Signature
+        <DataMember> Public Property SignatureId As Integer
         <DataMember> Public Property ActionOn As Date
         <DataMember> Public Property DeviceId As String
         <DataMember> Public Property Note As String

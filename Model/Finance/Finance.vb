@@ -366,17 +366,74 @@ Namespace Model.Finance
     <DataContract>
     Public Class Invoice
         <DataMember> Public Property InvoiceId As Integer
-        <DataMember> Public Property InvoiceItems As List(Of InvoiceItem)
+        <DataMember> Public Property InvoiceItems As New List(Of InvoiceItem)
         <DataMember> Public Property IsPosted As Boolean
-        <DataMember> Public Property ItemPickList As List(Of Inventory.ItemPick)
+        <DataMember> Public Property ItemPickList As New List(Of Inventory.ItemPick)
         <DataMember> Public Property RefFullName As String
+        <DataMember> Public Property CompanyId As Integer
+        <DataMember> Public Property TransTypeId As fnTransType
+        <DataMember> Public Property InvoiceNo As String
+        <DataMember> Public Property AltInvoiceNo As String
+        <DataMember> Public Property InvoiceDate As Date
+        ''' <summary>The party: coCustomer or coVendor, and its id.</summary>
+        <DataMember> Public Property RefName As String
+        <DataMember> Public Property RefId As Integer = -1
+        <DataMember> Public Property RefInfo As String
+        <DataMember> Public Property CurrencyId As Integer
+        <DataMember> Public Property LCRate As Decimal = 1
+        <DataMember> Public Property WarehouseId As Integer = -1
+        <DataMember> Public Property PaymentTypeId As Integer
+        <DataMember> Public Property PONo As String
+        <DataMember> Public Property Note As String
+        <DataMember> Public Property Conditions As String
+        <DataMember> Public Property SubTotal As Decimal
+        <DataMember> Public Property Discount As Decimal
+        <DataMember> Public Property Total As Decimal
+        ''' <summary>1 draft, 2 posted, 3 cancelled (DetailsBarCtl.SetStatus).</summary>
+        <DataMember> Public Property StatusId As Integer = 1
+        <DataMember> Public Property PostDate As Date?
+        ''' <summary>The voucher the posting made, and its line of the party (which the payment schedule follows).</summary>
+        <DataMember> Public Property VhrId As Integer = -1
+        <DataMember> Public Property VhrItemId As Integer = -1
+        <DataMember> Public Property VhrNo As String
+        <DataMember> Public Property ShippingNo As String
+        <DataMember> Public Property ShippingNote As String
+        <DataMember> Public Property ShippingCost As Decimal
+        <DataMember> Public Property ShippingCostMethodId As Integer
+        <DataMember> Public Property ShippingRefId As Integer = -1
+        <DataMember> Public Property ShippingSameRef As Boolean
+        <DataMember> Public Property IsRecurring As Boolean
+        <DataMember> Public Property RecStartDate As Date?
+        <DataMember> Public Property RecEndDate As Date?
+        <DataMember> Public Property RecNeverExpires As Boolean
+        <DataMember> Public Property RecEveryXMonths As Integer
+        <DataMember> Public Property DeferredStartDate As Date?
+        <DataMember> Public Property DeferredMonths As Integer
+        <DataMember> Public Property Dimensions As New List(Of ObjectDimension)
+        <DataMember> Public Property RecordInfo As Common.RecordInfo
     End Class
 
     <DataContract>
     Public Class InvoiceItem
         <DataMember> Public Property EligibleToReturn As String
         <DataMember> Public Property ReturnQuantity As Decimal
-        <DataMember> Public Property InvoiceItemId As Integer
+        <DataMember> Public Property InvoiceItemId As Integer = -1
+        <DataMember> Public Property ProductId As Integer = -1
+        <DataMember> Public Property ProductName As String
+        <DataMember> Public Property ProductNo As String
+        <DataMember> Public Property Description As String
+        <DataMember> Public Property SerialNo As String
+        <DataMember> Public Property Quantity As Decimal
+        <DataMember> Public Property UnitPrice As Decimal
+        <DataMember> Public Property LineTotal As Decimal
+        <DataMember> Public Property TaxId As Integer
+        <DataMember> Public Property AccountId As Integer
+        <DataMember> Public Property AccountName As String
+        <DataMember> Public Property ShippingCost As Decimal
+        <DataMember> Public Property Printout As Boolean = True
+        ''' <summary>The line of the invoice that a return line gives back.</summary>
+        <DataMember> Public Property ReturnOfInvoiceItemId As Integer = -1
+        <DataMember> Public Property IsDeleted As Boolean
     End Class
 
     <DataContract>

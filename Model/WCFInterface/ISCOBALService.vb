@@ -470,6 +470,10 @@ Namespace WCFInterface
         <OperationContract>
         Function InvoiceRow(ByVal InvoiceId As Integer) As LORSAZO.Model.Finance.Invoice
         <OperationContract>
+        Function InvoiceSave(ByRef Inv As LORSAZO.Model.Finance.Invoice, ByVal UserId As Integer) As Integer
+        <OperationContract>
+        Sub InvoiceUnPost(ByVal InvoiceId As Integer, ByVal UserId As Integer, ByVal Cancel As Boolean)
+        <OperationContract>
         Function ItemExpiryReport(ByVal CompanyId As Integer, ByVal SelectedWarehouseId As Integer, ByVal FromDate As Date, ByVal ToDate As Date) As List(Of LORSAZO.Model.Inventory.Item)
         <OperationContract>
         Function ItemIsValidSN(ByVal ProductId As Integer, ByVal SerialNo As String) As Boolean
@@ -888,7 +892,7 @@ Namespace WCFInterface
         <OperationContract>
         Function SignatorySave(ByVal Row As LORSAZO.Model.HR.Signatory, ByVal UserId As Integer) As Integer
         <OperationContract>
-        Sub SignatureRequest(ByVal Obj As LORSAZO.Model.Common.Signature, ByVal UserId As Integer)
+        Sub SignatureRequest(ByRef Obj As LORSAZO.Model.Common.Signature, ByVal UserId As Integer)
         <OperationContract>
         Function SignatureRow(ByVal RefName As String, ByVal RefId As Integer, Optional ByVal Arg3 As String = "") As LORSAZO.Model.Common.Signature
         <OperationContract>

@@ -7,7 +7,7 @@ Partial Public Class Service
 
     ''' <summary>The list operation that ListHelper.GetListData calls for each ListType.</summary>
     Private Const ListOperations As String =
-        "User=UserList;BankAccount=BankAccountList;BankAccountByCurrency=BankAccountList;Company=CompanyList;Country=CountryList;Currency=CurrencyList;ExchangeRate=ExchangeList;Customer=CustomerList" & ";" &
+        "User=UserList;BankAccount=BankAccountList;BankAccountByCurrency=BankAccountList;Company=CompanyList;Country=CountryList;Currency=CurrencyList;ExchangeRate=ExchangeList;Customer=CustomerList;Customers=CustomerList;coCustomer=CustomerList" & ";" &
         "Lookup=LookupList;Vendor=VendorList;OU=OUList;OrgUnit=OUList;Role=RoleList;DashboardWidget=DashboardWidgetList;Image=ImageList;LogTable=LogTableList;Report=PublishList" & ";" &
         "Design=PublishList;Workflow=PublishList;Webform=PublishList;Dashboard=PublishList;UOM=UOMList;ChequeBook=ChequeBookList;ChequeDesign=ChequeDesignList;ChequePrint=ChequePrintList" & ";" &
         "LetterHead=LetterHeadList;Area=AreaList;AreaGroup=AreaGroupList;Default=DefaultValueList;EmailSetting=EmailSettingList;Document=DocumentListGeneral;DocType=DocTypeList;JobPost=JobPostList" & ";" &
@@ -463,10 +463,6 @@ Partial Public Class Service
     End Function
 
 
-    Public Function EmailInfo(RefName As String, RefId As Integer) As Common.Email Implements ISCOBALService.EmailInfo
-        Throw NotAvailable("EmailInfo")
-    End Function
-
     Public Function EmailSettingList(WithDeleted As Boolean) As ObjectList Implements ISCOBALService.EmailSettingList
         Return XList(Of ObjectList)("EmailSettingList", WithDeleted)
     End Function
@@ -661,10 +657,6 @@ Partial Public Class Service
 
     Public Function IncomeStatement(CompanyIds As String, MasterCOACompanyId As Integer, LCExchRate As Decimal, FromDate As Date, ToDate As Date, DimensionValue As Integer, NonPosted As Boolean) As List(Of Finance.AccountBalance) Implements ISCOBALService.IncomeStatement
         Throw NotAvailable("IncomeStatement")
-    End Function
-
-    Public Function InvoiceList(CompanyId As Integer, FnTransType As Finance.fnTransType, FromDate As Date, ToDate As Date, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.InvoiceList
-        Return XList(Of ObjectList)("InvoiceList", CompanyId, FnTransType, FromDate, ToDate, WithDeleted)
     End Function
 
     Public Function InvoiceRow(InvoiceId As Integer) As Finance.Invoice Implements ISCOBALService.InvoiceRow
@@ -919,10 +911,6 @@ Partial Public Class Service
         Return XList(Of ObjectList)("ProcessList", WithDeleted)
     End Function
 
-    Public Function ProductBreakdown(SalesOrderId As Integer, InvoiceId As Integer, TransId As Integer) As List(Of Inventory.Product) Implements ISCOBALService.ProductBreakdown
-        Throw NotAvailable("ProductBreakdown")
-    End Function
-
     Public Function ProductList(CompanyId As Integer, Param1 As Integer, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.ProductList
         Return XList(Of ObjectList)("ProductList", CompanyId, Param1, WithDeleted)
     End Function
@@ -1115,21 +1103,9 @@ Partial Public Class Service
         Return XSave("SignatorySave", Row, UserId)
     End Function
 
-    Public Sub SignatureRequest(Obj As Common.Signature, UserId As Integer) Implements ISCOBALService.SignatureRequest
-        Throw NotAvailable("SignatureRequest")
-    End Sub
-
     Public Function SignatureRow(RefName As String, RefId As Integer, Optional Arg3 As String = "") As Common.Signature Implements ISCOBALService.SignatureRow
         Return XRow(Of Common.Signature)("SignatureRow", RefName, RefId, Arg3)
     End Function
-
-    Public Sub SignatureSendEmail(Obj As Common.Signature, Recepient As String, Email As String) Implements ISCOBALService.SignatureSendEmail
-        Throw NotAvailable("SignatureSendEmail")
-    End Sub
-
-    Public Sub SignatureUpdate(Obj As Common.Signature) Implements ISCOBALService.SignatureUpdate
-        Throw NotAvailable("SignatureUpdate")
-    End Sub
 
     Public Function SPAccountList(CompanyId As Integer) As List(Of Finance.SPAccount) Implements ISCOBALService.SPAccountList
         Return XList(Of List(Of Finance.SPAccount))("SPAccountList", CompanyId)
@@ -1138,10 +1114,6 @@ Partial Public Class Service
     Public Sub SPAccountSaveList(SP As List(Of Finance.SPAccount), UserId As Integer) Implements ISCOBALService.SPAccountSaveList
         XSaveList("SPAccountSaveList", SP, UserId)
     End Sub
-
-    Public Function StockItemLocation(SalesOrderId As Integer, InvoiceId As Integer, TransId As Integer) As List(Of Inventory.ItemLocation) Implements ISCOBALService.StockItemLocation
-        Throw NotAvailable("StockItemLocation")
-    End Function
 
     Public Function SubAccountList(CompanyId As Integer, ActiveOnly As Boolean, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.SubAccountList
         Return XList(Of ObjectList)("SubAccountList", CompanyId, ActiveOnly, WithDeleted)

@@ -85,6 +85,9 @@ Partial Public Class Service
         Select Case ReportFilename.ToLowerInvariant()
             Case "fnfaitembarcoderpt" : rpt.RegisterData(FAItemLabels(CompanyId, param("ItemIds")), "FAItems")
             Case "pscashinvoicerpt" : CashInvoice(rpt, CInt(Val(param("InvoiceId"))), CInt(Val(param("PaymentId"))), CInt(Val(param("SessionId"))))
+            Case "inproductbarcoderpt" : rpt.RegisterData(ProductLabels(param("ProductIds"), CInt(Val(param("InvoiceId"))), CInt(Val(param("TransId"))), CInt(Val(param("CountSheetId")))), "Products")
+            Case "inproductbreakdownrpt" : rpt.RegisterData(RecordsTable(InvoiceBreakdown(CInt(Val(param("InvoiceId"))))), "Products")
+            Case "fninvoicerpt" : InvoicePrint(rpt, CInt(Val(param("InvoiceId"))))
         End Select
         If Store.List(Of HR.ContractTemplate)(Function(t) String.Equals(t.FileName, ReportFilename, StringComparison.OrdinalIgnoreCase)).Any() Then rpt.RegisterData(ContractEmployee(param("EmployeeId")), "Employee")
         rpt.Prepare()
