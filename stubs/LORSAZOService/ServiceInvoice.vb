@@ -183,6 +183,7 @@ Partial Public Class Service
             Dim src = Store.List(Of Product)(Function(x) x.ProductId = g.Key).FirstOrDefault()
             If src Is Nothing Then Continue For
             Dim p = Copy(Of Product)(src)
+            p.StockLocation = src.StockLocation
             StockQuantities(p, -1)
             p.ProductTypeName = FALookupName(LookupTypeEnum.ProductType, p.ProductTypeId)
             p.Quantity = CInt(g.Sum(Function(x) x.Quantity))
