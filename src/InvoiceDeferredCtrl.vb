@@ -6,9 +6,6 @@ Public Class InvoiceDeferredCtrl
 
     Private _Amount As Decimal
 
-    ''' <summary>Raised when the user changes the start or the months.</summary>
-    Public Event EditValueChanged()
-
     Public Sub New()
         InitializeComponent()
         lblStartDate.SetRes("StartDate", ":")
@@ -72,7 +69,6 @@ Public Class InvoiceDeferredCtrl
 
     Private Sub Terms_EditValueChanged(sender As Object, e As EventArgs) Handles dtpStartDate.EditValueChanged, txtMonths.EditValueChanged
         ShowSchedule()
-        RaiseEvent EditValueChanged()
     End Sub
 
 End Class

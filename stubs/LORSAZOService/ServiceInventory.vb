@@ -344,9 +344,9 @@ Partial Public Class Service
 
 #Region "Stock items"
 
-    ''' <summary>The items a stock transaction brought in, with their product's names.</summary>
+    ''' <summary>The items a stock transaction brought in (with no transaction, every item held), with their product's names.</summary>
     Public Function StockItemsList(TransId As Integer) As List(Of Item) Implements ISCOBALService.StockItemsList
-        Return StockItems(0).Where(Function(i) i.TransId = TransId).ToList()
+        Return StockItems(0).Where(Function(i) If(TransId > 0, i.TransId = TransId, IsHeld(i) AndAlso i.Quantity > 0)).ToList()
     End Function
 
     ''' <summary>Stores the changed items; a change of location is kept in the item's track.</summary>

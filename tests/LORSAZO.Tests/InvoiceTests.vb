@@ -152,8 +152,18 @@ Public Class InvoiceTests
         End Using
     End Sub
 
+    ''' <summary>The text of the report preview that is open, which is then closed.</summary>
+    Private Shared Function Preview() As String
+        Dim viewer = Application.OpenForms.OfType(Of ReportViewerFrm)().Single()
+        Using ms As New IO.MemoryStream
+            viewer.rpt.SavePrepared(ms)
+            viewer.Close()
+            Return Text.Encoding.UTF8.GetString(ms.ToArray())
+        End Using
+    End Function
+
     <Fact>
-    Public Sub PickingListAndSignature_OfASavedInvoice()
+    Public Sub PrintsPickingListAndSignature_OfASavedInvoice()
         Dim w = NewWarehouse()
         Dim a = NewProduct(10D, w, 5D)
         Dim id As Integer = -1
@@ -164,8 +174,13 @@ Public Class InvoiceTests
                                         frm.DetailsBarCtl1.btnSaveClose.PerformClick()
                                         id = frm._RecordId
                                     End Sub)
-        Dim picked As Boolean, signed As Boolean
+        Dim picked As Boolean, signed As Boolean, labels As String = ""
         OpenInvoice("SalesInvoice", Sub(frm)
+                                        ' The invoice's print, and a label for each unit of its lines.
+                                        frm.DetailsBarCtl1.btnPreview.PerformClick()
+                                        Assert.Contains(frm.txtInvoiceNo.Text, Preview())
+                                        frm.btnBarcodePrint.PerformClick()
+                                        labels = Preview()
                                         frm.btnPickingList.PerformClick()
                                         GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm.SignatureCtrl1.picSignature, {EventArgs.Empty})
                                     End Sub, id,
@@ -184,6 +199,7 @@ Public Class InvoiceTests
                             signed = True
                         End If
                     End Sub)
+        Assert.Equal(2, Text.RegularExpressions.Regex.Matches(labels, "Item " & a).Count)
         Assert.True(picked)
         Assert.True(signed)
         Using s As New WCFServiceProvider
