@@ -15,6 +15,18 @@ Partial Public Class Service
         Return New ObjectList(XList(Of List(Of Invoice))("InvoiceList", CompanyId, FnTransType, FromDate, ToDate, WithDeleted).Where(Function(x) x.TransTypeId = FnTransType))
     End Function
 
+    ''' <summary>An invoice with, on each line, what may still be returned: its quantity less the posted returns of it.</summary>
+    Public Function InvoiceRow(InvoiceId As Integer) As Invoice Implements ISCOBALService.InvoiceRow
+        Dim inv = XRow(Of Invoice)("InvoiceRow", InvoiceId)
+        If inv Is Nothing Then Return Nothing
+        Dim returned = Store.List(Of Invoice)(Function(x) x.IsPosted AndAlso IsReturn(x.TransTypeId)).SelectMany(Function(x) x.InvoiceItems).ToList()
+        For Each i In inv.InvoiceItems
+            Dim itemId = i.InvoiceItemId
+            i.EligibleToReturn = (i.Quantity - returned.Where(Function(r) r.ReturnOfInvoiceItemId = itemId).Sum(Function(r) r.Quantity)).ToString(Globalization.CultureInfo.InvariantCulture)
+        Next
+        Return inv
+    End Function
+
     Private Shared Function InvoicePrefix(TransType As fnTransType) As String
         Select Case TransType
             Case fnTransType.ARInv : Return "ARI"

@@ -659,10 +659,6 @@ Partial Public Class Service
         Throw NotAvailable("IncomeStatement")
     End Function
 
-    Public Function InvoiceRow(InvoiceId As Integer) As Finance.Invoice Implements ISCOBALService.InvoiceRow
-        Return XRow(Of Finance.Invoice)("InvoiceRow", InvoiceId)
-    End Function
-
     Public Function ItemIsValidSN(ProductId As Integer, SerialNo As String) As Boolean Implements ISCOBALService.ItemIsValidSN
         Throw NotAvailable("ItemIsValidSN")
     End Function

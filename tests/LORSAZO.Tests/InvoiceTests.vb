@@ -135,6 +135,39 @@ Public Class InvoiceTests
     End Sub
 
     <Fact>
+    Public Sub SalesReturn_OfAPostedInvoicesLinePickedByItsNumberBringsTheStockBack()
+        Dim w = NewWarehouse()
+        Dim a = NewProduct(10D, w, 5D)
+        Dim sale As New Invoice With {.InvoiceId = -1, .TransTypeId = fnTransType.SalesInv, .CompanyId = PublicMdl.CurrentUser.CurrentCompany.CompanyId, .InvoiceDate = Today,
+                                      .RefName = "coCustomer", .RefId = CustomerId, .WarehouseId = w, .LCRate = 1, .IsPosted = True,
+                                      .InvoiceItems = New List(Of InvoiceItem) From {New InvoiceItem With {.ProductId = Product(a, w).ProductId, .Quantity = 3, .UnitPrice = 10D, .AccountId = 40}}}
+        Using s As New WCFServiceProvider
+            s.channel.InvoiceSave(sale, PublicMdl.CurrentUser.UserId)
+        End Using
+        Assert.Equal(2D, Product(a, w).QtyAvailable)
+        OpenInvoice("ReturnSales", Sub(frm)
+                                       frm.ddlWarehouse.EditValue = w
+                                       frm.grdView.FocusedColumn = frm.colProduct
+                                       GetType(ColumnView).GetMethod("RaiseKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm.grdView, {New KeyEventArgs(Keys.F1)})
+                                       Assert.Equal(CustomerId, frm.qbReference.EditValue)
+                                       Assert.Equal(20D, CDec(frm.txtTotal.EditValue))
+                                       frm.DetailsBarCtl1.btnPost.PerformClick()
+                                   End Sub,, Sub(f)
+                                                 Dim rf = CType(f, ReturnItemsFrm)
+                                                 rf.txtSearch.Text = sale.InvoiceNo
+                                                 rf.btnFind.PerformClick()
+                                                 rf.grdView.SetRowCellValue(0, "ReturnQuantity", 2D)
+                                                 rf.grdView.SelectRow(0)
+                                                 rf.btnOK.PerformClick()
+                                             End Sub)
+        Assert.Equal(4D, Product(a, w).QtyAvailable)
+        Using s As New WCFServiceProvider
+            ' What is left to return of the line.
+            Assert.Equal("1", s.channel.InvoiceRow(sale.InvoiceId).InvoiceItems(0).EligibleToReturn)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Invoice_WithNoCustomerIsRefused()
         Dim before As Integer
         Using s As New WCFServiceProvider
