@@ -264,6 +264,13 @@ Partial Public Class InvoiceFrm
         End Try
     End Sub
 
+    ''' <summary>Shows the lines as they now are, with their totals, and lets the invoice be saved.</summary>
+    Private Sub LinesChanged()
+        grdLines.RefreshDataSource()
+        CalculateTotals()
+        DetailsBarCtl1.SetMode(DetailsBarCtl.DocMode.Changed)
+    End Sub
+
     Private Sub RefreshFocusedRow()
         FocusedRow = TryCast(grdView.GetRow(grdView.FocusedRowHandle), InvoiceItem)
     End Sub
@@ -341,9 +348,7 @@ Partial Public Class InvoiceFrm
             Case Else
                 Exit Sub
         End Select
-        grdLines.RefreshDataSource()
-        CalculateTotals()
-        DetailsBarCtl1.SetMode(DetailsBarCtl.DocMode.Changed)
+        LinesChanged()
     End Sub
 
 #End Region
@@ -427,10 +432,8 @@ Partial Public Class InvoiceFrm
                 Else
                     SetProduct(line, p)
                 End If
-                grdLines.RefreshDataSource()
             End If
-            CalculateTotals()
-            DetailsBarCtl1.SetMode(DetailsBarCtl.DocMode.Changed)
+            LinesChanged()
         Catch ex As Exception
             SMessage.Show(ex, "")
         End Try
@@ -459,9 +462,7 @@ Partial Public Class InvoiceFrm
             RefreshFocusedRow()
             If e.KeyCode = Keys.Delete AndAlso FocusedRow IsNot Nothing Then
                 FocusedRow.IsDeleted = True
-                grdView.RefreshData()
-                CalculateTotals()
-                DetailsBarCtl1.SetMode(DetailsBarCtl.DocMode.Changed)
+                LinesChanged()
             ElseIf e.KeyCode = Keys.F1 Then
                 QBrowseLists()
             End If
@@ -530,9 +531,7 @@ Partial Public Class InvoiceFrm
                                                            .UnitPrice = i.UnitPrice})
             Next
             If txtPONo.Text = "" Then txtPONo.Text = frm.SelectedItems(0).TransNo
-            grdLines.RefreshDataSource()
-            CalculateTotals()
-            DetailsBarCtl1.SetMode(DetailsBarCtl.DocMode.Changed)
+            LinesChanged()
         Catch ex As Exception
             SMessage.Show(ex, "")
         End Try

@@ -73,6 +73,16 @@ Public Class InvoiceTests
         lst.ParentForm.Close()
     End Sub
 
+    ''' <summary>An invoice of one line, of the seeded customer (or vendor 1), posted as the form posts it.</summary>
+    Private Shared Function PostedInvoice(TransType As fnTransType, WarehouseId As Integer, Line As InvoiceItem, Optional Discount As Decimal = 0) As Invoice
+        Dim inv As New Invoice With {.InvoiceId = -1, .TransTypeId = TransType, .CompanyId = PublicMdl.CurrentUser.CurrentCompany.CompanyId, .InvoiceDate = Today, .RefId = CustomerId,
+                                     .WarehouseId = WarehouseId, .LCRate = 1, .Discount = Discount, .IsPosted = True, .InvoiceItems = New List(Of InvoiceItem) From {Line}}
+        Using s As New WCFServiceProvider
+            s.channel.InvoiceSave(inv, PublicMdl.CurrentUser.UserId)
+        End Using
+        Return inv
+    End Function
+
     <Fact>
     Public Sub SalesInvoiceJob_TwoLinesSavedReopenedAndPostedTakeTheStockAndMakeTheVoucher()
         Dim w = NewWarehouse()
@@ -117,11 +127,9 @@ Public Class InvoiceTests
         Dim w = NewWarehouse()
         Dim a = NewProduct(10D, w, 1D)
         Dim p = Product(a, w)
-        Dim inv As New Invoice With {.InvoiceId = -1, .TransTypeId = fnTransType.PurchaseInv, .CompanyId = p.CompanyId, .InvoiceDate = Today, .RefName = "coVendor", .RefId = 1,
-                                     .WarehouseId = w, .LCRate = 1, .Discount = 2D, .ShippingSameRef = True, .IsPosted = True,
-                                     .InvoiceItems = New List(Of InvoiceItem) From {New InvoiceItem With {.ProductId = p.ProductId, .Quantity = 4, .UnitPrice = 5D, .AccountId = 50, .ShippingCost = 3D}}}
+        Dim inv = PostedInvoice(fnTransType.PurchaseInv, w, New InvoiceItem With {.ProductId = p.ProductId, .Quantity = 4, .UnitPrice = 5D, .AccountId = 50, .ShippingCost = 3D}, 2D)
+        Dim id = inv.InvoiceId
         Using s As New WCFServiceProvider
-            Dim id = s.channel.InvoiceSave(inv, PublicMdl.CurrentUser.UserId)
             Assert.Equal(5D, Product(a, w).QtyAvailable)
             Dim v = s.channel.VhrRow(inv.VhrId, PublicMdl.CurrentUser.UserId)
             Assert.Equal(21D, v.VhrItems.Single(Function(x) x.AccountTypeId = 5).LCCredit)
@@ -138,12 +146,7 @@ Public Class InvoiceTests
     Public Sub SalesReturn_OfAPostedInvoicesLinePickedByItsNumberBringsTheStockBack()
         Dim w = NewWarehouse()
         Dim a = NewProduct(10D, w, 5D)
-        Dim sale As New Invoice With {.InvoiceId = -1, .TransTypeId = fnTransType.SalesInv, .CompanyId = PublicMdl.CurrentUser.CurrentCompany.CompanyId, .InvoiceDate = Today,
-                                      .RefName = "coCustomer", .RefId = CustomerId, .WarehouseId = w, .LCRate = 1, .IsPosted = True,
-                                      .InvoiceItems = New List(Of InvoiceItem) From {New InvoiceItem With {.ProductId = Product(a, w).ProductId, .Quantity = 3, .UnitPrice = 10D, .AccountId = 40}}}
-        Using s As New WCFServiceProvider
-            s.channel.InvoiceSave(sale, PublicMdl.CurrentUser.UserId)
-        End Using
+        Dim sale = PostedInvoice(fnTransType.SalesInv, w, New InvoiceItem With {.ProductId = Product(a, w).ProductId, .Quantity = 3, .UnitPrice = 10D, .AccountId = 40})
         Assert.Equal(2D, Product(a, w).QtyAvailable)
         OpenInvoice("ReturnSales", Sub(frm)
                                        frm.ddlWarehouse.EditValue = w
