@@ -87,6 +87,9 @@ Partial Public Class Service
             Case "pscashinvoicerpt" : CashInvoice(rpt, CInt(Val(param("InvoiceId"))), CInt(Val(param("PaymentId"))), CInt(Val(param("SessionId"))))
             Case "hremployeecardrpt" : rpt.RegisterData(EmployeeCard(param("EmployeeId"), param("WithSalary")), "Card")
             Case "hrjobofferrpt" : rpt.RegisterData(JobOffer(param("CandidateId")), "Offer")
+            Case "inproductbarcoderpt" : rpt.RegisterData(ProductLabels(param("ProductIds"), CInt(Val(param("InvoiceId"))), CInt(Val(param("TransId"))), CInt(Val(param("CountSheetId")))), "Products")
+            Case "inproductbreakdownrpt" : rpt.RegisterData(RecordsTable(InvoiceBreakdown(CInt(Val(param("InvoiceId"))))), "Products")
+            Case "fninvoicerpt" : InvoicePrint(rpt, CInt(Val(param("InvoiceId"))))
         End Select
         If Store.List(Of HR.ContractTemplate)(Function(t) String.Equals(t.FileName, ReportFilename, StringComparison.OrdinalIgnoreCase)).Any() Then rpt.RegisterData(ContractEmployee(param("EmployeeId"), param("CandidateId")), "Employee")
         rpt.Prepare()
