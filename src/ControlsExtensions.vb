@@ -178,10 +178,10 @@ Module ControlsExtensions
     End Function
 
     ''' <summary>
-    ''' The ids joined with commas, "" when nothing is selected.
+    ''' The ids (or codes) joined with commas, "" when nothing is selected.
     ''' </summary>
     <Extension> Public Function GetSelectedIds(view As GridView, FieldName As String) As String
-        Return String.Join(",", view.GetSelectedIdsList(FieldName))
+        Return String.Join(",", view.GetSelectedRows().Where(Function(h) h >= 0).Select(Function(h) CStr(view.GetRowCellValue(h, FieldName))))
     End Function
 
     <Extension> Public Sub SetSelectedIds(view As GridView, FieldName As String, Ids As String)

@@ -31,7 +31,7 @@ Partial Friend Class ListHelper
                     ' in those places instead, so Param1 and ActiveOnly have no effect there.
                     List = svModel.channel.BankAccountList(e.CompanyId, 3, e.Param1, e.ActiveOnly, e.WithDeleted)
                 End Using
-            Case Model.Common.ListType.Company
+            Case Model.Common.ListType.Company, Model.Common.ListType.Branch
                 Using svModel As New WCFReference.WCFServiceProvider
                     List = svModel.channel.CompanyList(e.WithDeleted)
                 End Using
@@ -356,7 +356,8 @@ Partial Friend Class ListHelper
                 Using svModel As New WCFReference.WCFServiceProvider
                     List = svModel.channel.VhrList(e.CompanyId, PublicMdl.CurrentUser.UserId, e.FromDate, e.ToDate, e.WithDeleted)
                 End Using
-            Case Model.Common.ListType.Account
+            Case Model.Common.ListType.Account, Model.Common.ListType.GLAccountList, Model.Common.ListType.GLChartAccounts, Model.Common.ListType.GLCashBox,
+                 Model.Common.ListType.LedgerAccounts, Model.Common.ListType.Ledger_Account, Model.Common.ListType.Accounts
                 Using svModel As New WCFReference.WCFServiceProvider
                     ' The Account list sends the constant 5 followed by Param1 and Param2. The
                     ' AllAccount variants below send -1 in all three places and fix ActiveOnly at
@@ -386,6 +387,11 @@ Partial Friend Class ListHelper
                                                        -1, -1,
                                                        False, e.SecuredOnly,
                                                        PublicMdl.CurrentUser.UserId, PublicMdl.CurrentLanguage.LanguageId, e.WithDeleted)
+                End Using
+            Case Model.Common.ListType.AccountConsolidation
+                Using svModel As New WCFReference.WCFServiceProvider
+                    ' The consolidation chart, which belongs to no company.
+                    List = svModel.channel.AccountConsolidationList(-1)
                 End Using
             Case Model.Common.ListType.SubAccount
                 Using svModel As New WCFReference.WCFServiceProvider

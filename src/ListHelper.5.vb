@@ -121,6 +121,34 @@ Partial Friend Class ListHelper
             Case ListType.Document : FormName = "DocumentFrm"
             Case ListType.DocType : FormName = "DocTypeFrm"
             Case ListType.NotfPlan : FormName = "NotfPlanFrm"
+            Case ListType.CashFlow : FormName = "CashFlowItemFrm"
+            Case ListType.FiscalYear
+                ' A period of the list opens its closing.
+                If e.SelectedRecordId > 0 Then
+                    FormName = "PeriodicClosingFrm" : RecordMember = "FiscalPeriodId"
+                    Dim p = If(GetListData(e), New List(Of Object)).OfType(Of FiscalPeriod).FirstOrDefault(Function(x) x.FiscalPeriodId = e.SelectedRecordId)
+                    If p IsNot Nothing Then FormMembers("FiscalYearName") = p.FiscalYearName : FormMembers("FisacalPeriodName") = p.FiscalPeriodName
+                End If
+            ' The source documents that a voucher's source number opens.
+            Case ListType.Ins : FormName = "InvoiceFrm" : FormMembers("TransType") = fnTransType.InInvoice
+            Case ListType.Rins : FormName = "InvoiceFrm" : FormMembers("TransType") = fnTransType.ReturnIn
+            Case ListType.Sins : FormName = "InvoiceFrm" : FormMembers("TransType") = fnTransType.Sins
+            Case ListType.Rsins : FormName = "InvoiceFrm" : FormMembers("TransType") = fnTransType.Rsins
+            Case ListType.FAINS : FormName = "InvoiceFrm" : FormMembers("TransType") = fnTransType.FaInvoice
+            Case ListType.CFAINS : FormName = "InvoiceFrm" : FormMembers("TransType") = fnTransType.CFaInvoice
+            Case ListType.ISS : FormName = "TransFrm" : FormMembers("TransType") = Model.Inventory.inTransType.Inissue
+            Case ListType.RISS : FormName = "TransFrm" : FormMembers("TransType") = Model.Inventory.inTransType.ReturnIssue
+            Case ListType.SISS : FormName = "TransFrm" : FormMembers("TransType") = Model.Inventory.inTransType.Sissue
+            Case ListType.RSISS : FormName = "TransFrm" : FormMembers("TransType") = Model.Inventory.inTransType.Rsissue
+            Case ListType.OISS : FormName = "TransFrm" : FormMembers("TransType") = Model.Inventory.inTransType.Outissue
+            Case ListType.ROISS : FormName = "TransFrm" : FormMembers("TransType") = Model.Inventory.inTransType.ReturnOut
+            Case ListType.REQ : FormName = "TransFrm" : FormMembers("TransType") = Model.Inventory.inTransType.Request
+            Case ListType.INIBal : FormName = "TransFrm" : FormMembers("TransType") = Model.Inventory.inTransType.InitialBalance
+            Case ListType.STKTrans : FormName = "TransFrm" : FormMembers("TransType") = Model.Inventory.inTransType.StockTransfer
+            Case ListType.INBal : FormName = "TransFrm" : FormMembers("TransType") = Model.Inventory.inTransType.InInitialBalance
+            Case ListType.Commitment : FormName = "TransFrm" : FormMembers("TransType") = Model.Inventory.inTransType.Commitment
+            Case ListType.POAllocation : FormName = "TransFrm" : FormMembers("TransType") = Model.Inventory.inTransType.POAllocation
+            Case ListType.Payments : FormName = "HRPaymentFrm"
         End Select
 
         Dim frm As Form = If(FormName = "", Nothing, FormsHelper.CreateForm(FormName))

@@ -10,11 +10,11 @@ Namespace Model.Common
     End Enum
 
     Public Enum AccountCategoryEnum
-        COGS
-        Expenses
-        OtherExpenses
-        OtherIncomeExpense
-        Revenue
+        Revenue = 1
+        OtherIncomeExpense = 2
+        COGS = 3
+        Expenses = 4
+        OtherExpenses = 5
     End Enum
 
     Public Enum AssociateType

@@ -21,6 +21,10 @@ Namespace Model.Finance
         <DataMember> Public Property AccountId As Integer
         <DataMember> Public Property ImageIndex As Integer
         <DataMember> Public Property ParentId As Integer
+        <DataMember> Public Property AccountName As String
+        <DataMember> Public Property AccountLevel As Integer
+        <DataMember> Public Property ConsolidationAccountId As Integer = -1
+        <DataMember> Public Property ConsolidationAccountName As String
     End Class
 
     <DataContract>
@@ -129,6 +133,11 @@ Namespace Model.Finance
         <DataMember> Public Property AccountName As String
         <DataMember> Public Property AccountNo As String
         <DataMember> Public Property ADConditionId As Integer
+        <DataMember> Public Property CompanyId As Integer
+        <DataMember> Public Property ParentId As Integer = -1
+        <DataMember> Public Property AccountLevel As Integer
+        <DataMember> Public Property AccountCategoryId As Integer
+        <DataMember> Public Property ConsolidationAccountId As Integer = -1
     End Class
 
     <DataContract>
@@ -143,7 +152,7 @@ Namespace Model.Finance
         <DataMember> Public Property IsRoot As Boolean
         <DataMember> Public Property LCBalance As Decimal
         <DataMember> Public Property ParentId As Integer
-        <DataMember> Public Property Ratio As Decimal
+        <DataMember> Public Property Ratio As String
     End Class
 
     <DataContract>
@@ -176,6 +185,22 @@ Namespace Model.Finance
 
     <DataContract>
     Public Class BusinessPlanItemCompare
+        <DataMember> Public Property DimensionValueId As Integer
+        <DataMember> Public Property ParentId As Integer = -1
+        <DataMember> Public Property DimensionValueName As String
+        <DataMember> Public Property RowTypeId As Integer
+        <DataMember> Public Property PlannedSales As Decimal
+        <DataMember> Public Property ActualSales As Decimal
+        <DataMember> Public Property SalesDiff As Decimal
+        <DataMember> Public Property SalesPerc As Decimal
+        <DataMember> Public Property PlannedCost As Decimal
+        <DataMember> Public Property ActualCost As Decimal
+        <DataMember> Public Property CostDiff As Decimal
+        <DataMember> Public Property CostPerc As Decimal
+        <DataMember> Public Property PlannedProfit As Decimal
+        <DataMember> Public Property ActualProfit As Decimal
+        <DataMember> Public Property ProfitDiff As Decimal
+        <DataMember> Public Property ProfitPerc As Decimal
     End Class
 
     <DataContract>
@@ -337,7 +362,7 @@ Namespace Model.Finance
         <DataMember> Public Property IsDeleted As Boolean
         <DataMember> Public Property ParentId As Integer
         <DataMember> Public Property Profit As Decimal
-        <DataMember> Public Property Ratio As Decimal
+        <DataMember> Public Property Ratio As String
         <DataMember> Public Property Sales As Decimal
         <DataMember> Public Property SortNo As Integer
         <DataMember> Public Property Value As String

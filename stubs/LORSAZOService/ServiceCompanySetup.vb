@@ -11,14 +11,21 @@ Partial Public Class Service
     End Function
 
     ''' <summary>
-    ''' The entities a company's records can be copied by: the record classes that a Save operation stores and that carry
-    ''' a CompanyId of their own (not as their key), in a fixed order; an entity's code is its place in that order.
+    ''' The entities a company's records can be copied by: the record classes that a Save operation stores, and the chart
+    ''' of accounts (seeded), that carry a CompanyId of their own (not as their key), in a fixed order.
     ''' </summary>
     Private Shared Function CloneEntities() As List(Of Type)
         Return GetType(ISCOBALService).GetMethods().Where(Function(m) m.Name.EndsWith("Save")).
-            SelectMany(Function(m) m.GetParameters()).Select(Function(p) ElementType(p.ParameterType)).
+            SelectMany(Function(m) m.GetParameters()).Select(Function(p) ElementType(p.ParameterType)).Concat({GetType(Finance.Account)}).
             Where(Function(t) t IsNot Nothing AndAlso Prop(t, "CompanyId") IsNot Nothing AndAlso Store.KeyMember(t) IsNot Nothing AndAlso Store.KeyMember(t).Name <> "CompanyId").
             Distinct().OrderBy(Function(t) t.FullName).ToList()
+    End Function
+
+    ''' <summary>An entity's code: its module's prefix and its class name ("fnAccount", "coArea").</summary>
+    Private Shared Function EntityCode(t As Type) As String
+        Dim prefixes As New Dictionary(Of String, String) From {{"Common", "co"}, {"Finance", "fn"}, {"HR", "hr"}, {"Inventory", "in"}, {"CRM", "cr"}, {"POS", "ps"}, {"DMS", "dm"}, {"Utility", "ut"}, {"Workflow", "wf"}}
+        Dim m = t.Namespace.Split("."c).Last()
+        Return If(prefixes.ContainsKey(m), prefixes(m), m) & t.Name
     End Function
 
     Private Shared Function CompanyRecords(t As Type, CompanyId As Integer) As List(Of Store.Stored)
@@ -27,7 +34,7 @@ Partial Public Class Service
 
     ''' <summary>Each entity, by module; one can be copied into the company only while the company has none of its records.</summary>
     Public Function CompanyCloneList(ToCompanyId As Integer) As List(Of Common.CompanyClone) Implements ISCOBALService.CompanyCloneList
-        Return CloneEntities().Select(Function(t, i) New Common.CompanyClone With {.EntityCode = CStr(i + 1), .EntityName = t.Name,
+        Return CloneEntities().Select(Function(t) New Common.CompanyClone With {.EntityCode = EntityCode(t), .EntityName = t.Name,
             .ModuleName = t.Namespace.Split("."c).Last(), .IsAllowed = CompanyRecords(t, ToCompanyId).Count = 0}).ToList()
     End Function
 
@@ -38,15 +45,22 @@ Partial Public Class Service
         Dim entities = CloneEntities()
         Dim userId = CallerUserId()
         For Each code In If(Ids, "").Split(","c).Where(Function(x) x.Trim() <> "")
-            Dim i As Integer = CInt(code) - 1
-            If i < 0 OrElse i >= entities.Count Then Throw New FaultException("No entity " & code)
-            Dim t = entities(i)
+            Dim t = entities.FirstOrDefault(Function(x) EntityCode(x) = code.Trim())
+            If t Is Nothing Then Throw New FaultException("No entity " & code)
             If CompanyRecords(t, ToCompanyId).Count > 0 Then Continue For
             Dim key = Store.KeyMember(t)
+            Dim copies As New Dictionary(Of Long, Object)
             For Each s In CompanyRecords(t, QValue)
                 Dim rec = Store.FromXml(t, Store.ToXml(s.Rec))
                 key.SetValue(rec, Convert.ChangeType(0, key.PropertyType))
                 SetMember(rec, "CompanyId", ToCompanyId)
+                SaveRecord(rec, userId)
+                copies(s.Key) = rec
+            Next
+            ' A copy whose parent was copied too goes under that parent's copy (an account under its header).
+            Dim parent = Prop(t, "ParentId")
+            For Each rec In copies.Values.Where(Function(r) parent IsNot Nothing AndAlso copies.ContainsKey(Convert.ToInt64(parent.GetValue(r))))
+                SetMember(rec, "ParentId", key.GetValue(copies(Convert.ToInt64(parent.GetValue(rec)))))
                 SaveRecord(rec, userId)
             Next
         Next

@@ -26,15 +26,8 @@ Partial Public Class Service
         "DisposeTrans=TransList;PriceList=PriceListList;CountSheet=CountSheetList;POSSalesInvoice=POSInvoiceList;POSSalesPayment=POSPaymentList;POSSalesReturnInvoice=POSInvoiceList;POSSalesReturnPayment=POSPaymentList;POSLocation=POSLocationList" & ";" &
         "POSSession=POSSessionList;AppointmentStatus=AppointmentStatusList;Lead=LeadList;Activity=ActivityList;Campaign=CampaignList;Ticket=TicketList;TicketCategory=TicketCategoryList;Competitor=CompetitorList" & ";" &
         "Opportunity=OpportunityList;Quotation=QuotationList;SalesOrder=SalesOrderList;SalesReturn=SalesOrderList;DeliveryAgent=DeliveryAgentList;DeliveryOrder=DeliveryOrderList;DeliverySlot=DeliverySlotList;DeliveryStatus=DeliveryStatusList" & ";" &
-        "AppointmentWeek=AppointmentWeekList;ProspectList=ProspectList;Form=FormList;FormDrawer=FormDrawerList;Permission=PermissionList;Job=JobList;NotfPlan=NotfPlanList;Process=ProcessList"
-
-    Public Function AccountConsolidationList(CompanyId As Integer) As List(Of Finance.AccountMini) Implements ISCOBALService.AccountConsolidationList
-        Return XList(Of List(Of Finance.AccountMini))("AccountConsolidationList", CompanyId)
-    End Function
-
-    Public Sub AccountConsolidationSave(MappingList As List(Of Finance.AccountMini)) Implements ISCOBALService.AccountConsolidationSave
-        XSaveList("AccountConsolidationSave", MappingList)
-    End Sub
+        "AppointmentWeek=AppointmentWeekList;ProspectList=ProspectList;Form=FormList;FormDrawer=FormDrawerList;Permission=PermissionList;Job=JobList;NotfPlan=NotfPlanList;Process=ProcessList" & ";" &
+        "GLAccountList=AccountList;GLChartAccounts=AccountList;GLCashBox=AccountList;LedgerAccounts=AccountList;Ledger_Account=AccountList;Accounts=AccountList;AccountConsolidation=AccountList;Branch=CompanyList"
 
     Public Function AccountList(CompanyId As Integer, Arg2 As Integer, Arg3 As Integer, Arg4 As Integer, ActiveOnly As Boolean, SecuredOnly As Boolean, UserId As Integer, LanguageId As Integer, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.AccountList
         Return XList(Of ObjectList)("AccountList", CompanyId, Arg2, Arg3, Arg4, ActiveOnly, SecuredOnly, UserId, LanguageId, WithDeleted)
@@ -142,10 +135,6 @@ Partial Public Class Service
 
     Public Function BankAccountList(CompanyId As Integer, Arg2 As Integer, Arg3 As Integer, ActiveOnly As Boolean, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.BankAccountList
         Return XList(Of ObjectList)("BankAccountList", CompanyId, Arg2, Arg3, ActiveOnly, WithDeleted)
-    End Function
-
-    Public Function BusinessPlanItemCompare(CompanyId As Integer, FromMonth As Date, ToMonth As Date) As List(Of Finance.BusinessPlanItemCompare) Implements ISCOBALService.BusinessPlanItemCompare
-        Throw NotAvailable("BusinessPlanItemCompare")
     End Function
 
     Public Function BusinessPlanList(CompanyId As Integer, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.BusinessPlanList
@@ -420,20 +409,12 @@ Partial Public Class Service
         Return XSave("DeliveryStatusSave", Ct, UserId)
     End Function
 
-    Public Function DimensionDetailed(CompanyId As Integer, Dimension As Integer, Currency As Integer, LCExchRate As Decimal, FromDate As Date, ToDate As Date, NonPosted As Boolean, GroupBy As Integer) As List(Of Finance.FDimensionValue) Implements ISCOBALService.DimensionDetailed
-        Throw NotAvailable("DimensionDetailed")
-    End Function
-
     Public Function DimensionList(CompanyId As Integer, WithDeleted As Boolean) As List(Of Finance.FDimension) Implements ISCOBALService.DimensionList
         Return XList(Of List(Of Finance.FDimension))("DimensionList", CompanyId, WithDeleted)
     End Function
 
     Public Function DimensionRow(Id As Integer) As Finance.FDimension Implements ISCOBALService.DimensionRow
         Return XRow(Of Finance.FDimension)("DimensionRow", Id)
-    End Function
-
-    Public Function DimensionSummary(CompanyId As Integer, Dimension As Integer, Currency As Integer, LCExchRate As Decimal, FromDate As Date, ToDate As Date, GLLevel As Finance.GLLevelEnum, NonPosted As Boolean) As List(Of Finance.AccountBalance) Implements ISCOBALService.DimensionSummary
-        Throw NotAvailable("DimensionSummary")
     End Function
 
     Public Sub DocNumSave(Lst As BindingList(Of Common.DocNum), UserId As Integer) Implements ISCOBALService.DocNumSave
@@ -657,10 +638,6 @@ Partial Public Class Service
 
     Public Function ImageSave(O As Common.IImage, UserId As Integer) As Integer Implements ISCOBALService.ImageSave
         Return XSave("ImageSave", O, UserId)
-    End Function
-
-    Public Function IncomeStatement(CompanyIds As String, MasterCOACompanyId As Integer, LCExchRate As Decimal, FromDate As Date, ToDate As Date, DimensionValue As Integer, NonPosted As Boolean) As List(Of Finance.AccountBalance) Implements ISCOBALService.IncomeStatement
-        Throw NotAvailable("IncomeStatement")
     End Function
 
     Public Function InvoiceList(CompanyId As Integer, FnTransType As Finance.fnTransType, FromDate As Date, ToDate As Date, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.InvoiceList
@@ -1007,10 +984,6 @@ Partial Public Class Service
         Return XSave("PRStatusSave", Rec, UserId)
     End Function
 
-    Public Function PRTransItemPending(CompanyId As Integer, Target As Integer, DimensionValueId As Integer) As List(Of Finance.PRTransItem) Implements ISCOBALService.PRTransItemPending
-        Throw NotAvailable("PRTransItemPending")
-    End Function
-
     Public Function PRTransList(CompanyId As Integer, FnPRTransType As Finance.fnPRTransType, FromDate As Date, ToDate As Date, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.PRTransList
         Return XList(Of ObjectList)("PRTransList", CompanyId, FnPRTransType, FromDate, ToDate, WithDeleted)
     End Function
@@ -1077,10 +1050,6 @@ Partial Public Class Service
 
     Public Function SalesOrderStatusReport(CompanyId As Integer) As List(Of CRM.SalesOrderItem) Implements ISCOBALService.SalesOrderStatusReport
         Return Store.List(Of CRM.SalesOrderItem)()
-    End Function
-
-    Public Function SalesPurchaseReport(CompanyId As Integer, RefName As String, FromDate As Date, ToDate As Date) As DataTable Implements ISCOBALService.SalesPurchaseReport
-        Throw NotAvailable("SalesPurchaseReport")
     End Function
 
     Public Function ScheduleList(RefName As String, RefId As Integer, VhrItemId As Integer) As BindingList(Of Finance.Schedule) Implements ISCOBALService.ScheduleList

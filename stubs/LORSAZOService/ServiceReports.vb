@@ -85,6 +85,8 @@ Partial Public Class Service
         Select Case ReportFilename.ToLowerInvariant()
             Case "fnfaitembarcoderpt" : rpt.RegisterData(FAItemLabels(CompanyId, param("ItemIds")), "FAItems")
             Case "pscashinvoicerpt" : CashInvoice(rpt, CInt(Val(param("InvoiceId"))), CInt(Val(param("PaymentId"))), CInt(Val(param("SessionId"))))
+            Case "fnincomestatementrpt" : IncomeStatementReport(rpt, param("CompanyIds"), CInt(Val(param("MasterCOACompanyId"))), CDec(Val(param("LCExchRate"))), CDate(param("FromDate")), CDate(param("ToDate")), CInt(Val(param("LevelNo"))), param("WithNonPosted") = "True")
+            Case "fnvoucherrpt" : VoucherReport(rpt, CInt(Val(param("VhrId"))))
         End Select
         If Store.List(Of HR.ContractTemplate)(Function(t) String.Equals(t.FileName, ReportFilename, StringComparison.OrdinalIgnoreCase)).Any() Then rpt.RegisterData(ContractEmployee(param("EmployeeId")), "Employee")
         rpt.Prepare()
