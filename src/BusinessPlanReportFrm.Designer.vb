@@ -218,7 +218,6 @@ Partial Class BusinessPlanReportFrm
         Me.colPlannedSales.Name = "colPlannedSales"
         Me.colPlannedSales.OptionsColumn.AllowEdit = False
         Me.colPlannedSales.OptionsColumn.AllowSort = False
-        Me.colPlannedSales.UnboundType = DevExpress.XtraTreeList.Data.UnboundColumnType.[String]
         Me.colPlannedSales.Visible = True
         Me.colPlannedSales.VisibleIndex = 1
         Me.colPlannedSales.Width = 90

@@ -73,7 +73,7 @@ Partial Public Class Service
     ''' <summary>
     ''' For each value of the dimension that the company's voucher lines of the period are allocated to, a group row
     ''' (GSortNo 2) with its sales (income categories), expenses and profit, and under it a row for each GL account
-    ''' (GroupBy 1) or each party (GroupBy 2: its account type and reference) of those lines.
+    ''' (GroupBy 1) or each party (GroupBy 2: its account type and reference; a line with no party by its account) of those lines.
     ''' </summary>
     Public Function DimensionDetailed(CompanyId As Integer, Dimension As Integer, Currency As Integer, LCExchRate As Decimal, FromDate As Date, ToDate As Date, NonPosted As Boolean, GroupBy As Integer) As List(Of FDimensionValue) Implements ISCOBALService.DimensionDetailed
         Dim values = DimensionValues(Dimension)
@@ -84,7 +84,7 @@ Partial Public Class Service
             Dim cat = CategoryOf(l.Value, accounts)
             If v Is Nothing OrElse cat < 1 OrElse cat > 5 Then Continue For
             If Not groups.ContainsKey(v.DimensionValueId) Then groups(v.DimensionValueId) = New FDimensionValue With {.DimensionValueId = v.DimensionValueId, .ParentId = -1, .Value = v.Value, .TypeId = v.TypeId, .SortNo = v.SortNo, .GSortNo = 2}
-            Dim byParty = GroupBy = 2
+            Dim byParty = GroupBy = 2 AndAlso l.Key.RefId > 0
             Dim key = v.DimensionValueId & "/" & If(byParty, l.Key.AccountTypeId & "/" & l.Key.RefId, CStr(l.Value.AccountId))
             ' Keys below -1 keep the rows apart from the values' ids and from the groups' parent (-1).
             If Not items.ContainsKey(key) Then items(key) = New FDimensionValue With {.DimensionValueId = -(items.Count + 2), .ParentId = v.DimensionValueId, .GSortNo = 1,

@@ -5,8 +5,8 @@ Imports LORSAZO
 Imports LORSAZO.Model.Finance
 
 ''' <summary>
-''' Finance jobs on the seeded chart of accounts from the main window: the income statement, the summary by dimension
-''' value, the consolidation mapping and the account pickers.
+''' Finance jobs on the seeded chart of accounts from the main window: the income statement, the reports by dimension
+''' value and against the business plan, the consolidation mapping, the voucher's print and source, the account pickers.
 ''' </summary>
 <Collection("Server")>
 Public Class FinanceReportTests
@@ -33,6 +33,17 @@ Public Class FinanceReportTests
         Return trv.GetNodeList().Single(Function(n) CInt(n.GetValue("AccountId")) = AccountId)
     End Function
 
+    ''' <summary>The pages of the report viewer that the action opens, as text; the viewer is closed.</summary>
+    Private Shared Function Preview(Open As Action) As String
+        Open()
+        Dim viewer = Application.OpenForms.OfType(Of ReportViewerFrm)().Single()
+        Using ms As New IO.MemoryStream
+            viewer.rpt.SavePrepared(ms)
+            viewer.Close()
+            Return Text.Encoding.UTF8.GetString(ms.ToArray())
+        End Using
+    End Function
+
     Private Shared Sub DoubleClick(ctl As Control)
         GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ctl, {EventArgs.Empty})
     End Sub
@@ -56,6 +67,11 @@ Public Class FinanceReportTests
         Dim net = frm.trvData.GetNodeList().Single(Function(n) CStr(n.GetValue("AccountName")) = "NET Income")
         Assert.Equal(200D, CDec(net.GetValue("LCBalance")))
         Assert.Equal("40 %", CStr(net.GetValue("Ratio")))
+        Using w As New DialogWatcher
+            Dim page = Preview(Sub() frm.btnPreview.PerformClick())
+            Assert.Contains("Sales of goods and services", page)
+            Assert.Contains(200D.ToString("N3"), page)
+        End Using
         frm.Close()
     End Sub
 
@@ -87,6 +103,36 @@ Public Class FinanceReportTests
         Assert.Equal(70D, CDec(revenue.GetValue("Dim" & south.DimensionValueId)))
         Assert.Equal(220D, CDec(revenue.GetValue("Dim_3")))
         frm.Close()
+        ' In detail: each value with its lines' GL accounts.
+        Dim dd = CType(Ui.OpenFromDrawer("DimensionDetailedFrm"), DimensionDetailedFrm)
+        dd.ddlDimension.EditValue = d.DimensionId
+        dd.dtpFrom.EditValue = #7/1/2027#
+        dd.dtpTo.EditValue = #7/31/2027#
+        Using w As New DialogWatcher
+            dd.btnApply.PerformClick()
+        End Using
+        Dim rows = dd.trvData.GetNodeList().Select(Function(n) CType(dd.trvData.GetDataRecordByNode(n), FDimensionValue)).ToList()
+        Assert.Equal(150D, rows.Single(Function(x) x.DimensionValueId = north.DimensionValueId).Sales)
+        Assert.Equal(50D, rows.Single(Function(x) x.ParentId = north.DimensionValueId AndAlso x.AccountId = 30).Sales)
+        Assert.Equal(220D, rows.Single(Function(x) x.Value = "Total").Profit)
+        dd.Close()
+        ' Against a plan of 200 sales for the north in July.
+        Using s As New WCFReference.WCFServiceProvider
+            s.channel.BusinessPlanSave(New BusinessPlan With {.PlanId = -1, .CompanyId = d.CompanyId, .PlanName = d.DimensionName, .FromMonth = #7/1/2027#, .ToMonth = #7/1/2027#,
+                .Items = New List(Of BusinessPlanItem) From {New BusinessPlanItem With {.DimensionValueId = north.DimensionValueId, .SubItems = New List(Of BusinessPlanItemMonth) From {
+                    New BusinessPlanItemMonth With {.ItemMonth = #7/1/2027#, .Sales = 200D}}}}}, PublicMdl.CurrentUser.UserId)
+        End Using
+        Dim bp = CType(Ui.OpenFromDrawer("BusinessPlanReportFrm"), BusinessPlanReportFrm)
+        bp.dtpFromMonth.DateTime = #7/1/2027#
+        bp.dtpToMonth.DateTime = #7/1/2027#
+        Using w As New DialogWatcher
+            bp.btnRefresh.PerformClick()
+        End Using
+        Dim plan = bp.trvData.FindNodeByKeyID(north.DimensionValueId)
+        Assert.Equal(200D, CDec(plan.GetValue("PlannedSales")))
+        Assert.Equal(150D, CDec(plan.GetValue("ActualSales")))
+        Assert.Equal(-0.25D, CDec(plan.GetValue("SalesPerc")))
+        bp.Close()
     End Sub
 
     <Fact>
@@ -118,11 +164,13 @@ Public Class FinanceReportTests
     <Fact>
     Public Sub Voucher_SourceNumberOpensTheSourceDocument()
         Dim v As New Voucher With {.VhrId = -1, .CompanyId = PublicMdl.CurrentUser.CurrentCompany.CompanyId, .VhrTypeId = 1, .VhrDate = Today, .SourceName = "hrPayment", .SourceNo = "HRP-1"}
+        v.VhrItems.Add(New VoucherItem With {.AccountId = 42, .AccountName = "Salaries", .Debit = 75D, .LCDebit = 75D})
+        v.VhrItems.Add(New VoucherItem With {.AccountId = 5, .AccountName = "Cash on hand", .Credit = 75D, .LCCredit = 75D})
         Using s As New WCFReference.WCFServiceProvider
             v.SourceId = s.channel.HRPaymentSave(New Model.HR.HRPayment With {.HRPaymentId = -1, .CompanyId = v.CompanyId, .EmployeeId = 1, .Amount = 75D, .PaymentDate = Today}, PublicMdl.CurrentUser.UserId)
             s.channel.VhrSave(v)
         End Using
-        Dim opened As Integer = -1
+        Dim opened As Integer = -1, page As String = ""
         Dim lst As ListCtl = CType(Ui.OpenFromDrawer("VHR"), ListFrm).ListCtl1
         Dim run As Action(Of Form) = Nothing
         run = Sub(f)
@@ -138,6 +186,7 @@ Public Class FinanceReportTests
                       t.Start()
                       Return
                   Else
+                      page = Preview(Sub() CType(f, VoucherFrm).btnPrintPreview.PerformClick())
                       DoubleClick(CType(f, VoucherFrm).txtSourceNo)
                   End If
                   f.Close()
@@ -147,6 +196,23 @@ Public Class FinanceReportTests
         End Using
         lst.ParentForm.Close()
         Assert.Equal(v.SourceId, opened)
+        ' Its print, from the voucher report definition.
+        Assert.Contains(v.VhrNo, page)
+        Assert.Contains("Salaries", page)
+    End Sub
+
+    <Fact>
+    Public Sub CashFlow_NewOpensTheCashFlowItem()
+        Dim lf = CType(Ui.OpenFromDrawer("CashFlow"), ListFrm)
+        Dim opened As Boolean
+        Using w As New DialogWatcher With {.Handler = Sub(f)
+                                                          opened = TypeOf f Is CashFlowItemFrm
+                                                          f.Close()
+                                                      End Sub}
+            lf.ListCtl1.btnNew.PerformClick()
+        End Using
+        lf.Close()
+        Assert.True(opened)
     End Sub
 
     <Fact>
