@@ -75,6 +75,16 @@ Public Class FinanceReportTests
         frm.Close()
     End Sub
 
+    ''' <summary>Applies a dimension report to the dimension for July 2027.</summary>
+    Private Shared Sub ApplyForJuly(DimensionId As Integer, ddlDimension As DevExpress.XtraEditors.BaseEdit, dtpFrom As DevExpress.XtraEditors.BaseEdit, dtpTo As DevExpress.XtraEditors.BaseEdit, btnApply As DevExpress.XtraBars.BarButtonItem)
+        ddlDimension.EditValue = DimensionId
+        dtpFrom.EditValue = #7/1/2027#
+        dtpTo.EditValue = #7/31/2027#
+        Using w As New DialogWatcher
+            btnApply.PerformClick()
+        End Using
+    End Sub
+
     <Fact>
     Public Sub DimensionSummary_SumsTwoVoucherLinesByValue()
         Dim d As New FDimension With {.DimensionId = -1, .CompanyId = PublicMdl.CurrentUser.CurrentCompany.CompanyId, .DimensionName = "Region " & Guid.NewGuid().ToString("N"), .IsActive = True}
@@ -92,12 +102,7 @@ Public Class FinanceReportTests
         Post(#7/7/2027#, 70D, 5, 29, alloc(south))
         Lookups.ClearCache()
         Dim frm = CType(Ui.OpenFromDrawer("DimensionSummaryFrm"), DimensionSummaryFrm)
-        frm.ddlDimension.EditValue = d.DimensionId
-        frm.dtpFrom.EditValue = #7/1/2027#
-        frm.dtpTo.EditValue = #7/31/2027#
-        Using w As New DialogWatcher
-            frm.btnApply.PerformClick()
-        End Using
+        ApplyForJuly(d.DimensionId, frm.ddlDimension, frm.dtpFrom, frm.dtpTo, frm.btnApply)
         Dim revenue = Node(frm.trvData, 25)
         Assert.Equal(150D, CDec(revenue.GetValue("Dim" & north.DimensionValueId)))
         Assert.Equal(70D, CDec(revenue.GetValue("Dim" & south.DimensionValueId)))
@@ -105,12 +110,7 @@ Public Class FinanceReportTests
         frm.Close()
         ' In detail: each value with its lines' GL accounts.
         Dim dd = CType(Ui.OpenFromDrawer("DimensionDetailedFrm"), DimensionDetailedFrm)
-        dd.ddlDimension.EditValue = d.DimensionId
-        dd.dtpFrom.EditValue = #7/1/2027#
-        dd.dtpTo.EditValue = #7/31/2027#
-        Using w As New DialogWatcher
-            dd.btnApply.PerformClick()
-        End Using
+        ApplyForJuly(d.DimensionId, dd.ddlDimension, dd.dtpFrom, dd.dtpTo, dd.btnApply)
         Dim rows = dd.trvData.GetNodeList().Select(Function(n) CType(dd.trvData.GetDataRecordByNode(n), FDimensionValue)).ToList()
         Assert.Equal(150D, rows.Single(Function(x) x.DimensionValueId = north.DimensionValueId).Sales)
         Assert.Equal(50D, rows.Single(Function(x) x.ParentId = north.DimensionValueId AndAlso x.AccountId = 30).Sales)
@@ -171,30 +171,13 @@ Public Class FinanceReportTests
             s.channel.VhrSave(v)
         End Using
         Dim opened As Integer = -1, page As String = ""
-        Dim lst As ListCtl = CType(Ui.OpenFromDrawer("VHR"), ListFrm).ListCtl1
-        Dim run As Action(Of Form) = Nothing
-        run = Sub(f)
-                  If TypeOf f Is HRPaymentFrm Then
-                      opened = CType(f, HRPaymentFrm)._RecordId
-                  ElseIf CType(f, VoucherFrm).Vhr Is Nothing Then
-                      ' Its Load yields to the message loop before the voucher is read: try again after it.
-                      Dim t As New Timer With {.Interval = 50}
-                      AddHandler t.Tick, Sub()
-                                             t.Dispose()
-                                             run(f)
-                                         End Sub
-                      t.Start()
-                      Return
-                  Else
-                      page = Preview(Sub() CType(f, VoucherFrm).btnPrintPreview.PerformClick())
-                      DoubleClick(CType(f, VoucherFrm).txtSourceNo)
-                  End If
-                  f.Close()
-              End Sub
-        Using w As New DialogWatcher With {.Handler = run}
-            Ui.DoubleClickRow(lst.grdView, "VhrId", v.VhrId)
-        End Using
-        lst.ParentForm.Close()
+        FinanceTests.OpenVoucher(Sub(frm)
+                                     page = Preview(Sub() frm.btnPrintPreview.PerformClick())
+                                     DoubleClick(frm.txtSourceNo)
+                                 End Sub, v.VhrId, Other:=Sub(f)
+                                                              opened = CType(f, HRPaymentFrm)._RecordId
+                                                              f.Close()
+                                                          End Sub)
         Assert.Equal(v.SourceId, opened)
         ' Its print, from the voucher report definition.
         Assert.Contains(v.VhrNo, page)

@@ -28,10 +28,10 @@ Public Class FinanceTests
 
     ''' <summary>
     ''' Opens a voucher from the VHR list (a new one, or the one of VhrId by double-click) and lets Fill drive it once
-    ''' it is loaded (its Load yields to the message loop first); the voucher search, when it opens, looks for Find.
-    ''' Returns how many message boxes were shown.
+    ''' it is loaded (its Load yields to the message loop first); the voucher search, when it opens, looks for Find; Other
+    ''' drives any other dialog the voucher opens. Returns how many message boxes were shown.
     ''' </summary>
-    Private Shared Function OpenVoucher(Fill As Action(Of VoucherFrm), Optional VhrId As Integer = -1, Optional Find As String = "") As Integer
+    Friend Shared Function OpenVoucher(Fill As Action(Of VoucherFrm), Optional VhrId As Integer = -1, Optional Find As String = "", Optional Other As Action(Of Form) = Nothing) As Integer
         Dim lst As ListCtl = CType(Ui.OpenFromDrawer("VHR"), ListFrm).ListCtl1
         Dim shown As Integer
         Dim failure As Exception = Nothing
@@ -40,6 +40,10 @@ Public Class FinanceTests
                   If TypeOf f Is VoucherFindFrm Then
                       CType(f, VoucherFindFrm).txtSearch.Text = Find
                       CType(f, VoucherFindFrm).btnFind.PerformClick()
+                      Return
+                  End If
+                  If Other IsNot Nothing AndAlso Not TypeOf f Is VoucherFrm Then
+                      Other(f)
                       Return
                   End If
                   Dim frm = CType(f, VoucherFrm)
