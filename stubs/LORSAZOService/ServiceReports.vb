@@ -90,6 +90,8 @@ Partial Public Class Service
             Case "inproductbarcoderpt" : rpt.RegisterData(ProductLabels(param("ProductIds"), CInt(Val(param("InvoiceId"))), CInt(Val(param("TransId"))), CInt(Val(param("CountSheetId")))), "Products")
             Case "inproductbreakdownrpt" : rpt.RegisterData(RecordsTable(InvoiceBreakdown(CInt(Val(param("InvoiceId"))))), "Products")
             Case "fninvoicerpt" : InvoicePrint(rpt, CInt(Val(param("InvoiceId"))))
+            Case "fnincomestatementrpt" : IncomeStatementReport(rpt, param("CompanyIds"), CInt(Val(param("MasterCOACompanyId"))), CDec(Val(param("LCExchRate"))), CDate(param("FromDate")), CDate(param("ToDate")), CInt(Val(param("LevelNo"))), param("WithNonPosted") = "True")
+            Case "fnvoucherrpt" : VoucherReport(rpt, CInt(Val(param("VhrId"))))
         End Select
         If Store.List(Of HR.ContractTemplate)(Function(t) String.Equals(t.FileName, ReportFilename, StringComparison.OrdinalIgnoreCase)).Any() Then rpt.RegisterData(ContractEmployee(param("EmployeeId"), param("CandidateId")), "Employee")
         rpt.Prepare()
