@@ -13,7 +13,7 @@ Partial Friend Class ListHelper
             ' UserList, like the other lists that take only WithDeleted (Company, Country,
             ' Currency, Role, UOM, Area and similar), sends no company or user. e.CompanyId has no
             ' effect on these requests.
-            Case Model.Common.ListType.User
+            Case Model.Common.ListType.User, Model.Common.ListType.LKP_USER
                 ' Each branch builds its own provider inside Using, so Dispose runs when the
                 ' branch ends, even if the service call throws. No provider instance is kept
                 ' between calls to this method.
@@ -661,7 +661,7 @@ Partial Friend Class ListHelper
                     ' constant True and WithDeleted. e.CompanyId has no effect here.
                     List = svModel.channel.TicketList(e.FromDate, e.ToDate, True, e.WithDeleted)
                 End Using
-            Case Model.Common.ListType.TicketCategory
+            Case Model.Common.ListType.TicketCategory, Model.Common.ListType.CRMTicketCategory
                 Using svModel As New WCFReference.WCFServiceProvider
                     ' Two constant False flags come before the user id. Only e.CompanyId and
                     ' e.WithDeleted come from ListArgs.
@@ -718,7 +718,7 @@ Partial Friend Class ListHelper
                 Using svModel As New WCFReference.WCFServiceProvider
                     List = svModel.channel.FormList(e.WithDeleted)
                 End Using
-            Case Model.Common.ListType.FormDrawer
+            Case Model.Common.ListType.FormDrawer, Model.Common.ListType.FormsPackageList
                 Using svModel As New WCFReference.WCFServiceProvider
                     List = svModel.channel.FormDrawerList(e.WithDeleted)
                 End Using

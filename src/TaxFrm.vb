@@ -64,6 +64,7 @@ Public Class TaxFrm
                     txtTaxName.Text = obj.TaxName
                     chkIsActive.Checked = obj.IsActive
                     qbAccountId.EditValue = obj.AccountId
+                    txtValue.EditValue = obj.Value
                     DetailsBarCtl1.RecordInfo = obj.RecordInfo
                     Me.Text = obj.TaxName
                 End If
@@ -99,6 +100,7 @@ Public Class TaxFrm
             _obj.TaxName = txtTaxName.Text
             _obj.IsActive = chkIsActive.Checked
             _obj.AccountId = qbAccountId.EditValue
+            _obj.Value = txtValue.EditValue
             _obj.Dimensions = DimensionsCtrl1.GetData
 
             Using client As New WCFReference.WCFServiceProvider

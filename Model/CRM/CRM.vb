@@ -86,6 +86,7 @@ Namespace Model.CRM
         <DataMember> Public Property Note As String
         <DataMember> Public Property OrderDate As Date
         <DataMember> Public Property OrderNo As String
+        <DataMember> Public Property DeliveryOrderId As Integer
     End Class
 
     <DataContract>
@@ -132,7 +133,8 @@ Namespace Model.CRM
     <DataContract>
     Public Class AppointmentDay
         <DataMember> Public Property AppointmentDayId As Integer
-        <DataMember> Public Property lstSlots As List(Of AppointmentSlot)
+        <DataMember> Public Property lstSlots As New List(Of AppointmentSlot)
+        <DataMember> Public Property WeekDayId As Integer
     End Class
 
     <DataContract>
@@ -160,7 +162,7 @@ Namespace Model.CRM
     Public Class Ticket
         <DataMember> Public Property AssignedTo As Integer
         <DataMember> Public Property CategoryId As Integer
-        <DataMember> Public Property Comments As List(Of TicketComment)
+        <DataMember> Public Property Comments As New List(Of TicketComment)
         <DataMember> Public Property CompanyId As Integer
         <DataMember> Public Property Description As String
         <DataMember> Public Property PriorityId As Integer

@@ -43,7 +43,7 @@ Namespace Model.Finance
     Public Class FAPostProfile
         <DataMember> Public Property CompanyId As Integer
         <DataMember> Public Property PostProfileId As Integer
-        <DataMember> Public Property PostProfileItems As List(Of FAPostProfileItem)
+        <DataMember> Public Property PostProfileItems As New ComponentModel.BindingList(Of FAPostProfileItem)
         <DataMember> Public Property PostProfileLevelId As Integer
         <DataMember> Public Property PostProfileName As String
         <DataMember> Public Property RecordInfo As Common.RecordInfo
@@ -74,6 +74,7 @@ Namespace Model.Finance
         <DataMember> Public Property MachineId As Integer
         <DataMember> Public Property PaymentMethodId As Integer
         <DataMember> Public Property TransTypeId As Integer
+        <DataMember> Public Property PaymentPostSetupId As Integer
     End Class
 
     <DataContract>
@@ -150,7 +151,7 @@ Namespace Model.Finance
     Public Class BusinessPlan
         <DataMember> Public Property CompanyId As Integer
         <DataMember> Public Property FromMonth As Date
-        <DataMember> Public Property Items As List(Of BusinessPlanItem)
+        <DataMember> Public Property Items As New List(Of BusinessPlanItem)
         <DataMember> Public Property PlanId As Integer
         <DataMember> Public Property PlanName As String
         <DataMember> Public Property RecordInfo As Common.RecordInfo
@@ -169,7 +170,7 @@ Namespace Model.Finance
         <DataMember> Public Property RowTotal As Decimal
         <DataMember> Public Property RowType As BusinessPlanItemRowType
         <DataMember> Public Property RowTypeId As Integer
-        <DataMember> Public Property SubItems As List(Of BusinessPlanItemMonth)
+        <DataMember> Public Property SubItems As New List(Of BusinessPlanItemMonth)
         <DataMember> Public Property TypeId As Integer
         <DataMember> Public Property ValueTypeName As String
     End Class
@@ -434,6 +435,7 @@ Namespace Model.Finance
         <DataMember> Public Property TaxId As Integer
         <DataMember> Public Property TaxName As String
         <DataMember> Public Property TaxTypeId As Integer
+        <DataMember> Public Property Value As Decimal
     End Class
 
     <DataContract>

@@ -802,10 +802,10 @@ Namespace Model.HR
     <DataContract>
     Public Class PRProject
         <DataMember> Public Property CompanyId As Integer
-        <DataMember> Public Property Dimensions As List(Of Finance.ObjectDimension)
+        <DataMember> Public Property Dimensions As New List(Of Finance.ObjectDimension)
         <DataMember> Public Property HeadOfMonth As Integer
         <DataMember> Public Property IsActive As Boolean
-        <DataMember> Public Property JobRoles As List(Of PRProjectJobRole)
+        <DataMember> Public Property JobRoles As New ComponentModel.BindingList(Of PRProjectJobRole)
         <DataMember> Public Property MustAssignEmployeeToJobRole As Boolean
         <DataMember> Public Property ProjectId As Integer
         <DataMember> Public Property ProjectName As String
@@ -821,6 +821,14 @@ Namespace Model.HR
         <DataMember> Public Property IsDeleted As Boolean
         <DataMember> Public Property JobRoleId As Integer
         <DataMember> Public Property JobRoleName As String
+        <DataMember> Public Property EmployeesCount As Integer
+        <DataMember> Public Property MonthlySalary As Decimal
+        <DataMember> Public Property DefaultAttStatusId As Integer
+        <DataMember> Public Property AttSalary As Decimal
+        <DataMember> Public Property DefaultTarQuantity As Decimal
+        <DataMember> Public Property TarReq As Boolean
+        <DataMember> Public Property TarSalary As Decimal
+        <DataMember> Public Property AchSalary As Decimal
     End Class
 
     <DataContract>
@@ -833,7 +841,7 @@ Namespace Model.HR
         <DataMember> Public Property ProjectId As Integer
         <DataMember> Public Property RecordInfo As Common.RecordInfo
         <DataMember> Public Property SalesIncentiveId As Integer
-        <DataMember> Public Property SalesIncentiveItems As List(Of PRSalesIncentiveItem)
+        <DataMember> Public Property SalesIncentiveItems As New List(Of PRSalesIncentiveItem)
         <DataMember> Public Property WKDate As Date?
     End Class
 
@@ -949,7 +957,7 @@ Namespace Model.HR
         <DataMember> Public Property CompanyId As Integer
         <DataMember> Public Property ImageIndex As Integer
         <DataMember> Public Property IsActive As Boolean
-        <DataMember> Public Property Penalties As List(Of ViolationPenalty)
+        <DataMember> Public Property Penalties As New List(Of ViolationPenalty)
         <DataMember> Public Property RecordInfo As Common.RecordInfo
         <DataMember> Public Property SortNo As Integer
         <DataMember> Public Property TypeId As Integer

@@ -31,9 +31,9 @@ Namespace Model.POS
     <DataContract>
     Public Class POSLocation
         <DataMember> Public Property CompanyId As Integer
-        <DataMember> Public Property Dimensions As List(Of Finance.ObjectDimension)
+        <DataMember> Public Property Dimensions As New List(Of Finance.ObjectDimension)
         <DataMember> Public Property POSAccountId As Integer
-        <DataMember> Public Property POSCounters As List(Of POS.POSCounter)
+        <DataMember> Public Property POSCounters As New ComponentModel.BindingList(Of POS.POSCounter)
         <DataMember> Public Property POSId As Integer
         <DataMember> Public Property POSName As String
         <DataMember> Public Property RecordInfo As Common.RecordInfo

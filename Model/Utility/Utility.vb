@@ -5,7 +5,7 @@ Namespace Model.Utility
         <DataMember> Public Property Color As String
         <DataMember> Public Property IsActive As Boolean
         <DataMember> Public Property PlanId As Integer
-        <DataMember> Public Property PlanItems As List(Of NotfPlanItem)
+        <DataMember> Public Property PlanItems As New ComponentModel.BindingList(Of NotfPlanItem)
         <DataMember> Public Property PlanName As String
         <DataMember> Public Property RecordInfo As Common.RecordInfo
         <DataMember> Public Property SendToReportingTo As Boolean
@@ -14,6 +14,11 @@ Namespace Model.Utility
     <DataContract>
     Public Class NotfPlanItem
         <DataMember> Public Property IsDeleted As Boolean
+        <DataMember> Public Property GraceId As Integer
+        <DataMember> Public Property FromValue As Decimal
+        <DataMember> Public Property ToValue As Decimal
+        <DataMember> Public Property ValueTypeId As Integer
+        <DataMember> Public Property ImageIndex As Integer
     End Class
 
     <DataContract>

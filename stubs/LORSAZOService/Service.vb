@@ -5,6 +5,7 @@ Imports System.Globalization
 Imports System.Reflection
 Imports System.Runtime.Serialization
 Imports System.ServiceModel
+Imports System.Xml.Linq
 
 <ServiceBehavior(InstanceContextMode:=InstanceContextMode.Single, ConcurrencyMode:=ConcurrencyMode.Multiple, IncludeExceptionDetailInFaults:=True)>
 Partial Public Class Service
@@ -72,9 +73,12 @@ Partial Public Class Service
         Return Nothing
     End Function
 
+    ''' <summary>Entities kept as the records of another class: a fiscal year is its periods.</summary>
+    Private Shared ReadOnly EntityClasses As New Dictionary(Of String, Type) From {{"FiscalYear", GetType(Finance.FiscalPeriod)}}
+
     ''' <summary>
     ''' The record class that an operation works on: its result's (List(Of T), T), else the class of the entity that
-    ''' its name starts with (XRow's result, XSave's record, or the Model class of that name).
+    ''' its name starts with (EntityClasses, XRow's result, XSave's record, or the Model class of that name).
     ''' </summary>
     Private Shared Function EntityType(Op As String) As Type
         Return _EntityTypes.GetOrAdd(Op, Function(o)
@@ -82,6 +86,7 @@ Partial Public Class Service
                                              If t IsNot Nothing AndAlso t IsNot GetType(Common.Lookup) Then Return t
                                              Dim i = o.LastIndexOf("List")
                                              Dim entity = If(i > 0, o.Substring(0, i), o)
+                                             If EntityClasses.ContainsKey(entity) Then Return EntityClasses(entity)
                                              Dim row = Operation(entity & "Row")
                                              If row IsNot Nothing AndAlso ElementType(row.ReturnType) IsNot Nothing Then Return ElementType(row.ReturnType)
                                              Dim save = Operation(entity & "Save")
@@ -210,7 +215,7 @@ Partial Public Class Service
     ''' <summary>Stores a record with its RecordInfo (created and modified, by whom and when) filled where the class has it.</summary>
     Private Shared Function SaveRecord(rec As Object, UserId As Integer) As Long
         Dim ri = TryCast(GetMember(rec, "RecordInfo"), Common.RecordInfo)
-        If Prop(rec.GetType(), "RecordInfo") Is Nothing OrElse Prop(rec.GetType(), "RecordInfo").PropertyType IsNot GetType(Common.RecordInfo) Then Return Store.Save(rec)
+        If Prop(rec.GetType(), "RecordInfo") Is Nothing OrElse Prop(rec.GetType(), "RecordInfo").PropertyType IsNot GetType(Common.RecordInfo) Then Return Logged(rec, Store.Save(rec), UserId)
         Dim key = Store.KeyMember(rec.GetType())
         Dim id As Long = If(key Is Nothing, 0L, Convert.ToInt64(key.GetValue(rec)))
         Dim old = If(id > 0, Store.Records(rec.GetType()).FirstOrDefault(Function(s) s.Key = id), Nothing)
@@ -221,7 +226,16 @@ Partial Public Class Service
         SetMember(rec, "RecordInfo", ri)
         id = Store.Save(rec)
         ri.RecordId = CInt(id)
-        Return Store.Save(rec)
+        Return Logged(rec, Store.Save(rec), UserId)
+    End Function
+
+    ''' <summary>Writes the change log entry of a record just saved or deleted, its members under Rec as LogFrm reads them; returns id.</summary>
+    Private Shared Function Logged(rec As Object, id As Long, UserId As Integer, Optional Deleted As Boolean = False) As Long
+        Dim fields = Store.ScalarMembers(rec.GetType()).Select(Function(p) New XElement(p.Name, p.GetValue(rec))).ToList()
+        fields.Add(New XElement("RecordDeleted", Deleted))
+        Store.Save(New LogEntry With {.TableName = Store.TableName(rec.GetType()), .RecordId = CInt(id), .ModifiedAt = Now, .ModifiedByName = UserName(UserId),
+                   .RecordXML = New XElement("Log", New XElement("Rec", fields)).ToString()})
+        Return id
     End Function
 
     ''' <summary>
@@ -284,10 +298,13 @@ Partial Public Class Service
         Return t
     End Function
 
-    ''' <summary>The records of other classes that name this one by its key member (a record "in use").</summary>
+    ''' <summary>
+    ''' The records of other classes that name this one by its key member (a record "in use"). A member refers to the
+    ''' class only when its key is named after the class (AreaId of Area): StatusId of FiscalPeriod names no AppointmentStatus.
+    ''' </summary>
     Private Shared Function UsedBy(t As Type, Id As Long) As String
         Dim key = Store.KeyMember(t)
-        If key Is Nothing Then Return ""
+        If key Is Nothing OrElse key.Name <> t.Name & "Id" Then Return ""
         For Each other In ModelAssembly.GetTypes().Where(Function(x) x IsNot t AndAlso IsRecordClass(x) AndAlso Prop(x, key.Name) IsNot Nothing AndAlso Store.KeyMember(x) IsNot Nothing AndAlso Store.KeyMember(x).Name <> key.Name)
             Dim p = Prop(other, key.Name)
             If Store.Records(other).Any(Function(s) Not s.Deleted AndAlso SameValue(p.GetValue(s.Rec), Id)) Then Return other.Name
@@ -318,7 +335,9 @@ Partial Public Class Service
             Dim user = UsedBy(t, RecordId)
             If user <> "" Then ValidateMsg = String.Format("The record is in use ({0}) and can't be deleted.", user) : Return 0
         End If
-        Return Store.SetDeleted(t, RecordId, IsDeleted)
+        If Store.SetDeleted(t, RecordId, IsDeleted) = 0 Then Return 0
+        Logged(Store.Records(t).First(Function(s) s.Key = RecordId).Rec, RecordId, CallerUserId(), IsDeleted)
+        Return 1
     End Function
 
     Public Function Exists(ListType As Common.ListType, PKColumnName As String, ValidateColumnName As String, ValidateColumnValue As String, CurrentRecordId As Integer) As Boolean Implements ISCOBALService.Exists

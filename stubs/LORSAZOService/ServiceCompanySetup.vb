@@ -4,10 +4,16 @@ Imports System.ServiceModel
 
 Partial Public Class Service
 
-    ''' <summary>Stores a company under the name of its corporate profile, which the lists and the company choices show.</summary>
+    ''' <summary>
+    ''' Stores a company under the name of its corporate profile, which the lists and the company choices show; a new one
+    ''' gets its public GUID, and the user who saves it may work in it (Change Company offers it).
+    ''' </summary>
     Public Function CompanyeSave(Obj As Common.Company, UserId As Integer) As Integer Implements ISCOBALService.CompanyeSave
         If Obj.CorporatProfile IsNot Nothing AndAlso Not String.IsNullOrEmpty(Obj.CorporatProfile.CorporateName) Then Obj.CompanyName = Obj.CorporatProfile.CorporateName
-        Return XSave("CompanyeSave", Obj, UserId)
+        If String.IsNullOrEmpty(Obj.PublicGUID) Then Obj.PublicGUID = Guid.NewGuid().ToString()
+        Dim id = CInt(XSave("CompanyeSave", Obj, UserId))
+        If Not Store.List(Of UserCompany)(Function(x) x.UserId = UserId AndAlso x.CompanyId = id).Any() Then Store.Save(New UserCompany With {.UserId = UserId, .CompanyId = id})
+        Return id
     End Function
 
     ''' <summary>

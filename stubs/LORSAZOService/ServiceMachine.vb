@@ -22,7 +22,7 @@ Partial Public Class Service
             Return Nothing
         End If
         For Each loc As POS.POSLocation In Store.List(Of POS.POSLocation)()
-            Dim c = If(loc.POSCounters, New List(Of POS.POSCounter)).FirstOrDefault(Function(x) x.MachineId = m.MachineId AndAlso Not x.IsDeleted)
+            Dim c = loc.POSCounters.FirstOrDefault(Function(x) x.MachineId = m.MachineId AndAlso Not x.IsDeleted)
             If c IsNot Nothing Then
                 c.POSId = loc.POSId
                 c.POSName = loc.POSName

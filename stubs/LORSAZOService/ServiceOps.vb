@@ -5,11 +5,11 @@ Imports System.ComponentModel
 
 Partial Public Class Service
 
-    ''' <summary>The list operation that ListHelper.GetListData calls for each ListType.</summary>
+    ''' <summary>The list operation that ListHelper.GetListData calls for each ListType (Dashboard: the dashboards that DashboardChangeFrm deletes).</summary>
     Private Const ListOperations As String =
         "User=UserList;BankAccount=BankAccountList;BankAccountByCurrency=BankAccountList;Company=CompanyList;Country=CountryList;Currency=CurrencyList;ExchangeRate=ExchangeList;Customer=CustomerList" & ";" &
         "Lookup=LookupList;Vendor=VendorList;OU=OUList;OrgUnit=OUList;Role=RoleList;DashboardWidget=DashboardWidgetList;Image=ImageList;LogTable=LogTableList;Report=PublishList" & ";" &
-        "Design=PublishList;Workflow=PublishList;Webform=PublishList;Dashboard=PublishList;UOM=UOMList;ChequeBook=ChequeBookList;ChequeDesign=ChequeDesignList;ChequePrint=ChequePrintList" & ";" &
+        "Design=PublishList;Workflow=PublishList;Webform=PublishList;Dashboard=DashboardList;UOM=UOMList;ChequeBook=ChequeBookList;ChequeDesign=ChequeDesignList;ChequePrint=ChequePrintList" & ";" &
         "LetterHead=LetterHeadList;Area=AreaList;AreaGroup=AreaGroupList;Default=DefaultValueList;EmailSetting=EmailSettingList;Document=DocumentListGeneral;DocType=DocTypeList;JobPost=JobPostList" & ";" &
         "Candidate=CandidateList;Holiday=HolidayList;AdditionDeduction=AdditionDeductionList;Warning=WarningList;Position=PositionList;EmpPosition=PositionList;AnnualLeave=LeaveList;SickLeave=LeaveList;LifeInsuranceLeave=LeaveList" & ";" &
         "PaternalLeave=LeaveList;MaternalLeave=LeaveList;AllLeave=LeaveList;UnPaidLeave=LeaveList;ResumeDuty=ResumeDutyList;HRPayment=HRPaymentList;GForm=GFormList;MgrpAllowance=MGRPAllowanceList" & ";" &
@@ -26,7 +26,7 @@ Partial Public Class Service
         "DisposeTrans=TransList;PriceList=PriceListList;CountSheet=CountSheetList;POSSalesInvoice=POSInvoiceList;POSSalesPayment=POSPaymentList;POSSalesReturnInvoice=POSInvoiceList;POSSalesReturnPayment=POSPaymentList;POSLocation=POSLocationList" & ";" &
         "POSSession=POSSessionList;AppointmentStatus=AppointmentStatusList;Lead=LeadList;Activity=ActivityList;Campaign=CampaignList;Ticket=TicketList;TicketCategory=TicketCategoryList;Competitor=CompetitorList" & ";" &
         "Opportunity=OpportunityList;Quotation=QuotationList;SalesOrder=SalesOrderList;SalesReturn=SalesOrderList;DeliveryAgent=DeliveryAgentList;DeliveryOrder=DeliveryOrderList;DeliverySlot=DeliverySlotList;DeliveryStatus=DeliveryStatusList" & ";" &
-        "AppointmentWeek=AppointmentWeekList;ProspectList=ProspectList;Form=FormList;FormDrawer=FormDrawerList;Permission=PermissionList;Job=JobList;NotfPlan=NotfPlanList;Process=ProcessList"
+        "AppointmentWeek=AppointmentWeekList;ProspectList=ProspectList;Form=FormList;FormDrawer=FormDrawerList;Permission=PermissionList;Job=JobList;NotfPlan=NotfPlanList;Process=ProcessList;LKP_USER=UserList;CRMTicketCategory=TicketCategoryList;FormsPackageList=FormDrawerList"
 
     Public Function AccountConsolidationList(CompanyId As Integer) As List(Of Finance.AccountMini) Implements ISCOBALService.AccountConsolidationList
         Return XList(Of List(Of Finance.AccountMini))("AccountConsolidationList", CompanyId)
@@ -74,10 +74,6 @@ Partial Public Class Service
 
     Public Function AppointmentWeekList(CompanyId As Integer, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.AppointmentWeekList
         Return XList(Of ObjectList)("AppointmentWeekList", CompanyId, WithDeleted)
-    End Function
-
-    Public Function AppointmentWeekRow(Id As Integer) As CRM.AppointmentWeek Implements ISCOBALService.AppointmentWeekRow
-        Return XRow(Of CRM.AppointmentWeek)("AppointmentWeekRow", Id)
     End Function
 
     Public Function AppointmentWeekSave(Obj As CRM.AppointmentWeek, UserId As Integer) As Integer Implements ISCOBALService.AppointmentWeekSave
@@ -471,14 +467,6 @@ Partial Public Class Service
         Return XList(Of ObjectList)("EmailSettingList", WithDeleted)
     End Function
 
-    Public Function EmailValidationList(CompanyId As Integer, Arg2 As String) As List(Of Common.EmailValidation) Implements ISCOBALService.EmailValidationList
-        Return XList(Of List(Of Common.EmailValidation))("EmailValidationList", CompanyId, Arg2)
-    End Function
-
-    Public Sub EmailValidationSave(CompanyId As Integer, Arg2 As String, IsValidated As List(Of Common.EmailValidation)) Implements ISCOBALService.EmailValidationSave
-        XSaveList("EmailValidationSave", CompanyId, Arg2, IsValidated)
-    End Sub
-
     Public Function EmployeeEvalList(CompanyId As Integer, UserId As Integer, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.EmployeeEvalList
         Return XList(Of ObjectList)("EmployeeEvalList", CompanyId, UserId, WithDeleted)
     End Function
@@ -733,10 +721,6 @@ Partial Public Class Service
 
     Public Function LoanList(CompanyId As Integer, UserId As Integer, FromDate As Date, ToDate As Date, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.LoanList
         Return XList(Of ObjectList)("LoanList", CompanyId, UserId, FromDate, ToDate, WithDeleted)
-    End Function
-
-    Public Function LogList(TableName As String, RefId As Integer) As List(Of Common.Log) Implements ISCOBALService.LogList
-        Return XList(Of List(Of Common.Log))("LogList", TableName, RefId)
     End Function
 
     Public Function LogTableChildrenList(TableName As String) As List(Of Common.LogTable) Implements ISCOBALService.LogTableChildrenList
@@ -1016,7 +1000,7 @@ Partial Public Class Service
     End Function
 
     Public Function PublishList(CompanyId As Integer, PubllishSource As Common.PubllishSource, FromDate As Date, ToDate As Date, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.PublishList
-        Return XList(Of ObjectList)("PublishList", CompanyId, PubllishSource, FromDate, ToDate, WithDeleted)
+        Return New ObjectList(XList(Of List(Of Common.Publish))("PublishList", CompanyId, PubllishSource, FromDate, ToDate, WithDeleted).Where(Function(x) x.PublishSourceId = PubllishSource))
     End Function
 
     Public Function PublishRow(Id As Integer) As Common.Publish Implements ISCOBALService.PublishRow
@@ -1185,10 +1169,6 @@ Partial Public Class Service
 
     Public Function TicketRow(Id As Integer, Arg2 As Boolean) As CRM.Ticket Implements ISCOBALService.TicketRow
         Return XRow(Of CRM.Ticket)("TicketRow", Id, Arg2)
-    End Function
-
-    Public Function TicketSave(Obj As CRM.Ticket, Arg2 As Boolean) As Integer Implements ISCOBALService.TicketSave
-        Return XSave("TicketSave", Obj, Arg2)
     End Function
 
     Public Function TransList(CompanyId As Integer, InTransType As Inventory.inTransType, FromDate As Date, ToDate As Date, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.TransList

@@ -29,9 +29,9 @@ Partial Public Class Service
 
     ''' <summary>Stores a location; each new counter gets the next counter id (over every location).</summary>
     Public Function POSLocationSave(Obj As POS.POSLocation, UserId As Integer) As Integer Implements ISCOBALService.POSLocationSave
-        Dim counters = Store.Records(GetType(POS.POSLocation)).SelectMany(Function(s) If(CType(s.Rec, POS.POSLocation).POSCounters, New List(Of POS.POSCounter))).ToList()
+        Dim counters = Store.Records(GetType(POS.POSLocation)).SelectMany(Function(s) CType(s.Rec, POS.POSLocation).POSCounters).ToList()
         Dim lastId = If(counters.Count = 0, 0, counters.Max(Function(c) c.CounterId))
-        For Each c In If(Obj.POSCounters, New List(Of POS.POSCounter))
+        For Each c In Obj.POSCounters
             If c.CounterId <= 0 Then lastId += 1 : c.CounterId = lastId
         Next
         Return CInt(XSave("POSLocationSave", Obj, UserId))
@@ -50,7 +50,7 @@ Partial Public Class Service
     Public Function POSSessionOpen(POSId As Integer, CounterId As Integer, OpenAmount As Decimal, OpenNote As String) As POS.Session Implements ISCOBALService.POSSessionOpen
         If OpenSession(CounterId) IsNot Nothing Then Throw New FaultException("A session is already open on this counter.")
         Dim loc = Store.List(Of POS.POSLocation)(Function(x) x.POSId = POSId).FirstOrDefault()
-        Dim counter = If(loc Is Nothing, Nothing, If(loc.POSCounters, New List(Of POS.POSCounter)).FirstOrDefault(Function(x) x.CounterId = CounterId AndAlso Not x.IsDeleted))
+        Dim counter = If(loc Is Nothing, Nothing, loc.POSCounters.FirstOrDefault(Function(x) x.CounterId = CounterId AndAlso Not x.IsDeleted))
         If counter Is Nothing Then Throw New FaultException("The POS counter no longer exists.")
         Dim s As New POS.Session With {.SessionId = -1, .POSId = POSId, .POSName = loc.POSName, .CounterId = CounterId, .CounterCode = counter.CounterCode,
                                        .MachineId = counter.MachineId, .WarehouseId = loc.WarehouseId, .OpenAmount = OpenAmount, .OpenNote = OpenNote, .OpenAt = Now}

@@ -110,6 +110,8 @@ Partial Public Class Service
         If Not u.IsActive Then Return New ReturnInfo With {.RetNo = 102, .FriendlyMessage = "The account is not active."}
         Dim email = CredentialOf(u.UserId).Email
         If Not Expressions.IsEmailFormat(email) Then Return New ReturnInfo With {.RetNo = 103, .FriendlyMessage = "Invalid e-mail format."}
+        SendEmail(New Email With {.EmailTo = email, .RecepientName = u.DisplayName, .Subject = "Password recovery",
+                  .Body = String.Format("A password recovery was asked for the user {0} at {1}. Please contact the system administrator to set a new password.", u.Username, WCFServiceURL)})
         Return New ReturnInfo With {.RetNo = 100, .IsSuccessfull = True, .RetNote = email}
     End Function
 
@@ -141,8 +143,12 @@ Partial Public Class Service
         Dim u = Store.List(Of User)(Function(x) x.UserId = UserId).FirstOrDefault()
         If u Is Nothing Then Return New List(Of String)
         If u.IsAdmin Then Return Store.List(Of Permission).Select(Function(p) p.PermissionCode).ToList()
-        Dim roles = Store.List(Of UserRoleOU)(Function(x) x.UserId = UserId).Select(Function(x) x.RoleId).ToList()
-        Return Store.List(Of RolePermission)(Function(x) roles.Contains(x.RoleId)).Select(Function(x) x.PermissionCode).Distinct().ToList()
+        Dim roles = Store.List(Of UserRoleOU)(Function(x) x.UserId = UserId).Select(Function(x) x.RoleId.ToString()).ToList()
+        Dim granted As New HashSet(Of String)(Store.List(Of RolePermission)(Function(x) roles.Contains(x.RoleId.ToString())).Select(Function(x) x.PermissionCode))
+        ' The access saved for a permission (SecurityFrm) takes the place of its role grants: no role kept opens it to all.
+        Dim access = Store.List(Of RecordAccess)(Function(x) x.RefName = "utPermission").ToDictionary(Function(x) x.RefId, Function(x) x.RoleIds.Split({","c}, StringSplitOptions.RemoveEmptyEntries))
+        Return Store.List(Of Permission)().Where(Function(p) If(access.ContainsKey(p.PermissionId), access(p.PermissionId).Length = 0 OrElse access(p.PermissionId).Any(Function(r) roles.Contains(r.Trim())), granted.Contains(p.PermissionCode))).
+            Select(Function(p) p.PermissionCode).Distinct().ToList()
     End Function
 
     Public Function PermissionsByUser(CompanyId As Integer, UserId As Integer) As List(Of PermissionCache) Implements ISCOBALService.PermissionsByUser

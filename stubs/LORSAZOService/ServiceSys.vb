@@ -33,7 +33,26 @@ Public Class TranslatedName
     <DataMember> Public Property TranslationText As String
 End Class
 
+''' <summary>A change of a record (its table and key): the record as saved or deleted, by whom and when.</summary>
+<DataContract>
+Public Class LogEntry
+    <DataMember> Public Property LogEntryId As Integer
+    <DataMember> Public Property TableName As String
+    <DataMember> Public Property RecordId As Integer
+    <DataMember> Public Property RecordXML As String
+    <DataMember> Public Property ModifiedAt As Date
+    <DataMember> Public Property ModifiedByName As String
+End Class
+
 Partial Public Class Service
+
+    ''' <summary>The changes of a record, newest first; TableName is the ListType of its list (DetailsBarCtl's ListName).</summary>
+    Public Function LogList(TableName As String, RefId As Integer) As List(Of Common.Log) Implements ISCOBALService.LogList
+        Dim lt As Common.ListType
+        If Not [Enum].TryParse(TableName, lt) Then Return New List(Of Common.Log)
+        Dim tbl = Store.TableName(ListClass(lt, Nothing))
+        Return Store.List(Of LogEntry)(Function(x) x.TableName = tbl AndAlso x.RecordId = RefId).OrderByDescending(Function(x) x.LogEntryId).Select(Function(x) Copy(Of Common.Log)(x)).ToList()
+    End Function
 
     ''' <summary>The type and language of the list each user last read, which the rows of its save belong to.</summary>
     Private Shared ReadOnly _TranslationScope As New ConcurrentDictionary(Of Integer, Integer())
@@ -102,9 +121,15 @@ Partial Public Class Service
     ''' <summary>The user, role and unit whose assignments each user last read: the rows of its save replace them.</summary>
     Private Shared ReadOnly _UserRoleOUScope As New ConcurrentDictionary(Of Integer, Integer())
 
+    ''' <summary>Whether the assignment joins the user, role and unit; -1 stands for any, so UserRoleOUCtl's -2 (not saved yet) fits none.</summary>
+    Private Shared Function Fits(x As Common.UserRoleOU, ids As Integer()) As Boolean
+        Return (ids(0) = -1 OrElse x.UserId = ids(0)) AndAlso (ids(1) = -1 OrElse x.RoleId = ids(1)) AndAlso (ids(2) = -1 OrElse x.OUId = ids(2))
+    End Function
+
     Public Function UserRoleOUList(UserId As Integer, RoleId As Integer, OUId As Integer) As BindingList(Of Common.UserRoleOU) Implements ISCOBALService.UserRoleOUList
-        _UserRoleOUScope(CallerUserId()) = {UserId, RoleId, OUId}
-        Return XList(Of BindingList(Of Common.UserRoleOU))("UserRoleOUList", UserId, RoleId, OUId)
+        Dim ids = {UserId, RoleId, OUId}
+        _UserRoleOUScope(CallerUserId()) = ids
+        Return New BindingList(Of Common.UserRoleOU)(Store.List(Of Common.UserRoleOU)(Function(x) Fits(x, ids)))
     End Function
 
     ''' <summary>
@@ -113,7 +138,6 @@ Partial Public Class Service
     ''' </summary>
     Public Sub UserRoleOUSave(Lst As BindingList(Of Common.UserRoleOU), UserId As Integer) Implements ISCOBALService.UserRoleOUSave
         Dim scope As Integer() = Nothing
-        Dim Fits = Function(x As Common.UserRoleOU, ids As Integer()) (ids(0) <= 0 OrElse x.UserId = ids(0)) AndAlso (ids(1) <= 0 OrElse x.RoleId = ids(1)) AndAlso (ids(2) <= 0 OrElse x.OUId = ids(2))
         Dim read = _UserRoleOUScope.TryRemove(CallerUserId(), scope)
         For Each s In Store.Records(GetType(Common.UserRoleOU))
             Dim x = CType(s.Rec, Common.UserRoleOU)

@@ -34,7 +34,7 @@ Public Class POSTests
         Using s As New WCFServiceProvider
             Dim machine = s.channel.AdhocExecuteSQLStatement("SELECT MachineId, MachineGUID FROM Machine").Select().First(Function(r) CStr(r("MachineGUID")) = guid)
             s.channel.POSLocationSave(New POS.POSLocation With {.POSId = -1, .CompanyId = CompanyId, .POSName = "Main Shop", .WarehouseId = WarehouseId,
-                .POSCounters = New List(Of POS.POSCounter) From {New POS.POSCounter With {.CounterId = -1, .CounterCode = "C1", .MachineId = CInt(machine("MachineId"))}}}, PublicMdl.CurrentUser.UserId)
+                .POSCounters = New System.ComponentModel.BindingList(Of POS.POSCounter) From {New POS.POSCounter With {.CounterId = -1, .CounterCode = "C1", .MachineId = CInt(machine("MachineId"))}}}, PublicMdl.CurrentUser.UserId)
         End Using
         Return PublicMdl.GetPOSCounterRowByMachineGUID()
     End Function
