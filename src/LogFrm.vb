@@ -66,6 +66,7 @@ Public Class LogFrm
                     Dim attr As New Model.Common.LogAttribute
                     attr.FieldName = el.Name.ToString
                     attr.NewValue = el.Value
+                    attr.HasChanged = True
                     lst.Add(attr)
 
                 Next el
@@ -80,6 +81,7 @@ Public Class LogFrm
                         Dim attr = lst.FirstOrDefault(Function(x) x.FieldName = el.Name.ToString)
                         If attr IsNot Nothing Then
                             attr.OldValue = el.Value
+                            attr.HasChanged = attr.OldValue <> attr.NewValue
                         End If
 
                     Next el

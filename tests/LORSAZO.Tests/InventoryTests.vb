@@ -21,10 +21,6 @@ Public Class InventoryTests
         Return Prefix & " " & Guid.NewGuid().ToString("N").Substring(0, 8)
     End Function
 
-    Private Shared Sub PressGridKey(view As ColumnView, key As Keys)
-        GetType(ColumnView).GetMethod("RaiseKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(view, {New KeyEventArgs(key)})
-    End Sub
-
     Private Shared Iterator Function Descendants(c As Control) As IEnumerable(Of Control)
         For Each child As Control In c.Controls
             Yield child
