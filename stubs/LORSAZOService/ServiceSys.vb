@@ -1,6 +1,6 @@
 ' Part of the replacement for the LORSAZO application server (the real one can't be had here): the agent service that
-' runs the scheduled jobs (its state kept as a stored record), the names of records in other languages, and the date/time
-' round trip of the developer test screen.
+' runs the scheduled jobs (its state kept as a stored record), the names of records in other languages, the date/time
+' round trip of the developer test screen, the change log of the records, and the users' roles in units.
 Imports System.Collections.Concurrent
 Imports System.ComponentModel
 Imports System.Runtime.Serialization
