@@ -23,10 +23,7 @@ Partial Public Class Service
     ''' <summary>Stores the ticket; a new one gets its number.</summary>
     Public Function TicketSave(Obj As Ticket, Arg2 As Boolean) As Integer Implements ISCOBALService.TicketSave
         Dim id = CInt(XSave("TicketSave", Obj, Arg2))
-        If String.IsNullOrEmpty(Obj.TicketNo) Then
-            Obj.TicketNo = "TK-" & id.ToString("00000")
-            Store.Save(Obj)
-        End If
+        If String.IsNullOrEmpty(Obj.TicketNo) Then Obj.TicketNo = "TK-" & id.ToString("00000") : Store.Save(Obj)
         Return id
     End Function
 

@@ -17,10 +17,6 @@ Public Class InventoryTests
         Session.BeginBehindLicence()
     End Sub
 
-    Private Shared Function Unique(Prefix As String) As String
-        Return Prefix & " " & Guid.NewGuid().ToString("N").Substring(0, 8)
-    End Function
-
     Private Shared Iterator Function Descendants(c As Control) As IEnumerable(Of Control)
         For Each child As Control In c.Controls
             Yield child

@@ -15,10 +15,6 @@ Public Class StoreJobTests
         Session.BeginBehindLicence()
     End Sub
 
-    Private Shared Function Unique(Prefix As String) As String
-        Return Prefix & " " & Guid.NewGuid().ToString("N").Substring(0, 8)
-    End Function
-
     Private Shared ReadOnly Property UserId As Integer
         Get
             Return PublicMdl.CurrentUser.UserId
