@@ -217,7 +217,12 @@ Public Class StoreJobTests
             s.channel.EmployeeSave(New Model.HR.Employee With {.EmployeeId = -1, .CompanyId = PublicMdl.CurrentUser.CurrentCompany.CompanyId, .FirstName = "Nora", .IdNumber = idNo}, UserId)
             user = CInt(s.channel.EmployeePortalRegister(idNo & "@example.com", idNo).RetNote)
             roleId = s.channel.RoleSave(New Role With {.RoleId = -1, .RoleName = Unique("Auditors")}, UserId)
-            s.channel.UserRoleOUSave(New BindingList(Of UserRoleOU) From {New UserRoleOU With {.UserId = user, .RoleId = roleId}}, UserId)
+        End Using
+        Dim links As New UserRoleOUCtl With {.ReferType = UserRoleOUCtl.RefType.Role, .ReferId = roleId}
+        links.BindData()
+        CType(links.grdData.DataSource, BindingList(Of UserRoleOU)).Add(New UserRoleOU With {.UserId = user})
+        links.SaveData()
+        Using s As New WCFServiceProvider
             Assert.DoesNotContain(s.channel.PermissionsByUser(1, user), Function(p) p.PermissionCode = "Area_Export")
         End Using
         Dim frm = CType(OpenFromDrawer("SecurityFrm"), SecurityFrm)
