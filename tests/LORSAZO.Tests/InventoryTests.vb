@@ -17,14 +17,6 @@ Public Class InventoryTests
         Session.BeginBehindLicence()
     End Sub
 
-    Private Shared Function Unique(Prefix As String) As String
-        Return Prefix & " " & Guid.NewGuid().ToString("N").Substring(0, 8)
-    End Function
-
-    Private Shared Sub PressGridKey(view As ColumnView, key As Keys)
-        GetType(ColumnView).GetMethod("RaiseKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(view, {New KeyEventArgs(key)})
-    End Sub
-
     Private Shared Iterator Function Descendants(c As Control) As IEnumerable(Of Control)
         For Each child As Control In c.Controls
             Yield child
