@@ -10,6 +10,8 @@ Public Class HRSettlementFrm
     Public _RecordId As Integer = -1
     Public lControl As ListCtl
     Private obj As HRSettlement
+    ''' <summary>Set while a record is shown, so that its terms don't start a calculation.</summary>
+    Private IsLoading As Boolean
 
     Public Sub New()
         InitializeComponent()
@@ -47,6 +49,7 @@ Public Class HRSettlementFrm
             colItemToDate.FormatAsDate
             colItemAmount.FormatAsDecimal(False, True, -1)
             colFromDate.FormatAsDate
+            chkDetailed.Checked = True
             SetReqField(qbEmployee)
         Catch ex As Exception
             SMessage.Show(ex, "")
@@ -55,6 +58,7 @@ Public Class HRSettlementFrm
 
     Private Sub BindDataRow()
         Try
+            IsLoading = True
             obj = Nothing
             If _RecordId <> -1 Then
                 Using s As New WCFServiceProvider
@@ -93,6 +97,8 @@ Public Class HRSettlementFrm
             LoadEmployee()
         Catch ex As Exception
             SMessage.Show(ex, "")
+        Finally
+            IsLoading = False
         End Try
     End Sub
 
@@ -247,6 +253,71 @@ Public Class HRSettlementFrm
         Using frm As New HelpFrm
             frm.ShowDialog()
         End Using
+    End Sub
+
+    ''' <summary>A change of the settlement's terms shows its figures again, while it is a draft of a chosen employee.</summary>
+    Private Sub Terms_Changed(sender As Object, e As EventArgs) Handles chkIncludeIndemnitySettlement.CheckedChanged, chkIncludeLeavesSettlement.CheckedChanged,
+        ddlSettlementDecision.EditValueChanged, dtpDischargeDate.EditValueChanged, dtpLastWorkingDate.EditValueChanged, dtpNoticeDate.EditValueChanged,
+        rdoDischargeReason.SelectedIndexChanged, txtForcedGrossIndemnitySalary.EditValueChanged
+        If IsLoading OrElse obj Is Nothing OrElse obj.StatusId = 2 OrElse CInt(qbEmployee.EditValue) <= 0 Then Exit Sub
+        Calculate()
+    End Sub
+
+    ''' <summary>The indemnity calculator, with this settlement's salary, service and unpaid leave.</summary>
+    Private Sub btnDetails_Click(sender As Object, e As EventArgs) Handles btnDetails.Click
+        Using frm As New IndemnityCalcFrm
+            frm.txtGrossBasicSalary.Value = txtGrossIndemnitySalary.Value
+            frm.dtpJoiningDate.DateTime = dtpJoiningDate.DateTime
+            frm.dtpTillDate.DateTime = dtpLastWorkingDate.DateTime
+            frm.txtUnpaidLeaves.Value = txtUnpaidLeaveDays.Value
+            frm.ShowDialog()
+        End Using
+    End Sub
+
+    ''' <summary>The detailed print lists the last month's lines with their periods and days; the plain one without.</summary>
+    Private Sub chkDetailed_CheckedChanged(sender As Object, e As EventArgs) Handles chkDetailed.CheckedChanged
+        For Each c In {colWKMonth, colItemFromDate, colItemToDate, colItemWorkingDays}
+            c.Visible = chkDetailed.Checked
+        Next
+    End Sub
+#End Region
+
+#Region "Print"
+    ''' <summary>A report of the stored settlement (a new one is saved first), in the language given.</summary>
+    Private Sub SettlementPrint(ReportName As String, Optional LangId As Integer = 1)
+        Try
+            If _RecordId <= 0 AndAlso Not Save() Then Exit Sub
+            FReport.Show(Me.Text, ReportName, New List(Of ReportParameter) From {
+                New ReportParameter With {.ParameterName = "SettlementId", .ParameterValue = _RecordId.ToString},
+                New ReportParameter With {.ParameterName = "LangId", .ParameterValue = LangId.ToString}}, FReport.ReportDestination.PrintPreview, "")
+        Catch ex As Exception
+            SMessage.Show(ex, "")
+        End Try
+    End Sub
+
+    Private Sub btnSettlementPrint_Click(sender As Object, e As EventArgs) Handles btnSettlementPrint.Click
+        SettlementPrint("hrSettlementRpt")
+    End Sub
+
+    Private Sub btnDetailedPrint_Click(sender As Object, e As EventArgs) Handles btnDetailedPrint.Click
+        ShowPrintPreviewCustom(grdSettlementItem, Me.Text, dtpLastWorkingDate.Text, PrintOrientation.Portrait)
+    End Sub
+
+    Private Sub btnClearanceForm_Click(sender As Object, e As EventArgs) Handles btnClearanceForm.Click
+        SettlementPrint("hrClearanceFormRpt")
+    End Sub
+
+    Private Sub btnPrintClearanceForm_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPrintClearanceForm.ItemClick
+        SettlementPrint("hrClearanceFormRpt")
+    End Sub
+
+    Private Sub btnPrintSettlementLetterAr_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnPrintSettlementLetterAr.ItemClick
+        SettlementPrint("hrSettlementLetterRpt", 2)
+    End Sub
+
+    ''' <summary>The print-outs drop down under the button.</summary>
+    Private Sub btnPrintOutSettlement_Click(sender As Object, e As EventArgs) Handles btnPrintOutSettlement.Click
+        PopupMenu1.ShowPopup(btnPrintOutSettlement.PointToScreen(New Point(0, btnPrintOutSettlement.Height)))
     End Sub
 #End Region
 

@@ -52,9 +52,9 @@ Public Class LORSAZOWidget
             If myChart IsNot Nothing Then myChart.Dispose()
             If myGrid IsNot Nothing Then myGrid.Dispose()
 
-            ' Any widget type other than Chart or Grid leaves the panel empty.
+            ' Any widget type other than Chart, Pareto or Grid leaves the panel empty.
             Select Case DashItem.WidgetTypeId
-                Case WidgetType.Chart
+                Case WidgetType.Chart, WidgetType.ParetoWidget
                     LoadChart()
                 Case WidgetType.Grid
                     LoadGrid()
@@ -73,6 +73,8 @@ Public Class LORSAZOWidget
         Select Case DashItem.WidgetTypeId
             Case WidgetType.Chart
                 myChart.DataSource = Datasource
+            Case WidgetType.ParetoWidget
+                myChart.DataSource = ParetoTable()
             Case WidgetType.Grid
                 myGrid.DataSource = Datasource
         End Select
@@ -80,8 +82,38 @@ Public Class LORSAZOWidget
 
     Private Sub LoadChart()
         myChart = NewWidgetChart(Me, DashItem)
+        If DashItem.WidgetTypeId = WidgetType.ParetoWidget Then
+            Dim cumulative As New Series("Cumulative", ViewType.Line)
+            cumulative.ArgumentDataMember = DashItem.Widget.ArgumentDataMember
+            cumulative.ValueDataMembers.Add("Cumulative")
+            myChart.Series.Add(cumulative)
+        End If
         SetControlProperties()
     End Sub
+
+    ''' <summary>
+    ''' The Pareto rows: the source's rows (a table or a list) by their first value member, largest first, each with the
+    ''' running total of the values (Cumulative), which the chart draws as a line over the bars.
+    ''' </summary>
+    Private Function ParetoTable() As DataTable
+        Dim arg = DashItem.Widget.ArgumentDataMember, val = If(DashItem.Widget.ValueDataMembers, "").Split(","c)(0).Trim()
+        Dim dt As New DataTable
+        dt.Columns.Add(arg, GetType(String))
+        dt.Columns.Add(val, GetType(Decimal))
+        dt.Columns.Add("Cumulative", GetType(Decimal))
+        Dim rows As New List(Of KeyValuePair(Of String, Decimal))
+        Dim items As IEnumerable = If(TypeOf Datasource Is DataTable, CType(Datasource, DataTable).Rows, TryCast(Datasource, IEnumerable))
+        For Each r In If(items, New Object() {})
+            Dim member = Function(Name As String) If(TypeOf r Is DataRow, CType(r, DataRow)(Name), r.GetType().GetProperty(Name).GetValue(r))
+            rows.Add(New KeyValuePair(Of String, Decimal)(Convert.ToString(member(arg)), Convert.ToDecimal(member(val))))
+        Next
+        Dim total As Decimal = 0
+        For Each r In rows.OrderByDescending(Function(x) x.Value)
+            total += r.Value
+            dt.Rows.Add(r.Key, r.Value, total)
+        Next
+        Return dt
+    End Function
 
     Private Sub LoadGrid()
         myGrid = New DevExpress.XtraGrid.GridControl()

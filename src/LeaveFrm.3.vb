@@ -108,6 +108,7 @@ Partial Public Class LeaveFrm
         chkIncludePrevWorkingDays.Checked = obj.IncludePrevWorkingDays
         chkIsResumed.Checked = obj.IsResumed
         chkPayASAP.Checked = obj.PayASAP
+        btnPay.Enabled = obj.PayASAP
         chkIsUnPaidLeave.Checked = obj.IsUnPaidLeave
         rdoADMethod.EditValue = obj.ADMethodId
         txtTotalAmount.Value = obj.TotalAmount
@@ -120,7 +121,8 @@ Partial Public Class LeaveFrm
         txtBTHotel.Value = obj.BTHotel
         txtBTVISA.Value = obj.BTVISA
         txtBTAdvancedPayment.Value = obj.BTAdvancedPayment
-        TotalExpenses()
+        txtBTTotalPerDiem.Value = obj.BTTotalPerDiem
+        txtTotalExpenses.Value = obj.TotalExpenses
         ShowDays()
     End Sub
 
@@ -139,6 +141,7 @@ Partial Public Class LeaveFrm
         txtLostBalance.Value = obj.LostBalance
         txtNetBalance.Value = obj.NetBalance
         txtNewBalance.Value = obj.NewBalance
+        txtTotalAmount.Value = obj.TotalAmount
         grdLeaveDays.DataSource = If(obj.LeaveDays, New List(Of LeaveDay))
         CalendarControl1.BoldedDates = If(obj.LeaveDays, New List(Of LeaveDay)).Where(Function(x) x.IsNonWorkingDay).Select(Function(x) x.WKDate).ToArray()
         If obj.FromDate > Date.MinValue AndAlso obj.ToDate >= obj.FromDate Then
@@ -208,13 +211,14 @@ Partial Public Class LeaveFrm
     End Sub
 
     ''' <summary>
-    ''' Per diem for the days, plus ticket, hotel and visa, make the expenses; less the advance paid, the amount due.
+    ''' Per diem for the days, plus ticket, hotel and visa, make the expenses; less the advance paid, the amount due. A total
+    ''' typed in (Changed) stands, and what follows from it is worked out from it.
     ''' </summary>
-    Private Sub TotalExpenses()
+    Private Sub TotalExpenses(Optional Changed As Object = Nothing)
         If IsTotalling Then Exit Sub
         IsTotalling = True
-        txtBTTotalPerDiem.Value = txtBTLeaveDays.Value * txtBTPerDiem.Value
-        txtTotalExpenses.Value = txtBTTotalPerDiem.Value + txtBTTicket.Value + txtBTHotel.Value + txtBTVISA.Value
+        If Changed IsNot txtBTTotalPerDiem AndAlso Changed IsNot txtTotalExpenses Then txtBTTotalPerDiem.Value = txtBTLeaveDays.Value * txtBTPerDiem.Value
+        If Changed IsNot txtTotalExpenses Then txtTotalExpenses.Value = txtBTTotalPerDiem.Value + txtBTTicket.Value + txtBTHotel.Value + txtBTVISA.Value
         txtBTDue.Value = txtTotalExpenses.Value - txtBTAdvancedPayment.Value
         IsTotalling = False
     End Sub
@@ -300,13 +304,14 @@ Partial Public Class LeaveFrm
         CalculateDays()
     End Sub
 
-    Private Sub dtpTo_EditValueChanged(sender As Object, e As EventArgs) Handles dtpTo.EditValueChanged, chkIsUnPaidLeave.CheckedChanged, btnCalculate.Click
+    Private Sub dtpTo_EditValueChanged(sender As Object, e As EventArgs) Handles dtpTo.EditValueChanged, chkIsUnPaidLeave.CheckedChanged, btnCalculate.Click,
+        rdoADMethod.SelectedIndexChanged
         CalculateDays()
     End Sub
 
     Private Sub txtBT_EditValueChanged(sender As Object, e As EventArgs) Handles txtBTLeaveDays.EditValueChanged, txtBTPerDiem.EditValueChanged, txtBTTicket.EditValueChanged,
-        txtBTHotel.EditValueChanged, txtBTVISA.EditValueChanged, txtBTAdvancedPayment.EditValueChanged
-        TotalExpenses()
+        txtBTHotel.EditValueChanged, txtBTVISA.EditValueChanged, txtBTAdvancedPayment.EditValueChanged, txtBTTotalPerDiem.EditValueChanged, txtTotalExpenses.EditValueChanged
+        TotalExpenses(sender)
     End Sub
 
     Private Sub tabs_SelectedPageChanged(sender As Object, e As DevExpress.XtraTab.TabPageChangedEventArgs) Handles tabs.SelectedPageChanged
@@ -314,8 +319,9 @@ Partial Public Class LeaveFrm
         If e.Page Is tabExpenses AndAlso txtBTLeaveDays.Value = 0 Then txtBTLeaveDays.Value = txtLeaveDays.Value
     End Sub
 
-    Private Sub grdvLeaveDays_CustomDrawCell(sender As Object, e As RowCellCustomDrawEventArgs) Handles grdvLeaveDays.CustomDrawCell
-        If e.Column IsNot colStatusId OrElse lstStatus Is Nothing OrElse e.CellValue Is Nothing Then Return
+    ''' <summary>The status cells of the days and of the summary take their status's colours.</summary>
+    Private Sub grdvLeaveDays_CustomDrawCell(sender As Object, e As RowCellCustomDrawEventArgs) Handles grdvLeaveDays.CustomDrawCell, grdvSummary.CustomDrawCell
+        If (e.Column IsNot colStatusId AndAlso e.Column IsNot colStatusS) OrElse lstStatus Is Nothing OrElse e.CellValue Is Nothing Then Return
         Dim row = lstStatus.FirstOrDefault(Function(x) x.StatusId = CInt(e.CellValue))
         If row Is Nothing Then Return
         ' The stored colours are packed 32-bit ARGB integers.

@@ -31,6 +31,10 @@ Public Class SalesIncentiveByEmployeeFrm
     End Sub
 
 
+    Private Sub btnExport_Click(sender As Object, e As EventArgs) Handles btnExport.Click
+        grdvData.ExportToExcel("Sales_Incentive_" & qbEmployee.QBText)
+    End Sub
+
     Private Sub SalesIncentiveByEmployeeFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         colIncentiveDate.FormatAsPayrollMonth()
         colWKDate.FormatAsPayrollMonth()

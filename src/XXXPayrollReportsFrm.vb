@@ -43,14 +43,53 @@ Public Class XXXPayrollReportsFrm
         colDeduction.FormatAsDecimal(False, True, -1)
         colBalance.FormatAsDecimal(False, True, -1)
     End Sub
+    ''' <summary>
+    ''' The bank transfer of the sponsored employees in the saved payroll of the month (the To month): each one's
+    ''' work-permit salary, numbered, in the company's currency.
+    ''' </summary>
     Private Sub btnRefresh_Click(sender As Object, e As EventArgs) Handles btnRefresh.Click
+        Try
+            Dim lst As List(Of Model.HR.EmployeeMini)
+            Dim currency As Model.Common.Currency
+            Using s As New WCFReference.WCFServiceProvider
+                lst = s.channel.BankLetterFromPayroll(CurrentUser.CurrentCompany.CompanyId, CurrentUser.UserId, dtpToWKMonth.DateTime.Year, dtpToWKMonth.DateTime.Month).Where(Function(x) x.IsSponsored).ToList()
+                currency = s.channel.CurrencyRow(CurrentUser.CurrentCompany.LCCurrencyId)
+            End Using
+            For i = 0 To lst.Count - 1
+                lst(i).RowNum = i + 1
+                lst(i).CurrencyCode = If(currency Is Nothing, "", currency.CurrencyCode)
+            Next
+            grdBankLetter.DataSource = lst
+        Catch ex As Exception
+            SMessage.Show(ex, "")
+        End Try
     End Sub
     Private Sub btnExport_Click(sender As Object, e As EventArgs) Handles btnExport.Click
         Dim BnkNme As String = ""
         BnkNme = "Bank_Letter"
         grdvBankLetter.ExportToExcel(BnkNme)
     End Sub
+    ''' <summary>
+    ''' Each employee's earnings, deductions and the balance still to be paid over the saved payroll of the months from
+    ''' From to To, of those with a balance.
+    ''' </summary>
     Private Sub btnRefreshEmployeeStatementSummary_Click(sender As Object, e As EventArgs) Handles btnRefreshEmployeeStatementSummary.Click
+        Try
+            Dim fromMonth = dtpFromWKMonth.DateTime.Year * 12 + dtpFromWKMonth.DateTime.Month, toMonth = dtpToWKMonth.DateTime.Year * 12 + dtpToWKMonth.DateTime.Month
+            Dim lst As New List(Of Model.HR.Payroll)
+            Using s As New WCFReference.WCFServiceProvider
+                For Each e1 In s.channel.PayrollEmployees(CurrentUser.CurrentCompany.CompanyId)
+                    Dim months = s.channel.EmployeeStatement(e1.EmployeeId).Where(Function(x) x.WKYear * 12 + x.WKMonth >= fromMonth AndAlso x.WKYear * 12 + x.WKMonth <= toMonth).ToList()
+                    If months.Count = 0 OrElse months.Sum(Function(x) x.Balance) = 0 Then Continue For
+                    Dim last = months.Last()
+                    lst.Add(New Model.HR.Payroll With {.EmployeeId = e1.EmployeeId, .EmployeeName = e1.EmployeeName, .OUName = last.OUName, .PositionName = last.PositionName,
+                            .Earning = months.Sum(Function(x) x.TotalEarning), .Deduction = months.Sum(Function(x) x.TotalDeduction), .StatementBalance = months.Sum(Function(x) x.Balance)})
+                Next
+            End Using
+            grdStatementSummary.DataSource = lst
+        Catch ex As Exception
+            SMessage.Show(ex, "")
+        End Try
     End Sub
     Private Sub btnExportOutstandingBalances_Click(sender As Object, e As EventArgs) Handles btnExportOutstandingBalances.Click
         Dim BnkNme As String = ""

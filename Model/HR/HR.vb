@@ -100,6 +100,7 @@ Namespace Model.HR
         <DataMember> Public Property PDTypeId As Integer
         <DataMember> Public Property PositionName As String
         <DataMember> Public Property TransTypeName As String
+        <DataMember> Public Property AdditionDeductionId As Integer
     End Class
 
     <DataContract>
@@ -282,6 +283,8 @@ Namespace Model.HR
         <DataMember> Public Property WithLeaves As Boolean
         <DataMember> Public Property WithLifeInsurance As Boolean
         <DataMember> Public Property WorkPermitSalary As Decimal
+        <DataMember> Public Property OUName As String
+        <DataMember> Public Property NetSalary As Decimal
     End Class
 
     <DataContract>
@@ -414,6 +417,7 @@ Namespace Model.HR
         <DataMember> Public Property PureWorkPermitSalary As Decimal
         <DataMember> Public Property TransferCharges As Decimal
         <DataMember> Public Property UnPaidLeaveDays As Integer
+        <DataMember> Public Property WorkPermitSalary As Decimal
     End Class
 
     <DataContract>
@@ -695,6 +699,9 @@ Namespace Model.HR
         <DataMember> Public Property TotalDeduction As Decimal
         <DataMember> Public Property TotalEarning As Decimal
         <DataMember> Public Property WorkingDaysDisplay As String
+        <DataMember> Public Property Earning As Decimal
+        <DataMember> Public Property Deduction As Decimal
+        <DataMember> Public Property StatementBalance As Decimal
     End Class
 
     <DataContract>
@@ -786,6 +793,8 @@ Namespace Model.HR
         <DataMember> Public Property FromDate As Date
         <DataMember> Public Property IsPrimary As Boolean
         <DataMember> Public Property ShiftId As Integer
+        <DataMember> Public Property IdNumber As String
+        <DataMember> Public Property NetSalary As Decimal
     End Class
 
     <DataContract>
@@ -821,6 +830,10 @@ Namespace Model.HR
         <DataMember> Public Property IsDeleted As Boolean
         <DataMember> Public Property JobRoleId As Integer
         <DataMember> Public Property JobRoleName As String
+        <DataMember> Public Property MonthlySalary As Decimal
+        <DataMember> Public Property AttSalary As Decimal
+        <DataMember> Public Property TarSalary As Decimal
+        <DataMember> Public Property AchSalary As Decimal
     End Class
 
     <DataContract>
@@ -998,6 +1011,23 @@ Namespace Model.HR
     <DataContract>
     Public Class PayrollProject
         <DataMember> Public Property ProjectId As Integer
+        <DataMember> Public Property EmployeeId As Integer
+        <DataMember> Public Property EmployeeName As String
+        <DataMember> Public Property JobRoleId As Integer
+        <DataMember> Public Property JobRoleName As String
+        <DataMember> Public Property AttQuantity As Decimal
+        <DataMember> Public Property AttSalary As Decimal
+        <DataMember> Public Property TotalAttSalary As Decimal
+        <DataMember> Public Property TarQuantity As Decimal
+        <DataMember> Public Property TarSalary As Decimal
+        <DataMember> Public Property TotalTarSalary As Decimal
+        <DataMember> Public Property AchQuantity As Decimal
+        <DataMember> Public Property AchSalary As Decimal
+        <DataMember> Public Property TotalAchSalary As Decimal
+        <DataMember> Public Property MonthWorkDays As Integer
+        <DataMember> Public Property MonthlySalary As Decimal
+        <DataMember> Public Property TotalMonthlySalary As Decimal
+        <DataMember> Public Property NetSalary As Decimal
     End Class
 
     <DataContract>

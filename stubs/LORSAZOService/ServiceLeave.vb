@@ -58,7 +58,8 @@ Partial Public Class Service
     ''' holiday (a stored holiday that covers it) or a working day; only working days count as leave days. The balance is
     ''' the opening balance, plus the annual days earned from joining to the leave's start, less the paid days of the
     ''' employee's annual leaves that start before it; above the most that may be carried, the rest is lost. Annual leave
-    ''' days are paid as far as the net balance (and the negative balance allowed) goes; unpaid leave is never paid.
+    ''' days are paid as far as the net balance (and the negative balance allowed) goes; unpaid leave is never paid. The
+    ''' leave's amount is its paid days at the contract's gross salary over 26 working days.
     ''' </summary>
     Public Function LeaveCalculate(Obj As Leave) As Leave Implements ISCOBALService.LeaveCalculate
         Dim emp = PlanEmployee(Obj.EmployeeId)
@@ -110,6 +111,7 @@ Partial Public Class Service
         Obj.LeaveCalendarDays = Obj.LeaveDays.Count
         Obj.LeaveTotalDays = Obj.PaidDays + Obj.UnPaidDays
         Obj.NewBalance = Obj.NetBalance - If(annual, Obj.PaidDays, 0)
+        Obj.TotalAmount = Math.Round(Obj.PaidDays * If(emp.Contracts, New List(Of EmployeeContract)).Sum(Function(c) c.Amount) / 26, 3)
         Obj.SupposedResumeDate = Obj.ToDate.Date.AddDays(1)
         While Obj.SupposedResumeDate.DayOfWeek = WeekendDay OrElse Obj.SupposedResumeDate.DayOfWeek = RestWeekDay OrElse
               holidays.Any(Function(h) h.FromDate.Date <= Obj.SupposedResumeDate AndAlso h.ToDate.Date >= Obj.SupposedResumeDate)

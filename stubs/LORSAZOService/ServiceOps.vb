@@ -787,10 +787,6 @@ Partial Public Class Service
         Return XList(Of ObjectList)("OpportunityList", CompanyId, UserId, FromDate, ToDate, WithDeleted, RefTypeId, RefId)
     End Function
 
-    Public Function OUCosting(CompanyId As Integer, OUIds As String, Year As Integer, Month As Integer) As List(Of HR.Employee) Implements ISCOBALService.OUCosting
-        Throw NotAvailable("OUCosting")
-    End Function
-
     Public Function OUListByUser(CompanyId As Integer, UserId As Integer, OUTypeId As Integer, RoleTypeId As Integer) As List(Of Common.OU) Implements ISCOBALService.OUListByUser
         Return XList(Of List(Of Common.OU))("OUListByUser", CompanyId, UserId, OUTypeId, RoleTypeId)
     End Function
@@ -818,14 +814,6 @@ Partial Public Class Service
     Public Sub PaymentPostSetupSaveList(PP As BindingList(Of Finance.PaymentPostSetup), UserId As Integer) Implements ISCOBALService.PaymentPostSetupSaveList
         XSaveList("PaymentPostSetupSaveList", PP, UserId)
     End Sub
-
-    Public Function PayrollGenerateByProject(ProjectId As Integer, UserId As Integer, PayrollYear As Integer, IntPayrollMonth As Integer) As List(Of HR.Payroll) Implements ISCOBALService.PayrollGenerateByProject
-        Throw NotAvailable("PayrollGenerateByProject")
-    End Function
-
-    Public Function PayrollProjectGenerate(EmployeeId As Integer, PayrollYear As Integer, PayrollMonth As Integer) As List(Of HR.PayrollProject) Implements ISCOBALService.PayrollProjectGenerate
-        Throw NotAvailable("PayrollProjectGenerate")
-    End Function
 
     Public Function PermissionList(Arg1 As Integer, WithDeleted As Boolean) As List(Of Utility.Permission) Implements ISCOBALService.PermissionList
         Return XList(Of List(Of Utility.Permission))("PermissionList", Arg1, WithDeleted)
@@ -927,10 +915,6 @@ Partial Public Class Service
         Return XList(Of ObjectList)("ProductList", CompanyId, Param1, WithDeleted)
     End Function
 
-    Public Function ProjectCosting(CompanyId As Integer, Projects As String, Year As Integer, Month As Integer, IncludeContractSalary As Boolean) As List(Of HR.PREmployeeJobRole) Implements ISCOBALService.ProjectCosting
-        Throw NotAvailable("ProjectCosting")
-    End Function
-
     Public Function ProspectList(CompanyId As Integer, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.ProspectList
         Return XList(Of ObjectList)("ProspectList", CompanyId, WithDeleted)
     End Function
@@ -970,18 +954,6 @@ Partial Public Class Service
     Public Function PRSalesIncentiveSave(Obj As HR.PRSalesIncentive, UserId As Integer) As Integer Implements ISCOBALService.PRSalesIncentiveSave
         Return XSave("PRSalesIncentiveSave", Obj, UserId)
     End Function
-
-    Public Function PRSalesInsuranceItemDue(CompanyId As Integer, AtDate As Date, WithPosted As Boolean) As List(Of HR.PRSalesInsuranceItem) Implements ISCOBALService.PRSalesInsuranceItemDue
-        Throw NotAvailable("PRSalesInsuranceItemDue")
-    End Function
-
-    Public Sub PRSalesInsuranceItemPost(SelectedIds As String, Year As Integer, Month As Integer) Implements ISCOBALService.PRSalesInsuranceItemPost
-        Throw NotAvailable("PRSalesInsuranceItemPost")
-    End Sub
-
-    Public Sub PRSalesInsuranceItemUnPost(SelectedIds As String) Implements ISCOBALService.PRSalesInsuranceItemUnPost
-        Throw NotAvailable("PRSalesInsuranceItemUnPost")
-    End Sub
 
     Public Function PRSalesInsuranceList(CompanyId As Integer, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.PRSalesInsuranceList
         Return XList(Of ObjectList)("PRSalesInsuranceList", CompanyId, WithDeleted)

@@ -7,12 +7,12 @@ Partial Public Class Service
         Return Store.List(Of HR.Employee)(Function(x) x.CompanyId = CompanyId).ToDictionary(Function(x) x.EmployeeId)
     End Function
 
-    ''' <summary>A bank-letter line of the employee: the bank's code, the IBAN and the amount to transfer.</summary>
+    ''' <summary>A bank-letter line of the employee: the bank's code, the IBAN, the amount to transfer and the work-permit salary.</summary>
     Private Shared Function BankLetterLine(e As HR.Employee, NetSalary As Decimal) As HR.EmployeeMini
         Dim bank = LookupValues(Common.LookupTypeEnum.CompanyBank, True).Where(Function(v) v.LookupId = e.BankId).Select(Function(v) v.LookupName).FirstOrDefault()
         Return New HR.EmployeeMini With {.EmployeeId = e.EmployeeId, .EmployeeName = e.EmployeeName, .EmployeeNo = e.EmployeeNo, .IdNumber = e.IdNumber,
             .BankIBAN = If(e.BankIBAN, ""), .BankCode = If(bank, ""), .ContractTypeId = e.ContractTypeId, .IsSponsored = e.IsSponsored, .IsHold = e.IsHold,
-            .JoiningDate = e.JoiningDate, .NetSalary = NetSalary, .LegalNetSalary = NetSalary}
+            .JoiningDate = e.JoiningDate, .NetSalary = NetSalary, .LegalNetSalary = NetSalary, .WorkPermitSalary = e.WorkPermitSalary}
     End Function
 
     ''' <summary>

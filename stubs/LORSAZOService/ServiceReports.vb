@@ -85,6 +85,7 @@ Partial Public Class Service
         Select Case ReportFilename.ToLowerInvariant()
             Case "fnfaitembarcoderpt" : rpt.RegisterData(FAItemLabels(CompanyId, param("ItemIds")), "FAItems")
             Case "pscashinvoicerpt" : CashInvoice(rpt, CInt(Val(param("InvoiceId"))), CInt(Val(param("PaymentId"))), CInt(Val(param("SessionId"))))
+            Case "hrleaverpt", "hrmedicalreportrpt", "hrsettlementrpt", "hrclearanceformrpt", "hrsettlementletterrpt", "hrviolationsrpt", "hrviolationsbyemployeerpt", "hrviolationletterrpt" : HRReportData(rpt, ReportFilename, param)
         End Select
         If Store.List(Of HR.ContractTemplate)(Function(t) String.Equals(t.FileName, ReportFilename, StringComparison.OrdinalIgnoreCase)).Any() Then rpt.RegisterData(ContractEmployee(param("EmployeeId")), "Employee")
         rpt.Prepare()

@@ -1,5 +1,6 @@
 ' Part of the replacement for the LORSAZO application server (the real one can't be had here): monthly sales
-' incentives and the sales insurance that the project's rules collect from them and from the salary.
+' incentives and the sales insurance that the project's rules collect from them and from the salary, and pay back
+' once the employee leaves the project.
 Imports System.ServiceModel
 
 Partial Public Class Service
@@ -91,5 +92,71 @@ Partial Public Class Service
         Next
         Return res.OrderBy(Function(x) x.EmployeeName).ToList()
     End Function
+
+    ''' <summary>
+    ''' The sales insurance that each employee paid in each project (the payments of the company's posted insurances) and
+    ''' that is due back at the date, or paid back already: due once the employee is discharged (a settlement whose last
+    ''' working date has come) or once every job role of the employee in the project has ended and the project's payback
+    ''' days have passed. A paid one names the payroll month of its addition.
+    ''' </summary>
+    Private Shared Function InsuranceBack(CompanyId As Integer, AtDate As Date) As List(Of HR.PRSalesInsuranceItem)
+        Dim projects = Store.List(Of HR.PRProject)(Function(p) p.CompanyId = CompanyId)
+        Dim paid = Store.List(Of HR.AdditionDeduction)(Function(x) x.RefName = SalesInsuranceRef)
+        Dim res As New List(Of HR.PRSalesInsuranceItem)
+        For Each g In Store.List(Of HR.PRSalesInsurance)(Function(x) x.CompanyId = CompanyId AndAlso x.IsPosted AndAlso x.SalesInsuranceItems IsNot Nothing).
+                SelectMany(Function(x) x.SalesInsuranceItems).GroupBy(Function(i) New With {Key i.EmployeeId, Key i.ProjectName})
+            Dim emp = g.Key.EmployeeId
+            Dim project = If(projects.FirstOrDefault(Function(p) p.ProjectName = g.Key.ProjectName), New HR.PRProject)
+            Dim e = If(Store.List(Of HR.Employee)(Function(x) x.EmployeeId = emp).FirstOrDefault(), New HR.Employee With {.EmployeeName = g.First().EmployeeName})
+            Dim roles = Store.List(Of HR.PREmployeeJobRole)(Function(r) Not r.IsDeleted AndAlso r.EmployeeId = emp AndAlso r.ProjectId = project.ProjectId)
+            Dim ended = If(roles.Count > 0 AndAlso roles.All(Function(r) r.ToDate > Date.MinValue), roles.Max(Function(r) r.ToDate).Date, Date.MinValue)
+            Dim settlement = Store.List(Of HR.HRSettlement)(Function(s) s.EmployeeId = emp AndAlso s.LastWorkingDate.Date <= AtDate.Date).OrderByDescending(Function(s) s.LastWorkingDate).FirstOrDefault()
+            Dim post = paid.FirstOrDefault(Function(a) a.EmployeeId = emp AndAlso a.RefId = project.ProjectId)
+            If post Is Nothing AndAlso settlement Is Nothing AndAlso (ended = Date.MinValue OrElse ended.AddDays(CDbl(project.SalesInsurancePaybackDays)) > AtDate.Date) Then Continue For
+            Dim collected = g.Sum(Function(i) i.CurrentMonthPayment)
+            res.Add(New HR.PRSalesInsuranceItem With {.EmployeeId = emp, .EmployeeName = e.EmployeeName, .IdNumber = e.IdNumber, .JoiningDate = e.JoiningDate,
+                .ProjectName = g.Key.ProjectName, .JobRoleName = g.Last().JobRoleName, .JobRoleEndDate = ended, .EndDate = ended, .IsDischarged = settlement IsNot Nothing,
+                .SettlementStatusId = If(settlement Is Nothing, 0, settlement.StatusId), .PreviousPeriod = collected.ToString("0.000"), .Required = project.SalesInsuranceRequired,
+                .Remaining = Math.Max(0D, project.SalesInsuranceRequired - collected), .CurrentMonthPayment = collected, .IsPaid = post IsNot Nothing,
+                .PayrollMonthName = If(post Is Nothing, "", post.IssueDate.ToString("MMM yyyy"))})
+        Next
+        Return res.OrderBy(Function(x) x.EmployeeName).ToList()
+    End Function
+
+    ''' <summary>The RefName of the additions that pay sales insurance back (RefId: the project).</summary>
+    Private Const SalesInsuranceRef As String = "hrSalesInsurance"
+
+    ''' <summary>The sales insurance due back at the date, with those paid back already when asked.</summary>
+    Public Function PRSalesInsuranceItemDue(CompanyId As Integer, AtDate As Date, WithPosted As Boolean) As List(Of HR.PRSalesInsuranceItem) Implements ISCOBALService.PRSalesInsuranceItemDue
+        Return InsuranceBack(CompanyId, AtDate).Where(Function(x) WithPosted OrElse Not x.IsPaid).ToList()
+    End Function
+
+    ''' <summary>
+    ''' Pays back the employees' sales insurance due and not yet paid: an addition of the payroll month for each project,
+    ''' which the additions and deductions list shows.
+    ''' </summary>
+    Public Sub PRSalesInsuranceItemPost(SelectedIds As String, Year As Integer, Month As Integer) Implements ISCOBALService.PRSalesInsuranceItemPost
+        For Each emp In IdList(SelectedIds)
+            Dim e = Store.List(Of HR.Employee)(Function(x) x.EmployeeId = emp).FirstOrDefault()
+            If e Is Nothing Then Continue For
+            Dim ou = Store.List(Of Common.OU)(Function(o) o.OUId = e.OUId).Select(Function(o) o.OUName).FirstOrDefault()
+            Dim position = Store.List(Of HR.Position)(Function(p) p.PositionId = e.PositionId).Select(Function(p) p.PositionName).FirstOrDefault()
+            For Each r In InsuranceBack(e.CompanyId, Date.MaxValue).Where(Function(x) x.EmployeeId = emp AndAlso Not x.IsPaid)
+                Dim name = r.ProjectName
+                Store.Save(New HR.AdditionDeduction With {.RefName = SalesInsuranceRef, .RefId = Store.List(Of HR.PRProject)(Function(p) p.CompanyId = e.CompanyId AndAlso p.ProjectName = name).Select(Function(p) p.ProjectId).FirstOrDefault(),
+                    .EmployeeId = emp, .EmployeeName = e.EmployeeName, .EmployeeNo = e.EmployeeNo, .IdNumber = e.IdNumber, .MobileNo = e.MobileNo, .OUName = ou,
+                    .PositionName = position, .PDTypeId = 1, .IssueDate = New Date(Year, Month, 1), .Amount = r.CurrentMonthPayment, .TransTypeName = "Sales insurance",
+                    .Description = "Sales insurance paid back: " & name})
+            Next
+        Next
+    End Sub
+
+    ''' <summary>Reverses the employees' sales insurance paid back: their additions go.</summary>
+    Public Sub PRSalesInsuranceItemUnPost(SelectedIds As String) Implements ISCOBALService.PRSalesInsuranceItemUnPost
+        Dim ids = IdList(SelectedIds)
+        For Each a In Store.List(Of HR.AdditionDeduction)(Function(x) x.RefName = SalesInsuranceRef AndAlso ids.Contains(x.EmployeeId))
+            Store.Delete(GetType(HR.AdditionDeduction), a.AdditionDeductionId)
+        Next
+    End Sub
 
 End Class

@@ -118,4 +118,16 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Class
     End Class
     Public Delegate Sub RowIndicatorCustomDrawEventHandler(sender As Object, e As RowIndicatorCustomDrawEventArgs)
+
+    ' The appearance a data row is drawn with, set by the view's RowStyle handlers.
+    Public Class RowStyleEventArgs
+        Inherits EventArgs
+        Public Sub New(rowHandle As Integer, appearance As DevExpress.Utils.AppearanceObject)
+            Me.RowHandle = rowHandle
+            Me.Appearance = appearance
+        End Sub
+        Public ReadOnly Property RowHandle As Integer
+        Public ReadOnly Property Appearance As DevExpress.Utils.AppearanceObject
+    End Class
+    Public Delegate Sub RowStyleEventHandler(sender As Object, e As RowStyleEventArgs)
 End Namespace

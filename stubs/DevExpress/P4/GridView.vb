@@ -93,6 +93,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         Public Event CustomDrawCell As RowCellCustomDrawEventHandler
         Public Event CustomDrawRowIndicator As RowIndicatorCustomDrawEventHandler
+        Public Event RowStyle As RowStyleEventHandler
 
         Public ReadOnly Property Appearance As New GridViewAppearances()
         Public ReadOnly Property OptionsView As New GridOptionsView()
@@ -141,6 +142,10 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         Friend Sub RaiseCustomDrawCell(e As RowCellCustomDrawEventArgs)
             RaiseEvent CustomDrawCell(Me, e)
+        End Sub
+
+        Friend Sub RaiseRowStyle(e As RowStyleEventArgs)
+            RaiseEvent RowStyle(Me, e)
         End Sub
 
         Friend Function IndicatorText(rowHandle As Integer) As String

@@ -216,6 +216,11 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Dim app As New AppearanceObject()
             If c IsNot Nothing Then Merge(app, c.AppearanceCell)
             If _view.IsDataRow(h) Then
+                Dim rs As New RowStyleEventArgs(h, New AppearanceObject())
+                _view.RaiseRowStyle(rs)
+                If rs.Appearance.BackColor <> Color.Empty Then rs.Appearance.Options.UseBackColor = True
+                If rs.Appearance.ForeColor <> Color.Empty Then rs.Appearance.Options.UseForeColor = True
+                Merge(app, rs.Appearance)
                 For Each r In _view.FormatRules.RulesFor(_view, h, c)
                     Merge(app, r)
                 Next
