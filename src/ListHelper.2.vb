@@ -238,7 +238,7 @@ Partial Friend Class ListHelper
                 Using svModel As New WCFReference.WCFServiceProvider
                     List = svModel.channel.PRSalesInsuranceList(e.CompanyId, e.WithDeleted)
                 End Using
-            Case Model.Common.ListType.Employee
+            Case Model.Common.ListType.Employee, Model.Common.ListType.EmployeeSimplified
                 Using svModel As New WCFReference.WCFServiceProvider
                     ' IIf returns Object, so the Boolean reaches EmployeeList through implicit
                     ' conversion. Only a Param1 of exactly 1 gives True; 0, -1 or any other value

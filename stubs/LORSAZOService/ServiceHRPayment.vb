@@ -13,7 +13,7 @@ Partial Public Class Service
     End Function
 
     ''' <summary>
-    ''' The annual leaves of the company's employees that start in the period and have no HR payment yet ("hrLeave"):
+    ''' The annual leaves of the company's employees that start in the period, not settled and with no HR payment yet ("hrLeave"):
     ''' their leave salary, the days at the contract's gross salary over 26 working days, to be paid in advance.
     ''' </summary>
     Public Function InAdvancePayments(CompanyId As Integer, UserId As Integer, FromDate As Date, ToDate As Date) As List(Of HR.AdditionDeduction) Implements ISCOBALService.InAdvancePayments
@@ -21,7 +21,7 @@ Partial Public Class Service
         Dim paid = Store.List(Of HR.HRPayment)(Function(x) x.RefName = "hrLeave").Select(Function(x) x.RefId).ToList()
         Dim res As New List(Of HR.AdditionDeduction)
         For Each l In Store.List(Of HR.Leave)(Function(x) emps.ContainsKey(x.EmployeeId) AndAlso x.LeaveTypeId = HR.hrLeaveType.AnnualLeave AndAlso
-                                                  x.FromDate.Date >= FromDate.Date AndAlso x.FromDate.Date <= ToDate.Date AndAlso Not paid.Contains(x.LeaveId))
+                                                  x.FromDate.Date >= FromDate.Date AndAlso x.FromDate.Date <= ToDate.Date AndAlso Not x.IsPaid AndAlso Not paid.Contains(x.LeaveId))
             Dim e = emps(l.EmployeeId)
             Dim days = CInt((l.ToDate.Date - l.FromDate.Date).TotalDays) + 1
             res.Add(New HR.AdditionDeduction With {.RefName = "hrLeave", .RefId = l.LeaveId, .EmployeeId = e.EmployeeId, .EmployeeName = e.EmployeeName,

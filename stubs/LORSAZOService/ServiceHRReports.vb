@@ -9,7 +9,6 @@ Partial Public Class Service
     Private Shared Function EmployeesTable(Employees As List(Of HR.Employee)) As DataTable
         Dim dt = RecordsTable(Employees)
         dt.TableName = "Employee"
-        dt.Columns.Add("OUName", GetType(String))
         dt.Columns.Add("PositionName", GetType(String))
         dt.Columns.Add("Photo", GetType(Byte()))
         For i = 0 To Employees.Count - 1

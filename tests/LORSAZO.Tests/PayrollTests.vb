@@ -6,8 +6,9 @@ Imports LORSAZO.Model.HR
 Imports LORSAZO.WCFReference
 
 ''' <summary>
-''' Payroll jobs from the main window: the monthly payroll (generate from the contracts, save, lock) and the indemnity
-''' calculator; then the payroll rules they rest on.
+''' Payroll jobs from the main window: the monthly payroll (generate from the contracts, save, lock, post), leave pay,
+''' settlements and their prints, project payroll and costing, sales insurance and the indemnity calculator; then the
+''' payroll rules they rest on.
 ''' </summary>
 <Collection("Server")>
 Public Class PayrollTests
@@ -26,6 +27,41 @@ Public Class PayrollTests
             Return s.channel.EmployeeSave(e, PublicMdl.CurrentUser.UserId)
         End Using
     End Function
+
+    Private Shared Function Tag() As String
+        Return Guid.NewGuid().ToString("N").Substring(0, 6)
+    End Function
+
+    ''' <summary>Gives the employee annual leave of the days a year.</summary>
+    Private Shared Sub GiveAnnualLeave(EmployeeId As Integer, Days As Integer)
+        Using s As New WCFServiceProvider
+            Dim e = s.channel.EmployeeRow(EmployeeId)
+            e.AnnualLeaveDays = Days
+            s.channel.EmployeeSave(e, PublicMdl.CurrentUser.UserId)
+        End Using
+    End Sub
+
+    ''' <summary>The text of the report that the last print preview shows; the viewer is closed.</summary>
+    Private Shared Function PreviewText() As String
+        Dim viewer = Application.OpenForms.OfType(Of ReportViewerFrm)().Single()
+        Using ms As New IO.MemoryStream
+            viewer.rpt.SavePrepared(ms)
+            viewer.Close()
+            Return Text.Encoding.UTF8.GetString(ms.ToArray())
+        End Using
+    End Function
+
+    ''' <summary>The employees' payroll of the month generated, saved and locked.</summary>
+    Private Shared Sub LockMonth(Month As Date, ParamArray EmployeeIds() As Integer)
+        Dim company = PublicMdl.CurrentUser.CurrentCompany.CompanyId, uid = PublicMdl.CurrentUser.UserId
+        Using s As New WCFServiceProvider
+            For Each id In EmployeeIds
+                s.channel.PayrollSave(s.channel.PayrollGenerate(company, uid, Month.Year, Month.Month, id).Single(), company, Month.Year, Month.Month, uid)
+            Next
+            s.channel.PayrollMonthSave(company, Month.Year, Month.Month)
+            s.channel.PayrollMonthLock(company, Month.Year, Month.Month, True)
+        End Using
+    End Sub
 
     <Fact>
     Public Sub MonthlyPayroll_GeneratesFromTheContractsByWorkingDays_SavesAndLocksTheMonth()
@@ -169,6 +205,312 @@ Public Class PayrollTests
             Assert.True(s.channel.PRSalesInsuranceIsExists(-1, 2031, 8))
         End Using
         lst.ParentForm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub LeaveJob_PayOpensTheLeavesHRPayment_ProvisionAdjustmentSettlesWithoutOne()
+        Dim company = PublicMdl.CurrentUser.CurrentCompany.CompanyId, uid = PublicMdl.CurrentUser.UserId
+        Dim name = "On leave " & Tag()
+        Dim id = NewEmployee(name, New Date(2020, 1, 1), 0, 1, 520D)
+        GiveAnnualLeave(id, 30)
+        Dim paidLeave, settledLeave As Integer
+        Dim lst As ListCtl = CType(OpenFromDrawer("AnnualLeave"), ListFrm).ListCtl1
+        Dim fill = Sub(frm As LeaveFrm, From As Date)
+                       frm.qbEmployee.EditValue = id
+                       frm.dtpFrom.DateTime = From
+                       frm.dtpTo.DateTime = From.AddDays(4)
+                   End Sub
+        Using w As New DialogWatcher With {.Answer = DialogResult.Yes, .Handler = Sub(f)
+                                                                                 If TypeOf f Is HRPaymentFrm Then
+                                                                                     Dim pay = CType(f, HRPaymentFrm)
+                                                                                     Assert.Equal(100D, pay.txtAmount.Value)
+                                                                                     Assert.Equal(id, pay.qbEmployee.EditValue)
+                                                                                     pay.DetailsBarCtl1.btnSaveClose.PerformClick()
+                                                                                     Return
+                                                                                 End If
+                                                                                 Dim frm = CType(f, LeaveFrm)
+                                                                                 ' Sunday to Thursday: five working days at 520 over 26 days.
+                                                                                 fill(frm, New Date(2033, 3, 6))
+                                                                                 Assert.Equal(100D, frm.txtTotalAmount.Value)
+                                                                                 Assert.False(frm.btnPay.Enabled)
+                                                                                 frm.chkPayASAP.Checked = True
+                                                                                 frm.btnPay.PerformClick()
+                                                                                 paidLeave = frm._RecordId
+                                                                                 Assert.True(frm.chkIsPaid.Checked)
+                                                                                 frm.DetailsBarCtl1.btnPreview.PerformClick()
+                                                                                 Dim page = PreviewText()
+                                                                                 Assert.Contains(name, page)
+                                                                                 Assert.Contains("AnnualLeave", page)
+                                                                                 frm.Close()
+                                                                             End Sub}
+            lst.btnNew.PerformClick()
+        End Using
+        Using w As New DialogWatcher With {.Answer = DialogResult.Yes, .Handler = Sub(f)
+                                                                                 Dim frm = CType(f, LeaveFrm)
+                                                                                 fill(frm, New Date(2033, 3, 13))
+                                                                                 frm.btnProvisionAdjustmentOnly.PerformClick()
+                                                                                 settledLeave = frm._RecordId
+                                                                                 frm.Close()
+                                                                             End Sub}
+            lst.btnNew.PerformClick()
+        End Using
+        lst.ParentForm.Close()
+        Using s As New WCFServiceProvider
+            Dim payments = s.channel.HRPaymentList(company, uid, Date.MinValue, Date.MinValue, True, False).Cast(Of HRPayment).Where(Function(p) p.EmployeeId = id).ToList()
+            Assert.Equal(100D, payments.Single(Function(p) p.RefName = "hrLeave" AndAlso p.RefId = paidLeave).Amount)
+            Assert.DoesNotContain(payments, Function(p) p.RefId = settledLeave)
+            Assert.True(s.channel.LeaveRow(paidLeave).IsPaid)
+            Assert.True(s.channel.LeaveRow(settledLeave).IsPaid)
+            Assert.DoesNotContain(s.channel.InAdvancePayments(company, uid, New Date(2033, 3, 1), New Date(2033, 3, 31)), Function(x) x.EmployeeId = id)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SettlementJob_TermsRecalculate_PrintsTheSettlementAndTheArabicLetter()
+        Dim name = "Printed leaver " & Tag()
+        Dim id = NewEmployee(name, New Date(2015, 1, 1), 0, 1, 520D)
+        GiveAnnualLeave(id, 30)
+        Dim lst As ListCtl = CType(OpenFromDrawer("HRSettlement"), ListFrm).ListCtl1
+        Using w As New DialogWatcher With {.Handler = Sub(f)
+                                                          Dim frm = CType(f, HRSettlementFrm)
+                                                          frm.qbEmployee.EditValue = id
+                                                          ' A changed date calculates again, without Calculate.
+                                                          frm.dtpLastWorkingDate.DateTime = New Date(2020, 6, 22)
+                                                          Assert.Equal(2000D, frm.txtNetCalendarDays.Value)
+                                                          Dim leaves = frm.txtFinalLeavesSettlement.Value, net = frm.txtNetToPay.Value
+                                                          Assert.True(leaves > 0)
+                                                          frm.chkIncludeLeavesSettlement.Checked = False
+                                                          Assert.Equal(0D, frm.txtFinalLeavesSettlement.Value)
+                                                          Assert.Equal(net - leaves, frm.txtNetToPay.Value)
+                                                          frm.btnSettlementPrint.PerformClick()
+                                                          Assert.True(frm._RecordId > 0)
+                                                          Dim page = PreviewText()
+                                                          Assert.Contains(name, page)
+                                                          Assert.Contains(frm.txtNetToPay.Value.ToString("N3"), page)
+                                                          frm.btnPrintSettlementLetterAr.PerformClick()
+                                                          page = PreviewText()
+                                                          Assert.Contains("مخالصة", page)
+                                                          Assert.Contains(name, page)
+                                                          frm.Close()
+                                                      End Sub}
+            lst.btnNew.PerformClick()
+        End Using
+        lst.ParentForm.Close()
+    End Sub
+
+    ''' <summary>Runs Drive on the payroll voucher once the voucher window shows it, gives its open lines an account and saves it.</summary>
+    Private Shared Sub SaveVoucher(f As Form, Drive As Action(Of VoucherFrm))
+        Dim frm = CType(f, VoucherFrm)
+        If frm.grdVhrItem.DataSource Is Nothing Then
+            ' Its Load yields to the message loop before it shows the voucher: try again shortly.
+            Dim t As New Timer With {.Interval = 50}
+            AddHandler t.Tick, Sub()
+                                   t.Dispose()
+                                   SaveVoucher(f, Drive)
+                               End Sub
+            t.Start()
+            Return
+        End If
+        Drive(frm)
+        For h = 0 To frm.grdView.DataRowCount - 1
+            If CInt(frm.grdView.GetRowCellValue(h, "RefId")) = -1 Then frm.grdView.SetRowCellValue(h, "RefId", 7)
+        Next
+        frm.btnSave.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub LockedMonth_PostsToTheLedgerAndToTheOutstanding()
+        Dim company = PublicMdl.CurrentUser.CurrentCompany.CompanyId, uid = PublicMdl.CurrentUser.UserId
+        Dim a = NewEmployee("Ledger A " & Tag(), New Date(2020, 1, 1), 0, 1, 500D, 2, 100D, 3, 50D)
+        Dim b = NewEmployee("Ledger B " & Tag(), New Date(2020, 1, 1), 0, 1, 300D)
+        LockMonth(New Date(2031, 11, 1), a, b)
+        Dim frm = CType(OpenFromDrawer("MonthlyPayrollFrm"), MonthlyPayrollFrm)
+        frm.dtpWKMonth.DateTime = New Date(2031, 11, 1)
+        Using w As New DialogWatcher With {.Handler = Sub(f) SaveVoucher(f, Sub(v)
+                                                                                 Dim lines = v.Vhr.VhrItems
+                                                                                 ' The basic salaries and the allowance to debit; the deduction and the nets to credit.
+                                                                                 Assert.Equal({800D, 100D}, lines.Where(Function(l) l.Debit > 0).Select(Function(l) l.Debit).OrderByDescending(Function(x) x).ToArray())
+                                                                                 Assert.Equal(550D, lines.Single(Function(l) l.AccountTypeId = 2 AndAlso l.RefId = a).Credit)
+                                                                                 Assert.Equal(lines.Sum(Function(l) l.Debit), lines.Sum(Function(l) l.Credit))
+                                                                             End Sub)}
+            frm.btnRefresh.PerformClick()
+            frm.btnPostToGL.PerformClick()
+            frm.btnPostToOutstanding.PerformClick()
+        End Using
+        frm.Close()
+        Using s As New WCFServiceProvider
+            Dim vouchers = s.channel.VhrList(company, uid, New Date(2031, 11, 30), New Date(2031, 11, 30), False).Cast(Of Model.Finance.Voucher).Where(Function(v) v.SourceName = "hrPayroll" AndAlso v.SourceNo = "2031-11").ToList()
+            Assert.Equal(2, vouchers.Count)
+            ' Only the voucher posted to the outstanding leaves the net salaries due.
+            Dim due = s.channel.SettlementInvoice("hrEmployee", a, False).Single()
+            Assert.Equal(550D, due.DueAmount)
+            Assert.Equal(vouchers.Max(Function(v) v.VhrId), due.VhrId)
+            Assert.Equal(300D, s.channel.SettlementInvoice("hrEmployee", b, False).Single().DueAmount)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LockedMonth_StatisticsParetoAndTheReportsOutstandingBalancesAndSponsoredTransfer()
+        Dim a = NewEmployee("Owed A " & Tag(), New Date(2020, 1, 1), 0, 1, 450D)
+        Dim b = NewEmployee("Owed B " & Tag(), New Date(2020, 1, 1), 0, 1, 250D)
+        Using s As New WCFServiceProvider
+            Dim e = s.channel.EmployeeRow(b)
+            e.IsSponsored = True
+            e.WorkPermitSalary = 200D
+            s.channel.EmployeeSave(e, PublicMdl.CurrentUser.UserId)
+        End Using
+        LockMonth(New Date(2031, 12, 1), a, b)
+        Dim frm = CType(OpenFromDrawer("MonthlyPayrollFrm"), MonthlyPayrollFrm)
+        frm.dtpWKMonth.DateTime = New Date(2031, 12, 1)
+        Using w As New DialogWatcher With {.Handler = Sub(f)
+                                                          Dim chart = CType(f, PayrollStatisticsFrm).LorsazoWidget1.Controls.OfType(Of DevExpress.XtraCharts.ChartControl).Single()
+                                                          ' The bars by status, largest first, and the running total over them.
+                                                          Assert.Equal(2, chart.Series.Count)
+                                                          Dim rows = CType(chart.DataSource, DataTable).Rows
+                                                          Assert.Equal(rows(0)("Count"), rows(0)("Cumulative"))
+                                                          Assert.Equal(CDec(frm.grdvPayroll.DataRowCount), CDec(rows(rows.Count - 1)("Cumulative")))
+                                                          f.Close()
+                                                      End Sub}
+            frm.btnRefresh.PerformClick()
+            frm.btnStatistics.PerformClick()
+        End Using
+        frm.Close()
+        Dim rpt = CType(OpenFromDrawer("XXXPayrollReportsFrm"), XXXPayrollReportsFrm)
+        rpt.dtpFromWKMonth.DateTime = New Date(2031, 12, 1)
+        rpt.dtpToWKMonth.DateTime = New Date(2031, 12, 1)
+        Using w As New DialogWatcher
+            rpt.XtraTabControl1.SelectedTabPage = rpt.tabOutstandingBalances
+            rpt.btnRefreshEmployeeStatementSummary.PerformClick()
+            rpt.XtraTabControl1.SelectedTabPage = rpt.tabSponsoredDischarged
+            rpt.btnRefresh.PerformClick()
+        End Using
+        Dim owed = CType(rpt.grdStatementSummary.DataSource, List(Of Payroll))
+        Assert.Equal(450D, owed.Single(Function(x) x.EmployeeId = a).StatementBalance)
+        Assert.Equal(250D, owed.Single(Function(x) x.EmployeeId = b).Earning)
+        Dim transfer = CType(rpt.grdBankLetter.DataSource, List(Of EmployeeMini))
+        Assert.Equal(200D, transfer.Single(Function(x) x.EmployeeId = b).WorkPermitSalary)
+        Assert.DoesNotContain(transfer, Function(x) x.EmployeeId = a)
+        rpt.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ProjectPayrollJob_PaysTheSheetAtTheRolesRates_AndCostsTheProjectWithTheContractShare()
+        Dim company = PublicMdl.CurrentUser.CurrentCompany.CompanyId, uid = PublicMdl.CurrentUser.UserId
+        Dim month As New Date(2032, 5, 1)
+        Dim a = NewEmployee("Site A " & Tag(), New Date(2020, 1, 1), 0, 1, 600D)
+        Dim b = NewEmployee("Site B " & Tag(), New Date(2020, 1, 1), 0, 1, 400D)
+        Dim projectId, roleId As Integer
+        Dim roleName = "Promoter " & Tag()
+        Using s As New WCFServiceProvider
+            Dim e = s.channel.EmployeeRow(b)
+            e.CCTypeId = 1
+            s.channel.EmployeeSave(e, uid)
+            roleId = s.channel.PRJobRoleSave(New PRJobRole With {.JobRoleId = -1, .CompanyId = company, .JobRoleName = roleName}, uid)
+            projectId = s.channel.PRProjectSave(New PRProject With {.ProjectId = -1, .CompanyId = company, .ProjectName = "Mall " & Tag(), .IsActive = True,
+                .JobRoles = New List(Of PRProjectJobRole) From {New PRProjectJobRole With {.JobRoleId = roleId, .JobRoleName = roleName, .MonthlySalary = 310D, .AttSalary = 5D, .TarSalary = 2D, .AchSalary = 10D}}}, uid)
+            s.channel.PREmployeeJobRoleSave(New System.ComponentModel.BindingList(Of PREmployeeJobRole) From {
+                New PREmployeeJobRole With {.EmployeeId = a, .ProjectId = projectId, .JobRoleId = roleId, .FromDate = New Date(2031, 1, 1), .CCPerc = 50D},
+                New PREmployeeJobRole With {.EmployeeId = b, .ProjectId = projectId, .JobRoleId = roleId, .FromDate = New Date(2032, 5, 16), .CCPerc = 100D}}, uid)
+            ' A: four days present with a target of 3 each and an achievement of 2; B: one day present with a target of 1.
+            Dim days = Enumerable.Range(1, 4).Select(Function(d) New PRCalDay With {.EmployeeId = a, .JobRoleId = roleId, .WKDayNum = d, .AttStatusId = 10, .TarQuantity = 3D}).ToList()
+            days.Add(New PRCalDay With {.EmployeeId = b, .JobRoleId = roleId, .WKDayNum = 20, .AttStatusId = 10, .TarQuantity = 1D})
+            s.channel.PRCalDaySave(projectId, 2032, 5, days, uid)
+            Dim ach = s.channel.PRCalMonthList(projectId, 2032, 5, a).Single()
+            ach.AchQuantity = 2D
+            s.channel.PRCalMonthSave(projectId, 2032, 5, New List(Of PRCalMonth) From {ach}, uid)
+        End Using
+        Lookups.ClearCache()
+        Dim frm = CType(OpenFromDrawer("ProjectsPayrollFrm"), ProjectsPayrollFrm)
+        frm.ddlProject.EditValue = projectId
+        frm.dtpWKMonth.DateTime = month
+        Using w As New DialogWatcher With {.Answer = DialogResult.Yes}
+            frm.btnGeneratePayroll.PerformClick()
+        End Using
+        Dim lines = CType(frm.grdPayroll.DataSource, List(Of PayrollProject))
+        ' A: the month at 310, 4 days at 5, 12 targets at 2, 2 achievements at 10; B: 16 of 31 days, 1 day, 1 target.
+        Assert.Equal(310D + 20D + 24D + 20D, lines.Single(Function(x) x.EmployeeId = a).NetSalary)
+        Assert.Equal(160D + 5D + 2D, lines.Single(Function(x) x.EmployeeId = b).NetSalary)
+        frm.Close()
+
+        LockMonth(month, a, b)
+        Dim cost = CType(OpenFromDrawer("ProjectCostingFrm"), ProjectCostingFrm)
+        cost.dtpWKMonth.EditValue = month
+        cost.lstProjects.CheckIds(New List(Of Integer) From {projectId})
+        cost.chkIncludeContractSalary.Checked = True
+        cost.btnRefresh.PerformClick()
+        Dim rows = CType(cost.PivotGridControl1.DataSource, List(Of PREmployeeJobRole))
+        ' Half of A's salary goes to the project; B is costed to the unit alone.
+        Assert.Equal(374D + 300D, rows.Single(Function(x) x.EmployeeId = a).NetSalary)
+        Assert.Equal(167D, rows.Single(Function(x) x.EmployeeId = b).NetSalary)
+        cost.Close()
+    End Sub
+
+    <Fact>
+    Public Sub SalesInsuranceDue_PaysTheCollectedInsuranceBackAfterThePaybackDays_AndReversesIt()
+        Dim company = PublicMdl.CurrentUser.CurrentCompany.CompanyId, uid = PublicMdl.CurrentUser.UserId
+        Dim id = NewEmployee("Left seller " & Tag(), New Date(2020, 1, 1), 0, 1, 1000D)
+        Using s As New WCFServiceProvider
+            Dim projectId = s.channel.PRProjectSave(New PRProject With {.ProjectId = -1, .CompanyId = company, .ProjectName = "Kiosk " & Tag(), .IsActive = True,
+                .SalesInsuranceRequired = 500D, .SalesInsuranceMaxSalaryDeductionPerc = 10D, .SalesInsurancePaybackDays = 30D}, uid)
+            Dim roleId = s.channel.PRJobRoleSave(New PRJobRole With {.JobRoleId = -1, .CompanyId = company, .JobRoleName = "Seller " & Tag()}, uid)
+            s.channel.PREmployeeJobRoleSave(New System.ComponentModel.BindingList(Of PREmployeeJobRole) From {
+                New PREmployeeJobRole With {.EmployeeId = id, .ProjectId = projectId, .JobRoleId = roleId, .FromDate = New Date(2033, 1, 1), .ToDate = New Date(2033, 2, 28)}}, uid)
+            Dim incentive = s.channel.PRSalesIncentiveSave(New PRSalesIncentive With {.SalesIncentiveId = -1, .CompanyId = company, .ProjectId = projectId, .IncentiveDate = New Date(2033, 1, 5),
+                .SalesIncentiveItems = New List(Of PRSalesIncentiveItem) From {New PRSalesIncentiveItem With {.EmployeeId = id, .EmployeeName = "Left seller", .Amount = 300D}}}, uid)
+            ' Collected in January: the 300 incentive and 100 of the salary.
+            s.channel.PRSalesInsuranceSave(New PRSalesInsurance With {.SalesInsuranceId = -1, .CompanyId = company, .WKYear = 2033, .WKMonth = 1, .IsPosted = True,
+                .SalesInsuranceItems = s.channel.PRSalesInsuranceItemCalculate(company, CStr(incentive), 2033, 1)}, uid)
+        End Using
+        Dim frm = CType(OpenFromDrawer("SalesInsuranceDueFrm"), SalesInsuranceDueFrm)
+        Dim row = Function() CType(frm.grdData.DataSource, List(Of PRSalesInsuranceItem)).SingleOrDefault(Function(x) x.EmployeeId = id)
+        Dim added = Function()
+                        Using s As New WCFServiceProvider
+                            Return s.channel.AdditionDeductionList(company, uid, New Date(2033, 4, 1), New Date(2033, 4, 30), 0, True, False).Cast(Of AdditionDeduction).Where(Function(x) x.EmployeeId = id).ToList()
+                        End Using
+                    End Function
+        Using w As New DialogWatcher With {.Answer = DialogResult.Yes}
+            ' The role ended on 28 February; the 30 payback days end on 30 March.
+            frm.dtpAtDate.DateTime = New Date(2033, 3, 25)
+            frm.btnCalculate.PerformClick()
+            Assert.Null(row())
+            frm.dtpAtDate.DateTime = New Date(2033, 3, 31)
+            frm.btnCalculate.PerformClick()
+            Assert.Equal("400.000", row().PreviousPeriod)
+            frm.dtpPayrollMonth.DateTime = New Date(2033, 4, 1)
+            frm.grdvData.SelectRow(Ui.FocusRow(frm.grdvData, "EmployeeId", id))
+            frm.btnPost.PerformClick()
+            Assert.Null(row())
+            Assert.Equal(400D, added().Single().Amount)
+            frm.chkWithPosted.Checked = True
+            frm.btnCalculate.PerformClick()
+            Assert.True(row().IsPaid)
+            frm.grdvData.SelectRow(Ui.FocusRow(frm.grdvData, "EmployeeId", id))
+            frm.btnUnPost.PerformClick()
+            Assert.False(row().IsPaid)
+        End Using
+        Assert.Empty(added())
+        frm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ViolationReports_EachReportTypeIsPreparedByTheServer()
+        Dim id = NewEmployee("Warned " & Tag(), New Date(2020, 1, 1), 0, 1, 300D)
+        Dim frm = CType(OpenFromDrawer("ViolationReportsFrm"), ViolationReportsFrm)
+        Using w As New DialogWatcher
+            frm.qbEmployee.EditValue = id
+        End Using
+        Assert.StartsWith("Warned", frm.qbEmployee.QBText)
+        For Each t In {1, 2, 3}
+            frm.rdoReportType.EditValue = t
+            Using w As New DialogWatcher
+                frm.btnPrintPreview.PerformClick()
+            End Using
+            Dim page = PreviewText()
+            Assert.Contains(PublicMdl.CurrentUser.CurrentCompany.CompanyName, page)
+            ' The letter goes to the chosen employee.
+            If t = 3 Then Assert.Contains("Warned", page)
+        Next
+        frm.Close()
     End Sub
 
     <Fact>
