@@ -100,6 +100,7 @@ Namespace Model.HR
         <DataMember> Public Property PDTypeId As Integer
         <DataMember> Public Property PositionName As String
         <DataMember> Public Property TransTypeName As String
+        <DataMember> Public Property AdditionDeductionId As Integer
     End Class
 
     <DataContract>
@@ -284,6 +285,8 @@ Namespace Model.HR
         <DataMember> Public Property WorkPermitSalary As Decimal
         <DataMember> Public Property BankAccounts As List(Of EmployeeBankAccount)
         <DataMember> Public Property History As List(Of EmployeeHistory)
+        <DataMember> Public Property OUName As String
+        <DataMember> Public Property NetSalary As Decimal
     End Class
 
     <DataContract>
@@ -441,6 +444,7 @@ Namespace Model.HR
         <DataMember> Public Property PureWorkPermitSalary As Decimal
         <DataMember> Public Property TransferCharges As Decimal
         <DataMember> Public Property UnPaidLeaveDays As Integer
+        <DataMember> Public Property WorkPermitSalary As Decimal
     End Class
 
     <DataContract>
@@ -723,6 +727,9 @@ Namespace Model.HR
         <DataMember> Public Property TotalDeduction As Decimal
         <DataMember> Public Property TotalEarning As Decimal
         <DataMember> Public Property WorkingDaysDisplay As String
+        <DataMember> Public Property Earning As Decimal
+        <DataMember> Public Property Deduction As Decimal
+        <DataMember> Public Property StatementBalance As Decimal
     End Class
 
     <DataContract>
@@ -814,6 +821,8 @@ Namespace Model.HR
         <DataMember> Public Property FromDate As Date
         <DataMember> Public Property IsPrimary As Boolean
         <DataMember> Public Property ShiftId As Integer
+        <DataMember> Public Property IdNumber As String
+        <DataMember> Public Property NetSalary As Decimal
     End Class
 
     <DataContract>
@@ -1036,6 +1045,23 @@ Namespace Model.HR
     <DataContract>
     Public Class PayrollProject
         <DataMember> Public Property ProjectId As Integer
+        <DataMember> Public Property EmployeeId As Integer
+        <DataMember> Public Property EmployeeName As String
+        <DataMember> Public Property JobRoleId As Integer
+        <DataMember> Public Property JobRoleName As String
+        <DataMember> Public Property AttQuantity As Decimal
+        <DataMember> Public Property AttSalary As Decimal
+        <DataMember> Public Property TotalAttSalary As Decimal
+        <DataMember> Public Property TarQuantity As Decimal
+        <DataMember> Public Property TarSalary As Decimal
+        <DataMember> Public Property TotalTarSalary As Decimal
+        <DataMember> Public Property AchQuantity As Decimal
+        <DataMember> Public Property AchSalary As Decimal
+        <DataMember> Public Property TotalAchSalary As Decimal
+        <DataMember> Public Property MonthWorkDays As Integer
+        <DataMember> Public Property MonthlySalary As Decimal
+        <DataMember> Public Property TotalMonthlySalary As Decimal
+        <DataMember> Public Property NetSalary As Decimal
     End Class
 
     <DataContract>
