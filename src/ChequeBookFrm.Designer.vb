@@ -185,7 +185,7 @@ Partial Class ChequeBookFrm
         Me.qbDesign.QBParam1 = -1
         Me.qbDesign.QBParam2 = -1
         Me.qbDesign.QBText = ""
-        Me.qbDesign.QBType = LORSAZO.Model.Common.ListType.Design
+        Me.qbDesign.QBType = LORSAZO.Model.Common.ListType.ChequeDesign
         Me.qbDesign.QBView = QuickBrowseView.ListView
         Me.qbDesign.Size = New System.Drawing.Size(199, 20)
         Me.qbDesign.TabIndex = 3

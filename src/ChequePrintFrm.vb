@@ -140,6 +140,7 @@ Public Class ChequePrintFrm
             Using srv As New WCFReference.WCFServiceProvider
                 ' The returned id becomes _RecordId, which the next Save sends as PrintId.
                 _RecordId = srv.channel.ChequePrintSave(obj, CurrentUser.UserId)
+                obj.PrintId = _RecordId
             End Using
             Return True
         Catch ex As Exception

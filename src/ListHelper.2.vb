@@ -20,7 +20,7 @@ Partial Friend Class ListHelper
                 Using svModel As New WCFReference.WCFServiceProvider
                     List = svModel.channel.UserList(e.WithDeleted)
                 End Using
-            Case Model.Common.ListType.BankAccount
+            Case Model.Common.ListType.BankAccount, Model.Common.ListType.FinBanks, Model.Common.ListType.Banks
                 Using svModel As New WCFReference.WCFServiceProvider
                     List = svModel.channel.BankAccountList(e.CompanyId, -1, -1, False, e.WithDeleted)
                 End Using

@@ -82,6 +82,11 @@ Partial Friend Class ListHelper
             Case ListType.ReturnCriteria : FormName = "InvoiceFrm" : FormMembers("TransType") = fnTransType.ReturnCriteria
             Case ListType.ReturnSales : FormName = "InvoiceFrm" : FormMembers("TransType") = fnTransType.ReturnSales
             Case ListType.ReturnPurchase : FormName = "InvoiceFrm" : FormMembers("TransType") = fnTransType.ReturnPurchase
+            Case ListType.ARPayment : FormName = "PaymentFrm" : FormMembers("TransType") = fnTransType.ARPmt
+            Case ListType.APPayment : FormName = "PaymentFrm" : FormMembers("TransType") = fnTransType.APPmt
+            Case ListType.TransferMoney : FormName = "PaymentFrm" : FormMembers("TransType") = fnTransType.Bank_Pmt
+            Case ListType.SalesPayment : FormName = "PaymentFrm" : FormMembers("TransType") = fnTransType.SalesPmt
+            Case ListType.PurchasePayment : FormName = "PaymentFrm" : FormMembers("TransType") = fnTransType.PurchasePmt
             Case ListType.ChequeBook : FormName = "ChequeBookFrm"
             Case ListType.ChequeDesign : FormName = "ChequeDesignFrm"
             Case ListType.ChequePrint : FormName = "ChequePrintFrm"

@@ -64,6 +64,16 @@ Namespace Model.Common
     End Class
 
     <DataContract>
+    Public Class BankAccount
+        <DataMember> Public Property BankAccountId As Integer
+        <DataMember> Public Property BankAccountName As String
+        <DataMember> Public Property AccountNo As String
+        <DataMember> Public Property CompanyId As Integer
+        <DataMember> Public Property CurrencyId As Integer
+        <DataMember> Public Property IsActive As Boolean
+    End Class
+
+    <DataContract>
     Public Class ChequeBook
         <DataMember> Public Property BankAccountId As Integer
         <DataMember> Public Property BookId As Integer

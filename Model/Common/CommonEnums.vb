@@ -473,7 +473,7 @@ Namespace Model.Common
     End Enum
 
     Public Enum PrintChequeStatus
-        Passed
+        Passed = 2
     End Enum
 
     Public Enum PubllishSource

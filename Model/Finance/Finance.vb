@@ -64,6 +64,33 @@ Namespace Model.Finance
     End Class
 
     <DataContract>
+    Public Class Payment
+        <DataMember> Public Property PaymentId As Integer
+        <DataMember> Public Property PaymentNo As String
+        <DataMember> Public Property PaymentDate As Date
+        <DataMember> Public Property PartyName As String
+        <DataMember> Public Property BankAccountName As String
+        <DataMember> Public Property Amount As Decimal
+        <DataMember> Public Property LCAmount As Decimal
+        <DataMember> Public Property DocNo As String
+        <DataMember> Public Property DocDate As Date?
+        <DataMember> Public Property DocBankName As String
+        <DataMember> Public Property Note As String
+        <DataMember> Public Property IsPosted As Boolean
+        <DataMember> Public Property IsDeposited As Boolean
+        <DataMember> Public Property CompanyId As Integer
+        <DataMember> Public Property TransTypeId As fnTransType
+        <DataMember> Public Property AccountTypeId As Integer
+        <DataMember> Public Property RefId As Integer
+        <DataMember> Public Property BankAccountId As Integer
+        <DataMember> Public Property CurrencyId As Integer
+        <DataMember> Public Property PaymentMethodId As Integer
+        <DataMember> Public Property VhrId As Integer
+        <DataMember> Public Property Invoices As New List(Of SettlementInvoice)
+        <DataMember> Public Property RecordInfo As Common.RecordInfo
+    End Class
+
+    <DataContract>
     Public Class PaymentPostSetup
         <DataMember> Public Property AccountName As String
         <DataMember> Public Property AccountTypeId As Integer

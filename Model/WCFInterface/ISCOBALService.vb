@@ -598,6 +598,10 @@ Namespace WCFInterface
         <OperationContract>
         Function PaymentList(ByVal CompanyId As Integer, ByVal FnTransType As LORSAZO.Model.Finance.fnTransType, ByVal FromDate As Date, ByVal ToDate As Date, ByVal WithDeleted As Boolean) As ObjectList
         <OperationContract>
+        Function PaymentRow(ByVal Id As Integer) As LORSAZO.Model.Finance.Payment
+        <OperationContract>
+        Function PaymentSave(ByVal Obj As LORSAZO.Model.Finance.Payment, ByVal UserId As Integer) As Integer
+        <OperationContract>
         Function PaymentPostSetupList(ByVal CompanyId As Integer) As System.ComponentModel.BindingList(Of LORSAZO.Model.Finance.PaymentPostSetup)
         <OperationContract>
         Sub PaymentPostSetupSaveList(ByVal PP As System.ComponentModel.BindingList(Of LORSAZO.Model.Finance.PaymentPostSetup), ByVal UserId As Integer)

@@ -7,7 +7,7 @@ Partial Public Class Service
 
     ''' <summary>The list operation that ListHelper.GetListData calls for each ListType.</summary>
     Private Const ListOperations As String =
-        "User=UserList;BankAccount=BankAccountList;BankAccountByCurrency=BankAccountList;Company=CompanyList;Country=CountryList;Currency=CurrencyList;ExchangeRate=ExchangeList;Customer=CustomerList" & ";" &
+        "User=UserList;Bankaccount=BankAccountList;FinBanks=BankAccountList;Banks=BankAccountList;BankAccountByCurrency=BankAccountList;Company=CompanyList;Country=CountryList;Currency=CurrencyList;ExchangeRate=ExchangeList;Customer=CustomerList" & ";" &
         "Lookup=LookupList;Vendor=VendorList;OU=OUList;OrgUnit=OUList;Role=RoleList;DashboardWidget=DashboardWidgetList;Image=ImageList;LogTable=LogTableList;Report=PublishList" & ";" &
         "Design=PublishList;Workflow=PublishList;Webform=PublishList;Dashboard=PublishList;UOM=UOMList;ChequeBook=ChequeBookList;ChequeDesign=ChequeDesignList;ChequePrint=ChequePrintList" & ";" &
         "LetterHead=LetterHeadList;Area=AreaList;AreaGroup=AreaGroupList;Default=DefaultValueList;EmailSetting=EmailSettingList;Document=DocumentListGeneral;DocType=DocTypeList;JobPost=JobPostList" & ";" &
@@ -188,10 +188,6 @@ Partial Public Class Service
         Return XSave("CategorySave", Cat, UserId)
     End Function
 
-    Public Function ChequeBookItemListAvailable(CompanyId As Integer, Arg2 As Integer) As List(Of Common.ChequeBookItem) Implements ISCOBALService.ChequeBookItemListAvailable
-        Throw NotAvailable("ChequeBookItemListAvailable")
-    End Function
-
     Public Function ChequeBookList(CompanyId As Integer, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.ChequeBookList
         Return XList(Of ObjectList)("ChequeBookList", CompanyId, WithDeleted)
     End Function
@@ -199,18 +195,6 @@ Partial Public Class Service
     Public Function ChequeBookRow(Id As Integer) As Common.ChequeBook Implements ISCOBALService.ChequeBookRow
         Return XRow(Of Common.ChequeBook)("ChequeBookRow", Id)
     End Function
-
-    Public Function ChequeBookSave(Obj As Common.ChequeBook, UserId As Integer) As Integer Implements ISCOBALService.ChequeBookSave
-        Return XSave("ChequeBookSave", Obj, UserId)
-    End Function
-
-    Public Function ChequeDepositList(Currency As Integer, FromDate As Date, ToDate As Date, ShowDeposited As Boolean) As List(Of Finance.ChequeDeposit) Implements ISCOBALService.ChequeDepositList
-        Return XList(Of List(Of Finance.ChequeDeposit))("ChequeDepositList", Currency, FromDate, ToDate, ShowDeposited)
-    End Function
-
-    Public Sub ChequeDepositStatusChange(Ids As String, IsAccountCredit As Boolean) Implements ISCOBALService.ChequeDepositStatusChange
-        Throw NotAvailable("ChequeDepositStatusChange")
-    End Sub
 
     Public Function ChequeDesignList(CompanyId As Integer, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.ChequeDesignList
         Return XList(Of ObjectList)("ChequeDesignList", CompanyId, WithDeleted)
@@ -235,10 +219,6 @@ Partial Public Class Service
     Public Function ChequePrintSave(Obj As Common.ChequePrint, UserId As Integer) As Integer Implements ISCOBALService.ChequePrintSave
         Return XSave("ChequePrintSave", Obj, UserId)
     End Function
-
-    Public Sub ChequePrintSaveStatus(Ids As String, PrintChequeStatus As Common.PrintChequeStatus, UserId As Integer) Implements ISCOBALService.ChequePrintSaveStatus
-        Throw NotAvailable("ChequePrintSaveStatus")
-    End Sub
 
     Public Function CompanyLicenseList(CompanyId As Integer, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.CompanyLicenseList
         Return XList(Of ObjectList)("CompanyLicenseList", CompanyId, WithDeleted)
@@ -805,10 +785,6 @@ Partial Public Class Service
 
     Public Function PassportTransList(CompanyId As Integer, UserId As Integer, FromDate As Date, ToDate As Date, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.PassportTransList
         Return XList(Of ObjectList)("PassportTransList", CompanyId, UserId, FromDate, ToDate, WithDeleted)
-    End Function
-
-    Public Function PaymentList(CompanyId As Integer, FnTransType As Finance.fnTransType, FromDate As Date, ToDate As Date, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.PaymentList
-        Return XList(Of ObjectList)("PaymentList", CompanyId, FnTransType, FromDate, ToDate, WithDeleted)
     End Function
 
     Public Function PaymentPostSetupList(CompanyId As Integer) As BindingList(Of Finance.PaymentPostSetup) Implements ISCOBALService.PaymentPostSetupList

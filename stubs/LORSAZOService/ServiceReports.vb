@@ -85,6 +85,10 @@ Partial Public Class Service
         Select Case ReportFilename.ToLowerInvariant()
             Case "fnfaitembarcoderpt" : rpt.RegisterData(FAItemLabels(CompanyId, param("ItemIds")), "FAItems")
             Case "pscashinvoicerpt" : CashInvoice(rpt, CInt(Val(param("InvoiceId"))), CInt(Val(param("PaymentId"))), CInt(Val(param("SessionId"))))
+            Case "fnpaymentrpt"
+                Dim p = Store.List(Of Payment)(Function(x) x.PaymentId = CInt(Val(param("PaymentId"))))
+                rpt.RegisterData(RecordsTable(p), "Payment")
+                rpt.RegisterData(RecordsTable(p.SelectMany(Function(x) x.Invoices)), "Invoices")
         End Select
         If Store.List(Of HR.ContractTemplate)(Function(t) String.Equals(t.FileName, ReportFilename, StringComparison.OrdinalIgnoreCase)).Any() Then rpt.RegisterData(ContractEmployee(param("EmployeeId")), "Employee")
         rpt.Prepare()
