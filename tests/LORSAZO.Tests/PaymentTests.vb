@@ -171,4 +171,28 @@ Public Class PaymentTests
         frm.Close()
     End Sub
 
+    <Fact>
+    Public Sub PaymentPosting_SettlesTheInvoicesItNamesOldestDueFirst_AndNeedsAnOpenFiscalPeriod()
+        Dim company = PublicMdl.CurrentUser.CurrentCompany.CompanyId
+        Dim v As New Voucher With {.VhrId = -1, .CompanyId = company, .VhrTypeId = 1, .VhrDate = Today}
+        v.VhrItems.Add(New VoucherItem With {.AccountTypeId = 1, .RefId = 43, .AccountName = "Gulf Trading Co.", .Debit = 300D, .LCDebit = 300D})
+        v.VhrItems.Add(New VoucherItem With {.AccountTypeId = 2, .RefId = 8, .AccountName = "Sales", .Credit = 300D, .LCCredit = 300D})
+        Using s As New WCFServiceProvider
+            s.channel.VhrSave(v)
+            s.channel.ScheduleSave(New System.ComponentModel.BindingList(Of Schedule) From {
+                New Schedule With {.RefName = "coCustomer", .RefId = 43, .VhrItemId = v.VhrItems(0).VhrItemId, .DueDate = Today.AddMonths(1), .Amount = 100D, .LCAmount = 100D},
+                New Schedule With {.RefName = "coCustomer", .RefId = 43, .VhrItemId = v.VhrItems(0).VhrItemId, .DueDate = Today, .Amount = 200D, .LCAmount = 200D}}, PublicMdl.CurrentUser.UserId)
+            Dim p As New Payment With {.PaymentId = -1, .CompanyId = company, .TransTypeId = fnTransType.ARPmt, .AccountTypeId = 1, .RefId = 43, .PartyName = "Gulf Trading Co.",
+                .BankAccountId = 1, .BankAccountName = "Main Current Account", .CurrencyId = 1, .Amount = 250D, .PaymentDate = New Date(2031, 1, 5), .IsPosted = True}
+            p.Invoices.Add(New SettlementInvoice With {.InvoiceNo = v.VhrNo, .LCAmount = 250D})
+            Assert.ThrowsAny(Of FaultException)(Sub() s.channel.PaymentSave(p, PublicMdl.CurrentUser.UserId))
+            Assert.Equal(300D, s.channel.SettlementInvoice("coCustomer", 43, False).Sum(Function(x) x.DueAmount))
+            p.PaymentDate = Today
+            s.channel.PaymentSave(p, PublicMdl.CurrentUser.UserId)
+            Dim due = s.channel.SettlementInvoice("coCustomer", 43, False).Single()
+            Assert.Equal(50D, due.DueAmount)
+            Assert.Equal(Today.AddMonths(1), due.DueDate.Date)
+        End Using
+    End Sub
+
 End Class
