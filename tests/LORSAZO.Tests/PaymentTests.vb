@@ -1,6 +1,4 @@
-Imports System.IO
 Imports System.ServiceModel
-Imports System.Text
 Imports System.Windows.Forms
 Imports LORSAZO
 Imports LORSAZO.Model.Common
@@ -9,7 +7,7 @@ Imports LORSAZO.WCFReference
 
 ''' <summary>
 ''' Payments and cheques from the main window: a payment of its list (saved, reopened, printed and posted), the cheques
-''' printed from a cheque book, and the deposit of a cheque received.
+''' printed from a cheque book, the deposit of a cheque received, and what posting a payment settles.
 ''' </summary>
 <Collection("Server")>
 Public Class PaymentTests
@@ -17,13 +15,6 @@ Public Class PaymentTests
     Public Sub New(fx As ServerFixture)
         Session.BeginBehindLicence()
     End Sub
-
-    Private Shared Function PreparedText(viewer As ReportViewerFrm) As String
-        Using ms As New MemoryStream
-            viewer.rpt.SavePrepared(ms)
-            Return Encoding.UTF8.GetString(ms.ToArray())
-        End Using
-    End Function
 
     <Fact>
     Public Sub TransferMoneyJob_SavedFromItsListReopenedPrintedAndPosted()
@@ -60,7 +51,7 @@ Public Class PaymentTests
         End Using
         lst.ParentForm.Close()
         Dim viewer = Application.OpenForms.OfType(Of ReportViewerFrm)().Single()
-        Assert.Contains(no, PreparedText(viewer))
+        Assert.Contains(no, ServerOpsTests.PreparedText(viewer))
         viewer.Close()
         Using s As New WCFServiceProvider
             Dim p = s.channel.PaymentRow(id)
