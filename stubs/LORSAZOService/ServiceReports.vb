@@ -93,6 +93,10 @@ Partial Public Class Service
             Case "fnincomestatementrpt" : IncomeStatementReport(rpt, param("CompanyIds"), CInt(Val(param("MasterCOACompanyId"))), CDec(Val(param("LCExchRate"))), CDate(param("FromDate")), CDate(param("ToDate")), CInt(Val(param("LevelNo"))), param("WithNonPosted") = "True")
             Case "fnvoucherrpt" : VoucherReport(rpt, CInt(Val(param("VhrId"))))
             Case "hrleaverpt", "hrmedicalreportrpt", "hrsettlementrpt", "hrclearanceformrpt", "hrsettlementletterrpt", "hrviolationsrpt", "hrviolationsbyemployeerpt", "hrviolationletterrpt" : HRReportData(rpt, ReportFilename, param)
+            Case "fnpaymentrpt"
+                Dim p = Store.List(Of Payment)(Function(x) x.PaymentId = CInt(Val(param("PaymentId"))))
+                rpt.RegisterData(RecordsTable(p), "Payment")
+                rpt.RegisterData(RecordsTable(p.SelectMany(Function(x) x.Invoices)), "Invoices")
         End Select
         If Store.List(Of HR.ContractTemplate)(Function(t) String.Equals(t.FileName, ReportFilename, StringComparison.OrdinalIgnoreCase)).Any() Then rpt.RegisterData(ContractEmployee(param("EmployeeId"), param("CandidateId")), "Employee")
         rpt.Prepare()
