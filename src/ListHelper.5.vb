@@ -26,7 +26,7 @@ Partial Friend Class ListHelper
             Case ListType.Image : FormName = "ImageFrm"
             Case ListType.LogTable : FormName = "LogTableFrm"
             Case ListType.Job : FormName = "JobFrm"
-            Case ListType.Company : FormName = "CompanyFrm"
+            Case ListType.Company, ListType.CompanyInformation : FormName = "CompanyFrm"
             Case ListType.CompanyLicense : FormName = "CompanyLicenseFrm"
             Case ListType.Country : FormName = "CountryFrm"
             Case ListType.Area : FormName = "AreaFrm"
@@ -40,7 +40,7 @@ Partial Friend Class ListHelper
             Case ListType.LetterHead, ListType.coLetterHead : FormName = "LetterHeadFrm"
             Case ListType.Signatory : FormName = "SignatoryFrm"
             Case ListType.Extension : FormName = "ExtensionFrm"
-            Case ListType.Employee, ListType.EmployeeReport, ListType.EmployeeReportEditableOnly : FormName = "EmployeeFrm"
+            Case ListType.Employee, ListType.Employees, ListType.EmployeeReport, ListType.EmployeeReportEditableOnly : FormName = "EmployeeFrm"
             Case ListType.OU : FormName = "OUFrm"
             Case ListType.Position : FormName = "PositionFrm"
             Case ListType.Holiday : FormName = "HolidayFrm"
@@ -78,6 +78,13 @@ Partial Friend Class ListHelper
             Case ListType.APInvoice : FormName = "InvoiceFrm" : FormMembers("TransType") = fnTransType.APInv
             Case ListType.APCNInvoice : FormName = "InvoiceFrm" : FormMembers("TransType") = fnTransType.APCR
             Case ListType.SalesInvoice : FormName = "InvoiceFrm" : FormMembers("TransType") = fnTransType.SalesInv
+            Case ListType.FinancialTransaction
+                ' A pending transaction of the notifications: the invoice, in the form of its kind.
+                FormName = "InvoiceFrm"
+                Using s As New WCFReference.WCFServiceProvider
+                    Dim inv = s.channel.InvoiceRow(e.SelectedRecordId)
+                    If inv IsNot Nothing Then FormMembers("TransType") = inv.TransTypeId
+                End Using
             Case ListType.PurchaseInvoice : FormName = "InvoiceFrm" : FormMembers("TransType") = fnTransType.PurchaseInv
             Case ListType.ReturnCriteria : FormName = "InvoiceFrm" : FormMembers("TransType") = fnTransType.ReturnCriteria
             Case ListType.ReturnSales : FormName = "InvoiceFrm" : FormMembers("TransType") = fnTransType.ReturnSales

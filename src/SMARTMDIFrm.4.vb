@@ -80,6 +80,7 @@ Partial Class SMARTMDIFrm
             tmrNewVersion.Start()
             tmrNotifications.Start()
             CheckNotifications()
+            OpenStartupWindows()
         Catch ex As Exception
             SMessage.Show(ex, "")
         End Try
@@ -796,6 +797,20 @@ Partial Class SMARTMDIFrm
             AlertControl1.Show(Me, Res.GetRes("Notifications"), String.Format(Res.GetRes("YouHaveXNotifications", " ({0})"), NotificationsCount))
             IsAlertShowed = True
         End If
+    End Sub
+
+    ''' <summary>
+    ''' The user's dashboards marked Show on startup, opened as the dashboard selection opens one, and the notifications
+    ''' when the user chose to see them at start.
+    ''' </summary>
+    Private Sub OpenStartupWindows()
+        Using wcf As New WCFServiceProvider
+            For Each d In wcf.channel.DashboardList(CurrentUser.UserId, False).Where(Function(x) x.OnStartup)
+                Dim frm As New DashboardFrm With {.Tag = "coDashboard", .MdiParent = Me, .DashboardId = d.DashboardId}
+                frm.Show()
+            Next
+        End Using
+        If Reg.Get("ShowNotificationsOnStarup", "0") = "1" Then OpenByCode("NotificationReportFrm", Res.GetRes("Notifications"))
     End Sub
 
     Private Sub btnNotifications_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnNotifications.ItemClick

@@ -5,14 +5,14 @@ Namespace Model.Common
         <DataMember> Public Property AdhocId As Integer
         <DataMember> Public Property AdhocName As String
         <DataMember> Public Property ColumnAutoWidth As Boolean
-        <DataMember> Public Property Columns As List(Of AdhocColumn)
+        <DataMember> Public Property Columns As New ComponentModel.BindingList(Of AdhocColumn)
         <DataMember> Public Property Description As String
         <DataMember> Public Property FReportName As String
         <DataMember> Public Property GroupByCount As Boolean
         <DataMember> Public Property GroupName As String
         <DataMember> Public Property IsActive As Boolean
         <DataMember> Public Property IsScheduled As Boolean
-        <DataMember> Public Property Labels As List(Of AdhocLabel)
+        <DataMember> Public Property Labels As New ComponentModel.BindingList(Of AdhocLabel)
         <DataMember> Public Property LogoHeight As Decimal
         <DataMember> Public Property LogoWidth As Decimal
         <DataMember> Public Property MarginBottom As Decimal
@@ -22,7 +22,7 @@ Namespace Model.Common
         <DataMember> Public Property ModuleId As Integer
         <DataMember> Public Property OrientationId As Integer
         <DataMember> Public Property PageHeaderHeight As Decimal
-        <DataMember> Public Property Parameters As List(Of AdhocParameter)
+        <DataMember> Public Property Parameters As New ComponentModel.BindingList(Of AdhocParameter)
         <DataMember> Public Property RecordInfo As RecordInfo
         <DataMember> Public Property RowHeight As Integer
         <DataMember> Public Property ScheduleJobId As Integer
@@ -656,6 +656,16 @@ Namespace Model.Common
         <DataMember> Public Property ColumnId As Integer
         <DataMember> Public Property IsDeleted As Boolean
         <DataMember> Public Property ThemeColorTypeId As Integer
+        <DataMember> Public Property FieldName As String
+        <DataMember> Public Property FieldCaption As String
+        <DataMember> Public Property ColumnFormatTypeId As Integer
+        <DataMember> Public Property CustomFormat As String
+        <DataMember> Public Property HeaderAlignmentTypeId As Integer
+        <DataMember> Public Property CellAlignmentTypeId As Integer
+        <DataMember> Public Property ColumnWidth As Integer
+        <DataMember> Public Property GroupBy As Boolean
+        <DataMember> Public Property SortNo As Integer
+        <DataMember> Public Property SummaryTypeId As Integer
     End Class
 
     <DataContract>
@@ -663,6 +673,8 @@ Namespace Model.Common
         <DataMember> Public Property AdhocId As Integer
         <DataMember> Public Property IsDeleted As Boolean
         <DataMember> Public Property ParameterId As Integer
+        <DataMember> Public Property ParameterInputId As Integer
+        <DataMember> Public Property DisplayName As String
     End Class
 
     <DataContract>

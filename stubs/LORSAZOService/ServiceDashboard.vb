@@ -1,5 +1,5 @@
-' Part of the replacement for the LORSAZO application server (the real one can't be had here): the dashboard
-' widgets' queries.
+' Part of the replacement for the LORSAZO application server (the real one can't be had here): the dashboards and
+' the widgets' queries.
 Imports System.Runtime.Serialization
 Imports System.ServiceModel
 Imports System.Text.RegularExpressions
@@ -12,6 +12,12 @@ Public Class WidgetQuery
 End Class
 
 Partial Public Class Service
+
+    ''' <summary>Stores a dashboard and returns its id; the widgets closed on it (marked deleted) are dropped.</summary>
+    Public Function DashboardSave(Obj As Common.Dashboard, UserId As Integer) As Integer Implements ISCOBALService.DashboardSave
+        If Obj.Items IsNot Nothing Then Obj.Items.RemoveAll(Function(x) x.IsDeleted)
+        Return CInt(XSave("DashboardSave", Obj, UserId))
+    End Function
 
     ''' <summary>Runs the widget's stored query with the period (dates as stored, yyyy-MM-dd HH:mm:ss), company and user as parameters.</summary>
     Public Function DashboardWidgetExecute(WidgetId As Integer, CompanyId As Integer, UserId As Integer, FromDate As Date, ToDate As Date) As DataTable Implements ISCOBALService.DashboardWidgetExecute

@@ -15,7 +15,12 @@ Partial Public Class Service
         Return d > Date.MinValue AndAlso d.Date <= Today.Date.AddDays(NotifyDaysAhead)
     End Function
 
-    ''' <summary>Documents of the company, and employees' ID cards and passports, that expire within NotifyDaysAhead days of Today or have expired.</summary>
+    ''' <summary>
+    ''' Documents of the company, and employees' ID cards and passports, that expire within NotifyDaysAhead days of Today or
+    ''' have expired; employees whose probation (their policy's days from joining) ends within NotifyDaysAhead days either
+    ''' side of Today; the company's pending transactions (invoices not posted). CRM activities are kept by no record class
+    ''' here, so none is listed.
+    ''' </summary>
     Public Function NotificationReport(CompanyId As Integer, UserId As Integer, Today As Date) As List(Of Utility.Notification) Implements ISCOBALService.NotificationReport
         Dim res As New List(Of Utility.Notification)
         For Each s In Store.Records(GetType(DMS.Document)).Where(Function(x) Not x.Deleted)
@@ -29,6 +34,16 @@ Partial Public Class Service
             Dim e = CType(s.Rec, HR.Employee)
             If IsDue(e.IdExpiryDate, Today) Then res.Add(EmployeeNote(ExpiryNote(Common.PlanType.IdExpiry, "hrEmployee", s.Key, e.IdExpiryDate, Today), e, e.IdNumber))
             If IsDue(e.PassportExpiryDate, Today) Then res.Add(EmployeeNote(ExpiryNote(Common.PlanType.PassportExpiry, "hrEmployee", s.Key, e.PassportExpiryDate, Today), e, e.PassportNo))
+            Dim policy = Store.List(Of HR.PolicyGeneral)(Function(x) x.PolicyId = e.PolicyId).FirstOrDefault()
+            If policy Is Nothing OrElse policy.ProbationPeriodDays <= 0 OrElse e.JoiningDate = Date.MinValue Then Continue For
+            Dim probationEnd = e.JoiningDate.AddDays(CDbl(policy.ProbationPeriodDays))
+            If IsDue(probationEnd, Today) AndAlso probationEnd >= Today.Date.AddDays(-NotifyDaysAhead) Then
+                res.Add(EmployeeNote(ExpiryNote(Common.PlanType.ProbationEvaluation, "hrEmployee", s.Key, probationEnd, Today), e, e.IdNumber))
+            End If
+        Next
+        For Each i In Store.List(Of Finance.Invoice)(Function(x) x.StatusId = 1 AndAlso (CompanyId <= 0 OrElse x.CompanyId = CompanyId))
+            res.Add(New Utility.Notification With {.PlanId = Common.PlanType.PendingTransactions, .RefName = "fnFATrans", .RefId = i.InvoiceId, .TransNo = i.InvoiceNo,
+                .TransTypeName = i.TransTypeId.ToString(), .TransDate = i.InvoiceDate, .ExpiryPeriod = String.Format("Pending for {0} day(s)", CInt((Today.Date - i.InvoiceDate.Date).TotalDays))})
         Next
         Return res.OrderBy(Function(x) x.TransDate).ToList()
     End Function

@@ -341,10 +341,6 @@ Partial Public Class Service
         Return XRow(Of Common.Dashboard)("DashboardRow", DashboardId)
     End Function
 
-    Public Function DashboardSave(Obj As Common.Dashboard, UserId As Integer) As Integer Implements ISCOBALService.DashboardSave
-        Return XSave("DashboardSave", Obj, UserId)
-    End Function
-
     Public Function DashboardWidgetList(CompanyId As Integer, UserId As Integer, WithDeleted As Boolean) As List(Of Common.DashboardWidget) Implements ISCOBALService.DashboardWidgetList
         Return XList(Of List(Of Common.DashboardWidget))("DashboardWidgetList", CompanyId, UserId, WithDeleted)
     End Function

@@ -37,8 +37,18 @@ Partial Public Class Service
         Throw New FaultException(String.Format("The report ""{0}"" is not on the server.", ReportFilename))
     End Function
 
+    ''' <summary>The definition to design: the saved or shipped one; a new report (a name of neither) starts from an empty page.</summary>
     Public Function GetFastReportBytesForDesign(ReportFilename As String, ReportFolderName As String) As Byte() Implements ISCOBALService.GetFastReportBytesForDesign
-        Return ReportDefinitionBytes(ReportFilename, ReportFolderName)
+        Try
+            Return ReportDefinitionBytes(ReportFilename, ReportFolderName)
+        Catch ex As FaultException When Not String.IsNullOrWhiteSpace(ReportFilename)
+            Dim rpt As New FastReport.Report
+            rpt.Pages.Add(New FastReport.ReportPage With {.Name = "Page1"})
+            Using ms As New MemoryStream
+                rpt.Save(ms)
+                Return ms.ToArray()
+            End Using
+        End Try
     End Function
 
     ''' <summary>Keeps the definition (it must load as a report) in place of the one saved or shipped before.</summary>

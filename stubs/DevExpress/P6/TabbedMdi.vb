@@ -114,6 +114,8 @@ Namespace DevExpress.XtraTabbedMdi
             Dim f = TryCast(e.Control, Form)
             If f Is Nothing Then Return
             f.FormBorderStyle = FormBorderStyle.None
+            ' A tab already fills the MDI area; Mono's MDI layout and the fill would resize a maximized child back and forth for ever.
+            If f.WindowState = FormWindowState.Maximized Then f.WindowState = FormWindowState.Normal
             f.Dock = DockStyle.Fill
             AddHandler f.VisibleChanged, AddressOf ChildVisibleChanged
             AddHandler f.FormClosed, AddressOf ChildClosed
