@@ -18,10 +18,6 @@ Public Class DashboardReportTests
         Session.BeginBehindLicence()
     End Sub
 
-    Private Shared Function Unique(Prefix As String) As String
-        Return Prefix & " " & Guid.NewGuid().ToString("N").Substring(0, 8)
-    End Function
-
     ''' <summary>The dashboard of that name, chosen in the drawer's dashboard selection: the window it opens in the main window.</summary>
     Private Shared Function OpenDashboard(Name As String) As DashboardFrm
         Dim chooser = CType(Ui.OpenFromDrawer("DashboardChangeFrm"), DashboardChangeFrm)
@@ -63,7 +59,7 @@ Public Class DashboardReportTests
 
     <Fact>
     Public Sub DashboardJob_OpenedInTheMainWindow_AClosedWidgetStaysClosed()
-        Dim name = Unique("Sales board")
+        Dim name = Ui.Unique("Sales board")
         SavedDashboard(name, False, 2, 4)
         Dim frm = OpenDashboard(name)
         Assert.True(frm.Visible)
@@ -85,7 +81,7 @@ Public Class DashboardReportTests
 
     <Fact>
     Public Sub DashboardShownOnStartup_OpensWithTheMainWindow()
-        Dim name = Unique("Start board")
+        Dim name = Ui.Unique("Start board")
         Dim id = SavedDashboard(name, True, 4)
         Dim main As New SMARTMDIFrm
         Try
@@ -104,13 +100,13 @@ Public Class DashboardReportTests
 
     <Fact>
     Public Sub AdhocJob_TwoColumnsSavedAndReopened()
-        Dim name = Unique("Areas by name")
+        Dim name = Ui.Unique("Areas by name")
         Dim frm = CType(Ui.OpenFromDrawer("AdhocFrm"), AdhocFrm)
         frm.txtName.Text = name
         frm.txtSQLStatement.SQLText = "SELECT AreaId, AreaName FROM Area"
         Dim grid = frm.grdColumns.Controls.Cast(Of Control)().SelectMany(Function(c) c.Controls.OfType(Of DataGridView)()).Single()
         ' The first line from a key in the empty grid, the second typed in the new-item row.
-        Ui.PressKey(grid, Keys.Insert)
+        Ui.PressGridKey(frm.grdvColumns, Keys.Insert)
         frm.grdvColumns.SetRowCellValue(0, "FieldName", "AreaId")
         frm.grdvColumns.SetRowCellValue(0, "FieldCaption", "Id")
         GetType(DataGridView).GetMethod("OnCellMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid,
@@ -180,9 +176,9 @@ Public Class DashboardReportTests
     Public Sub Notification_DoubleClickedOpensTheEmployee()
         Dim company = PublicMdl.CurrentUser.CurrentCompany.CompanyId
         Dim id As Integer
-        Dim idNo = Unique("ID")
+        Dim idNo = Ui.Unique("ID")
         Using s As New WCFServiceProvider
-            Dim ou = s.channel.OUSave(New OU With {.OUId = -1, .OUName = Unique("Unit"), .CompanyId = company, .IsActive = True}, PublicMdl.CurrentUser.UserId)
+            Dim ou = s.channel.OUSave(New OU With {.OUId = -1, .OUName = Ui.Unique("Unit"), .CompanyId = company, .IsActive = True}, PublicMdl.CurrentUser.UserId)
             Dim pos = s.channel.PositionSave(New Position With {.PositionId = -1, .PositionName = "Officer", .CompanyId = company}, PublicMdl.CurrentUser.UserId)
             id = s.channel.EmployeeSave(New Employee With {.EmployeeId = -1, .CompanyId = company, .FirstName = "Sara", .OUId = ou, .PositionId = pos,
                 .IdNumber = idNo, .IdExpiryDate = Today.AddDays(10)}, PublicMdl.CurrentUser.UserId)
@@ -200,7 +196,7 @@ Public Class DashboardReportTests
         Dim id As Integer
         Using s As New WCFServiceProvider
             id = s.channel.InvoiceSave(New Invoice With {.InvoiceId = -1, .CompanyId = PublicMdl.CurrentUser.CurrentCompany.CompanyId, .TransTypeId = fnTransType.APInv,
-                .InvoiceNo = Unique("PI"), .InvoiceDate = Today.AddDays(-3)}, PublicMdl.CurrentUser.UserId)
+                .InvoiceNo = Ui.Unique("PI"), .InvoiceDate = Today.AddDays(-3)}, PublicMdl.CurrentUser.UserId)
         End Using
         Dim opened As fnTransType = fnTransType.SalesInv
         OpenNotification(Function(f) f.tabPendingTrans, id, Sub(f)

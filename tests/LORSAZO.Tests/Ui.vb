@@ -13,6 +13,16 @@ Public Module Ui
         GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ctrl, {New KeyEventArgs(key)})
     End Sub
 
+    ''' <summary>A name no other record has: the prefix and a short random suffix.</summary>
+    Public Function Unique(Prefix As String) As String
+        Return Prefix & " " & Guid.NewGuid().ToString("N").Substring(0, 8)
+    End Function
+
+    ''' <summary>A key pressed in a grid view (its KeyDown, then its grid control's).</summary>
+    Public Sub PressGridKey(view As ColumnView, key As Keys)
+        GetType(ColumnView).GetMethod("RaiseKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(view, {New KeyEventArgs(key)})
+    End Sub
+
     ''' <summary>
     ''' Double-clicks the row of the view whose field has the value (which becomes the focused row).
     ''' </summary>
