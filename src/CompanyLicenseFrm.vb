@@ -153,7 +153,7 @@ Public Class CompanyLicenseFrm
 
                     DocumentsCtrl1.RefName = "hrCompanyLicense"
                     DocumentsCtrl1.RefId = _RecordId
-                    DocumentsCtrl1._CompanyId =_RecordId
+                    DocumentsCtrl1._CompanyId = obj.CompanyId
                     DocumentsCtrl1.BindData()
 
                 End If
@@ -221,9 +221,8 @@ Public Class CompanyLicenseFrm
                 _RecordId = wfs.channel.CompanyLicenseSave(obj,PublicMdl.CurrentUser.UserId)
             End Using
             ' Runs after the licence save so documents attach to the id the service returned, not
-            ' -1 for a new record. The same id is also passed as the company id, matching the load
-            ' path.
-            DocumentsCtrl1.SaveDocs(_RecordId,"",_RecordId)
+            ' -1 for a new record. They are stored under the licence's company, as the load path reads them.
+            DocumentsCtrl1.SaveDocs(_RecordId, "", obj.CompanyId)
             Return True
         Catch ex As Exception
             SMessage.Show(ex)

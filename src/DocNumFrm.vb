@@ -40,7 +40,7 @@ Public Class DocNumFrm
             If _RecordId <> -1 Then
                 Dim vDoc As Model.Common.DocNum
                 Using wcfProxy As New LORSAZO.WCFReference.WCFServiceProvider
-
+                    vDoc = wcfProxy.channel.DocNumRow(_RecordId)
                 End Using
                 If Not vDoc Is Nothing Then
                     txtDigits.EditValue = vDoc.Digits
@@ -77,7 +77,7 @@ Public Class DocNumFrm
             vDoc.Suffix = txtSuffix.Text
 
             Using wcfProxy As New LORSAZO.WCFReference.WCFServiceProvider
-
+                _RecordId = wcfProxy.channel.DocNumSaveRow(vDoc, CurrentUser.UserId)
             End Using
 
             Return True

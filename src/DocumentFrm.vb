@@ -4,6 +4,7 @@ Public Class DocumentFrm
 
     Property CompanyId As Integer = PublicMdl.CurrentUser.CurrentCompany.CompanyId
     Public doc As LORSAZO.Model.DMS.Document = Nothing
+    Public _RecordId As Integer = -1
     Public RefName As String = ""
     Public RefId As Int32 = -1
     Public FolderId As Int32 = -1
@@ -48,6 +49,11 @@ Public Class DocumentFrm
 
     Private Sub BindDataRow()
         Try
+            If doc Is Nothing AndAlso _RecordId <> -1 Then
+                Using wcfServices As New WCFReference.WCFServiceProvider
+                    doc = wcfServices.channel.DocumentRow(_RecordId)
+                End Using
+            End If
             If doc IsNot Nothing Then
                 txtFileName.Text = doc.FileName
                 txtFileName.Tag = doc.FileExt
@@ -100,6 +106,11 @@ Public Class DocumentFrm
             doc.IsChanged = True
 
             doc.FileName = txtFileName.Text
+            ' The returned ids are the saved documents', so a later save of the form updates this one.
+            Using wcfServices As New WCFReference.WCFServiceProvider
+                doc.DocId = CInt(wcfServices.channel.DocumentSaveList(New List(Of LORSAZO.Model.DMS.Document) From {doc}, LORSAZOConfig("RepositoryPath"), CInt(Val(LORSAZOConfig("DMSId", "-1"))), CompanyId, RefName, RefId, "", Nothing, PublicMdl.CurrentUser.UserId))
+            End Using
+            _RecordId = doc.DocId
             Return True
         Catch exp As Exception
             SMessage.Show(exp, "")
@@ -120,7 +131,8 @@ Public Class DocumentFrm
     End Sub
 
     Private Sub DetailsCtl1_SelectedRecordChanged(ByVal RecordId As Integer) Handles DetailsBarCtl1.SelectedRecordChanged
-        ' With doc cleared, BindDataRow falls through to Reset and starts a new record.
+        ' With doc cleared, BindDataRow reads the record, or falls through to Reset for a new one.
+        _RecordId = RecordId
         doc = Nothing
         BindDataRow()
     End Sub

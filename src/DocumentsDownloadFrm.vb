@@ -48,15 +48,14 @@ Public Class DocumentsDownloadFrm
         If AllowedDM() = False Then Return
         Try
             Dim aDocBlob() As Byte
+            Dim written As Integer = 0
             ProgressStart()
             For Each oDoc As Document In lstDocs
                 If oDoc.HasDoc Then
                     aDocBlob = GetDocBLOB(oDoc.DocId, oDoc.DMSFileId)
                     ' GetDocBLOB shows its own error and returns Nothing, so a failed file is
                     ' skipped and the loop goes on.
-                    If Not aDocBlob Is Nothing Then
-                        FilesHelper.DownloadFileToPath(aDocBlob, oDoc.FileName, path)
-                    End If
+                    If Not aDocBlob Is Nothing AndAlso FilesHelper.DownloadFileToPath(aDocBlob, oDoc.FileName, path) Then written += 1
                 End If
                 ' Advances for every document, including ones without a file or whose fetch
                 ' failed, so the bar ends at Maximum, which ProgressStart sets to lstDocs.Count.
@@ -65,7 +64,7 @@ Public Class DocumentsDownloadFrm
                 ' repaint between downloads.
                 Application.DoEvents()
             Next
-            XtraMessageBox.Show("Documents downloaded successfully.", Me.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information)
+            XtraMessageBox.Show(String.Format("{0} documents downloaded successfully.", written), Me.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information)
             ' Reached only when no iteration threw; after an error the form stays open.
             Me.Close()
         Catch ex As Exception

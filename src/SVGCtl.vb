@@ -95,10 +95,19 @@ Public Class SVGCtl
         btnBrowse_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub picPhoto_KeyDown(sender As Object, e As KeyEventArgs)
-
+    Private Sub picPhoto_KeyDown(sender As Object, e As KeyEventArgs) Handles picPhoto.KeyDown
+        If e.KeyCode = Keys.Delete Then
+            Reset()
+        ElseIf e.KeyCode = Keys.F1 Then
+            ' F1 opens the preview even when EnablePreview has hidden the button.
+            btnPreview_Click(Nothing, Nothing)
+        End If
     End Sub
 
     Private Sub btnPreview_Click(sender As Object, e As EventArgs) Handles btnPreview.Click
+        Dim frm As New PhotoPreviewFrm
+        frm.picPhoto.SvgImage = picPhoto.SvgImage
+        ' The preview opens non-modally, so this control stays usable while it is open.
+        frm.Show()
     End Sub
 End Class

@@ -272,6 +272,10 @@ Namespace WCFInterface
         <OperationContract>
         Sub DocNumSave(ByVal Lst As System.ComponentModel.BindingList(Of LORSAZO.Model.Common.DocNum), ByVal UserId As Integer)
         <OperationContract>
+        Function DocNumRow(ByVal Id As Integer) As LORSAZO.Model.Common.DocNum
+        <OperationContract>
+        Function DocNumSaveRow(ByVal Obj As LORSAZO.Model.Common.DocNum, ByVal UserId As Integer) As Integer
+        <OperationContract>
         Function DocTypeList(ByVal WithDeleted As Boolean) As ObjectList
         <OperationContract>
         Function DocTypeRow(ByVal Id As Integer) As LORSAZO.Model.DMS.DocType

@@ -61,6 +61,15 @@ Partial Public Class Service
         Return res
     End Function
 
+    Public Function DocNumRow(Id As Integer) As Common.DocNum Implements ISCOBALService.DocNumRow
+        Return XRow(Of Common.DocNum)("DocNumRow", Id)
+    End Function
+
+    ''' <summary>Stores one document numbering (from DocNumFrm); returns its id.</summary>
+    Public Function DocNumSaveRow(Obj As Common.DocNum, UserId As Integer) As Integer Implements ISCOBALService.DocNumSaveRow
+        Return XSave("DocNumSaveRow", Obj, UserId)
+    End Function
+
     ''' <summary>The company's licences that expire in the period, of the document type when one is given.</summary>
     Public Function CompanyLicenseReport(CompanyId As Integer, FromDate As Date, ToDate As Date, Doctype As Integer) As List(Of HR.CompanyLicense) Implements ISCOBALService.CompanyLicenseReport
         Return Store.List(Of HR.CompanyLicense)(Function(x) x.CompanyId = CompanyId AndAlso x.ExpiryDate.Date >= FromDate.Date AndAlso x.ExpiryDate.Date <= ToDate.Date AndAlso (Doctype <= 0 OrElse x.DocTypeId = Doctype)).

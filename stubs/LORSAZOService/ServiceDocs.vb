@@ -36,6 +36,9 @@ Partial Public Class Service
             If CompanyId > 0 Then d.CompanyId = CompanyId
             If Not String.IsNullOrEmpty(RefName) Then d.RefName = RefName
             If RefId > 0 Then d.RefId = RefId
+            Dim id = d.DocId
+            ' A stored document sent without a file keeps the file it has.
+            If d.DocBLOB Is Nothing AndAlso id > 0 Then d.DocBLOB = Store.List(Of DMS.Document)(Function(x) x.DocId = id).Select(Function(x) x.DocBLOB).FirstOrDefault()
             If d.FileSize = 0 AndAlso d.DocBLOB IsNot Nothing Then d.FileSize = d.DocBLOB.Length
             If d.CreatedOn = Date.MinValue Then d.CreatedOn = Now
             d.IsChanged = False

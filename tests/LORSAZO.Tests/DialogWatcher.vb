@@ -26,6 +26,10 @@ Public Class DialogWatcher
     ''' </summary>
     Public Property SaveAs As String
     ''' <summary>
+    ''' The file chosen in an open-file dialog, or the folder chosen in a folder dialog.
+    ''' </summary>
+    Public Property Choose As String
+    ''' <summary>
     ''' The errors the program reported (its exception window), which fail the test.
     ''' </summary>
     Public ReadOnly Errors As New List(Of String)
@@ -54,6 +58,13 @@ Public Class DialogWatcher
                     ' Mono's own file dialog: its file name box is the editable combo box.
                     AllControls(f).OfType(Of ComboBox).First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = SaveAs
                     AllControls(f).OfType(Of Button).First(Function(c) c.Text = "Save").PerformClick()
+                ElseIf Choose IsNot Nothing AndAlso f.GetType().Assembly Is GetType(Form).Assembly AndAlso AllControls(f).OfType(Of Button).Any(Function(b) b.Text = "Open") Then
+                    AllControls(f).OfType(Of ComboBox).First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = Choose
+                    AllControls(f).OfType(Of Button).First(Function(c) c.Text = "Open").PerformClick()
+                ElseIf Choose IsNot Nothing AndAlso TypeOf DialogOwner(f) Is FolderBrowserDialog Then
+                    ' Mono's folder dialog has no box to type a path in: its choice is set as its tree sets it.
+                    GetType(FolderBrowserDialog).GetField("selectedPath", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(DialogOwner(f), Choose)
+                    f.DialogResult = DialogResult.OK
                 ElseIf Handler IsNot Nothing AndAlso f.GetType().Assembly IsNot GetType(Form).Assembly Then
                     ' Run after this tick, so that the dialogs the handler itself opens are watched too.
                     f.BeginInvoke(New Action(Sub() Drive(f)))
@@ -67,6 +78,12 @@ Public Class DialogWatcher
             End If
         Next
     End Sub
+
+    ''' <summary>The common dialog (file, folder) that Mono's dialog window belongs to; Nothing for other windows.</summary>
+    Private Shared Function DialogOwner(f As Form) As Object
+        Dim owner = f.GetType().GetField("owner", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Return If(owner Is Nothing, Nothing, owner.GetValue(f))
+    End Function
 
     Private Shared Iterator Function AllControls(c As Control) As IEnumerable(Of Control)
         For Each child As Control In c.Controls
