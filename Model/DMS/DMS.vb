@@ -31,7 +31,7 @@ Namespace Model.DMS
         <DataMember> Public Property DocTypeName As String
         <DataMember> Public Property EntityName As String
         <DataMember> Public Property EntityNo As Integer
-        <DataMember> Public Property ExpiryDate As Date
+        <DataMember> Public Property ExpiryDate As Date?
         <DataMember> Public Property FileExt As String
         <DataMember> Public Property FileName As String
         <DataMember> Public Property FileSize As Integer
@@ -39,7 +39,7 @@ Namespace Model.DMS
         <DataMember> Public Property HasDoc As Boolean
         <DataMember> Public Property HasError As Boolean
         <DataMember> Public Property IsChanged As Boolean
-        <DataMember> Public Property IssueDate As Date
+        <DataMember> Public Property IssueDate As Date?
         <DataMember> Public Property Note As String
         <DataMember> Public Property RecordInfo As Common.RecordInfo
         <DataMember> Public Property RefId As Integer

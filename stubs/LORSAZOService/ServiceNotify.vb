@@ -20,7 +20,7 @@ Partial Public Class Service
         Dim res As New List(Of Utility.Notification)
         For Each s In Store.Records(GetType(DMS.Document)).Where(Function(x) Not x.Deleted)
             Dim d = CType(s.Rec, DMS.Document)
-            If (CompanyId > 0 AndAlso d.CompanyId <> CompanyId) OrElse Not IsDue(d.ExpiryDate, Today) Then Continue For
+            If (CompanyId > 0 AndAlso d.CompanyId <> CompanyId) OrElse Not IsDue(d.ExpiryDate.GetValueOrDefault(), Today) Then Continue For
             Dim n = ExpiryNote(Common.PlanType.Documents, d.RefName, d.RefId, d.ExpiryDate, Today)
             n.TransTypeName = d.DocTypeName : n.Description = If(d.EntityName, d.DocName) : n.TransNo = d.DocNo
             res.Add(n)

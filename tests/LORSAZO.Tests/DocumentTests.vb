@@ -83,8 +83,6 @@ Public Class DocumentTests
                                                                                                      Dim frm = CType(f, DocumentFrm)
                                                                                                      frm.txtFileName.Controls.OfType(Of Button).First(Function(b) CType(b.Tag, EditorButton).Tag.Equals(1)).PerformClick()
                                                                                                      frm.txtDocNo.Text = docNo
-                                                                                                     frm.dtpIssueDate.DateTime = Today
-                                                                                                     frm.dtpExpiryDate.DateTime = Today
                                                                                                      frm.DetailsBarCtl1.btnSaveClose.PerformClick()
                                                                                                  End Sub}
             lst.btnNew.PerformClick()
