@@ -86,7 +86,7 @@ Partial Friend Class ListHelper
                     ' list.
                     List = svModel.channel.ImageList(False)
                 End Using
-            Case Model.Common.ListType.LogTable
+            Case Model.Common.ListType.LogTable, Model.Common.ListType.tblTables
                 Using svModel As New WCFReference.WCFServiceProvider
                     ' LogTableList takes no arguments, so no ListArgs filter applies to this list.
                     List = svModel.channel.LogTableList()
