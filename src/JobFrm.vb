@@ -285,12 +285,13 @@ Public Class JobFrm
         If rt <> "Done" Then
             XtraMessageBox.Show(rt, ProductName, MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End If
+        CheckStatus()
 
     End Sub
     Private Sub CheckStatus()
 
         Using WCFServiceProvider As New WCFReference.WCFServiceProvider
-            ' Read once on load; the status label is not refreshed after start, stop or restart.
+            ' Read on load and again after start, stop or restart.
             lblStatus.Text = WCFServiceProvider.channel.LORSAZOAgentStatus()
         End Using
 
@@ -304,6 +305,7 @@ Public Class JobFrm
         If rt <> "Done" Then
             XtraMessageBox.Show(rt, ProductName, MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End If
+        CheckStatus()
 
     End Sub
     Private Sub btnStopService_Click(sender As Object, e As EventArgs) Handles btnStopService.Click
@@ -315,6 +317,7 @@ Public Class JobFrm
         If rt <> "Done" Then
             XtraMessageBox.Show(rt, ProductName, MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End If
+        CheckStatus()
 
     End Sub
 End Class

@@ -37,4 +37,21 @@ Public Class SystemTests
         tl.ParentForm.Close()
     End Sub
 
+    <Fact>
+    Public Sub JobAgent_StatusFollowsStartAndStop()
+        Dim lst As ListCtl = CType(OpenFromDrawer("Job"), ListFrm).ListCtl1
+        Using w As New DialogWatcher With {.Handler = Sub(f)
+                                                          Dim frm = CType(f, JobFrm)
+                                                          frm.XtraTabControl1.SelectedTabPage = frm.XtraTabPage1
+                                                          frm.btnStart.PerformClick()
+                                                          Assert.StartsWith("Running", frm.lblStatus.Text)
+                                                          frm.btnStopService.PerformClick()
+                                                          Assert.StartsWith("Stopped", frm.lblStatus.Text)
+                                                          f.Close()
+                                                      End Sub}
+            lst.btnNew.PerformClick()
+        End Using
+        lst.ParentForm.Close()
+    End Sub
+
 End Class
