@@ -111,10 +111,10 @@ Module ControlsExtensions
 #Region "Grids"
 
     ''' <summary>
-    ''' RowHeight -1 takes the height the user saved (GridRowHeight), itself -1 (automatic) until set.
+    ''' RowHeight -1 takes the height the user saved in RowHeightFrm (ListRowHeight), itself -1 (automatic) until set.
     ''' </summary>
     <Extension> Public Sub InitiateGridView(view As GridView, Optional RowHeight As Integer = -1)
-        If RowHeight = -1 Then RowHeight = CInt(Reg.Get("GridRowHeight", "-1"))
+        If RowHeight = -1 Then RowHeight = CInt(Reg.Get("ListRowHeight", "-1"))
         view.RowHeight = RowHeight
         view.OptionsView.EnableAppearanceOddRow = True
         view.OptionsSelection.EnableAppearanceFocusedCell = False

@@ -123,6 +123,7 @@ Public Class ListCtl
             lblCompany.Visible = Companies IsNot Nothing AndAlso Companies.Count > 1
             ddlCompany.Visible = lblCompany.Visible
 
+            grdView.InitiateGridView()
             grdView.OptionsSelection.MultiSelect = Not _QuickBrowse OrElse _MultiSelectQBrowse
             grdView.OptionsSelection.MultiSelectMode = If(_QuickBrowse AndAlso _MultiSelectQBrowse, GridMultiSelectMode.CheckBoxRowSelect, GridMultiSelectMode.RowSelect)
         Catch ex As Exception

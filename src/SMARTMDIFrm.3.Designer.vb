@@ -67,6 +67,12 @@ Partial Class SMARTMDIFrm
         Me.chkSmallIcons = New DevExpress.XtraBars.BarCheckItem()
         Me.chkMediumIcons = New DevExpress.XtraBars.BarCheckItem()
         Me.chkLargeIcons = New DevExpress.XtraBars.BarCheckItem()
+        Me.btnAddSeparator = New DevExpress.XtraBars.BarButtonItem()
+        Me.btnLORSAZOWebsite = New DevExpress.XtraBars.BarButtonItem()
+        Me.BarWorkspaceMenuItem1 = New DevExpress.XtraBars.BarWorkspaceMenuItem()
+        Me.BarWorkspaceMenuItem2 = New DevExpress.XtraBars.BarWorkspaceMenuItem()
+        Me.BarButtonItem1 = New DevExpress.XtraBars.BarButtonItem()
+        Me.BarButtonItem2 = New DevExpress.XtraBars.BarButtonItem()
         Me.NavBarControl1 = New DevExpress.XtraNavBar.NavBarControl()
         Me.grpDrawer = New DevExpress.XtraNavBar.NavBarGroup()
         Me.navBarTransactions = New DevExpress.XtraNavBar.NavBarGroup()
@@ -89,6 +95,7 @@ Partial Class SMARTMDIFrm
         Me.AlertControl1 = New DevExpress.XtraBars.Alerter.AlertControl(Me.components)
         Me.WorkspaceManager1 = New DevExpress.Utils.WorkspaceManager(Me.components)
         Me.svgSearchType = New DevExpress.Utils.SvgImageCollection(Me.components)
+        Me.svgDrawer = New DevExpress.Utils.SvgImageCollection(Me.components)
         Me.SplashScreenManager1 = New DevExpress.XtraSplashScreen.SplashScreenManager(Me)
         CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ddlSearchType, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -109,7 +116,7 @@ Partial Class SMARTMDIFrm
         Me.BarManager1.DockControls.Add(Me.barDockControlLeft)
         Me.BarManager1.DockControls.Add(Me.barDockControlRight)
         Me.BarManager1.Form = Me
-        Me.BarManager1.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.btnAddNew, Me.itmddlSearchType, Me.itmtxtSearch, Me.btnNotifications, Me.btnUsername, Me.btnMyProfile, Me.btnChangePassword, Me.btnLogout, Me.btnSystem, Me.btnUsers, Me.btnPermissions, Me.btnSecurity, Me.btnForms, Me.btnFormsDrawer, Me.btnRefreshMenu, Me.btnClearCache, Me.btnCloseAllForms, Me.btnLanguage, Me.btnEnglish, Me.btnArabic, Me.btnFrench, Me.btnSkin, Me.btnRowHeight, Me.btnConnectionInfo, Me.btnAbout, Me.btnHibernate, Me.btnExit, Me.btnCompany, Me.btnLicensedTo, Me.lblMessage, Me.lblNewVersion, Me.btnRating, Me.btnVersion, Me.lblDate, Me.lblTime, Me.btnAddToTransactions, Me.btnAddToReports, Me.btnAddToDefinitions, Me.btnAddtoAddNew, Me.btnAddtoQuickSearch, Me.btnRefreshDrawer, Me.lblSelectedItem, Me.btnRemove, Me.btnMoveUp, Me.btnMoveDown, Me.chkSmallIcons, Me.chkMediumIcons, Me.chkLargeIcons})
+        Me.BarManager1.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.btnAddNew, Me.itmddlSearchType, Me.itmtxtSearch, Me.btnNotifications, Me.btnUsername, Me.btnMyProfile, Me.btnChangePassword, Me.btnLogout, Me.btnSystem, Me.btnUsers, Me.btnPermissions, Me.btnSecurity, Me.btnForms, Me.btnFormsDrawer, Me.btnRefreshMenu, Me.btnClearCache, Me.btnCloseAllForms, Me.btnLanguage, Me.btnEnglish, Me.btnArabic, Me.btnFrench, Me.btnSkin, Me.btnRowHeight, Me.btnConnectionInfo, Me.btnAbout, Me.btnHibernate, Me.btnExit, Me.btnCompany, Me.btnLicensedTo, Me.lblMessage, Me.lblNewVersion, Me.btnRating, Me.btnVersion, Me.lblDate, Me.lblTime, Me.btnAddToTransactions, Me.btnAddToReports, Me.btnAddToDefinitions, Me.btnAddtoAddNew, Me.btnAddtoQuickSearch, Me.btnRefreshDrawer, Me.lblSelectedItem, Me.btnRemove, Me.btnMoveUp, Me.btnMoveDown, Me.chkSmallIcons, Me.chkMediumIcons, Me.chkLargeIcons, Me.btnAddSeparator, Me.btnLORSAZOWebsite, Me.BarWorkspaceMenuItem1, Me.BarWorkspaceMenuItem2, Me.BarButtonItem1, Me.BarButtonItem2})
         Me.BarManager1.MainMenu = Me.barMenu
         Me.BarManager1.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.ddlSearchType, Me.txtSearch1, Me.itmRating})
         Me.BarManager1.StatusBar = Me.barStatus
@@ -118,7 +125,7 @@ Partial Class SMARTMDIFrm
         '
         Me.barMenu.BarName = "Main menu"
         Me.barMenu.DockStyle = DevExpress.XtraBars.BarDockStyle.Top
-        Me.barMenu.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.btnAddNew), New DevExpress.XtraBars.LinkPersistInfo(Me.itmddlSearchType, True), New DevExpress.XtraBars.LinkPersistInfo(Me.itmtxtSearch), New DevExpress.XtraBars.LinkPersistInfo(Me.btnNotifications), New DevExpress.XtraBars.LinkPersistInfo(Me.btnUsername), New DevExpress.XtraBars.LinkPersistInfo(Me.btnSystem)})
+        Me.barMenu.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.btnAddNew), New DevExpress.XtraBars.LinkPersistInfo(Me.itmddlSearchType, True), New DevExpress.XtraBars.LinkPersistInfo(Me.itmtxtSearch), New DevExpress.XtraBars.LinkPersistInfo(Me.BarWorkspaceMenuItem2), New DevExpress.XtraBars.LinkPersistInfo(Me.btnNotifications), New DevExpress.XtraBars.LinkPersistInfo(Me.btnUsername), New DevExpress.XtraBars.LinkPersistInfo(Me.btnSystem)})
         Me.barMenu.OptionsBar.UseWholeRow = True
         Me.barMenu.Text = "Main menu"
         '
@@ -230,7 +237,7 @@ Partial Class SMARTMDIFrm
         Me.btnSystem.Alignment = DevExpress.XtraBars.BarItemLinkAlignment.Right
         Me.btnSystem.Caption = "System"
         Me.btnSystem.Id = 9
-        Me.btnSystem.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.btnUsers), New DevExpress.XtraBars.LinkPersistInfo(Me.btnPermissions), New DevExpress.XtraBars.LinkPersistInfo(Me.btnSecurity), New DevExpress.XtraBars.LinkPersistInfo(Me.btnForms, True), New DevExpress.XtraBars.LinkPersistInfo(Me.btnFormsDrawer), New DevExpress.XtraBars.LinkPersistInfo(Me.btnRefreshMenu), New DevExpress.XtraBars.LinkPersistInfo(Me.btnClearCache, True), New DevExpress.XtraBars.LinkPersistInfo(Me.btnCloseAllForms), New DevExpress.XtraBars.LinkPersistInfo(Me.btnLanguage, True), New DevExpress.XtraBars.LinkPersistInfo(Me.btnSkin), New DevExpress.XtraBars.LinkPersistInfo(Me.btnRowHeight), New DevExpress.XtraBars.LinkPersistInfo(Me.btnConnectionInfo, True), New DevExpress.XtraBars.LinkPersistInfo(Me.btnAbout), New DevExpress.XtraBars.LinkPersistInfo(Me.btnHibernate, True), New DevExpress.XtraBars.LinkPersistInfo(Me.btnExit)})
+        Me.btnSystem.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.btnUsers), New DevExpress.XtraBars.LinkPersistInfo(Me.btnPermissions), New DevExpress.XtraBars.LinkPersistInfo(Me.btnSecurity), New DevExpress.XtraBars.LinkPersistInfo(Me.btnForms, True), New DevExpress.XtraBars.LinkPersistInfo(Me.btnFormsDrawer), New DevExpress.XtraBars.LinkPersistInfo(Me.btnRefreshMenu), New DevExpress.XtraBars.LinkPersistInfo(Me.btnClearCache, True), New DevExpress.XtraBars.LinkPersistInfo(Me.btnCloseAllForms), New DevExpress.XtraBars.LinkPersistInfo(Me.btnLanguage, True), New DevExpress.XtraBars.LinkPersistInfo(Me.btnSkin), New DevExpress.XtraBars.LinkPersistInfo(Me.btnRowHeight), New DevExpress.XtraBars.LinkPersistInfo(Me.BarWorkspaceMenuItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.btnConnectionInfo, True), New DevExpress.XtraBars.LinkPersistInfo(Me.btnAbout), New DevExpress.XtraBars.LinkPersistInfo(Me.btnLORSAZOWebsite), New DevExpress.XtraBars.LinkPersistInfo(Me.btnHibernate, True), New DevExpress.XtraBars.LinkPersistInfo(Me.btnExit)})
         Me.btnSystem.Name = "btnSystem"
         '
         'btnUsers
@@ -408,7 +415,7 @@ Partial Class SMARTMDIFrm
         '
         'mnuDrawer
         '
-        Me.mnuDrawer.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.btnAddToTransactions), New DevExpress.XtraBars.LinkPersistInfo(Me.btnAddToReports), New DevExpress.XtraBars.LinkPersistInfo(Me.btnAddToDefinitions), New DevExpress.XtraBars.LinkPersistInfo(Me.btnAddtoAddNew, True), New DevExpress.XtraBars.LinkPersistInfo(Me.btnAddtoQuickSearch), New DevExpress.XtraBars.LinkPersistInfo(Me.btnRefreshDrawer, True)})
+        Me.mnuDrawer.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.btnAddToTransactions), New DevExpress.XtraBars.LinkPersistInfo(Me.btnAddToReports), New DevExpress.XtraBars.LinkPersistInfo(Me.btnAddToDefinitions), New DevExpress.XtraBars.LinkPersistInfo(Me.btnAddtoAddNew, True), New DevExpress.XtraBars.LinkPersistInfo(Me.btnAddtoQuickSearch), New DevExpress.XtraBars.LinkPersistInfo(Me.BarButtonItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.BarButtonItem2), New DevExpress.XtraBars.LinkPersistInfo(Me.btnRefreshDrawer, True)})
         Me.mnuDrawer.Manager = Me.BarManager1
         Me.mnuDrawer.Name = "mnuDrawer"
         '
@@ -450,7 +457,7 @@ Partial Class SMARTMDIFrm
         '
         'mnuFavorite
         '
-        Me.mnuFavorite.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.lblSelectedItem), New DevExpress.XtraBars.LinkPersistInfo(Me.btnRemove, True), New DevExpress.XtraBars.LinkPersistInfo(Me.btnMoveUp, True), New DevExpress.XtraBars.LinkPersistInfo(Me.btnMoveDown), New DevExpress.XtraBars.LinkPersistInfo(Me.chkSmallIcons, True), New DevExpress.XtraBars.LinkPersistInfo(Me.chkMediumIcons), New DevExpress.XtraBars.LinkPersistInfo(Me.chkLargeIcons)})
+        Me.mnuFavorite.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.lblSelectedItem), New DevExpress.XtraBars.LinkPersistInfo(Me.btnRemove, True), New DevExpress.XtraBars.LinkPersistInfo(Me.btnMoveUp, True), New DevExpress.XtraBars.LinkPersistInfo(Me.btnMoveDown), New DevExpress.XtraBars.LinkPersistInfo(Me.btnAddSeparator), New DevExpress.XtraBars.LinkPersistInfo(Me.chkSmallIcons, True), New DevExpress.XtraBars.LinkPersistInfo(Me.chkMediumIcons), New DevExpress.XtraBars.LinkPersistInfo(Me.chkLargeIcons)})
         Me.mnuFavorite.Manager = Me.BarManager1
         Me.mnuFavorite.Name = "mnuFavorite"
         '
@@ -495,6 +502,45 @@ Partial Class SMARTMDIFrm
         Me.chkLargeIcons.Caption = "Large Icons"
         Me.chkLargeIcons.Id = 48
         Me.chkLargeIcons.Name = "chkLargeIcons"
+        '
+        'btnAddSeparator
+        '
+        Me.btnAddSeparator.Caption = "Add separator"
+        Me.btnAddSeparator.Id = 49
+        Me.btnAddSeparator.Name = "btnAddSeparator"
+        '
+        'btnLORSAZOWebsite
+        '
+        Me.btnLORSAZOWebsite.Caption = "LORSAZO Website"
+        Me.btnLORSAZOWebsite.Id = 50
+        Me.btnLORSAZOWebsite.Name = "btnLORSAZOWebsite"
+        '
+        'BarWorkspaceMenuItem1
+        '
+        Me.BarWorkspaceMenuItem1.Caption = "Workspaces"
+        Me.BarWorkspaceMenuItem1.Id = 51
+        Me.BarWorkspaceMenuItem1.Name = "BarWorkspaceMenuItem1"
+        Me.BarWorkspaceMenuItem1.WorkspaceManager = Me.WorkspaceManager1
+        '
+        'BarWorkspaceMenuItem2
+        '
+        Me.BarWorkspaceMenuItem2.Alignment = DevExpress.XtraBars.BarItemLinkAlignment.Right
+        Me.BarWorkspaceMenuItem2.Caption = "Workspaces"
+        Me.BarWorkspaceMenuItem2.Id = 52
+        Me.BarWorkspaceMenuItem2.Name = "BarWorkspaceMenuItem2"
+        Me.BarWorkspaceMenuItem2.WorkspaceManager = Me.WorkspaceManager1
+        '
+        'BarButtonItem1
+        '
+        Me.BarButtonItem1.Caption = "Customize Add New..."
+        Me.BarButtonItem1.Id = 53
+        Me.BarButtonItem1.Name = "BarButtonItem1"
+        '
+        'BarButtonItem2
+        '
+        Me.BarButtonItem2.Caption = "Customize Quick Search..."
+        Me.BarButtonItem2.Id = 54
+        Me.BarButtonItem2.Name = "BarButtonItem2"
         '
         'NavBarControl1
         '
@@ -554,6 +600,7 @@ Partial Class SMARTMDIFrm
         Me.trvDrawer.OptionsView.ShowHorzLines = False
         Me.trvDrawer.OptionsView.ShowVertLines = False
         Me.trvDrawer.ParentFieldName = "ParentId"
+        Me.trvDrawer.SelectImageList = Me.svgDrawer
         Me.trvDrawer.TabIndex = 2
         '
         'colFormName

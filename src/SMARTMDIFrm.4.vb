@@ -54,6 +54,12 @@ Partial Class SMARTMDIFrm
         chkSmallIcons.SetRes("SmallIcons")
         chkMediumIcons.SetRes("MediumIcons")
         chkLargeIcons.SetRes("LargeIcons")
+        btnAddSeparator.SetRes("AddSeparator")
+        btnLORSAZOWebsite.SetRes("LORSAZOWebsite")
+        BarWorkspaceMenuItem1.SetRes("Workspaces")
+        BarWorkspaceMenuItem2.SetRes("Workspaces")
+        BarButtonItem1.SetRes("CustomizeAddNew")
+        BarButtonItem2.SetRes("CustomizeQuickSearch")
         btnExpandAll.SetRes("ExpandAll")
         btnCollapseAll.SetRes("CollapseAll")
         btnRefresh2.SetRes("Refresh")
@@ -131,10 +137,21 @@ Partial Class SMARTMDIFrm
 
 #Region "Drawer"
 
+    ''' <summary>
+    ''' The drawer entries, each with its form's icon at the size kept by RowHeightFrm (DrawerIconSize).
+    ''' </summary>
     Private Sub LoadDrawer()
         Using wcf As New WCFServiceProvider
             lstDrawerForms = wcf.channel.FormDrawerMenu(CurrentLanguage.LanguageId, 1, False)
         End Using
+        For i As Integer = svgDrawer.Count - 1 To 0 Step -1
+            svgDrawer.RemoveAt(i)
+        Next
+        For Each f As utForm In lstDrawerForms.Where(Function(x) x.SVGImage IsNot Nothing)
+            svgDrawer.Add(DrawingHelper.Byte2SVG(f.SVGImage))
+        Next
+        Dim IconSize As Integer = CInt(Reg.Get("DrawerIconSize", "16"))
+        svgDrawer.ImageSize = New Size(IconSize, IconSize)
         trvDrawer.DataSource = lstDrawerForms
         If txtFindDrawer.Text <> "" Then FindInDrawer()
     End Sub
@@ -153,6 +170,11 @@ Partial Class SMARTMDIFrm
     Private Sub OpenByCode(FormCode As String, FormName As String)
         If String.IsNullOrEmpty(FormCode) Then Exit Sub
         FormsHelper.OpenForm(FormCode, FormName)
+    End Sub
+
+    Private Sub trvDrawer_GetSelectImage(sender As Object, e As DevExpress.XtraTreeList.GetSelectImageEventArgs) Handles trvDrawer.GetSelectImage
+        Dim frm As utForm = TryCast(trvDrawer.GetDataRecordByNode(e.Node), utForm)
+        e.NodeImageIndex = If(frm Is Nothing OrElse frm.SVGImage Is Nothing, -1, lstDrawerForms.Where(Function(x) x.SVGImage IsNot Nothing).ToList().IndexOf(frm))
     End Sub
 
     Private Sub OpenDrawerForm()
@@ -269,7 +291,7 @@ Partial Class SMARTMDIFrm
 
     ''' <summary>
     ''' Reloads a favourites group. The FormFavoriteId is kept in each item's name after the "btnForm" prefix
-    ''' (Remove and MoveUpDown read it back), its form code in the Tag.
+    ''' (Remove and MoveUpDown read it back), its form code in the Tag. A favourite without a form is a separator.
     ''' </summary>
     Private Sub FillFavorites(navGrp As NavBarGroup)
         Dim formFavorites As List(Of FormFavorite)
@@ -282,7 +304,7 @@ Partial Class SMARTMDIFrm
             (CurrentUser.CurrentCompany.CompanyId, CurrentUser.UserId, CurrentLanguage.LanguageId, GroupFavoriteType(navGrp))
         End Using
         For Each f As FormFavorite In formFavorites
-            Dim navItem As New NavBarItem
+            Dim navItem As NavBarItem = If(String.IsNullOrEmpty(f.FormCode), New NavBarSeparatorItem, New NavBarItem)
             navItem.Caption = f.FormName
             navItem.Name = "btnForm" & f.FormFavoriteId
             navItem.Tag = f.FormCode
@@ -407,12 +429,19 @@ Partial Class SMARTMDIFrm
     Private Function AddFavorite(fType As FavoriteType) As Boolean
         Dim frm As utForm = FocusedDrawerForm()
         If frm Is Nothing OrElse String.IsNullOrEmpty(frm.FormCode) Then Return False
+        Return SaveFavorite(fType, frm.FormCode)
+    End Function
+
+    ''' <summary>
+    ''' A new favourite at the end of its group; an empty form code makes it a separator.
+    ''' </summary>
+    Private Function SaveFavorite(fType As FavoriteType, FormCode As String) As Boolean
         Try
             Using svcProvider As New WCFServiceProvider
                 svcProvider.channel.FormFavoriteSave(New FormFavorite With {
                     .FormFavoriteId = -1,
                     .FavoriteTypeId = fType,
-                    .FormCode = frm.FormCode,
+                    .FormCode = FormCode,
                     .UserId = CurrentUser.UserId}, CurrentUser.UserId)
             End Using
             Return True
@@ -427,6 +456,15 @@ Partial Class SMARTMDIFrm
         Try
             FillFavorites(navGrp)
             NavBarControl1.ActiveGroup = navGrp
+        Catch ex As Exception
+            SMessage.Show(ex, "")
+        End Try
+    End Sub
+
+    Private Sub btnAddSeparator_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnAddSeparator.ItemClick
+        If FocusedNavBarGroup Is Nothing OrElse Not SaveFavorite(GroupFavoriteType(FocusedNavBarGroup), "") Then Exit Sub
+        Try
+            FillFavorites(FocusedNavBarGroup)
         Catch ex As Exception
             SMessage.Show(ex, "")
         End Try
@@ -462,12 +500,36 @@ Partial Class SMARTMDIFrm
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The Add New shortcuts or the quick search types are removed, ordered and sized in FavoriteCustomizeFrm,
+    ''' then shown again here.
+    ''' </summary>
+    Private Sub CustomizeFavorites(fType As FavoriteType)
+        Try
+            Using frm As New FavoriteCustomizeFrm With {.FavoriteTypeId = fType}
+                frm.ShowDialog(Me)
+            End Using
+            If fType = FavoriteType.AddNew Then FillAddNew() Else FillSearchTypes()
+        Catch ex As Exception
+            SMessage.Show(ex, "")
+        End Try
+    End Sub
+
+    Private Sub BarButtonItem1_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem1.ItemClick
+        CustomizeFavorites(FavoriteType.AddNew)
+    End Sub
+
+    Private Sub BarButtonItem2_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem2.ItemClick
+        CustomizeFavorites(FavoriteType.QuickSearch)
+    End Sub
+
 #End Region
 
 #Region "Add New and quick search"
 
     ''' <summary>
-    ''' One item per Add New shortcut (singular form name), each opening a new record of its list.
+    ''' One item per Add New shortcut (singular form name, icon at the size set in FavoriteCustomizeFrm), each
+    ''' opening a new record of its list.
     ''' </summary>
     Private Sub FillAddNew()
         Dim lst As List(Of FormFavorite)
@@ -481,6 +543,7 @@ Partial Class SMARTMDIFrm
         For Each f As FormFavorite In lst
             Dim itm As New BarButtonItem With {.Caption = f.FormNameSingular, .Name = "btnForm" & f.FormFavoriteId, .Tag = f.FormCode}
             If f.SVGImage IsNot Nothing Then itm.ImageOptions.SvgImage = DrawingHelper.Byte2SVG(f.SVGImage)
+            itm.ImageOptions.SvgImageSize = DrawingHelper.IconSizeToSize(CType(CInt(Reg.Get("AddNewIconSize", "1")), IconSize))
             AddHandler itm.ItemClick, AddressOf AddNewItem_ItemClick
             BarManager1.Items.Add(itm)
             btnAddNew.AddItem(itm)
@@ -735,7 +798,8 @@ Partial Class SMARTMDIFrm
 
     Private Sub btnRowHeight_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnRowHeight.ItemClick
         Using frm As New RowHeightFrm With {.WithIconSize = True}
-            frm.ShowDialog(Me)
+            ' Lists opened from now on take the row height; the drawer shows its icons at the new size now.
+            If frm.ShowDialog(Me) = DialogResult.OK Then RefreshDrawer()
         End Using
     End Sub
 
@@ -828,6 +892,17 @@ Partial Class SMARTMDIFrm
         If ret <> "NEW_VERSION" Then Exit Sub
         tmrNewVersion.Stop()
         lblNewVersion.Visibility = BarItemVisibility.Always
+        ShowNewVersion()
+    End Sub
+
+    ''' <summary>
+    ''' The notice in the status bar offers the update again.
+    ''' </summary>
+    Private Sub lblNewVersion_ItemClick(sender As Object, e As ItemClickEventArgs) Handles lblNewVersion.ItemClick
+        ShowNewVersion()
+    End Sub
+
+    Private Sub ShowNewVersion()
         Using frm As New NewVersionFrm
             If frm.ShowDialog(Me) = DialogResult.OK Then Program.CheckForUpdates()
         End Using
@@ -838,6 +913,14 @@ Partial Class SMARTMDIFrm
                                           Res.GetRes("ClientVersion"), CurrentUser.ClientVersion,
                                           Res.GetRes("ServerVersion"), CurrentUser.ServerVersion),
                             ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Sub
+
+    Private Sub btnLORSAZOWebsite_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnLORSAZOWebsite.ItemClick
+        Try
+            Process.Start("http://www.lorsazo.example")
+        Catch ex As Exception
+            SMessage.Show(ex, "")
+        End Try
     End Sub
 
     Private Sub btnAbout_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnAbout.ItemClick

@@ -84,6 +84,19 @@ Public Class SessionsFrm
         frm.Show()
     End Sub
 
+    ''' <summary>
+    ''' The message goes by e-mail to the user of the focused session on the tab showing.
+    ''' </summary>
+    Private Sub BarButtonItem2_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem2.ItemClick
+        Dim Session As USession = TryCast(If(tab.SelectedTabPage Is tabCached, grdViewCached, grdView).GetFocusedRow(), USession)
+        If Session Is Nothing Then Exit Sub
+        Using frm As New AdhocSendByEmailFrm
+            frm.txtTo.Text = Session.Email
+            frm.txtRecepientName.Text = Session.DisplayName
+            frm.ShowDialog(Me)
+        End Using
+    End Sub
+
     Private Sub btnKill_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnKill.ItemClick
         Dim SelectedRows As Integer
         Try

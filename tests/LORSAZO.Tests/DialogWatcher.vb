@@ -22,7 +22,7 @@ Public Class DialogWatcher
     ''' </summary>
     Public Property Handler As Action(Of Form)
     ''' <summary>
-    ''' The path typed into a save-file dialog, which is then saved.
+    ''' The path typed into a save-file or open-file dialog, which is then saved or opened.
     ''' </summary>
     Public Property SaveAs As String
     ''' <summary>
@@ -50,10 +50,10 @@ Public Class DialogWatcher
                 ElseIf TypeOf f Is ThreadExceptionDialog Then
                     Errors.Add("Unhandled: " & String.Join(" ", AllTexts(f)))
                     f.DialogResult = DialogResult.Ignore
-                ElseIf SaveAs IsNot Nothing AndAlso AllControls(f).OfType(Of Button).Any(Function(b) b.Text = "Save") Then
+                ElseIf SaveAs IsNot Nothing AndAlso AllControls(f).OfType(Of Button).Any(Function(b) b.Text = "Save" OrElse b.Text = "Open") Then
                     ' Mono's own file dialog: its file name box is the editable combo box.
                     AllControls(f).OfType(Of ComboBox).First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = SaveAs
-                    AllControls(f).OfType(Of Button).First(Function(c) c.Text = "Save").PerformClick()
+                    AllControls(f).OfType(Of Button).First(Function(c) c.Text = "Save" OrElse c.Text = "Open").PerformClick()
                 ElseIf Handler IsNot Nothing AndAlso f.GetType().Assembly IsNot GetType(Form).Assembly Then
                     ' Run after this tick, so that the dialogs the handler itself opens are watched too.
                     f.BeginInvoke(New Action(Sub() Drive(f)))

@@ -1,10 +1,14 @@
+Imports System.Drawing
+Imports System.Reflection
 Imports System.Windows.Forms
+Imports DevExpress.XtraNavBar
 Imports LORSAZO
 Imports LORSAZO.Model.Common
 Imports LORSAZO.WCFReference
 
 ''' <summary>
-''' System screens from the main window: the log tables' tree.
+''' The main window's own parts (favourites, Add New, workspaces, row height, skins) and the system screens
+''' reached from it (log tables, job agent).
 ''' </summary>
 <Collection("Server")>
 Public Class SystemTests
@@ -52,6 +56,91 @@ Public Class SystemTests
             lst.btnNew.PerformClick()
         End Using
         lst.ParentForm.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Right-clicks the first point of the navigation bar whose hit the test accepts.
+    ''' </summary>
+    Private Shared Sub RightClick(nav As NavBarControl, Where As Func(Of NavBarHitInfo, Boolean))
+        Dim y = Enumerable.Range(0, nav.Height).First(Function(i) Where(nav.CalcHitInfo(New Point(10, i))))
+        GetType(Control).GetMethod("OnMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(nav, {New MouseEventArgs(MouseButtons.Right, 1, 10, y, 0)})
+    End Sub
+
+    <Fact>
+    Public Sub FavouritesGroup_ASeparatorIsAddedAndRemoved()
+        Dim mdi As SMARTMDIFrm = PublicMdl.MDIForm
+        Dim grp = mdi.navBarTransactions
+        mdi.NavBarControl1.ActiveGroup = grp
+        RightClick(mdi.NavBarControl1, Function(h) h.InGroupCaption AndAlso h.Group Is grp)
+        mdi.btnAddSeparator.PerformClick()
+        Assert.IsType(Of NavBarSeparatorItem)(grp.ItemLinks.Last().Item)
+        RightClick(mdi.NavBarControl1, Function(h) h.InLink AndAlso TypeOf h.Link.Item Is NavBarSeparatorItem)
+        mdi.btnRemove.PerformClick()
+        Assert.DoesNotContain(grp.ItemLinks, Function(l) TypeOf l.Item Is NavBarSeparatorItem)
+    End Sub
+
+    <Fact>
+    Public Sub AddNewCustomization_ARemovedShortcutLeavesTheAddNewMenu()
+        Dim mdi As SMARTMDIFrm = PublicMdl.MDIForm
+        mdi.trvDrawer.FocusedNode = mdi.trvDrawer.GetNodeList().First(Function(n) CStr(n.GetValue("FormCode")) = "Area")
+        mdi.btnAddtoAddNew.PerformClick()
+        Assert.Contains(mdi.btnAddNew.LinksPersistInfo, Function(l) CStr(l.Item.Tag) = "Area")
+        Using w As New DialogWatcher With {.Handler = Sub(f)
+                                                          Dim frm = CType(f, FavoriteCustomizeFrm)
+                                                          RightClick(frm.NavBarControl1, Function(h) h.InLink AndAlso CStr(h.Link.Item.Tag) = "Area")
+                                                          frm.btnRemove.PerformClick()
+                                                          f.Close()
+                                                      End Sub}
+            mdi.BarButtonItem1.PerformClick()
+        End Using
+        Assert.DoesNotContain(mdi.btnAddNew.LinksPersistInfo, Function(l) CStr(l.Item.Tag) = "Area")
+    End Sub
+
+    <Fact>
+    Public Sub Workspace_SavedAndLoadedBackRestoresTheDrawerWidth()
+        Dim mdi As SMARTMDIFrm = PublicMdl.MDIForm
+        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "ws" & Guid.NewGuid().ToString("N").Substring(0, 8) & ".xml")
+        Dim Click = Sub(Caption As String) mdi.BarWorkspaceMenuItem1.LinksPersistInfo.First(Function(l) l.Item.Caption = Caption).Item.PerformClick()
+        mdi.NavBarControl1.Width = 320
+        Using w As New DialogWatcher With {.SaveAs = file}
+            Click("Save Workspace As...")
+        End Using
+        mdi.NavBarControl1.Width = 200
+        Using w As New DialogWatcher With {.SaveAs = file}
+            Click("Load Workspace...")
+        End Using
+        Assert.Equal(320, mdi.NavBarControl1.Width)
+        Assert.Contains(mdi.BarWorkspaceMenuItem2.LinksPersistInfo, Function(l) l.Item.Caption = IO.Path.GetFileNameWithoutExtension(file))
+        IO.File.Delete(file)
+    End Sub
+
+    <Fact>
+    Public Sub RowHeight_ReachesTheListsAndTheDrawerIcons()
+        Dim mdi As SMARTMDIFrm = PublicMdl.MDIForm
+        Using w As New DialogWatcher With {.Handler = Sub(f)
+                                                          Dim frm = CType(f, RowHeightFrm)
+                                                          frm.txtRowHeight.Value = 30
+                                                          frm.txtIconSize.Value = 24
+                                                          frm.btnOK.PerformClick()
+                                                      End Sub}
+            mdi.btnRowHeight.PerformClick()
+        End Using
+        Try
+            Assert.Equal(New Size(24, 24), mdi.svgDrawer.ImageSize)
+            Dim lst As ListCtl = CType(OpenFromDrawer("Area"), ListFrm).ListCtl1
+            Assert.Equal(30, lst.grdView.RowHeight)
+            lst.ParentForm.Close()
+        Finally
+            Reg.Set("ListRowHeight", "-1")
+            Reg.Set("DrawerIconSize", "16")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Skin_PickedFromTheSkinMenuIsKept()
+        Dim mdi As SMARTMDIFrm = PublicMdl.MDIForm
+        mdi.btnSkin.LinksPersistInfo.First(Function(l) l.Item.Caption = "Office 2019 Black").Item.PerformClick()
+        Assert.Equal("Office 2019 Black", Reg.Get("SkinName"))
     End Sub
 
 End Class

@@ -20,11 +20,13 @@ Namespace DevExpress.XtraTreeList
         Private _initCount As Integer
         Private _findText As String = ""
         Private _showing As Boolean
+        Private ReadOnly _images As New Dictionary(Of TreeListNode, Image)
 
         Public Event FocusedNodeChanged As FocusedNodeChangedEventHandler
         Public Event CustomUnboundColumnData As CustomColumnDataEventHandler
         Public Event NodeCellStyle As GetCustomNodeCellStyleEventHandler
         Public Event ShowingEditor As CancelEventHandler
+        Public Event GetSelectImage As GetSelectImageEventHandler
 
         Public Sub New()
             Nodes = New TreeListNodes()
@@ -369,9 +371,15 @@ Namespace DevExpress.XtraTreeList
                 If _grid.Columns.Count = 0 AndAlso Columns.Count > 0 Then BuildColumns()
                 _grid.ReadOnly = Not OptionsBehavior.Editable
                 _grid.Rows.Clear()
+                _images.Clear()
                 For Each n In VisibleNodes()
                     Dim i = _grid.Rows.Add()
                     _grid.Rows(i).Tag = n
+                    Dim img = NodeImage(n)
+                    If img IsNot Nothing Then
+                        _images(n) = img
+                        _grid.Rows(i).Height = Math.Max(_grid.RowTemplate.Height, img.Height + 4)
+                    End If
                     FillRow(_grid.Rows(i))
                 Next
             Finally
@@ -396,6 +404,19 @@ Namespace DevExpress.XtraTreeList
                 End If
             Next
         End Sub
+
+        ' The node's picture in SelectImageList, at the index its ImageIndexFieldName value or GetSelectImage gives.
+        Private Function NodeImage(n As TreeListNode) As Image
+            If SelectImageList Is Nothing Then Return Nothing
+            Dim v = ListData.GetValue(n.Row, ImageIndexFieldName)
+            Dim args As New GetSelectImageEventArgs(n, If(v Is Nothing, -1, Convert.ToInt32(v)))
+            RaiseEvent GetSelectImage(Me, args)
+            Dim i = args.NodeImageIndex
+            Dim svgs = TryCast(SelectImageList, SvgImageCollection)
+            If svgs IsNot Nothing Then Return If(i >= 0 AndAlso i < svgs.Count, svgs(i).Render(svgs.ImageSize), Nothing)
+            Dim imgs = TryCast(SelectImageList, ImageCollection)
+            Return If(imgs IsNot Nothing AndAlso i >= 0 AndAlso i < imgs.Images.Count, imgs.Images(i), Nothing)
+        End Function
 
         Private Function FirstTextColumn() As Integer
             For Each gc As DataGridViewColumn In _grid.Columns
@@ -444,6 +465,10 @@ Namespace DevExpress.XtraTreeList
                 e.Graphics.DrawRectangle(Pens.Gray, x, y, 8, 8)
                 e.Graphics.DrawLine(Pens.Black, x + 2, y + 4, x + 6, y + 4)
                 If Not n.Expanded Then e.Graphics.DrawLine(Pens.Black, x + 4, y + 2, x + 4, y + 6)
+            End If
+            If _images.ContainsKey(n) Then
+                Dim img = _images(n)
+                e.Graphics.DrawImage(img, e.CellBounds.X + (n.Level + 1) * Indent, e.CellBounds.Y + (e.CellBounds.Height - img.Height) \ 2, img.Width, img.Height)
             End If
             e.Handled = True
         End Sub
@@ -507,7 +532,7 @@ Namespace DevExpress.XtraTreeList
             Dim n = TryCast(_grid.Rows(e.RowIndex).Tag, TreeListNode)
             Dim col = TryCast(_grid.Columns(e.ColumnIndex).Tag, TreeListColumn)
             If n Is Nothing Then Return
-            If e.ColumnIndex = FirstTextColumn() Then e.CellStyle.Padding = New Padding((n.Level + 1) * Indent, 0, 0, 0)
+            If e.ColumnIndex = FirstTextColumn() Then e.CellStyle.Padding = New Padding((n.Level + 1) * Indent + If(_images.ContainsKey(n), _images(n).Width + 3, 0), 0, 0, 0)
             Apply(Appearance.Row, e.CellStyle, False)
             Apply(If(e.RowIndex Mod 2 = 0, Appearance.EvenRow, Appearance.OddRow), e.CellStyle, False)
             If col Is Nothing Then Return

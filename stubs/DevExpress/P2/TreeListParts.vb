@@ -49,6 +49,17 @@ Namespace DevExpress.XtraTreeList
     End Class
     Public Delegate Sub CustomColumnDataEventHandler(sender As Object, e As TreeListCustomColumnDataEventArgs)
 
+    Public Class GetSelectImageEventArgs
+        Inherits EventArgs
+        Public Sub New(node As TreeListNode, nodeImageIndex As Integer)
+            Me.Node = node
+            Me.NodeImageIndex = nodeImageIndex
+        End Sub
+        Public ReadOnly Property Node As TreeListNode
+        Public Property NodeImageIndex As Integer
+    End Class
+    Public Delegate Sub GetSelectImageEventHandler(sender As Object, e As GetSelectImageEventArgs)
+
     Public Class GetCustomNodeCellStyleEventArgs
         Inherits EventArgs
         Public Sub New(node As TreeListNode, column As TreeListColumn, appearance As AppearanceObject)

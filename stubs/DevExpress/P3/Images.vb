@@ -220,6 +220,7 @@ Namespace DevExpress.Utils
         End Sub
 
         Public Property ImageColorizationMode As SvgImageColorizationMode
+        Public Property ImageSize As New Size(16, 16)
 
         Public ReadOnly Property Count As Integer
             Get

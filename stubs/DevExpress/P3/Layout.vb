@@ -337,9 +337,13 @@ Namespace DevExpress.Utils
         Public Property FlyoutPanel As FlyoutPanel
     End Class
 
-    ' Keeps the target control whose layout a workspace describes.
+    ' A workspace is the layout of the target control's named parts: the width or height of each part docked to an edge
+    ' and the open group of each navigation bar. Workspaces are kept by name and saved to and loaded from files of
+    ' "Part.Property=value" lines.
     Public Class WorkspaceManager
         Inherits Component
+
+        Private ReadOnly _workspaces As New Dictionary(Of String, Dictionary(Of String, String))
 
         Public Sub New(container As IContainer)
             If container IsNot Nothing Then container.Add(Me)
@@ -347,6 +351,69 @@ Namespace DevExpress.Utils
 
         Public Property TargetControl As Control
         Public Property TransitionType As Animation.BaseTransition
+
+        Friend Event WorkspacesChanged As EventHandler
+
+        Friend ReadOnly Property WorkspaceNames As IEnumerable(Of String)
+            Get
+                Return _workspaces.Keys
+            End Get
+        End Property
+
+        ' The parts of the target, without those of the forms it holds.
+        Private Function Parts(c As Control) As IEnumerable(Of Control)
+            Dim result As New List(Of Control)
+            For Each child As Control In c.Controls
+                If TypeOf child Is Form Then Continue For
+                If child.Name <> "" Then result.Add(child)
+                result.AddRange(Parts(child))
+            Next
+            Return result
+        End Function
+
+        Public Sub CaptureWorkspace(name As String)
+            Dim layout As New Dictionary(Of String, String)
+            For Each c In Parts(TargetControl)
+                If c.Dock = DockStyle.Left OrElse c.Dock = DockStyle.Right Then layout(c.Name & ".Width") = CStr(c.Width)
+                If c.Dock = DockStyle.Top OrElse c.Dock = DockStyle.Bottom Then layout(c.Name & ".Height") = CStr(c.Height)
+                Dim nav = TryCast(c, XtraNavBar.NavBarControl)
+                If nav IsNot Nothing AndAlso nav.ActiveGroup IsNot Nothing Then layout(c.Name & ".ActiveGroup") = nav.ActiveGroup.Name
+            Next
+            _workspaces(name) = layout
+            RaiseEvent WorkspacesChanged(Me, EventArgs.Empty)
+        End Sub
+
+        Public Sub ApplyWorkspace(name As String)
+            If Not _workspaces.ContainsKey(name) Then Return
+            Dim layout = _workspaces(name)
+            For Each c In Parts(TargetControl)
+                Dim v As String = Nothing
+                If layout.TryGetValue(c.Name & ".Width", v) Then c.Width = CInt(v)
+                If layout.TryGetValue(c.Name & ".Height", v) Then c.Height = CInt(v)
+                Dim nav = TryCast(c, XtraNavBar.NavBarControl)
+                If nav IsNot Nothing AndAlso layout.TryGetValue(c.Name & ".ActiveGroup", v) Then
+                    Dim g = nav.Groups.FirstOrDefault(Function(x) x.Name = v)
+                    If g IsNot Nothing Then nav.ActiveGroup = g
+                End If
+            Next
+        End Sub
+
+        Public Function SaveWorkspace(name As String, path As Object, Optional createIfNotExisting As Boolean = False) As Boolean
+            If Not _workspaces.ContainsKey(name) Then
+                If Not createIfNotExisting Then Return False
+                CaptureWorkspace(name)
+            End If
+            IO.File.WriteAllLines(CStr(path), _workspaces(name).Select(Function(kv) kv.Key & "=" & kv.Value))
+            Return True
+        End Function
+
+        Public Function LoadWorkspace(name As String, path As Object) As Boolean
+            If Not IO.File.Exists(CStr(path)) Then Return False
+            _workspaces(name) = IO.File.ReadAllLines(CStr(path)).Where(Function(l) l.Contains("=")).
+                ToDictionary(Function(l) l.Substring(0, l.IndexOf("="c)), Function(l) l.Substring(l.IndexOf("="c) + 1))
+            RaiseEvent WorkspacesChanged(Me, EventArgs.Empty)
+            Return True
+        End Function
     End Class
 End Namespace
 

@@ -90,8 +90,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 _syncing = True
                 Try
                     _grid.RowCount = 0
-                    If _grid.Columns.Count > 0 Then _grid.RowCount = _handles.Count + If(_hasNewRow, 1, 0)
                     If _view.RowHeight > 0 Then _grid.RowTemplate.Height = _view.RowHeight
+                    If _grid.Columns.Count > 0 Then _grid.RowCount = _handles.Count + If(_hasNewRow, 1, 0)
                 Finally
                     _syncing = False
                 End Try

@@ -556,14 +556,93 @@ Namespace DevExpress.XtraBars
         End Sub
     End Class
 
-    ''' Drop-down of the application skins; WinForms draws one look, so it lists only its own links.
+    ''' Drop-down of the application skins; the one picked becomes the default look and feel's skin and is checked.
+    ''' WinForms draws one look, so a skin is only its name here.
     Public Class SkinBarSubItem
         Inherits BarSubItem
+
+        Friend Shared ReadOnly SkinNames As String() = {"DevExpress Style", "Office 2010 Silver", "Office 2019 Black"}
+
+        Public Sub New()
+            For Each n In SkinNames
+                Dim itm As New BarCheckItem With {.Caption = n}
+                AddHandler itm.ItemClick, Sub(s, e) LookAndFeel.UserLookAndFeel.Default.SetSkinStyle(n)
+                AddItem(itm)
+            Next
+            ShowSkin(Nothing, EventArgs.Empty)
+            AddHandler LookAndFeel.UserLookAndFeel.Default.StyleChanged, AddressOf ShowSkin
+        End Sub
+
+        Private Sub ShowSkin(sender As Object, e As EventArgs)
+            For Each l In LinksPersistInfo
+                CType(l.Item, BarCheckItem).Checked = l.Item.Caption = LookAndFeel.UserLookAndFeel.Default.SkinName
+            Next
+        End Sub
+
+        Protected Overrides Sub Dispose(disposing As Boolean)
+            RemoveHandler LookAndFeel.UserLookAndFeel.Default.StyleChanged, AddressOf ShowSkin
+            MyBase.Dispose(disposing)
+        End Sub
     End Class
 
-    ''' Drop-down of the saved workspaces; it lists its own links.
+    ''' Drop-down of the workspaces of its manager: save the layout as a workspace file, load one from a file and apply
+    ''' it, and apply one of those saved or loaded before.
     Public Class BarWorkspaceMenuItem
         Inherits BarSubItem
+
+        Private _manager As WorkspaceManager
+        Private ReadOnly _save As New BarButtonItem With {.Caption = "Save Workspace As..."}
+        Private ReadOnly _load As New BarButtonItem With {.Caption = "Load Workspace..."}
+        Private Const Filter As String = "Workspace (*.xml)|*.xml|All files|*.*"
+
+        Public Sub New()
+            AddHandler _save.ItemClick, Sub(s, e) SaveAs()
+            AddHandler _load.ItemClick, Sub(s, e) Load()
+            ShowWorkspaces(Nothing, EventArgs.Empty)
+        End Sub
+
+        Public Property WorkspaceManager As WorkspaceManager
+            Get
+                Return _manager
+            End Get
+            Set(value As WorkspaceManager)
+                If _manager IsNot Nothing Then RemoveHandler _manager.WorkspacesChanged, AddressOf ShowWorkspaces
+                _manager = value
+                If value IsNot Nothing Then AddHandler value.WorkspacesChanged, AddressOf ShowWorkspaces
+                ShowWorkspaces(Nothing, EventArgs.Empty)
+            End Set
+        End Property
+
+        Private Sub ShowWorkspaces(sender As Object, e As EventArgs)
+            LinksPersistInfo.Clear()
+            AddItem(_save)
+            AddItem(_load)
+            If _manager Is Nothing Then Return
+            For Each n In _manager.WorkspaceNames.ToList()
+                Dim itm As New BarButtonItem With {.Caption = n}
+                AddHandler itm.ItemClick, Sub(s, a) _manager.ApplyWorkspace(n)
+                LinksPersistInfo.Add(New LinkPersistInfo(itm, LinksPersistInfo.Count = 2))
+            Next
+        End Sub
+
+        Private Sub SaveAs()
+            If _manager Is Nothing Then Return
+            Using dlg As New SaveFileDialog With {.Filter = Filter}
+                If dlg.ShowDialog() <> DialogResult.OK Then Return
+                Dim n = IO.Path.GetFileNameWithoutExtension(dlg.FileName)
+                _manager.CaptureWorkspace(n)
+                _manager.SaveWorkspace(n, dlg.FileName)
+            End Using
+        End Sub
+
+        Private Sub Load()
+            If _manager Is Nothing Then Return
+            Using dlg As New OpenFileDialog With {.Filter = Filter}
+                If dlg.ShowDialog() <> DialogResult.OK Then Return
+                Dim n = IO.Path.GetFileNameWithoutExtension(dlg.FileName)
+                If _manager.LoadWorkspace(n, dlg.FileName) Then _manager.ApplyWorkspace(n)
+            End Using
+        End Sub
     End Class
 
     ''' An item hosting an editor made from its repository item (Edit); EditValue is shared by all its links.

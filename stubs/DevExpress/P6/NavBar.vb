@@ -70,6 +70,11 @@ Namespace DevExpress.XtraNavBar
         End Function
     End Class
 
+    ''' A line between the links of a group.
+    Public Class NavBarSeparatorItem
+        Inherits NavBarItem
+    End Class
+
     Public Class NavBarItemLink
         Public Sub New(item As NavBarItem)
             Me.Item = item
@@ -292,6 +297,7 @@ Namespace DevExpress.XtraNavBar
         End Sub
 
         Private Function LinkHeight(g As NavBarGroup, l As NavBarItemLink) As Integer
+            If TypeOf l.Item Is NavBarSeparatorItem Then Return 9
             Dim img = l.Item.GetImage()
             Return Math.Max(If(g.GroupStyle = NavBarGroupStyle.LargeIconsText, 40, 24), If(img IsNot Nothing, img.Height + 6, 0))
         End Function
@@ -343,6 +349,10 @@ Namespace DevExpress.XtraNavBar
                 If Not IsOpen(g) OrElse (g.GroupStyle = NavBarGroupStyle.ControlContainer AndAlso g.ControlContainer IsNot Nothing) Then Continue For
                 For Each l In g.ItemLinks
                     Dim lr = l.Bounds
+                    If TypeOf l.Item Is NavBarSeparatorItem Then
+                        gr.DrawLine(SystemPens.ControlDark, lr.Left + 8, lr.Top + lr.Height \ 2, lr.Right - 8, lr.Top + lr.Height \ 2)
+                        Continue For
+                    End If
                     Dim img = l.Item.GetImage()
                     Dim x = lr.X + 8
                     If img IsNot Nothing Then
