@@ -451,8 +451,11 @@ Partial Class SMARTMDIFrm
         End Try
     End Function
 
-    Private Sub AddToGroup(navGrp As NavBarGroup)
-        If Not AddFavorite(GroupFavoriteType(navGrp)) Then Exit Sub
+    ''' <summary>
+    ''' Adds the focused drawer form to the group, or a separator.
+    ''' </summary>
+    Private Sub AddToGroup(navGrp As NavBarGroup, Optional Separator As Boolean = False)
+        If Not If(Separator, SaveFavorite(GroupFavoriteType(navGrp), ""), AddFavorite(GroupFavoriteType(navGrp))) Then Exit Sub
         Try
             FillFavorites(navGrp)
             NavBarControl1.ActiveGroup = navGrp
@@ -462,12 +465,7 @@ Partial Class SMARTMDIFrm
     End Sub
 
     Private Sub btnAddSeparator_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnAddSeparator.ItemClick
-        If FocusedNavBarGroup Is Nothing OrElse Not SaveFavorite(GroupFavoriteType(FocusedNavBarGroup), "") Then Exit Sub
-        Try
-            FillFavorites(FocusedNavBarGroup)
-        Catch ex As Exception
-            SMessage.Show(ex, "")
-        End Try
+        If FocusedNavBarGroup IsNot Nothing Then AddToGroup(FocusedNavBarGroup, True)
     End Sub
 
     Private Sub btnAddToTransactions_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnAddToTransactions.ItemClick

@@ -593,11 +593,10 @@ Namespace DevExpress.XtraBars
         Private _manager As WorkspaceManager
         Private ReadOnly _save As New BarButtonItem With {.Caption = "Save Workspace As..."}
         Private ReadOnly _load As New BarButtonItem With {.Caption = "Load Workspace..."}
-        Private Const Filter As String = "Workspace (*.xml)|*.xml|All files|*.*"
 
         Public Sub New()
-            AddHandler _save.ItemClick, Sub(s, e) SaveAs()
-            AddHandler _load.ItemClick, Sub(s, e) Load()
+            AddHandler _save.ItemClick, Sub(s, e) UseFile(New SaveFileDialog)
+            AddHandler _load.ItemClick, Sub(s, e) UseFile(New OpenFileDialog)
             ShowWorkspaces(Nothing, EventArgs.Empty)
         End Sub
 
@@ -625,22 +624,18 @@ Namespace DevExpress.XtraBars
             Next
         End Sub
 
-        Private Sub SaveAs()
-            If _manager Is Nothing Then Return
-            Using dlg As New SaveFileDialog With {.Filter = Filter}
-                If dlg.ShowDialog() <> DialogResult.OK Then Return
+        ' Saves the layout as a workspace named after the file chosen, or loads that file's workspace and applies it.
+        Private Sub UseFile(dlg As FileDialog)
+            Using dlg
+                dlg.Filter = "Workspace (*.xml)|*.xml|All files|*.*"
+                If _manager Is Nothing OrElse dlg.ShowDialog() <> DialogResult.OK Then Return
                 Dim n = IO.Path.GetFileNameWithoutExtension(dlg.FileName)
-                _manager.CaptureWorkspace(n)
-                _manager.SaveWorkspace(n, dlg.FileName)
-            End Using
-        End Sub
-
-        Private Sub Load()
-            If _manager Is Nothing Then Return
-            Using dlg As New OpenFileDialog With {.Filter = Filter}
-                If dlg.ShowDialog() <> DialogResult.OK Then Return
-                Dim n = IO.Path.GetFileNameWithoutExtension(dlg.FileName)
-                If _manager.LoadWorkspace(n, dlg.FileName) Then _manager.ApplyWorkspace(n)
+                If TypeOf dlg Is SaveFileDialog Then
+                    _manager.CaptureWorkspace(n)
+                    _manager.SaveWorkspace(n, dlg.FileName)
+                ElseIf _manager.LoadWorkspace(n, dlg.FileName) Then
+                    _manager.ApplyWorkspace(n)
+                End If
             End Using
         End Sub
     End Class
