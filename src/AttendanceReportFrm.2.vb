@@ -102,7 +102,7 @@ Partial Public Class AttendanceReportFrm
     Private Sub grdvDetailed_CustomDrawCell(sender As Object, e As RowCellCustomDrawEventArgs) Handles grdvDetailed.CustomDrawCell
         ' A status of -1 means no leave status, so the cell keeps its normal look.
         If e.Column.Name = "colLeaveStatusId" AndAlso CInt(e.CellValue) <> -1 Then
-            Dim row = lstStatus.FirstOrDefault(Function(x) x.Id = e.CellValue)
+            Dim row = lstStatus.FirstOrDefault(Function(x) x.StatusId = e.CellValue)
 
             ' A status id that is not in lstStatus also keeps the default appearance.
             If row Is Nothing Then Return
@@ -157,5 +157,94 @@ Partial Public Class AttendanceReportFrm
 
     End Sub
 
+    ''' <summary>
+    ''' The report of the kind ("Summary", "Detailed", "Absense" or "Punches") for the period, employee, department
+    ''' and position chosen.
+    ''' </summary>
+    Private Function GetReport(ReportType As String) As List(Of Model.HR.Attendance)
+        Using client As New WCFReference.WCFServiceProvider
+            Return client.channel.AttendanceReport(CurrentUser.CurrentCompany.CompanyId, ReportType, dtpFrom.DateTime, dtpTo.DateTime, qbEmployee.EditValue, ddlOU.EditValue, qbPosition.EditValue)
+        End Using
+    End Function
+
+    ''' <summary>The grid of the selected tab.</summary>
+    Private Function CurrentGrid() As GridControl
+        Return CType(tabControl.SelectedTabPage.Controls(0), GridControl)
+    End Function
+
+    Private Sub ShowRecords()
+        lblRecords.Text = String.Format(Res.GetRes("XRecordsFound"), CType(CurrentGrid().MainView, ColumnView).DataRowCount)
+    End Sub
+
+    Private Sub tabControl_SelectedPageChanged(sender As Object, e As DevExpress.XtraTab.TabPageChangedEventArgs) Handles tabControl.SelectedPageChanged
+        ShowRecords()
+    End Sub
+
+    Private Function Period() As String
+        Return $"{dtpFrom.DateTime.ToString("dd-MMM-yyyy")} - {dtpTo.DateTime.ToString("dd-MMM-yyyy")}"
+    End Function
+
+    Private Sub btnExport_Click(sender As Object, e As EventArgs) Handles btnExport.Click
+        CType(CurrentGrid().MainView, DevExpress.XtraGrid.Views.Grid.GridView).ExportToExcel($"Attendance_{tabControl.SelectedTabPage.Text}_{Period()}")
+    End Sub
+
+    Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
+        CurrentGrid().ShowPrintPreviewCustom($"Attendance Report ({tabControl.SelectedTabPage.Text})", Period(), PrintOrientation.Landscape, Nothing)
+    End Sub
+
+    ''' <summary>
+    ''' Posts the summary last shown to the additions and deductions: an addition for each employee whose extra
+    ''' time is more than the time lost, else a deduction.
+    ''' </summary>
+    Private Sub btnPostToPD_Click(sender As Object, e As EventArgs) Handles btnPostToPD.Click
+        Try
+            If lstSummary Is Nothing OrElse Not lstSummary.Exists(Function(x) x.Overall <> 0) Then
+                XtraMessageBox.Show("Nothing to post: refresh the summary first.", Me.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                Return
+            End If
+            If XtraMessageBox.Show(String.Format("Post the attendance of {0} to P&D?", Period()), Me.ProductName, MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then Return
+            Dim count As Integer
+            Using client As New WCFReference.WCFServiceProvider
+                count = client.channel.AttendancePostToPD(lstSummary, dtpFrom.DateTime, dtpTo.DateTime, CurrentUser.UserId)
+            End Using
+            XtraMessageBox.Show(String.Format("{0} addition(s) and deduction(s) posted", count), Me.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Catch ex As Exception
+            SMessage.Show(ex, "")
+        End Try
+    End Sub
+
+    ''' <summary>Opens the attendance of the focused day, to enter it by hand; the report shows what is saved.</summary>
+    Private Sub OpenAttendance()
+        If grdvDetailed.GetFocusedRow Is Nothing OrElse grdvDetailed.IsGroupRow(grdvDetailed.FocusedRowHandle) Then Return
+        Dim row = CType(grdvDetailed.GetFocusedRow, Model.HR.Attendance)
+        Using frm As New AttendanceFrm With {._RecordId = row.AttendanceId, .obj = row}
+            If frm.ShowDialog() = DialogResult.OK Then btnRefresh_Click(Nothing, Nothing)
+        End Using
+    End Sub
+
+    Private Sub grdvDetailed_DoubleClick(sender As Object, e As EventArgs) Handles grdvDetailed.DoubleClick
+        OpenAttendance()
+    End Sub
+
+    Private Sub grdDetailed_KeyDown(sender As Object, e As KeyEventArgs) Handles grdDetailed.KeyDown
+        If e.KeyCode = Keys.Enter Then OpenAttendance()
+    End Sub
+
+    ''' <summary>Opens the punches of the focused punch's employee and day.</summary>
+    Private Sub OpenPunches()
+        If grdvPunches.GetFocusedRow Is Nothing OrElse grdvPunches.IsGroupRow(grdvPunches.FocusedRowHandle) Then Return
+        Dim row = CType(grdvPunches.GetFocusedRow, Model.HR.Attendance)
+        Using frm As New PunchesListReportFrm With {.EmployeeId = row.EmployeeId, .AtDate = row.PunchTime.Date}
+            frm.ShowDialog()
+        End Using
+    End Sub
+
+    Private Sub grdvPunches_DoubleClick(sender As Object, e As EventArgs) Handles grdvPunches.DoubleClick
+        OpenPunches()
+    End Sub
+
+    Private Sub grdvPunches_KeyDown(sender As Object, e As KeyEventArgs) Handles grdvPunches.KeyDown
+        If e.KeyCode = Keys.Enter Then OpenPunches()
+    End Sub
 
 End Class

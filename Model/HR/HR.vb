@@ -100,6 +100,7 @@ Namespace Model.HR
         <DataMember> Public Property PDTypeId As Integer
         <DataMember> Public Property PositionName As String
         <DataMember> Public Property TransTypeName As String
+        <DataMember> Public Property AdditionDeductionId As Integer
     End Class
 
     <DataContract>
@@ -287,6 +288,45 @@ Namespace Model.HR
     <DataContract>
     Public Class Attendance
         <DataMember> Public Property Has2Shifts As Boolean
+        <DataMember> Public Property AttendanceId As Integer
+        <DataMember> Public Property EmployeeId As Integer
+        <DataMember> Public Property EmployeeNo As String
+        <DataMember> Public Property EmployeeName As String
+        <DataMember> Public Property IdNumber As String
+        <DataMember> Public Property OUName As String
+        <DataMember> Public Property PositionName As String
+        <DataMember> Public Property WKDate As Date
+        <DataMember> Public Property ShiftId As Integer
+        <DataMember> Public Property ShiftDayTypeId As Integer
+        <DataMember> Public Property ShiftDayTypeCode As String
+        <DataMember> Public Property LeaveStatusId As Integer
+        <DataMember> Public Property CheckIn1 As Date
+        <DataMember> Public Property CheckOut1 As Date
+        <DataMember> Public Property CheckIn2 As Date
+        <DataMember> Public Property CheckOut2 As Date
+        <DataMember> Public Property CheckIn1Status As Integer
+        <DataMember> Public Property CheckOut1Status As Integer
+        <DataMember> Public Property CheckIn2Status As Integer
+        <DataMember> Public Property CheckOut2Status As Integer
+        <DataMember> Public Property CheckIn1LateMin As Integer
+        <DataMember> Public Property CheckIn1ExtraMin As Integer
+        <DataMember> Public Property CheckOut1EarlyMin As Integer
+        <DataMember> Public Property CheckOut1ExtraMin As Integer
+        <DataMember> Public Property CheckIn2LateMin As Integer
+        <DataMember> Public Property CheckIn2ExtraMin As Integer
+        <DataMember> Public Property CheckOut2EarlyMin As Integer
+        <DataMember> Public Property CheckOut2ExtraMin As Integer
+        <DataMember> Public Property Overall As Integer
+        <DataMember> Public Property OverallHours As Decimal
+        <DataMember> Public Property OverallDays As Decimal
+        <DataMember> Public Property PunchId As Integer
+        <DataMember> Public Property PunchTime As Date
+        <DataMember> Public Property ReaderName As String
+        <DataMember> Public Property CreatedOn As Date
+        <DataMember> Public Property Note As String
+        <DataMember> Public Property Distance As Decimal
+        <DataMember> Public Property IsEPunch As Boolean
+        <DataMember> Public Property RecordInfo As Common.RecordInfo
     End Class
 
     <DataContract>
@@ -898,6 +938,19 @@ Namespace Model.HR
         <DataMember> Public Property PositionName As String
         <DataMember> Public Property PunchTime As Date
         <DataMember> Public Property ReaderName As String
+        <DataMember> Public Property EmployeeId As Integer
+    End Class
+
+    ''' <summary>A working shift: its first and, when it has one, second period of the day.</summary>
+    <DataContract>
+    Public Class Shift
+        <DataMember> Public Property ShiftId As Integer
+        <DataMember> Public Property CompanyId As Integer
+        <DataMember> Public Property ShiftName As String
+        <DataMember> Public Property CheckIn1 As Date
+        <DataMember> Public Property CheckOut1 As Date
+        <DataMember> Public Property CheckIn2 As Date
+        <DataMember> Public Property CheckOut2 As Date
     End Class
 
     <DataContract>

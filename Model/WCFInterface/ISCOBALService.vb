@@ -48,6 +48,14 @@ Namespace WCFInterface
         <OperationContract>
         Function AreaSave(ByVal LData As LORSAZO.Model.Common.Area, ByVal UserId As Integer) As Integer
         <OperationContract>
+        Function AttendancePostToPD(ByVal lst As List(Of LORSAZO.Model.HR.Attendance), ByVal FromDate As Date, ByVal ToDate As Date, ByVal UserId As Integer) As Integer
+        <OperationContract>
+        Function AttendanceReport(ByVal CompanyId As Integer, ByVal ReportType As String, ByVal FromDate As Date, ByVal ToDate As Date, ByVal EmployeeId As Integer, ByVal OUId As Integer, ByVal PositionId As Integer) As List(Of LORSAZO.Model.HR.Attendance)
+        <OperationContract>
+        Function AttendanceRow(ByVal Id As Integer) As LORSAZO.Model.HR.Attendance
+        <OperationContract>
+        Function AttendanceSave(ByVal Obj As LORSAZO.Model.HR.Attendance, ByVal UserId As Integer) As Integer
+        <OperationContract>
         Function AttendanceStatusList(ByVal WithDeleted As Boolean) As List(Of LORSAZO.Model.HR.AttendanceStatus)
         <OperationContract>
         Function AttendanceStatusRow(ByVal Id As Integer) As LORSAZO.Model.HR.AttendanceStatus

@@ -1,6 +1,6 @@
 ' Part of the replacement for the LORSAZO application server (the real one can't be had here): the project
 ' timesheets (a month's daily attendance status and target of each employee working on a project, and the month's
-' achievements), and their draft copy.
+' achievements), and their draft copy; the migration of the attendance device's punches.
 Imports System.Runtime.Serialization
 Imports LORSAZO.Model.HR
 
@@ -170,12 +170,36 @@ Partial Public Class Service
     End Sub
 
     ''' <summary>
-    ''' Moves the punches of the attendance devices into the store; the replacement server reaches no device, so it
-    ''' answers as the real one does when the devices can't be read: -1 and why.
+    ''' Moves the new punches of the attendance device (AttendanceDevice.vb) into the store, each for the employee its
+    ''' device id is enrolled to, and keeps the run; a punch already stored, or of a device id enrolled to nobody, is
+    ''' left. Returns the count moved, or -1 and why when the device can't be read.
     ''' </summary>
     Public Function MigratePunches(ByRef ErrMsg As String) As Integer Implements ISCOBALService.MigratePunches
-        ErrMsg = "No attendance device is connected to this server."
-        Return -1
+        Dim log As List(Of KeyValuePair(Of String, Date))
+        Try
+            log = AttendanceDevice.ReadPunches()
+        Catch ex As FormatException
+            ErrMsg = ex.Message
+            Return -1
+        End Try
+        If log Is Nothing Then
+            ErrMsg = "No attendance device is connected to this server."
+            Return -1
+        End If
+        Dim enrolled = Store.List(Of PunchEnrollment)(Function(x) x.EmployeeId > 0)
+        Dim stored = Store.List(Of Punch)()
+        Dim run As New PunchMigration With {.MigratedOn = Now}
+        For Each p In log
+            Dim en = enrolled.FirstOrDefault(Function(x) String.Equals(x.DeviceID, p.Key, StringComparison.OrdinalIgnoreCase))
+            If en Is Nothing OrElse stored.Any(Function(x) x.EmployeeId = en.EmployeeId AndAlso x.PunchTime = p.Value) Then Continue For
+            Dim punch As New Punch With {.EmployeeId = en.EmployeeId, .PunchTime = p.Value, .ReaderName = AttendanceDevice.ReaderName, .CreatedOn = Now}
+            Store.Save(punch)
+            stored.Add(punch)
+            run.PunchCount += 1
+            If p.Value > run.LastPunch Then run.LastPunch = p.Value
+        Next
+        If run.PunchCount > 0 Then Store.Save(run)
+        Return run.PunchCount
     End Function
 
 End Class

@@ -1039,10 +1039,6 @@ Partial Public Class Service
         Return XSave("PunchEnrollmentSave", Obj, UserId)
     End Function
 
-    Public Function PunchList(EmployeeId As Integer, AtDate As Date) As List(Of HR.Punch) Implements ISCOBALService.PunchList
-        Return XList(Of List(Of HR.Punch))("PunchList", EmployeeId, AtDate)
-    End Function
-
     Public Function PunchMigrationList() As List(Of HR.PunchMigration) Implements ISCOBALService.PunchMigrationList
         Return XList(Of List(Of HR.PunchMigration))("PunchMigrationList")
     End Function

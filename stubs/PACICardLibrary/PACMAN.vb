@@ -1,21 +1,31 @@
-' Stand-in for the PACI civil-ID card reader library: no card reader is attached to this machine, so it
-' lists no readers, raises no card events and reads no data.
+' Stand-in for the PACI civil-ID card reader library (a device that can't be had here): one reader, whose card is the
+' plain file CivilIdCard.txt in the working folder, a line per field of the card (CIVIL-NO=..., CARD-SERIAL-NO=...,
+' English_Name_Full=..., Arabic_Name_Full=..., BIRTH-DATE=..., CARD-EXPIRY-DATE=..., APPLICATION-VERSION=...). No file
+' means no card in the reader. It raises no card events: a card is read when asked for.
 Namespace PACICardLibrary
     Public Class PACMAN
+        Public Const CardFile As String = "CivilIdCard.txt"
+
         Public Event CardConnectionEvent(ReaderIndex As Integer)
         Public Event CardDisconnectionEvent(ReaderIndex As Integer)
         Public Event ReadersEvent()
 
         Public Function GetReaders(Refresh As Boolean) As String()
-            Return Nothing
+            Return {"PACI card reader"}
         End Function
 
+        ''' <summary>A field of the card in the reader (empty when the card lacks it).</summary>
         Public Function GetSpecificData(ReaderIndex As Integer, Field As String) As String
-            Throw New InvalidOperationException("No card reader is attached.")
+            If Not IO.File.Exists(CardFile) Then Throw New InvalidOperationException("No card in the reader.")
+            For Each line In IO.File.ReadAllLines(CardFile)
+                Dim i = line.IndexOf("="c)
+                If i > 0 AndAlso String.Equals(line.Substring(0, i).Trim(), Field, StringComparison.OrdinalIgnoreCase) Then Return line.Substring(i + 1).Trim()
+            Next
+            Return ""
         End Function
 
         Public Function Civil_ID(ReaderIndex As Integer) As String
-            Throw New InvalidOperationException("No card reader is attached.")
+            Return GetSpecificData(ReaderIndex, "CIVIL-NO")
         End Function
     End Class
 End Namespace
