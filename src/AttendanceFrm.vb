@@ -35,10 +35,6 @@ Public Class AttendanceFrm
         End Try
     End Sub
 
-    Private Shared Function TimeValue(t As Date) As Object
-        Return If(t = Date.MinValue, Nothing, CObj(t))
-    End Function
-
     Private Sub BindDataRow()
         Try
             If _RecordId <> -1 Then
@@ -51,10 +47,10 @@ Public Class AttendanceFrm
             End If
             qbEmployee.EditValue = obj.EmployeeId
             dtpWKDate.DateTime = obj.WKDate
-            dtpCheckIn1.EditValue = TimeValue(obj.CheckIn1)
-            dtpCheckOut1.EditValue = TimeValue(obj.CheckOut1)
-            dtpCheckIn2.EditValue = TimeValue(obj.CheckIn2)
-            dtpCheckOut2.EditValue = TimeValue(obj.CheckOut2)
+            dtpCheckIn1.EditValue = obj.CheckIn1
+            dtpCheckOut1.EditValue = obj.CheckOut1
+            dtpCheckIn2.EditValue = obj.CheckIn2
+            dtpCheckOut2.EditValue = obj.CheckOut2
             Me.Text = If(_RecordId = -1, Res.GetRes("[New]", ""), qbEmployee.txtQBField.Text)
         Catch ex As Exception
             SMessage.Show(ex, "")
@@ -62,8 +58,8 @@ Public Class AttendanceFrm
     End Sub
 
     ''' <summary>A time of the working day, or none when its box is empty.</summary>
-    Private Function DayTime(t As DevExpress.XtraEditors.TimeEdit) As Date
-        Return If(t.EditValue Is Nothing, Date.MinValue, dtpWKDate.DateTime.Date.Add(t.Time.TimeOfDay))
+    Private Function DayTime(t As DevExpress.XtraEditors.TimeEdit) As Date?
+        Return If(t.EditValue Is Nothing, CType(Nothing, Date?), dtpWKDate.DateTime.Date.Add(t.Time.TimeOfDay))
     End Function
 
     Private Function Save() As Boolean

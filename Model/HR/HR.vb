@@ -300,10 +300,10 @@ Namespace Model.HR
         <DataMember> Public Property ShiftDayTypeId As Integer
         <DataMember> Public Property ShiftDayTypeCode As String
         <DataMember> Public Property LeaveStatusId As Integer
-        <DataMember> Public Property CheckIn1 As Date
-        <DataMember> Public Property CheckOut1 As Date
-        <DataMember> Public Property CheckIn2 As Date
-        <DataMember> Public Property CheckOut2 As Date
+        <DataMember> Public Property CheckIn1 As Date?
+        <DataMember> Public Property CheckOut1 As Date?
+        <DataMember> Public Property CheckIn2 As Date?
+        <DataMember> Public Property CheckOut2 As Date?
         <DataMember> Public Property CheckIn1Status As Integer
         <DataMember> Public Property CheckOut1Status As Integer
         <DataMember> Public Property CheckIn2Status As Integer
@@ -947,10 +947,10 @@ Namespace Model.HR
         <DataMember> Public Property ShiftId As Integer
         <DataMember> Public Property CompanyId As Integer
         <DataMember> Public Property ShiftName As String
-        <DataMember> Public Property CheckIn1 As Date
-        <DataMember> Public Property CheckOut1 As Date
-        <DataMember> Public Property CheckIn2 As Date
-        <DataMember> Public Property CheckOut2 As Date
+        <DataMember> Public Property CheckIn1 As Date?
+        <DataMember> Public Property CheckOut1 As Date?
+        <DataMember> Public Property CheckIn2 As Date?
+        <DataMember> Public Property CheckOut2 As Date?
     End Class
 
     <DataContract>

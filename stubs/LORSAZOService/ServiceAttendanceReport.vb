@@ -45,8 +45,8 @@ Partial Public Class Service
 
     ''' <summary>The minutes of a day the shift asks for.</summary>
     Private Shared Function ShiftMinutes(s As Shift) As Integer
-        Dim m = (s.CheckOut1.TimeOfDay - s.CheckIn1.TimeOfDay).TotalMinutes
-        If s.CheckIn2 <> Date.MinValue Then m += (s.CheckOut2.TimeOfDay - s.CheckIn2.TimeOfDay).TotalMinutes
+        Dim m = (s.CheckOut1.Value.TimeOfDay - s.CheckIn1.Value.TimeOfDay).TotalMinutes
+        If s.CheckIn2.HasValue Then m += (s.CheckOut2.Value.TimeOfDay - s.CheckIn2.Value.TimeOfDay).TotalMinutes
         Return CInt(m)
     End Function
 
@@ -56,13 +56,13 @@ Partial Public Class Service
     ''' to the day's overall.
     ''' </summary>
     Private Shared Sub MeasurePeriod(a As Attendance, n As Integer, StartAt As Date, EndAt As Date)
-        Dim cin = CDate(GetMember(a, "CheckIn" & n)), cout = CDate(GetMember(a, "CheckOut" & n))
+        Dim cin = CType(GetMember(a, "CheckIn" & n), Date?), cout = CType(GetMember(a, "CheckOut" & n), Date?)
         Dim minutes = Function(d As TimeSpan) CInt(Math.Max(0, Math.Floor(d.TotalMinutes)))
         Dim late = 0, inExtra = 0, early = 0, outExtra = 0
-        If cin <> Date.MinValue Then late = minutes(cin - StartAt) : inExtra = minutes(StartAt - cin)
-        If cout <> Date.MinValue Then early = minutes(EndAt - cout) : outExtra = minutes(cout - EndAt)
-        SetMember(a, "CheckIn" & n & "Status", If(cin = Date.MinValue, PunchMissing, If(late > 0, PunchLate, PunchOnTime)))
-        SetMember(a, "CheckOut" & n & "Status", If(cout = Date.MinValue, PunchMissing, If(early > 0, PunchEarly, PunchOnTime)))
+        If cin.HasValue Then late = minutes(cin.Value - StartAt) : inExtra = minutes(StartAt - cin.Value)
+        If cout.HasValue Then early = minutes(EndAt - cout.Value) : outExtra = minutes(cout.Value - EndAt)
+        SetMember(a, "CheckIn" & n & "Status", If(cin.HasValue, If(late > 0, PunchLate, PunchOnTime), PunchMissing))
+        SetMember(a, "CheckOut" & n & "Status", If(cout.HasValue, If(early > 0, PunchEarly, PunchOnTime), PunchMissing))
         SetMember(a, "CheckIn" & n & "LateMin", late)
         SetMember(a, "CheckIn" & n & "ExtraMin", inExtra)
         SetMember(a, "CheckOut" & n & "EarlyMin", early)
@@ -77,15 +77,15 @@ Partial Public Class Service
     ''' </summary>
     Private Shared Function AttendanceDay(Who As Attendance, s As Shift, d As Date, Punches As List(Of Date), Manual As Attendance, Holidays As List(Of Holiday), Leaves As List(Of Leave)) As Attendance
         Dim a = Copy(Of Attendance)(Who)
-        a.AttendanceId = -1 : a.WKDate = d : a.ShiftId = s.ShiftId : a.Has2Shifts = s.CheckIn2 <> Date.MinValue : a.LeaveStatusId = -1
+        a.AttendanceId = -1 : a.WKDate = d : a.ShiftId = s.ShiftId : a.Has2Shifts = s.CheckIn2.HasValue : a.LeaveStatusId = -1
         If Manual IsNot Nothing Then
             a.AttendanceId = Manual.AttendanceId
             For Each m In {"CheckIn1", "CheckOut1", "CheckIn2", "CheckOut2"}
-                Dim t = CDate(GetMember(Manual, m))
-                If t <> Date.MinValue Then SetMember(a, m, d.Add(t.TimeOfDay))
+                Dim t = CType(GetMember(Manual, m), Date?)
+                If t.HasValue Then SetMember(a, m, d.Add(t.Value.TimeOfDay))
             Next
         Else
-            Dim split = If(a.Has2Shifts, d.AddMinutes((s.CheckOut1.TimeOfDay.TotalMinutes + s.CheckIn2.TimeOfDay.TotalMinutes) / 2), Date.MaxValue)
+            Dim split = If(a.Has2Shifts, d.AddMinutes((s.CheckOut1.Value.TimeOfDay.TotalMinutes + s.CheckIn2.Value.TimeOfDay.TotalMinutes) / 2), Date.MaxValue)
             For Each period In {Punches.Where(Function(t) t < split).ToList(), Punches.Where(Function(t) t >= split).ToList()}
                 Dim n = If(period.Count > 0 AndAlso period(0) >= split, 2, 1)
                 If period.Count > 0 Then SetMember(a, "CheckIn" & n, period.First())
@@ -100,13 +100,13 @@ Partial Public Class Service
         ElseIf a.ShiftDayTypeId <> WorkingDayType Then
             Dim st = StatusOf(a.ShiftDayTypeCode)
             If st IsNot Nothing Then a.LeaveStatusId = st.StatusId
-        ElseIf a.CheckIn1 = Date.MinValue AndAlso a.CheckIn2 = Date.MinValue Then
+        ElseIf Not a.CheckIn1.HasValue AndAlso Not a.CheckIn2.HasValue Then
             Dim st = StatusOf("A")
             If st IsNot Nothing Then a.LeaveStatusId = st.StatusId
             a.Overall = -ShiftMinutes(s)
         Else
-            MeasurePeriod(a, 1, d.Add(s.CheckIn1.TimeOfDay), d.Add(s.CheckOut1.TimeOfDay))
-            If a.Has2Shifts Then MeasurePeriod(a, 2, d.Add(s.CheckIn2.TimeOfDay), d.Add(s.CheckOut2.TimeOfDay))
+            MeasurePeriod(a, 1, d.Add(s.CheckIn1.Value.TimeOfDay), d.Add(s.CheckOut1.Value.TimeOfDay))
+            If a.Has2Shifts Then MeasurePeriod(a, 2, d.Add(s.CheckIn2.Value.TimeOfDay), d.Add(s.CheckOut2.Value.TimeOfDay))
         End If
         Return a
     End Function
@@ -147,7 +147,7 @@ Partial Public Class Service
         Dim manual = Store.List(Of Attendance)(Function(a) a.WKDate.Date >= FromDate.Date AndAlso a.WKDate.Date <= ToDate.Date)
         For Each e In emps.Where(Function(x) Not x.IsAttendanceFree AndAlso shifts.ContainsKey(x.ShiftId))
             Dim s = shifts(e.ShiftId)
-            Dim who As New Attendance With {.ShiftId = s.ShiftId, .Has2Shifts = s.CheckIn2 <> Date.MinValue}
+            Dim who As New Attendance With {.ShiftId = s.ShiftId, .Has2Shifts = s.CheckIn2.HasValue}
             NameRow(who, e)
             Dim days As New List(Of Attendance)
             Dim d = FromDate.Date
