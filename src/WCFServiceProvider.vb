@@ -18,10 +18,12 @@ Namespace WCFReference
 
         Private _channel As ISCOBALService
         ' Mono's WCF client completes a call through the thread's synchronization context, which on a
-        ' WinForms thread is blocked by the waiting call itself; so calls run without it.
+        ' WinForms thread is blocked by the waiting call itself; so calls run without it, also when a
+        ' window made inside the Using block has put the context back.
         Private ReadOnly _Context As Threading.SynchronizationContext = Threading.SynchronizationContext.Current
         Public ReadOnly Property channel As ISCOBALService
             Get
+                Threading.SynchronizationContext.SetSynchronizationContext(Nothing)
                 Return _channel
             End Get
         End Property
