@@ -649,6 +649,16 @@ Namespace Model.Common
         <DataMember> Public Property VersionNo As String
     End Class
 
+    ''' <summary>A supplier of the company: picked by the fixed assets, their custodians and the vouchers; no form creates one.</summary>
+    <DataContract>
+    Public Class Vendor
+        <DataMember> Public Property VendorId As Integer
+        <DataMember> Public Property CompanyId As Integer
+        <DataMember> Public Property VendorNo As String
+        <DataMember> Public Property VendorName As String
+        <DataMember> Public Property IsActive As Boolean
+    End Class
+
     <DataContract>
     Public Class AdhocColumn
         <DataMember> Public Property AdhocId As Integer

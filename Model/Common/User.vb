@@ -41,6 +41,7 @@ Namespace Model.Common
     Public Class Language
         <DataMember> Public Property LanguageId As Integer
         <DataMember> Public Property LanguageDir As String
+        <DataMember> Public Property LanguageName As String
     End Class
 
     <DataContract>

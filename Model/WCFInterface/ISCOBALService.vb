@@ -632,7 +632,7 @@ Namespace WCFInterface
         <OperationContract>
         Function PayrollUnPostAll(ByVal CompanyId As Integer, ByVal WKYear As Integer, ByVal WKMonth As Integer, ByVal UserId As Integer) As Integer
         <OperationContract>
-        Function PermissionList(ByVal Arg1 As Integer, ByVal WithDeleted As Boolean) As List(Of LORSAZO.Model.Utility.Permission)
+        Function PermissionList(ByVal ModuleId As Integer, ByVal WithDeleted As Boolean) As List(Of LORSAZO.Model.Utility.Permission)
         <OperationContract>
         Function PermissionRow(ByVal Id As Integer) As LORSAZO.Model.Utility.Permission
         <OperationContract>

@@ -5,8 +5,10 @@ Imports System.Xml.Linq
 ''' Reads seed.xml into an empty store. Elements, one record each:
 ''' &lt;Record Type="Common.User" UserId="1" .../&gt; a record of a Model class (or of the server's own, by its plain name),
 ''' its scalar members from the attributes (a LookupTypeId may be a LookupTypeEnum name);
-''' &lt;Form Id Parent Code Name Singular Module Image/&gt; a form (when it has a Code) and its drawer entry;
-''' &lt;Permissions RoleId Lists Actions Codes/&gt; the permissions Lists x Actions and Codes, each granted to the role.
+''' &lt;Form Id Parent Code Name Singular Module Image/&gt; a form (when it has a Code) and its drawer entry; a top-level
+''' entry (no Parent, no Code) is a module, a value of each lookup type that lists the modules;
+''' &lt;Permissions RoleId Lists Actions Codes/&gt; the permissions Lists x Actions and Codes, each granted to the role,
+''' in the module of the form whose code is their group (Area_View: the form Area).
 ''' </summary>
 Public Class Seed
 
@@ -40,6 +42,11 @@ Public Class Seed
                     Store.Save(New Utility.FormDrawer With {.FormDrawerId = id, .FormId = If(code Is Nothing, 0, id), .ParentId = CInt(If(CStr(el.Attribute("Parent")), "0")),
                                .DrawerName = CStr(el.Attribute("Name")), .DrawerNameSingular = CStr(el.Attribute("Singular")), .SmallImageName = CStr(el.Attribute("Image")),
                                .IsActive = True, .SortNo = sortNo, .TypeId = If(code Is Nothing, 0, 1)})
+                    If code Is Nothing AndAlso el.Attribute("Parent") Is Nothing Then
+                        For Each lt In {Common.LookupTypeEnum.Module, Common.LookupTypeEnum.Modules, Common.LookupTypeEnum.Utility, Common.LookupTypeEnum.Permission}
+                            Store.Save(New LookupValue With {.LookupTypeId = lt, .LookupId = id, .LookupName = CStr(el.Attribute("Name")), .SortNo = id})
+                        Next
+                    End If
                 Case "Permissions"
                     Dim roleId As Integer = CInt(el.Attribute("RoleId").Value)
                     Dim codes As New List(Of String)
@@ -54,6 +61,14 @@ Public Class Seed
                         Store.Save(New RolePermission With {.RoleId = roleId, .PermissionCode = c})
                     Next
             End Select
+        Next
+        Dim modules As New Dictionary(Of String, Integer)
+        For Each f In Store.List(Of Utility.utForm)()
+            modules(f.FormCode) = f.ModuleId
+        Next
+        For Each p In Store.List(Of Utility.Permission)(Function(x) x.ModuleId = 0 AndAlso modules.ContainsKey(x.GroupName))
+            p.ModuleId = modules(p.GroupName)
+            Store.Save(p)
         Next
         Store.Execute("COMMIT")
     End Sub

@@ -125,7 +125,7 @@ Partial Public Class Service
     ''' the company's profile is set), its debit account debited and its credit account credited with the total.
     ''' </summary>
     Public Function FAPeriodicDeprcVhr(CompanyId As Integer, PeriodicId As String, Year As Integer, Month As Integer, PostProfile As Integer) As BindingList(Of VoucherItem) Implements ISCOBALService.FAPeriodicDeprcVhr
-        Dim profile = Store.List(Of FAPostProfile)(Function(x) x.CompanyId = CompanyId).FirstOrDefault()
+        Dim profile = Store.List(Of FAPostProfile)(Function(x) x.CompanyId = CompanyId AndAlso (PostProfile <= 0 OrElse x.PostProfileId = PostProfile)).FirstOrDefault()
         If profile Is Nothing OrElse profile.PostProfileItems Is Nothing Then Throw New FaultException("The company has no FA posting profile.")
         Dim res As New BindingList(Of VoucherItem)
         Dim note = String.Format("FA Deprc. {0:00}/{1}", Month, Year)

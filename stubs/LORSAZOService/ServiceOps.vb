@@ -9,6 +9,7 @@ Partial Public Class Service
     Private Const ListOperations As String =
         "User=UserList;BankAccount=BankAccountList;BankAccountByCurrency=BankAccountList;Company=CompanyList;Country=CountryList;Currency=CurrencyList;ExchangeRate=ExchangeList;Customer=CustomerList" & ";" &
         "Lookup=LookupList;Vendor=VendorList;OU=OUList;OrgUnit=OUList;Role=RoleList;DashboardWidget=DashboardWidgetList;Image=ImageList;LogTable=LogTableList;Report=PublishList" & ";" &
+        "VendorsCRM=VendorList" & ";" &
         "Design=PublishList;Workflow=PublishList;Webform=PublishList;Dashboard=PublishList;UOM=UOMList;ChequeBook=ChequeBookList;ChequeDesign=ChequeDesignList;ChequePrint=ChequePrintList" & ";" &
         "LetterHead=LetterHeadList;Area=AreaList;AreaGroup=AreaGroupList;Default=DefaultValueList;EmailSetting=EmailSettingList;Document=DocumentListGeneral;DocType=DocTypeList;JobPost=JobPostList" & ";" &
         "Candidate=CandidateList;Holiday=HolidayList;AdditionDeduction=AdditionDeductionList;Warning=WarningList;Position=PositionList;EmpPosition=PositionList;AnnualLeave=LeaveList;SickLeave=LeaveList;LifeInsuranceLeave=LeaveList" & ";" &
@@ -827,8 +828,8 @@ Partial Public Class Service
         Throw NotAvailable("PayrollProjectGenerate")
     End Function
 
-    Public Function PermissionList(Arg1 As Integer, WithDeleted As Boolean) As List(Of Utility.Permission) Implements ISCOBALService.PermissionList
-        Return XList(Of List(Of Utility.Permission))("PermissionList", Arg1, WithDeleted)
+    Public Function PermissionList(ModuleId As Integer, WithDeleted As Boolean) As List(Of Utility.Permission) Implements ISCOBALService.PermissionList
+        Return XList(Of List(Of Utility.Permission))("PermissionList", ModuleId, WithDeleted)
     End Function
 
     Public Function PermissionRow(Id As Integer) As Utility.Permission Implements ISCOBALService.PermissionRow

@@ -160,10 +160,15 @@ Partial Public Class Service
         Return values.Select(Function(v) ToLookup(v, values)).ToList()
     End Function
 
-    ''' <summary>The values of a lookup type under a parent (Param1) and for a reference name (Param3), when given.</summary>
+    ''' <summary>
+    ''' The values of a lookup type under a parent (Param1) and for a reference name (Param3), when given. Param1 names a
+    ''' parent only for a type whose values have one (a source's ParentMember, or stored values with a parent).
+    ''' </summary>
     Public Function LookupDataList(LookupTypeId As Integer, Param1 As Integer, Param2 As Integer, Param3 As String) As List(Of Lookup) Implements ISCOBALService.LookupDataList
         Dim values = LookupValues(LookupTypeId, False)
-        Return values.Where(Function(v) (Param1 <= 0 OrElse v.ParentId = Param1) AndAlso (String.IsNullOrEmpty(Param3) OrElse String.IsNullOrEmpty(v.RefName) OrElse v.RefName = Param3)).
+        Dim src = Store.List(Of LookupSource)(Function(x) x.LookupTypeId = LookupTypeId).FirstOrDefault()
+        Dim byParent = Param1 > 0 AndAlso If(src Is Nothing, values.Any(Function(v) v.ParentId > 0), src.ParentMember IsNot Nothing)
+        Return values.Where(Function(v) (Not byParent OrElse v.ParentId = Param1) AndAlso (String.IsNullOrEmpty(Param3) OrElse String.IsNullOrEmpty(v.RefName) OrElse v.RefName = Param3)).
             Select(Function(v) ToLookup(v, values)).ToList()
     End Function
 
