@@ -192,8 +192,10 @@ Partial Public Class Service
                 Dim stored = Store.List(Of LanguageResource)(Function(x) x.LanguageResourceId = r.ResId).FirstOrDefault()
                 If stored IsNot Nothing Then stored.ResValue = r.ResValue : Store.Save(stored)
             Else
+                ' Asked once for every missing text that a window shows: counted in SQL, not read record by record.
                 For Each lang In Store.List(Of Language)()
-                    If Not Store.List(Of LanguageResource)(Function(x) x.LanguageId = lang.LanguageId AndAlso x.ResKey = r.ResKey).Any() Then
+                    If CLng(Store.Scalar(String.Format("SELECT COUNT(*) FROM [{0}] WHERE RecordDeleted = 0 AND LanguageId = @l AND ResKey = @k", Store.TableName(GetType(LanguageResource))),
+                                         "@l", lang.LanguageId, "@k", r.ResKey)) = 0 Then
                         Store.Save(New LanguageResource With {.LanguageId = lang.LanguageId, .ResKey = r.ResKey, .ResValue = r.ResValue})
                     End If
                 Next
