@@ -226,7 +226,7 @@ Public Class StoreJobTests
             Assert.DoesNotContain(s.channel.PermissionsByUser(1, user), Function(p) p.PermissionCode = "Area_Export")
         End Using
         Dim frm = CType(OpenFromDrawer("SecurityFrm"), SecurityFrm)
-        frm.ddlModule.EditValue = 1
+        frm.ddlModule.EditValue = 2 ' Areas belong to the common setup module
         Ui.FocusRow(frm.grdView, "PermissionCode", "Area_Export")
         frm.AccessCtl1.rdoAccess.EditValue = 1
         frm.AccessCtl1.chkRoles.CheckIds(roleId.ToString())
