@@ -119,6 +119,9 @@ Public Class FAPeriodicDeprcFrm
                 vhr.CompanyId = CurrentUser.CurrentCompany.CompanyId
                 vhr.Note = String.Format("Fixed Assets Deprc. as of [{0}]", Format(CDate(dtpDeprcPeriod.EditValue), "MMM, yyyy"))
                 vhr.VhrTypeId = 1
+                ' Dated at the end of the period it depreciates, and named as an FA transaction.
+                vhr.VhrDate = New Date(CDate(dtpDeprcPeriod.EditValue).Year, CDate(dtpDeprcPeriod.EditValue).Month, 1).AddMonths(1).AddDays(-1)
+                vhr.SourceName = "fnFATrans"
                 vhr.VhrItems = lstVoucherItems
                 Dim vhrFrm As New VoucherFrm()
 

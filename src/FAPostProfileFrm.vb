@@ -201,17 +201,18 @@ Public Class FAPostProfileFrm
                 Select Case grdView.FocusedColumn.Name
                     Case colRefName.Name
                         Dim Handler As QBrowseResult = Nothing
-                        ' The reference list depends on the chosen level. A level outside these
-                        ' four cases leaves Handler Nothing, and the row is unchanged.
+                        ' The reference list depends on the chosen level: the FA item, category,
+                        ' location or type that FAItemFrm and the depreciation match. A level
+                        ' outside these four cases leaves Handler Nothing, and the row is unchanged.
                         Select Case CInt(ddlPostProfileLevel.EditValue)
-                            Case CType(FAPostProfileLevelEnum.Party, Integer)
-                                Handler = QBrowse.ShowListView(ListType.Party, -1, -1, -1, -1, True)
-                            Case CType(FAPostProfileLevelEnum.Employee, Integer)
-                                Handler = QBrowse.ShowTreeView(ListType.Employee, -1, -1)
-                            Case CType(FAPostProfileLevelEnum.Department, Integer)
-                                Handler = QBrowse.ShowTreeView(ListType.Department, -1, -1)
-                            Case CType(FAPostProfileLevelEnum.Project, Integer)
-                                Handler = QBrowse.ShowListView(ListType.Project, 24, -1, -1, -1, True)
+                            Case CType(PostProfileLevel.[Item], Integer)
+                                Handler = QBrowse.ShowListView(ListType.FAItem, -1, -1, -1, -1, True)
+                            Case CType(PostProfileLevel.[Group], Integer)
+                                Handler = QBrowse.ShowTreeView(ListType.FACategory, -1, -1)
+                            Case CType(PostProfileLevel.Location, Integer)
+                                Handler = QBrowse.ShowListView(ListType.FALocation, -1, -1, -1, -1, True)
+                            Case CType(PostProfileLevel.[Type], Integer)
+                                Handler = QBrowse.ShowListView(ListType.Lookup, LookupTypeEnum.FAItemType, -1, -1, -1, True)
                         End Select
 
                         If Not Handler Is Nothing Then

@@ -31,6 +31,12 @@ Module FormsHelper
         ListType.Quotation, ListType.SalesOrder, ListType.SalesReturn, ListType.DeliveryOrder}
 
     ''' <summary>
+    ''' Drawer codes of a module's publishing: PublishFrm for that source, whose recipients it may add (the CRM's is
+    ''' Marketing's: leads, accounts and prospects).
+    ''' </summary>
+    Private ReadOnly PublishCodes As New Dictionary(Of String, PubllishSource)(StringComparer.OrdinalIgnoreCase) From {{"MarketingPublish", PubllishSource.Marketing}}
+
+    ''' <summary>
     ''' The ListType a form code names ("Area" for the areas list), or enuNone when the code names a
     ''' form.
     ''' </summary>
@@ -76,6 +82,14 @@ Module FormsHelper
                 Else
                     OpenListForm(FormCode, LType, FormName, False, -1, -1, -1, -1, False, False)
                 End If
+                Exit Sub
+            End If
+
+            If PublishCodes.ContainsKey(FormCode) Then
+                ' Its details bar goes by the code, as a list's details go by the list.
+                Dim pub As New PublishFrm With {.PublishSourceId = PublishCodes(FormCode)}
+                pub.DetailsBarCtl1.ListName = FormCode
+                ShowChild(pub)
                 Exit Sub
             End If
 

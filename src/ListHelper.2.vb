@@ -647,7 +647,7 @@ Partial Friend Class ListHelper
                 Using svModel As New WCFReference.WCFServiceProvider
                     List = svModel.channel.AppointmentStatusList(e.WithDeleted)
                 End Using
-            Case Model.Common.ListType.Lead
+            Case Model.Common.ListType.Lead, Model.Common.ListType.crLead
                 Using svModel As New WCFReference.WCFServiceProvider
                     List = svModel.channel.LeadList(e.CompanyId, PublicMdl.CurrentUser.UserId, e.FromDate, e.ToDate, e.WithDeleted)
                 End Using
@@ -716,7 +716,7 @@ Partial Friend Class ListHelper
                 Using svModel As New WCFReference.WCFServiceProvider
                     List = svModel.channel.AppointmentWeekList(PublicMdl.CurrentUser.CurrentCompany.CompanyId, e.WithDeleted)
                 End Using
-            Case Model.Common.ListType.ProspectList
+            Case Model.Common.ListType.ProspectList, Model.Common.ListType.crProspect
                 Using svModel As New WCFReference.WCFServiceProvider
                     List = svModel.channel.ProspectList(PublicMdl.CurrentUser.CurrentCompany.CompanyId, e.WithDeleted)
                 End Using

@@ -67,7 +67,7 @@ Partial Friend Class ListHelper
             Case ListType.PRSalesIncentive : FormName = "PRSalesIncentiveFrm"
             Case ListType.PRSalesInsurance : FormName = "PRSalesInsuranceFrm"
             Case ListType.SubAccount : FormName = "SubAccountFrm"
-            Case ListType.VHR : FormName = "VoucherFrm" : RecordMember = "VhrId"
+            Case ListType.VHR, ListType.FATrans : FormName = "VoucherFrm" : RecordMember = "VhrId"
             Case ListType.HRPayment : FormName = "HRPaymentFrm"
             Case ListType.VhrType : FormName = "VhrTypeFrm"
             Case ListType.Dimension : FormName = "DimensionFrm"
@@ -148,6 +148,19 @@ Partial Friend Class ListHelper
             Case ListType.INBal : FormName = "TransFrm" : FormMembers("TransType") = Model.Inventory.inTransType.InInitialBalance
             Case ListType.Commitment : FormName = "TransFrm" : FormMembers("TransType") = Model.Inventory.inTransType.Commitment
             Case ListType.POAllocation : FormName = "TransFrm" : FormMembers("TransType") = Model.Inventory.inTransType.POAllocation
+            ' The stock transaction lists of the drawer.
+            Case ListType.ReceiveTrans : FormName = "TransFrm" : FormMembers("TransType") = Model.Inventory.inTransType.Receive
+            Case ListType.TransferTrans : FormName = "TransFrm" : FormMembers("TransType") = Model.Inventory.inTransType.Transfer
+            Case ListType.IssueTrans : FormName = "TransFrm" : FormMembers("TransType") = Model.Inventory.inTransType.Issue
+            Case ListType.AdjustTrans : FormName = "TransFrm" : FormMembers("TransType") = Model.Inventory.inTransType.Adjust
+            Case ListType.StockAvailTrans : FormName = "TransFrm" : FormMembers("TransType") = Model.Inventory.inTransType.StockAvail
+            Case ListType.OIR : FormName = "TransFrm" : FormMembers("TransType") = Model.Inventory.inTransType.OIR
+            Case ListType.HoldTrans : FormName = "TransFrm" : FormMembers("TransType") = Model.Inventory.inTransType.Hold
+            Case ListType.ReturnTrans : FormName = "TransFrm" : FormMembers("TransType") = Model.Inventory.inTransType.Return
+            Case ListType.RejectTrans : FormName = "TransFrm" : FormMembers("TransType") = Model.Inventory.inTransType.Reject
+            Case ListType.ProductionTrans : FormName = "TransFrm" : FormMembers("TransType") = Model.Inventory.inTransType.Production
+            Case ListType.ConsumptionTrans : FormName = "TransFrm" : FormMembers("TransType") = Model.Inventory.inTransType.Consumption
+            Case ListType.DisposeTrans : FormName = "TransFrm" : FormMembers("TransType") = Model.Inventory.inTransType.Dispose
             Case ListType.Payments : FormName = "HRPaymentFrm"
         End Select
 

@@ -522,7 +522,7 @@ Namespace Model.Common
         <DataMember> Public Property PublishId As Integer
         <DataMember> Public Property PublishSourceId As Integer
         <DataMember> Public Property PublishTypeId As Integer
-        <DataMember> Public Property Recepients As List(Of PublishRecepient)
+        <DataMember> Public Property Recepients As New List(Of PublishRecepient)
         <DataMember> Public Property RecordInfo As RecordInfo
         <DataMember> Public Property Subject As String
     End Class

@@ -64,7 +64,15 @@ Namespace Model.Finance
         <DataMember> Public Property IsDeleted As Boolean
         <DataMember> Public Property RefId As Integer
         <DataMember> Public Property RefName As String
-        <DataMember> Public Property ItemId As Integer
+        ''' <summary>The record of the profile's level that the line covers, as FAItemFrm and the depreciation read RefId.</summary>
+        Public Property ItemId As Integer
+            Get
+                Return RefId
+            End Get
+            Set(value As Integer)
+                RefId = value
+            End Set
+        End Property
     End Class
 
     <DataContract>
@@ -238,6 +246,14 @@ Namespace Model.Finance
         <DataMember> Public Property IsActive As Boolean
         <DataMember> Public Property ParentId As Integer
         <DataMember> Public Property RecordInfo As Common.RecordInfo
+    End Class
+
+    ''' <summary>Where fixed assets are kept (an FA item's location).</summary>
+    <DataContract>
+    Public Class FALocation
+        <DataMember> Public Property CompanyId As Integer
+        <DataMember> Public Property LocationId As Integer
+        <DataMember> Public Property LocationName As String
     End Class
 
     <DataContract>

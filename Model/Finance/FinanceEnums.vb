@@ -23,13 +23,6 @@ Namespace Model.Finance
         Fullydepreciated = 3
     End Enum
 
-    Public Enum FAPostProfileLevelEnum
-        Party = 1
-        Employee = 2
-        Department = 3
-        Project = 4
-    End Enum
-
     Public Enum FormEnum
         SMSo = 1
         SMSq = 2

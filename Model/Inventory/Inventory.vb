@@ -274,7 +274,16 @@ Namespace Model.Inventory
     <DataContract>
     Public Class Trans
         <DataMember> Public Property RefFullName As String
-        <DataMember> Public Property TransItems As List(Of TransItem)
+        <DataMember> Public Property TransItems As New List(Of TransItem)
+        <DataMember> Public Property TransId As Integer
+        <DataMember> Public Property CompanyId As Integer
+        <DataMember> Public Property TransTypeId As Integer
+        <DataMember> Public Property TransNo As String
+        <DataMember> Public Property TransDate As Date
+        <DataMember> Public Property WarehouseId As Integer
+        ''' <summary>Where a transfer takes its lines.</summary>
+        <DataMember> Public Property ToWarehouseId As Integer
+        <DataMember> Public Property RecordInfo As Common.RecordInfo
     End Class
 
     <DataContract>
@@ -282,6 +291,11 @@ Namespace Model.Inventory
         <DataMember> Public Property TransItemId As Integer
         <DataMember> Public Property ReturnQuantity As Decimal
         <DataMember> Public Property EligibleToReturn As Decimal
+        <DataMember> Public Property ProductId As Integer
+        <DataMember> Public Property ProductName As String
+        <DataMember> Public Property Quantity As Decimal
+        <DataMember> Public Property UnitCost As Decimal
+        <DataMember> Public Property IsDeleted As Boolean
     End Class
 
     <DataContract>

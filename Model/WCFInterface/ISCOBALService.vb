@@ -741,8 +741,9 @@ Namespace WCFInterface
         Function ProductList(ByVal CompanyId As Integer, ByVal Param1 As Integer, ByVal WithDeleted As Boolean) As ObjectList
         <OperationContract>
         Function ProductListByCategory(ByVal WarehouseId As Integer, ByVal CategoryId As Integer) As List(Of LORSAZO.Model.Inventory.Product)
+        ''' <summary>TargetId is a ProductListTargetEnum, or -1 (a picker with no target), which the enum doesn't name.</summary>
         <OperationContract>
-        Function ProductListQBrowse(ByVal TargetId As LORSAZO.Model.Inventory.ProductListTargetEnum, ByVal WarehouseId As Integer, ByVal SelectedCategoryId As Integer, ByVal VendorId As Integer) As List(Of LORSAZO.Model.Inventory.Product)
+        Function ProductListQBrowse(ByVal TargetId As Integer, ByVal WarehouseId As Integer, ByVal SelectedCategoryId As Integer, ByVal VendorId As Integer) As List(Of LORSAZO.Model.Inventory.Product)
         <OperationContract>
         Function ProductMovement(ByVal Id As Integer) As List(Of LORSAZO.Model.Inventory.ProductMovement)
         <OperationContract>
@@ -809,8 +810,9 @@ Namespace WCFInterface
         Function PublishList(ByVal CompanyId As Integer, ByVal PubllishSource As LORSAZO.Model.Common.PubllishSource, ByVal FromDate As Date, ByVal ToDate As Date, ByVal WithDeleted As Boolean) As ObjectList
         <OperationContract>
         Function PublishRow(ByVal Id As Integer) As LORSAZO.Model.Common.Publish
+        ''' <summary>ByRef: PublishFrm binds its recipients again after the save, with the addresses the server gave them.</summary>
         <OperationContract>
-        Function PublishSave(ByVal Obj As LORSAZO.Model.Common.Publish, ByVal UserId As Integer) As Integer
+        Function PublishSave(ByRef Obj As LORSAZO.Model.Common.Publish, ByVal UserId As Integer) As Integer
         <OperationContract>
         Function PublishSend(ByVal Id As Integer, ByVal WCFServiceURL As String, ByVal UserId As Integer) As Integer
         <OperationContract>
@@ -951,6 +953,9 @@ Namespace WCFInterface
         Function TransList(ByVal CompanyId As Integer, ByVal InTransType As LORSAZO.Model.Inventory.inTransType, ByVal FromDate As Date, ByVal ToDate As Date, ByVal WithDeleted As Boolean) As ObjectList
         <OperationContract>
         Function TransRow(ByVal TransId As Integer) As LORSAZO.Model.Inventory.Trans
+        ''' <summary>Stores a stock transaction (TransFrm) and moves the stock it names; returns its id.</summary>
+        <OperationContract>
+        Function TransSave(ByRef Obj As LORSAZO.Model.Inventory.Trans, ByVal UserId As Integer) As Integer
         <OperationContract>
         Function TransTypeList(ByVal CompanyId As Integer, ByVal LanguageId As Integer, ByVal WithDeleted As Boolean) As List(Of LORSAZO.Model.HR.TransType)
         <OperationContract>

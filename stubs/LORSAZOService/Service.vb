@@ -73,8 +73,8 @@ Partial Public Class Service
         Return Nothing
     End Function
 
-    ''' <summary>Entities kept as the records of another class: a fiscal year is its periods.</summary>
-    Private Shared ReadOnly EntityClasses As New Dictionary(Of String, Type) From {{"FiscalYear", GetType(Finance.FiscalPeriod)}}
+    ''' <summary>Entities kept as the records of another class: a fiscal year is its periods, an FA transaction its voucher.</summary>
+    Private Shared ReadOnly EntityClasses As New Dictionary(Of String, Type) From {{"FiscalYear", GetType(Finance.FiscalPeriod)}, {"FATrans", GetType(Finance.Voucher)}}
 
     ''' <summary>
     ''' The record class that an operation works on: its result's (List(Of T), T), else the class of the entity that

@@ -122,10 +122,10 @@ Partial Public Class Service
 
     ''' <summary>
     ''' The voucher lines of the due depreciation: for each posting-profile line (by item, category, location or type, as
-    ''' the company's profile is set), its debit account debited and its credit account credited with the total.
+    ''' the chosen profile, else the company's, is set), its debit account debited and its credit account credited with the total.
     ''' </summary>
     Public Function FAPeriodicDeprcVhr(CompanyId As Integer, PeriodicId As String, Year As Integer, Month As Integer, PostProfile As Integer) As BindingList(Of VoucherItem) Implements ISCOBALService.FAPeriodicDeprcVhr
-        Dim profile = Store.List(Of FAPostProfile)(Function(x) x.CompanyId = CompanyId).FirstOrDefault()
+        Dim profile = Store.List(Of FAPostProfile)(Function(x) x.CompanyId = CompanyId AndAlso (PostProfile <= 0 OrElse x.PostProfileId = PostProfile)).FirstOrDefault()
         If profile Is Nothing OrElse profile.PostProfileItems Is Nothing Then Throw New FaultException("The company has no FA posting profile.")
         Dim res As New BindingList(Of VoucherItem)
         Dim note = String.Format("FA Deprc. {0:00}/{1}", Month, Year)
@@ -136,6 +136,11 @@ Partial Public Class Service
             res.Add(New VoucherItem With {.AccountId = g.Key.CrAccountId, .RefId = g.Key.CrAccountId, .AccountName = g.Key.CrAccountName, .Credit = amount, .LCCredit = amount, .Description = note})
         Next
         Return res
+    End Function
+
+    ''' <summary>The FA transactions: the company's vouchers in the period that the FA windows made (an item's acquisition or disposal, a depreciation).</summary>
+    Public Function FATransList(CompanyId As Integer, FromDate As Date, ToDate As Date, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.FATransList
+        Return New ObjectList(VhrList(CompanyId, 0, FromDate, ToDate, WithDeleted).Cast(Of Voucher).Where(Function(v) v.SourceName = "fnFAItem" OrElse v.SourceName = "fnFATrans"))
     End Function
 
     ''' <summary>

@@ -314,7 +314,7 @@ Partial Public Class Service
     ''' The product picker's list: the active products (of a category, when one is chosen; of the vendor, for products
     ''' kept to their vendors), each with its free stock in the warehouse and one unit to pick.
     ''' </summary>
-    Public Function ProductListQBrowse(TargetId As ProductListTargetEnum, WarehouseId As Integer, SelectedCategoryId As Integer, VendorId As Integer) As List(Of Product) Implements ISCOBALService.ProductListQBrowse
+    Public Function ProductListQBrowse(TargetId As Integer, WarehouseId As Integer, SelectedCategoryId As Integer, VendorId As Integer) As List(Of Product) Implements ISCOBALService.ProductListQBrowse
         Dim inCategory = Store.List(Of AssociateLink)(Function(x) x.SType = AssociateType.Category AndAlso x.ItemId = SelectedCategoryId).Select(Function(x) x.RefId).ToList()
         Dim ofVendor = Store.List(Of AssociateLink)(Function(x) x.SType = AssociateType.Vendor AndAlso x.ItemId = VendorId).Select(Function(x) x.RefId).ToList()
         Dim res = Store.List(Of Product)(Function(p) p.IsActive AndAlso (SelectedCategoryId <= 0 OrElse inCategory.Contains(p.ProductId)) AndAlso
@@ -344,9 +344,13 @@ Partial Public Class Service
 
 #Region "Stock items"
 
-    ''' <summary>The items a stock transaction brought in (with no transaction, every item held), with their product's names.</summary>
+    ''' <summary>
+    ''' The items a stock transaction moved (an invoice's items share its ids, not its number; with no transaction, every
+    ''' item held), with their product's names.
+    ''' </summary>
     Public Function StockItemsList(TransId As Integer) As List(Of Item) Implements ISCOBALService.StockItemsList
-        Return StockItems(0).Where(Function(i) If(TransId > 0, i.TransId = TransId, IsHeld(i) AndAlso i.Quantity > 0)).ToList()
+        Dim no = Store.List(Of Trans)(Function(t) t.TransId = TransId AndAlso TransId > 0).Select(Function(t) t.TransNo).FirstOrDefault()
+        Return StockItems(0).Where(Function(i) If(TransId > 0, i.TransId = TransId AndAlso (no Is Nothing OrElse i.TransNo = no), IsHeld(i) AndAlso i.Quantity > 0)).ToList()
     End Function
 
     ''' <summary>Stores the changed items; a change of location is kept in the item's track.</summary>
@@ -407,6 +411,80 @@ Partial Public Class Service
         End If
         If found IsNot Nothing Then StockQuantities(found, WarehouseId)
         Return found
+    End Function
+
+#End Region
+
+#Region "Stock transactions"
+
+    ''' <summary>A type's transactions of the company in the period.</summary>
+    Public Function TransList(CompanyId As Integer, InTransType As inTransType, FromDate As Date, ToDate As Date, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.TransList
+        Return New ObjectList(XList(Of ObjectList)("TransList", CompanyId, InTransType, FromDate, ToDate, WithDeleted).Cast(Of Trans).Where(Function(t) t.TransTypeId = InTransType))
+    End Function
+
+    ''' <summary>How a type moves its lines: 1 into its warehouse, -1 out of it, 0 as each line's quantity says (an adjustment).</summary>
+    Private Shared Function TransSign(Type As inTransType) As Integer
+        Select Case Type
+            Case inTransType.Receive, inTransType.Return, inTransType.Production : Return 1
+            Case inTransType.Issue, inTransType.Consumption, inTransType.Dispose, inTransType.Reject, inTransType.Hold, inTransType.Transfer : Return -1
+        End Select
+        Return 0
+    End Function
+
+    ''' <summary>
+    ''' Stores a stock transaction: its live lines (a new one gets the next line id), a new one the next number of its type.
+    ''' When its lines or warehouses change, the stock it moved is put again: what comes in makes one free item per unit at
+    ''' the line's cost (else the average cost), what goes out one item of minus the quantity at the average cost; a
+    ''' transfer takes its lines out of its warehouse into the other, a hold into the reserved stock.
+    ''' </summary>
+    Public Function TransSave(ByRef Obj As Trans, UserId As Integer) As Integer Implements ISCOBALService.TransSave
+        Dim id = Obj.TransId
+        Dim old = Store.List(Of Trans)(Function(x) x.TransId = id AndAlso id > 0).FirstOrDefault()
+        Dim lastItem = Store.List(Of Trans)().SelectMany(Function(x) x.TransItems).Select(Function(x) x.TransItemId).DefaultIfEmpty(0).Max()
+        Obj.TransItems = Obj.TransItems.Where(Function(x) Not x.IsDeleted AndAlso x.ProductId > 0).ToList()
+        For Each i In Obj.TransItems.Where(Function(x) x.TransItemId <= 0)
+            lastItem += 1 : i.TransItemId = lastItem
+        Next
+        Dim moves = Function(tr As Trans) String.Join(";", tr.WarehouseId, tr.ToWarehouseId, String.Join(",", tr.TransItems.Select(Function(li) String.Join("/", li.ProductId, li.Quantity, li.UnitCost))))
+        Dim moved = old IsNot Nothing AndAlso moves(old) = moves(Obj)
+        Obj.TransNo = If(old Is Nothing, Nothing, old.TransNo)
+        Obj.TransId = CInt(SaveRecord(Obj, UserId))
+        If String.IsNullOrEmpty(Obj.TransNo) Then
+            Dim typeId = Obj.TransTypeId
+            Obj.TransNo = String.Format("{0}-{1:00000}", CType(typeId, inTransType), Store.Records(GetType(Trans)).Where(Function(r) CType(r.Rec, Trans).TransTypeId = typeId).Count())
+            SaveRecord(Obj, UserId)
+        End If
+        If moved Then Return Obj.TransId
+        Dim t = Obj
+        For Each r In Store.Records(GetType(Item)).Where(Function(x) CType(x.Rec, Item).TransId = t.TransId AndAlso CType(x.Rec, Item).TransNo = t.TransNo).ToList()
+            Store.Delete(GetType(Item), r.Key)
+        Next
+        Dim kind = CType(Obj.TransTypeId, inTransType)
+        For Each l In Obj.TransItems
+            Dim pid = l.ProductId
+            Dim p = Store.List(Of Product)(Function(x) x.ProductId = pid).FirstOrDefault()
+            If p Is Nothing OrElse Not IsStocked(p) Then Continue For
+            Dim qty = If(TransSign(kind) = 0, l.Quantity, TransSign(kind) * Math.Abs(l.Quantity))
+            Dim cost = If(qty > 0 AndAlso l.UnitCost > 0, l.UnitCost, AverageCost(pid))
+            StockMove(Obj, pid, Obj.WarehouseId, qty, cost, ItemAvailable)
+            If kind = inTransType.Transfer Then StockMove(Obj, pid, Obj.ToWarehouseId, -qty, cost, ItemAvailable)
+            If kind = inTransType.Hold Then StockMove(Obj, pid, Obj.WarehouseId, -qty, cost, ItemReserved)
+        Next
+        Return Obj.TransId
+    End Function
+
+    ''' <summary>Stock items of the transaction: one per unit coming in (one for a part quantity), one of minus the quantity going out.</summary>
+    Private Shared Sub StockMove(T As Trans, ProductId As Integer, WarehouseId As Integer, Qty As Decimal, Cost As Decimal, StatusId As Integer)
+        Dim units = If(Qty > 0 AndAlso Qty = Math.Floor(Qty), CInt(Qty), 1)
+        For n As Integer = 1 To units
+            Store.Save(New Item With {.ProductId = ProductId, .WarehouseId = WarehouseId, .Quantity = Qty / units, .StatusId = StatusId, .UnitCostFromTrans = Cost,
+                       .TransId = T.TransId, .TransTypeId = T.TransTypeId, .TransTypeName = CType(T.TransTypeId, inTransType).ToString(), .TransNo = T.TransNo, .TransDate = T.TransDate})
+        Next
+    End Sub
+
+    ''' <summary>A serial number a product's item may take: one that no item of another product holds.</summary>
+    Public Function ItemIsValidSN(ProductId As Integer, SerialNo As String) As Boolean Implements ISCOBALService.ItemIsValidSN
+        Return Not String.IsNullOrWhiteSpace(SerialNo) AndAlso Not Store.List(Of Item)(Function(i) i.SerialNo = SerialNo AndAlso i.ProductId <> ProductId).Any()
     End Function
 
 #End Region

@@ -33,6 +33,28 @@ Partial Public Class Service
     ''' Sends a stored publication: one message to each address of each recipient that is not removed, with the
     ''' publication's attached documents. Returns 1 when at least one message went out, else 0.
     ''' </summary>
+    ''' <summary>
+    ''' Stores the publication without the recipients marked deleted; a recipient with no address takes the e-mail of the
+    ''' record it names (a customer, a lead, a prospect...), when it has one.
+    ''' </summary>
+    Public Function PublishSave(ByRef Obj As Common.Publish, UserId As Integer) As Integer Implements ISCOBALService.PublishSave
+        Obj.Recepients = If(Obj.Recepients, New List(Of Common.PublishRecepient)).Where(Function(r) Not r.IsDeleted).ToList()
+        For Each r In Obj.Recepients.Where(Function(x) String.IsNullOrEmpty(x.Email))
+            Dim lt As Common.ListType, t As Type = Nothing
+            If Not [Enum].TryParse(r.RefName, lt) Then Continue For
+            Try
+                t = ListClass(lt, "")
+            Catch ex As FaultException
+                Continue For
+            End Try
+            Dim id = r.RecordId
+            Dim rec = Store.Records(t).FirstOrDefault(Function(s) s.Key = id)
+            r.Email = If(rec Is Nothing, "", Convert.ToString(GetMember(rec.Rec, "Email")))
+        Next
+        Obj.PublishId = CInt(XSave("PublishSave", Obj, UserId))
+        Return Obj.PublishId
+    End Function
+
     Public Function PublishSend(Id As Integer, WCFServiceURL As String, UserId As Integer) As Integer Implements ISCOBALService.PublishSend
         Dim pub = XRow(Of Common.Publish)("PublishRow", Id)
         If pub Is Nothing Then Throw New FaultException("The publication no longer exists.")

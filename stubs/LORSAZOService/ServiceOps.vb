@@ -27,7 +27,7 @@ Partial Public Class Service
         "POSSession=POSSessionList;AppointmentStatus=AppointmentStatusList;Lead=LeadList;Activity=ActivityList;Campaign=CampaignList;Ticket=TicketList;TicketCategory=TicketCategoryList;Competitor=CompetitorList" & ";" &
         "Opportunity=OpportunityList;Quotation=QuotationList;SalesOrder=SalesOrderList;SalesReturn=SalesOrderList;DeliveryAgent=DeliveryAgentList;DeliveryOrder=DeliveryOrderList;DeliverySlot=DeliverySlotList;DeliveryStatus=DeliveryStatusList" & ";" &
         "AppointmentWeek=AppointmentWeekList;ProspectList=ProspectList;Form=FormList;FormDrawer=FormDrawerList;Permission=PermissionList;Job=JobList;NotfPlan=NotfPlanList;Process=ProcessList" & ";" &
-        "GLAccountList=AccountList;GLChartAccounts=AccountList;GLCashBox=AccountList;LedgerAccounts=AccountList;Ledger_Account=AccountList;Accounts=AccountList;AccountConsolidation=AccountList;Branch=CompanyList;LKP_USER=UserList;CRMTicketCategory=TicketCategoryList;FormsPackageList=FormDrawerList"
+        "GLAccountList=AccountList;GLChartAccounts=AccountList;GLCashBox=AccountList;LedgerAccounts=AccountList;Ledger_Account=AccountList;Accounts=AccountList;AccountConsolidation=AccountList;Branch=CompanyList;LKP_USER=UserList;CRMTicketCategory=TicketCategoryList;FormsPackageList=FormDrawerList;crLead=LeadList;crProspect=ProspectList"
 
     Public Function AccountList(CompanyId As Integer, Arg2 As Integer, Arg3 As Integer, Arg4 As Integer, ActiveOnly As Boolean, SecuredOnly As Boolean, UserId As Integer, LanguageId As Integer, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.AccountList
         Return XList(Of ObjectList)("AccountList", CompanyId, Arg2, Arg3, Arg4, ActiveOnly, SecuredOnly, UserId, LanguageId, WithDeleted)
@@ -544,10 +544,6 @@ Partial Public Class Service
         Return XSave("FAPostProfileSave", Obj, UserId)
     End Function
 
-    Public Function FATransList(CompanyId As Integer, FromDate As Date, ToDate As Date, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.FATransList
-        Return XList(Of ObjectList)("FATransList", CompanyId, FromDate, ToDate, WithDeleted)
-    End Function
-
     Public Function FormDrawerList(WithDeleted As Boolean) As ObjectList Implements ISCOBALService.FormDrawerList
         Return XList(Of ObjectList)("FormDrawerList", WithDeleted)
     End Function
@@ -622,10 +618,6 @@ Partial Public Class Service
 
     Public Function ImageSave(O As Common.IImage, UserId As Integer) As Integer Implements ISCOBALService.ImageSave
         Return XSave("ImageSave", O, UserId)
-    End Function
-
-    Public Function ItemIsValidSN(ProductId As Integer, SerialNo As String) As Boolean Implements ISCOBALService.ItemIsValidSN
-        Throw NotAvailable("ItemIsValidSN")
     End Function
 
     Public Function JobList(WithDeleted As Boolean) As ObjectList Implements ISCOBALService.JobList
@@ -964,10 +956,6 @@ Partial Public Class Service
         Return XRow(Of Common.Publish)("PublishRow", Id)
     End Function
 
-    Public Function PublishSave(Obj As Common.Publish, UserId As Integer) As Integer Implements ISCOBALService.PublishSave
-        Return XSave("PublishSave", Obj, UserId)
-    End Function
-
     Public Function PunchEnrollmentList(CompanyId As Integer, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.PunchEnrollmentList
         Return XList(Of ObjectList)("PunchEnrollmentList", CompanyId, WithDeleted)
     End Function
@@ -1106,10 +1094,6 @@ Partial Public Class Service
 
     Public Function TicketRow(Id As Integer, Arg2 As Boolean) As CRM.Ticket Implements ISCOBALService.TicketRow
         Return XRow(Of CRM.Ticket)("TicketRow", Id, Arg2)
-    End Function
-
-    Public Function TransList(CompanyId As Integer, InTransType As Inventory.inTransType, FromDate As Date, ToDate As Date, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.TransList
-        Return XList(Of ObjectList)("TransList", CompanyId, InTransType, FromDate, ToDate, WithDeleted)
     End Function
 
     Public Function TransRow(TransId As Integer) As Inventory.Trans Implements ISCOBALService.TransRow

@@ -41,7 +41,7 @@ Public Class DialogWatcher
 
     Private Sub tmr_Tick(sender As Object, e As EventArgs) Handles tmr.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If f.Modal AndAlso Not _Before.Contains(f) Then
+            If f.Modal AndAlso Not _Before.Contains(f) AndAlso IsShown(f) Then
                 _Before.Add(f)
                 Closed.Add(f.Text)
                 If TypeOf f Is ExceptionFrm Then
@@ -67,6 +67,15 @@ Public Class DialogWatcher
             End If
         Next
     End Sub
+
+    ''' <summary>
+    ''' Whether the dialog's Load is over (Mono raises Shown after it). A form's Load may pump messages (Application.DoEvents),
+    ''' which would otherwise run this watcher, and the handler, inside it, on a form not yet bound.
+    ''' </summary>
+    Private Shared Function IsShown(f As Form) As Boolean
+        Dim shown = GetType(Form).GetField("shown_raised", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Return shown Is Nothing OrElse CBool(shown.GetValue(f))
+    End Function
 
     Private Shared Iterator Function AllControls(c As Control) As IEnumerable(Of Control)
         For Each child As Control In c.Controls

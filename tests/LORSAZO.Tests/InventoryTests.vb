@@ -317,6 +317,78 @@ Public Class InventoryTests
     End Sub
 
     <Fact>
+    Public Sub ProductsList_ShowsTheProductsAndItsEditShowsTheAttributeSetAndGeneratesVariants()
+        Dim setName As String = Unique("Hats"), setId As Integer, productId As Integer
+        Using s As New WCFServiceProvider
+            setId = s.channel.AttributeSetSave(New AttributeSet With {.AttributeSetId = -1, .AttributeSetName = setName, .CompanyId = PublicMdl.CurrentUser.CurrentCompany.CompanyId}, PublicMdl.CurrentUser.UserId)
+            productId = s.channel.ProductSave(New Product With {.ProductId = -1, .ProductName = Unique("Hat"), .SKU = "H", .UPC = "H1", .ProductTypeId = 1, .SCMId = 2, .AttributeSetId = setId, .IsActive = True,
+                                                                .CompanyId = PublicMdl.CurrentUser.CurrentCompany.CompanyId}, PublicMdl.CurrentUser.UserId)
+        End Using
+        Dim otherId As Integer = NewProduct(Unique("Scarf"))
+        Dim lf = CType(OpenFromDrawer("ProductsListFrm"), ProductsListFrm)
+        Assert.True(Ui.FocusRow(lf.grdView, "ProductId", otherId) >= 0)
+        Assert.True(Ui.FocusRow(lf.grdView, "ProductId", productId) >= 0)
+        Dim generate As GenerateProductsFrm = Nothing
+        Using w As New DialogWatcher With {.Handler = Sub(f)
+                                                          If TypeOf f Is GenerateProductsFrm Then generate = CType(f, GenerateProductsFrm) : f.Close() : Return
+                                                          Dim frm = CType(f, ProductFrm)
+                                                          Assert.Equal(setName, frm.ddlAttributeSet.Text)
+                                                          frm.AttributesCtrl1.btnGenerateProducts.PerformClick()
+                                                          f.Close()
+                                                      End Sub}
+            lf.btnEdit.PerformClick()
+        End Using
+        Assert.Equal(setId, generate.AttributeSetId)
+        lf.Close()
+    End Sub
+
+    <Fact>
+    Public Sub StockReceipt_FromTheDrawerRaisesTheProductsStockInItsWarehouse()
+        Dim productId As Integer = NewProduct(Unique("Bolt"))
+        Dim warehouseId As Integer = NewWarehouse(Unique("Yard"))
+        Dim lst As ListCtl = CType(OpenFromDrawer("ReceiveTrans"), ListFrm).ListCtl1
+        Using w As New DialogWatcher With {.Handler = Sub(f)
+                                                          If TypeOf f Is ListFrm Then
+                                                              Dim pick = CType(f, ListFrm).ListCtl1
+                                                              Ui.FocusRow(pick.grdView, "ProductId", productId)
+                                                              pick.btnSelect.PerformClick()
+                                                              Return
+                                                          End If
+                                                          Dim frm = CType(f, TransFrm)
+                                                          frm.ddlWarehouse.EditValue = warehouseId
+                                                          frm.grdvLines.FocusedColumn = frm.colProduct
+                                                          PressGridKey(frm.grdvLines, Keys.F1)
+                                                          frm.grdvLines.SetRowCellValue(0, "Quantity", 5D)
+                                                          frm.grdvLines.SetRowCellValue(0, "UnitCost", 2D)
+                                                          frm.DetailsBarCtl1.btnSaveClose.PerformClick()
+                                                      End Sub}
+            lst.btnNew.PerformClick()
+        End Using
+        Assert.True(Ui.FocusRow(lst.grdView, "WarehouseId", warehouseId) >= 0)
+        lst.ParentForm.Close()
+        Using s As New WCFServiceProvider
+            Assert.Equal(5D, s.channel.ProductInfo(PublicMdl.CurrentUser.CurrentCompany.CompanyId, productId, -1, warehouseId, "", "", "", 1).QtyAvailable)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub StockTransfer_MovesTheLinesBetweenItsWarehousesAndAChangeReplacesWhatItMoved()
+        Dim productId As Integer = NewProduct(Unique("Rope"))
+        Dim fromId As Integer = NewWarehouse(Unique("North")), toId As Integer = NewWarehouse(Unique("South"))
+        Receive(productId, fromId, 4, 3D, Today)
+        Dim t As New Trans With {.TransId = -1, .CompanyId = PublicMdl.CurrentUser.CurrentCompany.CompanyId, .TransTypeId = inTransType.Transfer, .TransDate = Today,
+                                 .WarehouseId = fromId, .ToWarehouseId = toId}
+        t.TransItems.Add(New TransItem With {.ProductId = productId, .Quantity = 3})
+        Using s As New WCFServiceProvider
+            s.channel.TransSave(t, PublicMdl.CurrentUser.UserId)
+            t.TransItems(0).Quantity = 1
+            s.channel.TransSave(t, PublicMdl.CurrentUser.UserId)
+            Dim qty = Function(w As Integer) s.channel.ProductInfo(PublicMdl.CurrentUser.CurrentCompany.CompanyId, productId, -1, w, "", "", "", 1).QtyAvailable
+            Assert.Equal({3D, 1D}, {qty(fromId), qty(toId)})
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub PriceListJob_AProductPickedWithF1GetsItsPrice()
         Dim productName As String = Unique("Kettle")
         Dim productId As Integer = NewProduct(productName)

@@ -423,8 +423,14 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Private _addingRow As Boolean
 
-        Friend Sub OnSourceListChanged()
-            If Not _addingRow AndAlso ListData.Rows(Source).Count <> _rows.Count Then RefreshData()
+        Friend Sub OnSourceListChanged(e As ListChangedEventArgs)
+            If _addingRow OrElse ListData.Rows(Source).Count = _rows.Count Then Return
+            RefreshData()
+            ' OptionsNavigation.AutoFocusNewRow: a row that code adds to the data source takes the focus.
+            Dim gv = TryCast(Me, GridView)
+            If e.ListChangedType = ListChangedType.ItemAdded AndAlso gv IsNot Nothing AndAlso gv.OptionsNavigation.AutoFocusNewRow AndAlso _visible.Contains(e.NewIndex) Then
+                FocusedRowHandle = _visible.IndexOf(e.NewIndex)
+            End If
         End Sub
 
         ' A new row added at the end of the data source (the grid's new-item row); InitNewRow fills it.

@@ -68,7 +68,7 @@ Namespace DevExpress.XtraGrid
         ' Rows added to or removed from a binding list by code show at once, as on the real grid.
         Private Sub SourceListChanged(sender As Object, e As ListChangedEventArgs)
             If _initCount = 0 AndAlso (e.ListChangedType = ListChangedType.ItemAdded OrElse e.ListChangedType = ListChangedType.ItemDeleted OrElse e.ListChangedType = ListChangedType.Reset) Then
-                TryCast(_mainView, ColumnView)?.OnSourceListChanged()
+                TryCast(_mainView, ColumnView)?.OnSourceListChanged(e)
             End If
         End Sub
 

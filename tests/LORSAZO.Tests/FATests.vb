@@ -1,0 +1,91 @@
+Imports System.Windows.Forms
+Imports LORSAZO
+Imports LORSAZO.Model.Common
+Imports LORSAZO.Model.Finance
+Imports LORSAZO.WCFReference
+
+''' <summary>
+''' The fixed-assets jobs of the main window's drawer that post: the posting profile whose lines name the items, the
+''' acquisition voucher an item makes through it, and the FA transactions list of the vouchers made.
+''' </summary>
+<Collection("Server")>
+Public Class FATests
+
+    Public Sub New(fx As ServerFixture)
+        Session.BeginBehindLicence()
+    End Sub
+
+    Private Shared Function SaveItem(Name As String, Cost As Decimal) As Integer
+        Using s As New WCFServiceProvider
+            Return CInt(s.channel.FAItemSave(New FAItem With {.ItemId = -1, .CompanyId = PublicMdl.CurrentUser.CurrentCompany.CompanyId, .ItemName = Name,
+                .PurchaseDate = Today, .Quantity = 1, .UnitCost = Cost, .DeprcStartValue = Cost}, PublicMdl.CurrentUser.UserId))
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub PostProfile_TwoItemLinesSavedThenAnItemsAcquisitionVoucherDebitsItsAssetsAccount()
+        Dim truck As Integer = SaveItem(Unique("Truck"), 12000D), desk As Integer = SaveItem(Unique("Desk"), 2400D)
+        Dim profileName As String = Unique("By item")
+        Dim assetsAccount As Integer
+        Dim lines As New Queue(Of Integer)({truck, desk})
+        Using w As New DialogWatcher With {.Handler = Sub(f)
+                                                          If TypeOf f Is ListFrm Then
+                                                              ' The pickers: the line's FA item, then its accounts.
+                                                              Dim lst = CType(f, ListFrm).ListCtl1
+                                                              If CType(f, ListFrm)._ListType = ListType.FAItem Then
+                                                                  Ui.FocusRow(lst.grdView, "ItemId", lines.Dequeue())
+                                                              Else
+                                                                  Ui.FocusRow(lst.grdView, "AccountNo", "111102")
+                                                                  assetsAccount = CInt(lst.grdView.GetFocusedRowCellValue("AccountId"))
+                                                              End If
+                                                              lst.btnSelect.PerformClick()
+                                                              Return
+                                                          End If
+                                                          Dim frm = CType(f, FAPostProfileFrm)
+                                                          frm.DetailsBarCtl1.btnSaveClose.PerformClick()
+                                                          Assert.True(frm.Visible)
+                                                          frm.txtName.Text = profileName
+                                                          frm.ddlPostProfileLevel.EditValue = CInt(PostProfileLevel.Item)
+                                                          For n As Integer = 0 To 1
+                                                              frm.grdView.FocusedRowHandle = DevExpress.XtraGrid.GridControl.InvalidRowHandle
+                                                              frm.grdView.FocusedColumn = frm.colRefName
+                                                              PressGridKey(frm.grdView, Keys.F1)
+                                                              frm.grdView.FocusedColumn = frm.colAssetsAccountName
+                                                              PressGridKey(frm.grdView, Keys.F1)
+                                                          Next
+                                                          frm.DetailsBarCtl1.btnSaveClose.PerformClick()
+                                                      End Sub}
+            CType(OpenFromDrawer("FAPostProfile"), ListFrm).ListCtl1.btnNew.PerformClick()
+        End Using
+        Dim profile As FAPostProfile
+        Using s As New WCFServiceProvider
+            profile = s.channel.FAPostProfileRowByCompany(PublicMdl.CurrentUser.CurrentCompany.CompanyId)
+        End Using
+        Assert.Equal(profileName, profile.PostProfileName)
+        Assert.Equal({truck, desk}, profile.PostProfileItems.Select(Function(x) x.ItemId).ToArray())
+        Assert.All(profile.PostProfileItems, Sub(x) Assert.Equal(assetsAccount, x.AssetsAccountId))
+
+        Dim vhrId As Integer
+        Dim items As ListCtl = CType(OpenFromDrawer("FAItem"), ListFrm).ListCtl1
+        Using w As New DialogWatcher With {.Handler = Sub(f)
+                                                          Dim frm = CType(f, FAItemFrm)
+                                                          frm.btnGenerateAcqVhr.PerformClick()
+                                                          vhrId = CInt(frm.qbAcqVhr.EditValue)
+                                                          frm.DetailsBarCtl1.btnSaveClose.PerformClick()
+                                                      End Sub}
+            Ui.DoubleClickRow(items.grdView, "ItemId", truck)
+        End Using
+        items.ParentForm.Close()
+        Using s As New WCFServiceProvider
+            Dim debit = s.channel.VhrRow(vhrId, PublicMdl.CurrentUser.UserId).VhrItems.Single(Function(x) x.Debit <> 0)
+            Assert.Equal(assetsAccount, debit.AccountId)
+            Assert.Equal(12000D, debit.Debit)
+            Assert.Equal(vhrId, s.channel.FAItemRow(truck).AcquisitionVhrId)
+        End Using
+        ' The FA transactions list shows the voucher.
+        Dim trans As ListCtl = CType(OpenFromDrawer("FATrans"), ListFrm).ListCtl1
+        Assert.True(Ui.FocusRow(trans.grdView, "VhrId", vhrId) >= 0)
+        trans.ParentForm.Close()
+    End Sub
+
+End Class
