@@ -6,7 +6,7 @@ Imports LORSAZO.WCFReference
 
 ''' <summary>
 ''' The fixed-assets jobs of the main window's drawer that post: the posting profile whose lines name the items, the
-''' acquisition voucher an item makes through it, and the FA transactions list of the vouchers made.
+''' acquisition voucher an item makes through it, the periodic depreciation's voucher, and the FA transactions list.
 ''' </summary>
 <Collection("Server")>
 Public Class FATests
@@ -15,15 +15,18 @@ Public Class FATests
         Session.BeginBehindLicence()
     End Sub
 
+    ''' <summary>An item bought today, wholly depreciated in a month due last month.</summary>
     Private Shared Function SaveItem(Name As String, Cost As Decimal) As Integer
+        Dim item As New FAItem With {.ItemId = -1, .CompanyId = PublicMdl.CurrentUser.CurrentCompany.CompanyId, .ItemName = Name,
+                                     .PurchaseDate = Today, .Quantity = 1, .UnitCost = Cost, .DeprcStartValue = Cost}
+        item.ItemDeprc.Add(New FAItemDeprc With {.DeprcYear = Today.AddMonths(-1).Year, .DeprcMonth = Today.AddMonths(-1).Month, .DeprcExpense = Cost})
         Using s As New WCFServiceProvider
-            Return CInt(s.channel.FAItemSave(New FAItem With {.ItemId = -1, .CompanyId = PublicMdl.CurrentUser.CurrentCompany.CompanyId, .ItemName = Name,
-                .PurchaseDate = Today, .Quantity = 1, .UnitCost = Cost, .DeprcStartValue = Cost}, PublicMdl.CurrentUser.UserId))
+            Return CInt(s.channel.FAItemSave(item, PublicMdl.CurrentUser.UserId))
         End Using
     End Function
 
     <Fact>
-    Public Sub PostProfile_TwoItemLinesSavedThenAnItemsAcquisitionVoucherDebitsItsAssetsAccount()
+    Public Sub PostProfile_TwoItemLinesSavedThenAnItemsAcquisitionVoucherDebitsItsAssetsAccountAndTheDepreciationIsDated()
         Dim truck As Integer = SaveItem(Unique("Truck"), 12000D), desk As Integer = SaveItem(Unique("Desk"), 2400D)
         Dim profileName As String = Unique("By item")
         Dim assetsAccount As Integer
@@ -82,6 +85,18 @@ Public Class FATests
             Assert.Equal(12000D, debit.Debit)
             Assert.Equal(vhrId, s.channel.FAItemRow(truck).AcquisitionVhrId)
         End Using
+        ' The periodic depreciation posts through the profile, in a voucher dated at the end of the month.
+        Dim deprc = CType(OpenFromDrawer("FAPeriodicDeprcFrm"), FAPeriodicDeprcFrm)
+        Dim vhrDate As Date
+        Using w As New DialogWatcher With {.Handler = Sub(f)
+                                                          vhrDate = CType(f, VoucherFrm).dtpVhrDate.DateTime
+                                                          f.Close()
+                                                      End Sub}
+            deprc.ddlPostProfile.EditValue = profile.PostProfileId
+            deprc.btnPost.PerformClick()
+        End Using
+        deprc.Close()
+        Assert.Equal(New Date(Today.Year, Today.Month, 1).AddMonths(1).AddDays(-1), vhrDate)
         ' The FA transactions list shows the voucher.
         Dim trans As ListCtl = CType(OpenFromDrawer("FATrans"), ListFrm).ListCtl1
         Assert.True(Ui.FocusRow(trans.grdView, "VhrId", vhrId) >= 0)
