@@ -343,15 +343,33 @@ Public Class InventoryTests
     End Sub
 
     <Fact>
-    Public Sub StockReceipt_FromTheDrawerRaisesTheProductsStockInItsWarehouse()
+    Public Sub StockReceipt_FromTheDrawerRaisesTheProductsStockAndItsItemsRefuseASerialOfAnotherProduct()
         Dim productId As Integer = NewProduct(Unique("Bolt"))
         Dim warehouseId As Integer = NewWarehouse(Unique("Yard"))
+        Dim taken As String = Unique("SN")
+        Using s As New WCFServiceProvider
+            s.channel.StockItemsSave(New List(Of Item) From {New Item With {.ItemId = -1, .ProductId = NewProduct(Unique("Nut")), .WarehouseId = warehouseId, .Quantity = 1, .StatusId = 1,
+                                                                             .SerialNo = taken, .HasChanged = True}}, PublicMdl.CurrentUser.UserId)
+        End Using
+        Dim errors As Boolean() = Nothing
         Dim lst As ListCtl = CType(OpenFromDrawer("ReceiveTrans"), ListFrm).ListCtl1
         Using w As New DialogWatcher With {.Handler = Sub(f)
                                                           If TypeOf f Is ListFrm Then
                                                               Dim pick = CType(f, ListFrm).ListCtl1
                                                               Ui.FocusRow(pick.grdView, "ProductId", productId)
                                                               pick.btnSelect.PerformClick()
+                                                              Return
+                                                          ElseIf TypeOf f Is StockItemsFrm Then
+                                                              ' The receipt's items, one a unit; a serial another product holds is refused.
+                                                              Dim items = CType(f, StockItemsFrm)
+                                                              Assert.Equal("5", items.lblCount.Text)
+                                                              For Each r In {0, 1}
+                                                                  items.grdvData.SetRowCellValue(r, "SerialNo", If(r = 0, taken, Unique("SN")))
+                                                                  items.grdvData.SetRowCellValue(r, "ExpiryDate", Today.AddYears(1))
+                                                              Next
+                                                              items.btnSave.PerformClick()
+                                                              errors = {0, 1}.Select(Function(r) CType(items.grdvData.GetRow(r), Item).HasError).ToArray()
+                                                              f.Close()
                                                               Return
                                                           End If
                                                           Dim frm = CType(f, TransFrm)
@@ -360,10 +378,13 @@ Public Class InventoryTests
                                                           PressGridKey(frm.grdvLines, Keys.F1)
                                                           frm.grdvLines.SetRowCellValue(0, "Quantity", 5D)
                                                           frm.grdvLines.SetRowCellValue(0, "UnitCost", 2D)
-                                                          frm.DetailsBarCtl1.btnSaveClose.PerformClick()
+                                                          frm.DetailsBarCtl1.btnSave.PerformClick()
+                                                          frm.btnLocations.PerformClick()
+                                                          f.Close()
                                                       End Sub}
             lst.btnNew.PerformClick()
         End Using
+        Assert.Equal({True, False}, errors)
         Assert.True(Ui.FocusRow(lst.grdView, "WarehouseId", warehouseId) >= 0)
         lst.ParentForm.Close()
         Using s As New WCFServiceProvider
