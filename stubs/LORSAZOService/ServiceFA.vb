@@ -120,6 +120,11 @@ Partial Public Class Service
         Return FADueRows(CompanyId, "", Year, Month).Select(Function(x) x.Value).ToList()
     End Function
 
+    ''' <summary>The company's posting profile (its first one not deleted), which FAItemFrm posts an item's vouchers by.</summary>
+    Public Function FAPostProfileRowByCompany(CompanyId As Integer) As FAPostProfile Implements ISCOBALService.FAPostProfileRowByCompany
+        Return Store.List(Of FAPostProfile)(Function(x) x.CompanyId = CompanyId).FirstOrDefault()
+    End Function
+
     ''' <summary>
     ''' The voucher lines of the due depreciation: for each posting-profile line (by item, category, location or type, as
     ''' the chosen profile, else the company's, is set), its debit account debited and its credit account credited with the total.

@@ -536,10 +536,6 @@ Partial Public Class Service
         Return XRow(Of Finance.FAPostProfile)("FAPostProfileRow", Id)
     End Function
 
-    Public Function FAPostProfileRowByCompany(CompanyId As Integer) As Finance.FAPostProfile Implements ISCOBALService.FAPostProfileRowByCompany
-        Return XRow(Of Finance.FAPostProfile)("FAPostProfileRowByCompany", CompanyId)
-    End Function
-
     Public Function FAPostProfileSave(Obj As Finance.FAPostProfile, UserId As Integer) As Integer Implements ISCOBALService.FAPostProfileSave
         Return XSave("FAPostProfileSave", Obj, UserId)
     End Function

@@ -58,7 +58,9 @@ Public Class FATests
                                                           Next
                                                           frm.DetailsBarCtl1.btnSaveClose.PerformClick()
                                                       End Sub}
-            CType(OpenFromDrawer("FAPostProfile"), ListFrm).ListCtl1.btnNew.PerformClick()
+            Dim profiles = CType(OpenFromDrawer("FAPostProfile"), ListFrm)
+            profiles.ListCtl1.btnNew.PerformClick()
+            profiles.Close()
         End Using
         Dim profile As FAPostProfile
         Using s As New WCFServiceProvider
