@@ -45,7 +45,7 @@ Public Class DialogWatcher
 
     Private Sub tmr_Tick(sender As Object, e As EventArgs) Handles tmr.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If f.Modal AndAlso Not _Before.Contains(f) Then
+            If f.Modal AndAlso Not _Before.Contains(f) AndAlso IsShown(f) Then
                 _Before.Add(f)
                 Closed.Add(f.Text)
                 If TypeOf f Is ExceptionFrm Then
@@ -83,6 +83,15 @@ Public Class DialogWatcher
     Private Shared Function DialogOwner(f As Form) As Object
         Dim owner = f.GetType().GetField("owner", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         Return If(owner Is Nothing, Nothing, owner.GetValue(f))
+    End Function
+
+    ''' <summary>
+    ''' Whether the dialog's Load is over (Mono raises Shown after it). A form's Load may pump messages (Application.DoEvents),
+    ''' which would otherwise run this watcher, and the handler, inside it, on a form not yet bound.
+    ''' </summary>
+    Private Shared Function IsShown(f As Form) As Boolean
+        Dim shown = GetType(Form).GetField("shown_raised", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Return shown Is Nothing OrElse CBool(shown.GetValue(f))
     End Function
 
     Private Shared Iterator Function AllControls(c As Control) As IEnumerable(Of Control)
