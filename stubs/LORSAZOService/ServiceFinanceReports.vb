@@ -140,25 +140,20 @@ Partial Public Class Service
 
     ''' <summary>
     ''' A row for each line of the company's posted invoices of the period whose party is of RefName (coCustomer: sales,
-    ''' coVendor: purchases), read from the stored invoices' members of the report's column names.
+    ''' coVendor: purchases), with its price and total in the local currency at the invoice's rate.
     ''' </summary>
     Public Function SalesPurchaseReport(CompanyId As Integer, RefName As String, FromDate As Date, ToDate As Date) As DataTable Implements ISCOBALService.SalesPurchaseReport
         Dim dt As New DataTable("Result")
         For Each c In {"ProductName", "RefName", "InvoiceNo", "InvoiceDate", "Description", "CurrencyCode", "UnitPrice", "Quantity", "LCUnitPrice", "LCLineTotal"}
             dt.Columns.Add(c, If(c = "InvoiceDate", GetType(Date), If(c.EndsWith("Price") OrElse c.EndsWith("Total") OrElse c = "Quantity", GetType(Decimal), GetType(String))))
         Next
-        Dim value = Function(rec As Object, Name As String, Kind As Type) As Object
-                        Dim v = GetMember(rec, Name)
-                        If v Is Nothing Then Return DBNull.Value
-                        Return Convert.ChangeType(v, Kind, Globalization.CultureInfo.InvariantCulture)
-                    End Function
-        For Each inv In Store.List(Of Invoice)(Function(x) x.IsPosted AndAlso SameValue(GetMember(x, "CompanyId"), CompanyId) AndAlso SameValue(GetMember(x, "RefName"), RefName))
-            Dim d = GetMember(inv, "InvoiceDate")
-            If Not TypeOf d Is Date OrElse CDate(d).Date < FromDate.Date OrElse CDate(d).Date > ToDate.Date Then Continue For
-            For Each it In If(inv.InvoiceItems, New List(Of InvoiceItem)).Where(Function(x) Not CBool(If(GetMember(x, "IsDeleted"), False)))
-                dt.Rows.Add(value(it, "ProductName", GetType(String)), inv.RefFullName, value(inv, "InvoiceNo", GetType(String)), d, value(it, "Description", GetType(String)),
-                            value(inv, "CurrencyCode", GetType(String)), value(it, "UnitPrice", GetType(Decimal)), value(it, "Quantity", GetType(Decimal)),
-                            value(it, "LCUnitPrice", GetType(Decimal)), value(it, "LCLineTotal", GetType(Decimal)))
+        For Each inv In Store.List(Of Invoice)(Function(x) x.IsPosted AndAlso x.CompanyId = CompanyId AndAlso x.RefName = RefName AndAlso x.InvoiceDate.Date >= FromDate.Date AndAlso x.InvoiceDate.Date <= ToDate.Date)
+            Dim curId = inv.CurrencyId
+            Dim cur = Store.List(Of LORSAZO.Model.Common.Currency)(Function(x) x.CurrencyId = curId).FirstOrDefault()
+            Dim rate = If(inv.LCRate = 0, 1D, inv.LCRate)
+            For Each it In inv.InvoiceItems.Where(Function(x) Not x.IsDeleted)
+                dt.Rows.Add(it.ProductName, inv.RefFullName, inv.InvoiceNo, inv.InvoiceDate, it.Description, cur?.CurrencyCode, it.UnitPrice, it.Quantity,
+                            Math.Round(it.UnitPrice * rate, 3), Math.Round(it.LineTotal * rate, 3))
             Next
         Next
         Return dt

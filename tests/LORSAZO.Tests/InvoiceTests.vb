@@ -43,14 +43,15 @@ Public Class InvoiceTests
         End Using
     End Function
 
-    ''' <summary>A line as the grid's new-item row makes it, filled by its product number and posting to account 40.</summary>
-    Private Shared Sub AddLine(frm As InvoiceFrm, ProductNo As String, Quantity As Decimal)
+    ''' <summary>A line as the grid's new-item row makes it, filled by its product number and posting to account 40; its handle.</summary>
+    Private Shared Function AddLine(frm As InvoiceFrm, ProductNo As String, Quantity As Decimal) As Integer
         Dim h = CInt(GetType(ColumnView).GetMethod("AddNewRow", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm.grdView, Nothing))
         frm.grdView.SetRowCellValue(h, "ProductNo", ProductNo)
         frm.grdView.SetRowCellValue(h, "Quantity", Quantity)
         frm.grdView.SetRowCellValue(h, "AccountId", 40)
         frm.grdView.SetRowCellValue(h, "AccountName", "Sales")
-    End Sub
+        Return h
+    End Function
 
     ''' <summary>
     ''' Opens an invoice of the list (a new one, or InvoiceId's by double-click) and lets Fill drive it; the program's
@@ -119,26 +120,54 @@ Public Class InvoiceTests
             ' The customer owes the total; the sales account takes it.
             Assert.Equal(26D, v.VhrItems.Single(Function(x) x.AccountTypeId = 1 AndAlso x.RefId = CustomerId).LCDebit)
             Assert.Equal(26D, v.VhrItems.Single(Function(x) x.AccountId = 40).LCCredit)
+            ' The sales report lists its lines at their local value.
+            Dim rpt = CType(Ui.OpenFromDrawer("SalesPurchaseReportFrm"), SalesPurchaseReportFrm)
+            rpt.btnApply.PerformClick()
+            Dim rows = CType(rpt.grdList.DataSource, DataTable).Select($"InvoiceNo = '{inv.InvoiceNo}'")
+            rpt.Close()
+            Assert.Equal(26D, rows.Sum(Function(r) CDec(r("LCLineTotal"))))
+            Assert.Equal("Al Noor Trading", rows(0)("RefName"))
         End Using
     End Sub
 
     <Fact>
-    Public Sub PurchaseInvoice_PostedRaisesTheStockAndCreditsTheVendorWithTheShippingUntilReopened()
+    Public Sub PurchaseInvoiceJob_PostedRaisesTheStockAndCreditsTheVendorWithTheShippingUntilReopened()
         Dim w = NewWarehouse()
         Dim a = NewProduct(10D, w, 1D)
-        Dim p = Product(a, w)
-        Dim inv = PostedInvoice(fnTransType.PurchaseInv, w, New InvoiceItem With {.ProductId = p.ProductId, .Quantity = 4, .UnitPrice = 5D, .AccountId = 50, .ShippingCost = 3D}, 2D)
-        Dim id = inv.InvoiceId
+        Dim id As Integer = -1
+        OpenInvoice("PurchaseInvoice", Sub(frm)
+                                           frm.qbReference.QuickBrowse()
+                                           Assert.Equal("Al Noor Equipment", frm.qbReference.QBText)
+                                           frm.ddlWarehouse.EditValue = w
+                                           Dim h = AddLine(frm, a, 4D)
+                                           frm.grdView.SetRowCellValue(h, "UnitPrice", 5D)
+                                           ' The line's account picked by F1 in its cell.
+                                           frm.grdView.FocusedColumn = frm.colAccount
+                                           Ui.PressGridKey(frm.grdView, Keys.F1)
+                                           frm.txtDiscount.EditValue = 2D
+                                           frm.XtraTabControl2.SelectedTabPage = frm.tabShipping
+                                           frm.txtShippingCost.EditValue = 3D
+                                           frm.btnShippingCostCalc.PerformClick()
+                                           frm.DetailsBarCtl1.btnPost.PerformClick()
+                                           id = frm._RecordId
+                                       End Sub,, Sub(f)
+                                                     ' The vendor, then the account.
+                                                     Dim lst = CType(f, ListFrm).ListCtl1
+                                                     If Ui.FocusRow(lst.grdView, "VendorId", 2) < 0 Then Ui.FocusRow(lst.grdView, "AccountId", 35)
+                                                     lst.btnSelect.PerformClick()
+                                                 End Sub)
+        Assert.Equal(5D, Product(a, w).QtyAvailable)
         Using s As New WCFServiceProvider
-            Assert.Equal(5D, Product(a, w).QtyAvailable)
+            Dim inv = s.channel.InvoiceRow(id)
+            Assert.True(inv.IsPosted)
             Dim v = s.channel.VhrRow(inv.VhrId, PublicMdl.CurrentUser.UserId)
-            Assert.Equal(21D, v.VhrItems.Single(Function(x) x.AccountTypeId = 5).LCCredit)
-            Assert.Equal(21D, v.VhrItems.Single(Function(x) x.AccountId = 50).LCDebit)
+            Assert.Equal(21D, v.VhrItems.Single(Function(x) x.AccountTypeId = 5 AndAlso x.RefId = 2).LCCredit)
+            Assert.Equal(21D, v.VhrItems.Single(Function(x) x.AccountId = 35).LCDebit)
             Assert.ThrowsAny(Of ServiceModel.FaultException)(Sub() s.channel.InvoiceSave(inv, PublicMdl.CurrentUser.UserId))
             s.channel.InvoiceUnPost(id, PublicMdl.CurrentUser.UserId, False)
             Assert.Equal(1D, Product(a, w).QtyAvailable)
             Assert.Equal(1, s.channel.InvoiceRow(id).StatusId)
-            Assert.DoesNotContain(s.channel.VhrList(p.CompanyId, PublicMdl.CurrentUser.UserId, Nothing, Nothing, False).Cast(Of Voucher)(), Function(x) x.VhrId = inv.VhrId)
+            Assert.DoesNotContain(s.channel.VhrList(inv.CompanyId, PublicMdl.CurrentUser.UserId, Nothing, Nothing, False).Cast(Of Voucher)(), Function(x) x.VhrId = inv.VhrId)
         End Using
     End Sub
 
