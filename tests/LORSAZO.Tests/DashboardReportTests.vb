@@ -33,14 +33,21 @@ Public Class DashboardReportTests
     End Function
 
     ''' <summary>
-    ''' A dashboard made as the selection's New makes it (a dashboard window in the main window), the widgets added through
-    ''' the widget selector, then saved; gives the saved dashboard's id.
+    ''' A dashboard made with the selection's New (its properties dialog, then a dashboard window in the main window), the
+    ''' widgets added through the widget selector, then saved; gives the saved dashboard's id.
     ''' </summary>
     Private Shared Function SavedDashboard(Name As String, OnStartup As Boolean, ParamArray WidgetIds As Integer()) As Integer
-        Dim frm As New DashboardFrm With {.Tag = "coDashboard", .MdiParent = PublicMdl.MDIForm, .DashboardId = -1, .obj = New Dashboard With {
-            .DashboardName = Name, .RowsCount = 6, .ColumnsCount = 6, .ItemSpacing = 5, .UserId = PublicMdl.CurrentUser.UserId, .PeriodId = 4,
-            .FromDate = New Date(Today.Year, 1, 1), .ToDate = New Date(Today.Year, 12, 31), .OnStartup = OnStartup}}
-        frm.Show()
+        Dim chooser = CType(Ui.OpenFromDrawer("DashboardChangeFrm"), DashboardChangeFrm)
+        Using w As New DialogWatcher With {.Handler = Sub(f)
+                                                          Dim props = CType(f, DashboardDetailsFrm)
+                                                          Assert.Equal(PublicMdl.CurrentUser.UserId, CInt(props.qbUser.EditValue))
+                                                          props.txtName.Text = Name
+                                                          props.chkShowOnStartup.Checked = OnStartup
+                                                          props.btnOK.PerformClick()
+                                                      End Sub}
+            chooser.btnNew.PerformClick()
+        End Using
+        Dim frm = PublicMdl.MDIForm.MdiChildren.OfType(Of DashboardFrm)().Single(Function(d) d.Text = Name)
         Using w As New DialogWatcher With {.Handler = Sub(f)
                                                           Dim sel = CType(f, WidgetSelectorFrm)
                                                           For Each id In WidgetIds
