@@ -549,7 +549,7 @@ Partial Friend Class ListHelper
                 Using svModel As New WCFReference.WCFServiceProvider
                     List = svModel.channel.AttributeSetList(e.CompanyId, e.WithDeleted)
                 End Using
-            Case Model.Common.ListType.Warehouse
+            Case Model.Common.ListType.Warehouse, Model.Common.ListType.StoreHouse
                 Using svModel As New WCFReference.WCFServiceProvider
                     ' Argument order here is company, ActiveOnly, SecuredOnly, user, language,
                     ' WithDeleted. It needs both CurrentUser and CurrentLanguage.

@@ -120,9 +120,12 @@ Partial Public Class Service
         Return FADueRows(CompanyId, "", Year, Month).Select(Function(x) x.Value).ToList()
     End Function
 
-    ''' <summary>The company's posting profile (its first one not deleted), which FAItemFrm posts an item's vouchers by.</summary>
+    ''' <summary>
+    ''' The company's posting profile (its first one not deleted), which FAItemFrm posts an item's vouchers by; a company
+    ''' with none has an empty one, which covers no item.
+    ''' </summary>
     Public Function FAPostProfileRowByCompany(CompanyId As Integer) As FAPostProfile Implements ISCOBALService.FAPostProfileRowByCompany
-        Return Store.List(Of FAPostProfile)(Function(x) x.CompanyId = CompanyId).FirstOrDefault()
+        Return If(Store.List(Of FAPostProfile)(Function(x) x.CompanyId = CompanyId).FirstOrDefault(), New FAPostProfile With {.PostProfileId = -1, .CompanyId = CompanyId})
     End Function
 
     ''' <summary>
