@@ -412,4 +412,40 @@ Public Class POSTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub LocationJob_ANewLocationKeepsItsPickedWarehouseAndACounter()
+        Dim name = Ui.Unique("Mall shop"), wh As Integer
+        Using s As New WCFServiceProvider
+            wh = s.channel.WarehouseSave(New Inventory.Warehouse With {.WarehouseId = -1, .WarehouseName = name, .WarehouseCode = name, .ParentId = -1, .IsActive = True, .CompanyId = CompanyId}, PublicMdl.CurrentUser.UserId)
+        End Using
+        Dim lst = CType(Ui.OpenFromDrawer("POSLocation"), ListFrm).ListCtl1
+        Using w As New DialogWatcher With {.Handler = Sub(f)
+                                                          If TypeOf f Is ListFrm Then
+                                                              ' The warehouse picker.
+                                                              Ui.FocusRow(CType(f, ListFrm).ListCtl1.grdView, "WarehouseId", wh)
+                                                              CType(f, ListFrm).ListCtl1.btnSelect.PerformClick()
+                                                              If f.Visible Then f.Close() ' nothing to pick
+                                                              Return
+                                                          End If
+                                                          Dim frm = CType(f, POSLocationFrm)
+                                                          frm.txtPOSName.Text = name
+                                                          frm.qbWarehouse.QuickBrowse()
+                                                          frm.grdView.FocusedRowHandle = DevExpress.XtraGrid.GridControl.InvalidRowHandle
+                                                          Ui.PressGridKey(frm.grdView, Keys.Insert)
+                                                          CType(frm.grdView.GetFocusedRow(), POS.POSCounter).CounterCode = "K1"
+                                                          frm.DetailsBarCtl1.btnSaveClose.PerformClick()
+                                                          If frm.Visible Then frm.Close() ' refused
+                                                      End Sub}
+            lst.btnNew.PerformClick()
+            Assert.Empty(w.Errors)
+        End Using
+        Dim id = CInt(lst.grdView.GetRowCellValue(Ui.FocusRow(lst.grdView, "POSName", name), "POSId"))
+        lst.ParentForm.Close()
+        Using s As New WCFServiceProvider
+            Dim loc = s.channel.POSLocationRow(id)
+            Assert.Equal(wh, loc.WarehouseId)
+            Assert.Equal("K1", loc.POSCounters.Single().CounterCode)
+        End Using
+    End Sub
+
 End Class
