@@ -295,7 +295,7 @@ Public Class DimensionSummaryFrm
             If row.AccountId > 0 AndAlso row.ParentId <> -1 Then
                 Dim SOA As New SOAFrm
                 SOA.OpenReadOnly = True
-                SOA.AccountTypeId = 1
+                SOA.AccountTypeId = 0
                 SOA.RefId = row.AccountId
                 SOA.CurrencyId = -1
                 Dim parentRow As AccountBalance = CType(trvData.GetDataRecordByNode(trvData.FocusedNode.ParentNode), AccountBalance)

@@ -202,7 +202,7 @@ Public Class IncomeStatementFrm
             ' Drill-down to the account statement is offered only for rows whose IsRoot is False.
             If Rec.IsRoot = False Then
                 Dim SFrm As New SOAFrm
-                SFrm.AccountTypeId = 1
+                SFrm.AccountTypeId = 0
                 SFrm.RefId = Rec.AccountId
                 SFrm.CurrencyId = -1
                 SFrm.Show()

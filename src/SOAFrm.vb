@@ -3,7 +3,8 @@ Imports LORSAZO.Model.Finance
 ''' <summary>
 ''' Statement of account: the posted voucher lines of one account (its account type and reference) in a period, after
 ''' the balance brought forward, with the running balance. CurrencyId -1 shows every currency in local currency, any
-''' other only that currency's lines in their own amounts. DimensionFilter ("[Dimensions] Equals 'Value'") keeps the
+''' other only that currency's lines in their own amounts. AccountTypeId 0 is the statement of the GL account RefId: the lines
+''' of that account and of the accounts under it. DimensionFilter ("[Dimensions] Equals 'Value'") keeps the
 ''' lines allocated to that dimension value.
 ''' </summary>
 Public Class SOAFrm
@@ -13,6 +14,7 @@ Public Class SOAFrm
     Public CurrencyId As Integer = -1
     Public OpenReadOnly As Boolean
     Public DimensionFilter As String = ""
+    Private _Accounts As New HashSet(Of Integer)
 
     Public Sub New()
         InitializeComponent()
@@ -35,6 +37,7 @@ Public Class SOAFrm
 
     ''' <summary>Whether a voucher line belongs to this statement.</summary>
     Protected Overridable Function IsStatementLine(Line As VoucherItem) As Boolean
+        If AccountTypeId = 0 Then Return _Accounts.Contains(Line.AccountId)
         Return Line.AccountTypeId = AccountTypeId AndAlso Line.RefId = RefId
     End Function
 
@@ -59,6 +62,16 @@ Public Class SOAFrm
             Dim vouchers As List(Of Voucher)
             Using s As New WCFReference.WCFServiceProvider
                 vouchers = CType(s.channel.VhrList(CurrentUser.CurrentCompany.CompanyId, CurrentUser.UserId, Date.MinValue, dtpTo.DateTime, False), IEnumerable(Of Object)).Cast(Of Voucher).Where(Function(x) x.IsPosted).OrderBy(Function(x) x.VhrDate).ThenBy(Function(x) x.VhrId).ToList()
+                If AccountTypeId = 0 Then
+                    Dim accounts = CType(s.channel.AccountList(CurrentUser.CurrentCompany.CompanyId, 5, -1, -1, False, False, CurrentUser.UserId, CurrentLanguage.LanguageId, False), IEnumerable(Of Object)).Cast(Of Account).ToList()
+                    _Accounts = New HashSet(Of Integer) From {RefId}
+                    Dim count As Integer
+                    Do
+                        count = _Accounts.Count
+                        _Accounts.UnionWith(accounts.Where(Function(a) _Accounts.Contains(a.ParentId)).Select(Function(a) a.AccountId).ToList())
+                    Loop While _Accounts.Count > count
+                    lblAccount.Text = accounts.Where(Function(a) a.AccountId = RefId).Select(Function(a) a.AccountNo & " - " & a.AccountName).FirstOrDefault()
+                End If
             End Using
             Dim filterValue As String = If(DimensionFilter, "")
             If filterValue.Contains("'") Then filterValue = filterValue.Substring(filterValue.IndexOf("'") + 1).TrimEnd("'"c)

@@ -67,6 +67,15 @@ Public Class FinanceReportTests
         Dim net = frm.trvData.GetNodeList().Single(Function(n) CStr(n.GetValue("AccountName")) = "NET Income")
         Assert.Equal(200D, CDec(net.GetValue("LCBalance")))
         Assert.Equal("40 %", CStr(net.GetValue("Ratio")))
+        ' A level 4 account drills down to the statement of the GL accounts under it.
+        frm.trvData.FocusedNode = Node(frm.trvData, 28)
+        DoubleClick(frm.trvData)
+        Dim soa = Application.OpenForms.OfType(Of SOAFrm)().Single()
+        soa.dtpFrom.DateTime = #5/1/2027#
+        soa.dtpTo.DateTime = #5/31/2027#
+        soa.btnRefresh.PerformClick()
+        Assert.True(Ui.FocusRow(soa.grdView, "Credit", 500D) > 0)
+        soa.Close()
         Using w As New DialogWatcher
             Dim page = Preview(Sub() frm.btnPreview.PerformClick())
             Assert.Contains("Sales of goods and services", page)
