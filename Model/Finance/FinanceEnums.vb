@@ -75,20 +75,21 @@ Namespace Model.Finance
         Bank_Pmt
         CFaInvoice
         FaInvoice
-        InInvoice
-        POSSalesInvoice
+        ' The voucher's source names (in, return in, sales, return sales invoice) of the invoice lists' types.
+        InInvoice = PurchaseInv
+        POSSalesInvoice = 10
         PurchaseInv
         PurchaseInvoice
         PurchasePmt
         ReturnCriteria
-        ReturnIn
-        ReturnPurchase
+        ReturnIn = ReturnPurchase
+        ReturnPurchase = 16
         ReturnSales
-        Rsins
-        SalesInv
+        Rsins = ReturnSales
+        SalesInv = 19
         SalesInvoice
         SalesPmt
-        Sins
+        Sins = SalesInv
     End Enum
 
     Public Enum SPAccountTypeEnum

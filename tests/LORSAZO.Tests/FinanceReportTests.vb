@@ -188,6 +188,17 @@ Public Class FinanceReportTests
                                                               f.Close()
                                                           End Sub)
         Assert.Equal(v.SourceId, opened)
+        ' A posted sales invoice's voucher opens the invoice.
+        Dim inv As New Invoice With {.InvoiceId = -1, .TransTypeId = fnTransType.SalesInv, .CompanyId = v.CompanyId, .InvoiceDate = Today, .RefId = 1, .LCRate = 1, .IsPosted = True,
+                                     .InvoiceItems = New List(Of InvoiceItem) From {New InvoiceItem With {.ProductName = "Service", .Quantity = 1, .UnitPrice = 5D, .LineTotal = 5D, .AccountId = 29}}}
+        Using s As New WCFReference.WCFServiceProvider
+            s.channel.InvoiceSave(inv, PublicMdl.CurrentUser.UserId)
+        End Using
+        FinanceTests.OpenVoucher(Sub(frm) DoubleClick(frm.txtSourceNo), inv.VhrId, Other:=Sub(f)
+                                                                                           opened = CType(f, InvoiceFrm)._RecordId
+                                                                                           f.Close()
+                                                                                       End Sub)
+        Assert.Equal(inv.InvoiceId, opened)
         ' Its print, from the voucher report definition.
         Assert.Contains(v.VhrNo, page)
         Assert.Contains("Salaries", page)
