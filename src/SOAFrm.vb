@@ -62,7 +62,7 @@ Public Class SOAFrm
             Dim vouchers As List(Of Voucher)
             Using s As New WCFReference.WCFServiceProvider
                 vouchers = CType(s.channel.VhrList(CurrentUser.CurrentCompany.CompanyId, CurrentUser.UserId, Date.MinValue, dtpTo.DateTime, False), IEnumerable(Of Object)).Cast(Of Voucher).Where(Function(x) x.IsPosted).OrderBy(Function(x) x.VhrDate).ThenBy(Function(x) x.VhrId).ToList()
-                If AccountTypeId = 0 Then
+                If AccountTypeId = 0 AndAlso RefId > 0 Then
                     Dim accounts = CType(s.channel.AccountList(CurrentUser.CurrentCompany.CompanyId, 5, -1, -1, False, False, CurrentUser.UserId, CurrentLanguage.LanguageId, False), IEnumerable(Of Object)).Cast(Of Account).ToList()
                     _Accounts = New HashSet(Of Integer) From {RefId}
                     Dim count As Integer
