@@ -357,7 +357,7 @@ Partial Friend Class ListHelper
                     List = svModel.channel.VhrList(e.CompanyId, PublicMdl.CurrentUser.UserId, e.FromDate, e.ToDate, e.WithDeleted)
                 End Using
             Case Model.Common.ListType.Account, Model.Common.ListType.GLAccountList, Model.Common.ListType.GLChartAccounts, Model.Common.ListType.GLCashBox,
-                 Model.Common.ListType.LedgerAccounts, Model.Common.ListType.Ledger_Account, Model.Common.ListType.Accounts
+                 Model.Common.ListType.LedgerAccounts, Model.Common.ListType.Ledger_Account, Model.Common.ListType.Accounts, Model.Common.ListType.GLAccount
                 Using svModel As New WCFReference.WCFServiceProvider
                     ' The Account list sends the constant 5 followed by Param1 and Param2. The
                     ' AllAccount variants below send -1 in all three places and fix ActiveOnly at
