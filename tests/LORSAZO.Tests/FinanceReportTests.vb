@@ -67,6 +67,15 @@ Public Class FinanceReportTests
         Dim net = frm.trvData.GetNodeList().Single(Function(n) CStr(n.GetValue("AccountName")) = "NET Income")
         Assert.Equal(200D, CDec(net.GetValue("LCBalance")))
         Assert.Equal("40 %", CStr(net.GetValue("Ratio")))
+        ' A level 4 account drills down to the statement of the GL accounts under it.
+        frm.trvData.FocusedNode = Node(frm.trvData, 28)
+        DoubleClick(frm.trvData)
+        Dim soa = Application.OpenForms.OfType(Of SOAFrm)().Single()
+        soa.dtpFrom.DateTime = #5/1/2027#
+        soa.dtpTo.DateTime = #5/31/2027#
+        soa.btnRefresh.PerformClick()
+        Assert.True(Ui.FocusRow(soa.grdView, "Credit", 500D) > 0)
+        soa.Close()
         Using w As New DialogWatcher
             Dim page = Preview(Sub() frm.btnPreview.PerformClick())
             Assert.Contains("Sales of goods and services", page)
@@ -179,6 +188,17 @@ Public Class FinanceReportTests
                                                               f.Close()
                                                           End Sub)
         Assert.Equal(v.SourceId, opened)
+        ' A posted sales invoice's voucher opens the invoice.
+        Dim inv As New Invoice With {.InvoiceId = -1, .TransTypeId = fnTransType.SalesInv, .CompanyId = v.CompanyId, .InvoiceDate = Today, .RefId = 1, .LCRate = 1, .IsPosted = True,
+                                     .InvoiceItems = New List(Of InvoiceItem) From {New InvoiceItem With {.ProductName = "Service", .Quantity = 1, .UnitPrice = 5D, .LineTotal = 5D, .AccountId = 29}}}
+        Using s As New WCFReference.WCFServiceProvider
+            s.channel.InvoiceSave(inv, PublicMdl.CurrentUser.UserId)
+        End Using
+        FinanceTests.OpenVoucher(Sub(frm) DoubleClick(frm.txtSourceNo), inv.VhrId, Other:=Sub(f)
+                                                                                           opened = CType(f, InvoiceFrm)._RecordId
+                                                                                           f.Close()
+                                                                                       End Sub)
+        Assert.Equal(inv.InvoiceId, opened)
         ' Its print, from the voucher report definition.
         Assert.Contains(v.VhrNo, page)
         Assert.Contains("Salaries", page)
