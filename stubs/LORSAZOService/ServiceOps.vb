@@ -842,7 +842,14 @@ Partial Public Class Service
     End Function
 
     Public Function PRProjectRow(Id As Integer) As HR.PRProject Implements ISCOBALService.PRProjectRow
-        Return XRow(Of HR.PRProject)("PRProjectRow", Id)
+        Dim p = XRow(Of HR.PRProject)("PRProjectRow", Id)
+        ' Each job role counts the employees that the project holds in it.
+        If p IsNot Nothing AndAlso p.JobRoles IsNot Nothing Then
+            For Each r In p.JobRoles
+                r.EmployeesCount = Store.List(Of HR.PREmployeeJobRole)(Function(x) x.ProjectId = p.ProjectId AndAlso x.JobRoleId = r.JobRoleId AndAlso Not x.IsDeleted).Select(Function(x) x.EmployeeId).Distinct().Count()
+            Next
+        End If
+        Return p
     End Function
 
     Public Function PRProjectSave(ByRef Obj As HR.PRProject, UserId As Integer) As Integer Implements ISCOBALService.PRProjectSave

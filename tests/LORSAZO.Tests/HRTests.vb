@@ -315,4 +315,36 @@ Public Class HRTests
         lst.ParentForm.Close()
     End Sub
 
+    <Fact>
+    Public Sub PRProjectJob_ANewProjectKeepsItsJobRole_WhichCountsTheProjectsEmployees()
+        Dim name = Unique("Airport site")
+        Dim lst As ListCtl = CType(OpenFromDrawer("PRProject"), ListFrm).ListCtl1
+        Using w As New DialogWatcher With {.Handler = Sub(f)
+                                                          Dim frm = CType(f, PRProjectFrm)
+                                                          frm.txtName.Text = name
+                                                          Ui.PressGridKey(frm.grdView, Keys.A)
+                                                          frm.grdView.SetRowCellValue(0, "JobRoleId", 1)
+                                                          frm.grdView.SetRowCellValue(0, "MonthlySalary", 450D)
+                                                          frm.DetailsBarCtl1.btnSaveClose.PerformClick()
+                                                      End Sub}
+            lst.btnNew.PerformClick()
+            Assert.Empty(w.Errors)
+        End Using
+        Dim id = CInt(lst.grdView.GetRowCellValue(Ui.FocusRow(lst.grdView, "ProjectName", name), "ProjectId"))
+        Using s As New WCFReference.WCFServiceProvider
+            s.channel.PREmployeeJobRoleSave(New System.ComponentModel.BindingList(Of PREmployeeJobRole) From {
+                New PREmployeeJobRole With {.EmployeeId = 1, .ProjectId = id, .JobRoleId = 1, .FromDate = Today}}, PublicMdl.CurrentUser.UserId)
+        End Using
+        Dim roles As New List(Of PRProjectJobRole)
+        Using w As New DialogWatcher With {.Handler = Sub(f)
+                                                          Dim v = CType(f, PRProjectFrm).grdView
+                                                          roles.AddRange(Enumerable.Range(0, v.DataRowCount).Select(Function(h) CType(v.GetRow(h), PRProjectJobRole)))
+                                                          f.Close()
+                                                      End Sub}
+            Ui.DoubleClickRow(lst.grdView, "ProjectId", id)
+        End Using
+        Assert.Equal({1, 450, 1}, {roles.Single().JobRoleId, CInt(roles.Single().MonthlySalary), roles.Single().EmployeesCount})
+        lst.ParentForm.Close()
+    End Sub
+
 End Class
