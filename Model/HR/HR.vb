@@ -919,6 +919,12 @@ Namespace Model.HR
         <DataMember> Public Property SalesIncentiveId As Integer
         <DataMember> Public Property SalesIncentiveItems As New List(Of PRSalesIncentiveItem)
         <DataMember> Public Property WKDate As Date?
+
+        ''' <summary>An incentive stored without items reaches its form with an empty list.</summary>
+        <OnDeserialized>
+        Private Sub ItemsPresent(c As StreamingContext)
+            If SalesIncentiveItems Is Nothing Then SalesIncentiveItems = New List(Of PRSalesIncentiveItem)
+        End Sub
     End Class
 
     <DataContract>

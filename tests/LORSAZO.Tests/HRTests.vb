@@ -347,4 +347,26 @@ Public Class HRTests
         lst.ParentForm.Close()
     End Sub
 
+    <Fact>
+    Public Sub SalesIncentiveJob_ANewIncentiveWithoutItemsIsSavedAndReopens()
+        Dim note = Unique("August")
+        Dim lst As ListCtl = CType(OpenFromDrawer("PRSalesIncentive"), ListFrm).ListCtl1
+        Dim opened As New List(Of String)
+        Using w As New DialogWatcher With {.Handler = Sub(f)
+                                                          Dim frm = TryCast(f, PRSalesIncentiveFrm)
+                                                          If frm Is Nothing Then f.Close() : Return
+                                                          opened.Add(frm.txtNote.Text)
+                                                          frm.txtNote.Text = note
+                                                          frm.btnValidate.PerformClick()
+                                                          frm.DetailsBarCtl1.btnSaveClose.PerformClick()
+                                                          If frm.Visible Then frm.Close()
+                                                      End Sub}
+            lst.btnNew.PerformClick()
+            Ui.DoubleClickRow(lst.grdView, "Note", note)
+            Assert.Empty(w.Errors)
+        End Using
+        Assert.Equal({"", note}, opened.ToArray())
+        lst.ParentForm.Close()
+    End Sub
+
 End Class
