@@ -59,7 +59,7 @@ Partial Friend Class ListHelper
                     ' Lookup is the only list filtered by e.LookupTypeId, and no company is sent.
                     List = svModel.channel.LookupList(e.LookupTypeId, e.WithDeleted)
                 End Using
-            Case Model.Common.ListType.Vendor, Model.Common.ListType.VendorsCRM
+            Case Model.Common.ListType.Vendor, Model.Common.ListType.VendorsCRM, Model.Common.ListType.coVendor
                 Using svModel As New WCFReference.WCFServiceProvider
                     List = svModel.channel.VendorList(e.CompanyId, e.ActiveOnly, e.WithDeleted)
                 End Using

@@ -9,7 +9,7 @@ Partial Public Class Service
     Private Const ListOperations As String =
         "User=UserList;Bankaccount=BankAccountList;FinBanks=BankAccountList;Banks=BankAccountList;BankAccountByCurrency=BankAccountList;Company=CompanyList;Country=CountryList;Currency=CurrencyList;ExchangeRate=ExchangeList;Customer=CustomerList;Customers=CustomerList;coCustomer=CustomerList" & ";" &
         "Lookup=LookupList;Vendor=VendorList;OU=OUList;OrgUnit=OUList;Role=RoleList;DashboardWidget=DashboardWidgetList;Image=ImageList;LogTable=LogTableList;Report=PublishList" & ";" &
-        "tblTables=LogTableList;VendorsCRM=VendorList" & ";" &
+        "tblTables=LogTableList;VendorsCRM=VendorList;coVendor=VendorList" & ";" &
         "Design=PublishList;Workflow=PublishList;Webform=PublishList;Dashboard=DashboardList;UOM=UOMList;ChequeBook=ChequeBookList;ChequeDesign=ChequeDesignList;ChequePrint=ChequePrintList" & ";" &
         "LetterHead=LetterHeadList;Area=AreaList;AreaGroup=AreaGroupList;Default=DefaultValueList;EmailSetting=EmailSettingList;Document=DocumentListGeneral;DocType=DocTypeList;JobPost=JobPostList" & ";" &
         "Candidate=CandidateList;Holiday=HolidayList;AdditionDeduction=AdditionDeductionList;Warning=WarningList;Position=PositionList;EmpPosition=PositionList;AnnualLeave=LeaveList;SickLeave=LeaveList;LifeInsuranceLeave=LeaveList" & ";" &
