@@ -401,6 +401,10 @@ Partial Friend Class ListHelper
                 Using svModel As New WCFReference.WCFServiceProvider
                     List = svModel.channel.DimensionList(e.CompanyId, e.WithDeleted)
                 End Using
+            Case Model.Common.ListType.Ledger_Dimension_Value
+                Using svModel As New WCFReference.WCFServiceProvider
+                    List = svModel.channel.DimensionValueList(e.Param1, e.ActiveOnly)
+                End Using
             Case Model.Common.ListType.FiscalYear
                 Using svModel As New WCFReference.WCFServiceProvider
                     List = svModel.channel.FiscalYearList(e.CompanyId, e.WithDeleted)

@@ -273,12 +273,14 @@ Partial Friend Class ListHelper
 
     ''' <summary>
     ''' The text that names a row: its "...Name" member named after the row's class or its last words (TableName of a
-    ''' LogTable), else its first "...Name" text member, else its first text member.
+    ''' LogTable), else its first "...Name" text member, else the member named as the class's last word (Value of a
+    ''' dimension value), else its first text member.
     ''' </summary>
     Public Shared Function GetDisplayMember(ByVal RowType As Type) As String
         Dim texts = RowType.GetProperties(BindingFlags.Public Or BindingFlags.Instance).Where(Function(p) p.PropertyType Is GetType(String)).ToList()
         Dim d = texts.FirstOrDefault(Function(p) p.Name.EndsWith("Name") AndAlso Not p.Name.StartsWith("Alt") AndAlso RowType.Name.EndsWith(p.Name.Substring(0, p.Name.Length - 4)))
         If d Is Nothing Then d = texts.FirstOrDefault(Function(p) p.Name.EndsWith("Name") AndAlso Not p.Name.StartsWith("Alt"))
+        If d Is Nothing Then d = texts.FirstOrDefault(Function(p) RowType.Name.EndsWith(p.Name))
         If d Is Nothing Then d = texts.FirstOrDefault()
         Return If(d Is Nothing, "", d.Name)
     End Function

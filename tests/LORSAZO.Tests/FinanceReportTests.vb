@@ -125,12 +125,36 @@ Public Class FinanceReportTests
         Assert.Equal(50D, rows.Single(Function(x) x.ParentId = north.DimensionValueId AndAlso x.AccountId = 30).Sales)
         Assert.Equal(220D, rows.Single(Function(x) x.Value = "Total").Profit)
         dd.Close()
-        ' Against a plan of 200 sales for the north in July.
-        Using s As New WCFReference.WCFServiceProvider
-            s.channel.BusinessPlanSave(New BusinessPlan With {.PlanId = -1, .CompanyId = d.CompanyId, .PlanName = d.DimensionName, .FromMonth = #7/1/2027#, .ToMonth = #7/1/2027#,
-                .Items = New List(Of BusinessPlanItem) From {New BusinessPlanItem With {.DimensionValueId = north.DimensionValueId, .SubItems = New List(Of BusinessPlanItemMonth) From {
-                    New BusinessPlanItemMonth With {.ItemMonth = #7/1/2027#, .Sales = 200D}}}}}, PublicMdl.CurrentUser.UserId)
+        ' Against a plan of 200 sales for the north in July, made in the business plan form: its item picks the value.
+        Dim plans = CType(Ui.OpenFromDrawer("BusinessPlan"), ListFrm).ListCtl1
+        Using w As New DialogWatcher With {.Handler = Sub(f)
+                                                          If TypeOf f Is BusinessPlanFrm Then
+                                                              Dim planFrm = CType(f, BusinessPlanFrm)
+                                                              planFrm.txtName.Text = d.DimensionName
+                                                              planFrm.dtpFromMonth.EditValue = #7/1/2027#
+                                                              planFrm.dtpToMonth.EditValue = #7/31/2027#
+                                                              planFrm.btnBuild.PerformClick()
+                                                              planFrm.btnAdd.PerformClick()
+                                                              planFrm.trvData.GetNodeList().First(Function(n) CInt(n.GetValue("RowType")) = BusinessPlanItemRowType.Sales).SetValue("col2027_7", 200)
+                                                              planFrm.DetailsBarCtl1.btnSaveClose.PerformClick()
+                                                          ElseIf TypeOf f Is BusinessPlanItemFrm Then
+                                                              Dim item = CType(f, BusinessPlanItemFrm)
+                                                              item.txtItemName.Text = "North"
+                                                              item.rdoType.EditValue = 1
+                                                              item.ddlDimension.EditValue = d.DimensionId
+                                                              item.qbDimensionValue.QuickBrowse()
+                                                              Assert.Equal("North", item.qbDimensionValue.QBText)
+                                                              item.btnOK.PerformClick()
+                                                          Else
+                                                              Dim picker = CType(f, ListFrm).ListCtl1
+                                                              Ui.FocusRow(picker.grdView, "DimensionValueId", north.DimensionValueId)
+                                                              picker.btnSelect.PerformClick()
+                                                          End If
+                                                      End Sub}
+            plans.btnNew.PerformClick()
+            Assert.Empty(w.Errors)
         End Using
+        plans.ParentForm.Close()
         Dim bp = CType(Ui.OpenFromDrawer("BusinessPlanReportFrm"), BusinessPlanReportFrm)
         bp.dtpFromMonth.DateTime = #7/1/2027#
         bp.dtpToMonth.DateTime = #7/1/2027#
