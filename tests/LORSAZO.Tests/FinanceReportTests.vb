@@ -33,17 +33,6 @@ Public Class FinanceReportTests
         Return trv.GetNodeList().Single(Function(n) CInt(n.GetValue("AccountId")) = AccountId)
     End Function
 
-    ''' <summary>The pages of the report viewer that the action opens, as text; the viewer is closed.</summary>
-    Private Shared Function Preview(Open As Action) As String
-        Open()
-        Dim viewer = Application.OpenForms.OfType(Of ReportViewerFrm)().Single()
-        Using ms As New IO.MemoryStream
-            viewer.rpt.SavePrepared(ms)
-            viewer.Close()
-            Return Text.Encoding.UTF8.GetString(ms.ToArray())
-        End Using
-    End Function
-
     Private Shared Sub DoubleClick(ctl As Control)
         GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ctl, {EventArgs.Empty})
     End Sub
@@ -77,7 +66,8 @@ Public Class FinanceReportTests
         Assert.True(Ui.FocusRow(soa.grdView, "Credit", 500D) > 0)
         soa.Close()
         Using w As New DialogWatcher
-            Dim page = Preview(Sub() frm.btnPreview.PerformClick())
+            frm.btnPreview.PerformClick()
+            Dim page = PreviewedText()
             Assert.Contains("Sales of goods and services", page)
             Assert.Contains(200D.ToString("N3"), page)
         End Using
@@ -205,7 +195,8 @@ Public Class FinanceReportTests
         End Using
         Dim opened As Integer = -1, page As String = ""
         FinanceTests.OpenVoucher(Sub(frm)
-                                     page = Preview(Sub() frm.btnPrintPreview.PerformClick())
+                                     frm.btnPrintPreview.PerformClick()
+                                     page = PreviewedText()
                                      DoubleClick(frm.txtSourceNo)
                                  End Sub, v.VhrId, Other:=Sub(f)
                                                               opened = CType(f, HRPaymentFrm)._RecordId

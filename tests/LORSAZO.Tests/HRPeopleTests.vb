@@ -46,15 +46,6 @@ Public Class HRPeopleTests
         lst.ParentForm.Close()
     End Sub
 
-    Private Shared Function PreviewedPage() As String
-        Dim viewer = Application.OpenForms.OfType(Of ReportViewerFrm)().Single()
-        Using ms As New MemoryStream
-            viewer.rpt.SavePrepared(ms)
-            viewer.Close()
-            Return Encoding.UTF8.GetString(ms.ToArray())
-        End Using
-    End Function
-
     <Fact>
     Public Sub EmployeeDuplicate_FromTheDetailsBarSavesANewEmployeeWithTheJobAndContractButNotThePerson()
         Dim idNo = NewId(), copyIdNo = NewId()
@@ -110,10 +101,10 @@ Public Class HRPeopleTests
                                                          frm.XtraTabControl1.SelectedTabPage = frm.tabDraftContract
                                                          frm.ddlContractTemplate.EditValue = templateId
                                                          frm.btnContractPrint.PerformClick()
-                                                         pages.Add(PreviewedPage())
+                                                         pages.Add(PreviewedText())
                                                          frm.XtraTabControl1.SelectedTabPage = frm.tabJobOffer
                                                          frm.btnPrintJobOffer.PerformClick()
-                                                         pages.Add(PreviewedPage())
+                                                         pages.Add(PreviewedText())
                                                          frm.Close()
                                                      End Sub)
         Assert.Contains("Party: " & name, pages(0))

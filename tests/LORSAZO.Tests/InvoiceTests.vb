@@ -217,16 +217,6 @@ Public Class InvoiceTests
         End Using
     End Sub
 
-    ''' <summary>The text of the report preview that is open, which is then closed.</summary>
-    Private Shared Function Preview() As String
-        Dim viewer = Application.OpenForms.OfType(Of ReportViewerFrm)().Single()
-        Using ms As New IO.MemoryStream
-            viewer.rpt.SavePrepared(ms)
-            viewer.Close()
-            Return Text.Encoding.UTF8.GetString(ms.ToArray())
-        End Using
-    End Function
-
     <Fact>
     Public Sub PrintsPickingListAndSignature_OfASavedInvoice()
         Dim w = NewWarehouse()
@@ -243,9 +233,9 @@ Public Class InvoiceTests
         OpenInvoice("SalesInvoice", Sub(frm)
                                         ' The invoice's print, and a label for each unit of its lines.
                                         frm.DetailsBarCtl1.btnPreview.PerformClick()
-                                        Assert.Contains(frm.txtInvoiceNo.Text, Preview())
+                                        Assert.Contains(frm.txtInvoiceNo.Text, PreviewedText())
                                         frm.btnBarcodePrint.PerformClick()
-                                        labels = Preview()
+                                        labels = PreviewedText()
                                         frm.btnPickingList.PerformClick()
                                         GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm.SignatureCtrl1.picSignature, {EventArgs.Empty})
                                     End Sub, id,

@@ -51,7 +51,7 @@ Public Class PaymentTests
         End Using
         lst.ParentForm.Close()
         Dim viewer = Application.OpenForms.OfType(Of ReportViewerFrm)().Single()
-        Assert.Contains(no, ServerOpsTests.PreparedText(viewer))
+        Assert.Contains(no, PreparedText(viewer))
         viewer.Close()
         Using s As New WCFServiceProvider
             Dim p = s.channel.PaymentRow(id)

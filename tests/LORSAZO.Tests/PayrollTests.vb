@@ -41,16 +41,6 @@ Public Class PayrollTests
         End Using
     End Sub
 
-    ''' <summary>The text of the report that the last print preview shows; the viewer is closed.</summary>
-    Private Shared Function PreviewText() As String
-        Dim viewer = Application.OpenForms.OfType(Of ReportViewerFrm)().Single()
-        Using ms As New IO.MemoryStream
-            viewer.rpt.SavePrepared(ms)
-            viewer.Close()
-            Return Text.Encoding.UTF8.GetString(ms.ToArray())
-        End Using
-    End Function
-
     ''' <summary>The employees' payroll of the month generated, saved and locked.</summary>
     Private Shared Sub LockMonth(Month As Date, ParamArray EmployeeIds() As Integer)
         Dim company = PublicMdl.CurrentUser.CurrentCompany.CompanyId, uid = PublicMdl.CurrentUser.UserId
@@ -238,7 +228,7 @@ Public Class PayrollTests
                                                                                  paidLeave = frm._RecordId
                                                                                  Assert.True(frm.chkIsPaid.Checked)
                                                                                  frm.DetailsBarCtl1.btnPreview.PerformClick()
-                                                                                 Dim page = PreviewText()
+                                                                                 Dim page = PreviewedText()
                                                                                  Assert.Contains(name, page)
                                                                                  Assert.Contains("AnnualLeave", page)
                                                                                  frm.Close()
@@ -284,11 +274,11 @@ Public Class PayrollTests
                                                           Assert.Equal(net - leaves, frm.txtNetToPay.Value)
                                                           frm.btnSettlementPrint.PerformClick()
                                                           Assert.True(frm._RecordId > 0)
-                                                          Dim page = PreviewText()
+                                                          Dim page = PreviewedText()
                                                           Assert.Contains(name, page)
                                                           Assert.Contains(frm.txtNetToPay.Value.ToString("N3"), page)
                                                           frm.btnPrintSettlementLetterAr.PerformClick()
-                                                          page = PreviewText()
+                                                          page = PreviewedText()
                                                           Assert.Contains("مخالصة", page)
                                                           Assert.Contains(name, page)
                                                           frm.Close()
@@ -505,7 +495,7 @@ Public Class PayrollTests
             Using w As New DialogWatcher
                 frm.btnPrintPreview.PerformClick()
             End Using
-            Dim page = PreviewText()
+            Dim page = PreviewedText()
             Assert.Contains(PublicMdl.CurrentUser.CurrentCompany.CompanyName, page)
             ' The letter goes to the chosen employee.
             If t = 3 Then Assert.Contains("Warned", page)

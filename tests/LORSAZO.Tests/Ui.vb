@@ -57,4 +57,19 @@ Public Module Ui
         Return Application.OpenForms.Cast(Of Form).First(Function(f) Not before.Contains(f))
     End Function
 
+    ''' <summary>The text of the pages that a report viewer shows.</summary>
+    Public Function PreparedText(viewer As ReportViewerFrm) As String
+        Using ms As New IO.MemoryStream
+            viewer.rpt.SavePrepared(ms)
+            Return Text.Encoding.UTF8.GetString(ms.ToArray())
+        End Using
+    End Function
+
+    ''' <summary>The text of the report preview that is open, which is then closed.</summary>
+    Public Function PreviewedText() As String
+        Dim viewer = Application.OpenForms.OfType(Of ReportViewerFrm)().Single()
+        PreviewedText = PreparedText(viewer)
+        viewer.Close()
+    End Function
+
 End Module
