@@ -55,8 +55,7 @@ Partial Public Class Service
     End Function
 
     Public Function GetQBText(ListType As ListType, QBValue As Integer) As String Implements ISCOBALService.GetQBText
-        ' Dimension values are kept inside their dimension.
-        If ListType = ListType.Ledger_Dimension_Value Then Return Store.List(Of Finance.FDimension)().SelectMany(Function(x) If(x.DimensionValues, New List(Of Finance.FDimensionValue))).Where(Function(x) x.DimensionValueId = QBValue).Select(Function(x) x.Value).DefaultIfEmpty("").First()
+        If ListType = ListType.Ledger_Dimension_Value Then Return AllDimensionValues().Where(Function(x) x.DimensionValueId = QBValue).Select(Function(x) x.Value).DefaultIfEmpty("").First()
         Dim s = Store.Records(ListClass(ListType, Nothing)).FirstOrDefault(Function(r) r.Key = QBValue)
         Return If(s Is Nothing, "", RecordName(s.Rec))
     End Function
