@@ -57,6 +57,7 @@ Public Class AdhocFrm
             ControlsExtensions.InitiateGridView(grdvParameters, -1)
             'Set list control so user can move from one record to another. Also pass record id that will be loaded
             DetailsBarCtl1.CurrentListControl = lControl
+            DetailsBarCtl1.ListName = "coAdhoc"
             DetailsBarCtl1.LoadControl(_RecordId)
             'Fill all lookups used in this form
             LookupsControlsExtensions.FillLookup(ddlModule, LookupTypeEnum.AdhocModule, False, "", True, True, -1, -1, "")

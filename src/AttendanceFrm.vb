@@ -27,6 +27,7 @@ Public Class AttendanceFrm
     Private Sub InitializeControls()
         Try
             DetailsBarCtl1.CurrentListControl = lControl
+            DetailsBarCtl1.ListName = "hrAttendance"
             DetailsBarCtl1.LoadControl(_RecordId)
             dtpWKDate.FormatAsDate()
             qbEmployee.SetReqField()

@@ -23,7 +23,7 @@ Partial Public Class Service
     ''' <summary>
     ''' Registers the data of an HR report: "Leave", its "LeaveDays" and its "Employee" (LeaveId); the "Settlement", its
     ''' "Items", the employee's "Custodies" and "Employee" (SettlementId); for the violation reports the "Violations" of
-    ''' the chosen employee, unit and period, and the chosen "Employee" that a letter goes to.
+    ''' the chosen employee, unit and period, the chosen "Employee" that a letter goes to and its [Signatory].
     ''' </summary>
     Private Shared Sub HRReportData(rpt As FastReport.Report, ReportFilename As String, Param As Func(Of String, String))
         Dim employee = Function(Id As Integer) Store.List(Of HR.Employee)(Function(x) x.EmployeeId = Id)
@@ -53,6 +53,9 @@ Partial Public Class Service
                 v.Columns.Add("Photo", GetType(Byte()))
                 rpt.RegisterData(v, "Violations")
                 rpt.RegisterData(EmployeesTable(employee(CInt(Val(Param("EmployeeId"))))), "Employee")
+                ' The letter is signed by the signatory chosen among the admin lookups; "[Default]" signs as Human Resources.
+                Dim signatory = LookupValues(Common.LookupTypeEnum.AdminLookups, True).FirstOrDefault(Function(x) x.LookupId = CInt(Val(Param("SignatoryId"))))
+                rpt.SetParameterValue("Signatory", If(signatory Is Nothing, "Human Resources", signatory.LookupName))
         End Select
     End Sub
 

@@ -149,6 +149,7 @@ Public Class AttendanceReportTests
                                                           Assert.Equal(morning, att.qbEmployee.EditValue)
                                                           att.dtpCheckIn1.EditValue = New Date(2000, 1, 1, 8, 0, 0)
                                                           att.dtpCheckOut1.EditValue = New Date(2000, 1, 1, 15, 0, 0)
+                                                          Assert.Equal(DevExpress.XtraBars.BarItemVisibility.Always, att.DetailsBarCtl1.btnSaveClose.Visibility)
                                                           att.DetailsBarCtl1.btnSaveClose.PerformClick()
                                                       End Sub}
             frm.grdvDetailed.FocusedRowHandle = Enumerable.Range(0, frm.grdvDetailed.DataRowCount).First(Function(h) CType(frm.grdvDetailed.GetRow(h), Attendance).Equals(Day(days, morning, 3)))

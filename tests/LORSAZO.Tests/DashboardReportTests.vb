@@ -120,6 +120,7 @@ Public Class DashboardReportTests
             {New DataGridViewCellMouseEventArgs(0, grid.RowCount - 1, 1, 1, New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))})
         frm.grdvColumns.SetRowCellValue(1, "FieldName", "AreaName")
         frm.grdvColumns.SetRowCellValue(1, "FieldCaption", "Area")
+        Assert.Equal(DevExpress.XtraBars.BarItemVisibility.Always, frm.DetailsBarCtl1.btnSave.Visibility)
         Using w As New DialogWatcher
             frm.DetailsBarCtl1.btnSave.PerformClick()
         End Using

@@ -490,6 +490,7 @@ Public Class PayrollTests
             frm.qbEmployee.EditValue = id
         End Using
         Assert.StartsWith("Warned", frm.qbEmployee.QBText)
+        frm.ddlSignatory.EditValue = CType(frm.ddlSignatory.Properties.DataSource, List(Of Model.Common.Lookup)).Single(Function(x) x.LookupName = "HR Manager").LookupId
         For Each t In {1, 2, 3}
             frm.rdoReportType.EditValue = t
             Using w As New DialogWatcher
@@ -497,8 +498,9 @@ Public Class PayrollTests
             End Using
             Dim page = PreviewedText()
             Assert.Contains(PublicMdl.CurrentUser.CurrentCompany.CompanyName, page)
-            ' The letter goes to the chosen employee.
+            ' The letter goes to the chosen employee and is signed by the chosen signatory.
             If t = 3 Then Assert.Contains("Warned", page)
+            If t = 3 Then Assert.Contains("HR Manager", page)
         Next
         frm.Close()
     End Sub
