@@ -79,6 +79,10 @@ Public Class DimensionFrm
                     Me.Text = obj.DimensionName
                 End If
             Else
+                ' A new dimension's values go in its own list, so the tree shows them to be named.
+                trvValues.KeyFieldName = "DimensionValueId"
+                trvValues.ParentFieldName = "ParentId"
+                trvValues.DataSource = obj.DimensionValues
                 Me.Text= Res.GetRes("[New]", "")
             End If
         Catch ex As Exception

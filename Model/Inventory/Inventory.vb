@@ -162,7 +162,7 @@ Namespace Model.Inventory
 
     <DataContract>
     Public Class Item
-        <DataMember> Public Property ExpiryDate As Date
+        <DataMember> Public Property ExpiryDate As Date?
         <DataMember> Public Property HasChanged As Boolean
         <DataMember> Public Property HasError As Boolean
         <DataMember> Public Property ItemId As Integer

@@ -72,11 +72,17 @@ Partial Public Class Service
         Next
     End Sub
 
-    ''' <summary>The stored numbering of each document type, and a new row (from 1) for each document type that has none yet.</summary>
+    ''' <summary>
+    ''' The stored numbering of each document type, and a new row (from 1) for each document type that has none yet; each
+    ''' with its preview (prefix, next number padded to its digits, suffix).
+    ''' </summary>
     Public Function DocNumList(CompanyId As Integer) As ComponentModel.BindingList(Of Common.DocNum) Implements ISCOBALService.DocNumList
         Dim res As New ComponentModel.BindingList(Of Common.DocNum)(Store.List(Of Common.DocNum)())
         For Each v In LookupValues(CInt(Common.LookupTypeEnum.DocNumType), False).Where(Function(x) Not res.Any(Function(d) d.DocNumTypeId = x.LookupId))
             res.Add(New Common.DocNum With {.DocNumTypeId = v.LookupId, .ModuleId = v.ParentId, .NextNumber = 1})
+        Next
+        For Each d In res
+            d.Preview = String.Format("{0}{1}{2}", d.Prefix, d.NextNumber.ToString("D" & d.Digits), d.Suffix)
         Next
         Return res
     End Function
@@ -90,10 +96,24 @@ Partial Public Class Service
         Return XSave("DocNumSaveRow", Obj, UserId)
     End Function
 
-    ''' <summary>The company's licences that expire in the period, of the document type when one is given.</summary>
+    ''' <summary>
+    ''' The company's licences that expire in the period: a row for each document filed under the licence (hrCompanyLicense),
+    ''' with the document's type and number, or the licence alone when it has none; of the document type when one is given.
+    ''' </summary>
     Public Function CompanyLicenseReport(CompanyId As Integer, FromDate As Date, ToDate As Date, Doctype As Integer) As List(Of HR.CompanyLicense) Implements ISCOBALService.CompanyLicenseReport
-        Return Store.List(Of HR.CompanyLicense)(Function(x) x.CompanyId = CompanyId AndAlso x.ExpiryDate.Date >= FromDate.Date AndAlso x.ExpiryDate.Date <= ToDate.Date AndAlso (Doctype <= 0 OrElse x.DocTypeId = Doctype)).
-            OrderBy(Function(x) x.ExpiryDate).ToList()
+        Dim docs = Store.List(Of DMS.Document)(Function(d) d.RefName = "hrCompanyLicense")
+        Dim rows As New List(Of HR.CompanyLicense)
+        For Each l In Store.List(Of HR.CompanyLicense)(Function(x) x.CompanyId = CompanyId AndAlso x.ExpiryDate.Date >= FromDate.Date AndAlso x.ExpiryDate.Date <= ToDate.Date).OrderBy(Function(x) x.ExpiryDate)
+            Dim own = docs.Where(Function(d) d.RefId = l.LicenseId).ToList()
+            If own.Count = 0 Then rows.Add(l)
+            For Each d In own
+                Dim row = CType(Store.FromXml(GetType(HR.CompanyLicense), Store.ToXml(l)), HR.CompanyLicense)
+                row.DocTypeId = d.DocTypeId
+                row.DocNo = d.DocNo
+                rows.Add(row)
+            Next
+        Next
+        Return rows.Where(Function(x) Doctype <= 0 OrElse x.DocTypeId = Doctype).ToList()
     End Function
 
 End Class

@@ -1,6 +1,7 @@
 ' Part of the replacement for the LORSAZO application server (the real one can't be had here): the finance reports,
 ' computed from the stored vouchers, business plans, invoices and procurement lines: the income statement, the
-' summary and detail by dimension value, plan against actual, sales and purchases, pending procurement items.
+' summary and detail by dimension value, plan against actual, sales and purchases, pending procurement items; and the
+' business plans they read, whose items are stored with ids of their own.
 Imports System.ComponentModel
 Imports LORSAZO.Model.Finance
 
@@ -96,6 +97,17 @@ Partial Public Class Service
             Next
         Next
         Return groups.Values.OrderBy(Function(x) x.SortNo).Concat(items.Values).ToList()
+    End Function
+
+    ''' <summary>Stores the plan: each new item (an id of 0 or less) gets the next item id, and its link (OriginalPlanItemId) follows it.</summary>
+    Public Function BusinessPlanSave(Obj As BusinessPlan, UserId As Integer) As Integer Implements ISCOBALService.BusinessPlanSave
+        Dim nextId = Store.List(Of BusinessPlan)().SelectMany(Function(x) If(x.Items, New List(Of BusinessPlanItem))).Select(Function(x) x.PlanItemId).DefaultIfEmpty(0).Max()
+        For Each i In If(Obj.Items, New List(Of BusinessPlanItem)).Where(Function(x) x.PlanItemId <= 0)
+            nextId += 1
+            i.PlanItemId = nextId
+            i.OriginalPlanItemId = nextId
+        Next
+        Return CInt(XSave("BusinessPlanSave", Obj, UserId))
     End Function
 
     ''' <summary>

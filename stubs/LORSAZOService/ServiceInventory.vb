@@ -240,11 +240,11 @@ Partial Public Class Service
 
     ''' <summary>The items held whose expiry falls in the period, in one warehouse or all; HasError marks those already expired.</summary>
     Public Function ItemExpiryReport(CompanyId As Integer, SelectedWarehouseId As Integer, FromDate As Date, ToDate As Date) As List(Of Item) Implements ISCOBALService.ItemExpiryReport
-        Dim res = StockItems(CompanyId).Where(Function(i) IsHeld(i) AndAlso i.ExpiryDate <> Date.MinValue AndAlso i.ExpiryDate.Date >= FromDate.Date AndAlso
-                                                  i.ExpiryDate.Date <= ToDate.Date AndAlso (SelectedWarehouseId <= 0 OrElse i.WarehouseId = SelectedWarehouseId)).
+        Dim res = StockItems(CompanyId).Where(Function(i) IsHeld(i) AndAlso i.ExpiryDate.HasValue AndAlso i.ExpiryDate.Value.Date >= FromDate.Date AndAlso
+                                                  i.ExpiryDate.Value.Date <= ToDate.Date AndAlso (SelectedWarehouseId <= 0 OrElse i.WarehouseId = SelectedWarehouseId)).
             OrderBy(Function(i) i.ExpiryDate).ToList()
         For Each i In res
-            i.HasError = i.ExpiryDate.Date < Today
+            i.HasError = i.ExpiryDate.Value.Date < Today
         Next
         Return res
     End Function

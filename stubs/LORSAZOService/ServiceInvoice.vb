@@ -260,6 +260,13 @@ Partial Public Class Service
         Return Store.List(Of Signature)(Function(x) x.RefName = Obj.RefName AndAlso x.RefId = Obj.RefId).FirstOrDefault()
     End Function
 
+    ''' <summary>The document's signature; a request not signed yet comes with an empty image, as one with no signature.</summary>
+    Public Function SignatureRow(RefName As String, RefId As Integer, Optional Arg3 As String = "") As Signature Implements ISCOBALService.SignatureRow
+        Dim sig = XRow(Of Signature)("SignatureRow", RefName, RefId, Arg3)
+        If sig IsNot Nothing AndAlso sig.SSignature Is Nothing Then sig.SSignature = ""
+        Return sig
+    End Function
+
     ''' <summary>Asks for the document to be signed: the signature gets a new GUID, when it was asked for and status 1 (requested).</summary>
     Public Sub SignatureRequest(ByRef Obj As Signature, UserId As Integer) Implements ISCOBALService.SignatureRequest
         Dim old = StoredSignature(Obj)

@@ -142,10 +142,6 @@ Partial Public Class Service
         Return XRow(Of Finance.BusinessPlan)("BusinessPlanRow", Id)
     End Function
 
-    Public Function BusinessPlanSave(Obj As Finance.BusinessPlan, UserId As Integer) As Integer Implements ISCOBALService.BusinessPlanSave
-        Return XSave("BusinessPlanSave", Obj, UserId)
-    End Function
-
     Public Function CampaignList(CompanyId As Integer, WithDeleted As Boolean) As ObjectList Implements ISCOBALService.CampaignList
         Return XList(Of ObjectList)("CampaignList", CompanyId, WithDeleted)
     End Function
@@ -982,10 +978,6 @@ Partial Public Class Service
 
     Public Function SignatorySave(Row As HR.Signatory, UserId As Integer) As Integer Implements ISCOBALService.SignatorySave
         Return XSave("SignatorySave", Row, UserId)
-    End Function
-
-    Public Function SignatureRow(RefName As String, RefId As Integer, Optional Arg3 As String = "") As Common.Signature Implements ISCOBALService.SignatureRow
-        Return XRow(Of Common.Signature)("SignatureRow", RefName, RefId, Arg3)
     End Function
 
     Public Function SPAccountList(CompanyId As Integer) As List(Of Finance.SPAccount) Implements ISCOBALService.SPAccountList

@@ -123,7 +123,8 @@ Partial Public Class Service
 
     ''' <summary>
     ''' The values of a lookup type: from the records of its list operation where a LookupSource names one (Countries,
-    ''' Areas...), else the stored lookup values of the type; each with its name as a path through its parents.
+    ''' Areas...), with the record's reference name (a document type's), else the stored lookup values of the type; each
+    ''' with its name as a path through its parents.
     ''' </summary>
     Private Shared Function LookupValues(LookupTypeId As Integer, WithDeleted As Boolean) As List(Of LookupValue)
         Dim src = Store.List(Of LookupSource)(Function(x) x.LookupTypeId = LookupTypeId).FirstOrDefault()
@@ -134,7 +135,8 @@ Partial Public Class Service
             values = If(t Is Nothing, New List(Of Store.Stored), Store.Records(t)).Where(Function(s) WithDeleted OrElse Not s.Deleted).
                 Select(Function(s) New LookupValue With {.LookupTypeId = LookupTypeId, .LookupId = Convert.ToInt32(If(src.IdMember Is Nothing, s.Key, GetMember(s.Rec, src.IdMember))),
                                                          .LookupName = CStr(If(src.NameMember Is Nothing, RecordName(s.Rec), GetMember(s.Rec, src.NameMember))),
-                                                         .ParentId = If(src.ParentMember Is Nothing, 0, Convert.ToInt32(GetMember(s.Rec, src.ParentMember)))}).ToList()
+                                                         .ParentId = If(src.ParentMember Is Nothing, 0, Convert.ToInt32(GetMember(s.Rec, src.ParentMember))),
+                                                         .RefName = CStr(GetMember(s.Rec, "RefName"))}).ToList()
         Else
             values = Store.Records(GetType(LookupValue)).Where(Function(s) (WithDeleted OrElse Not s.Deleted) AndAlso CType(s.Rec, LookupValue).LookupTypeId = LookupTypeId).
                 Select(Function(s) CType(s.Rec, LookupValue)).OrderBy(Function(v) v.SortNo).ToList()

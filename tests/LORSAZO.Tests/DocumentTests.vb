@@ -67,6 +67,7 @@ Public Class DocumentTests
         Assert.Single(rows)
         Assert.Equal(8, rows(0).NextNumber)
         Assert.Equal(4, rows(0).Digits)
+        Assert.Equal(prefix & "0008/26", rows(0).Preview)
 
         Dim again As New DocNumFrm With {._RecordId = rows(0).DocNumId}
         again.Show()
@@ -210,6 +211,29 @@ Public Class DocumentTests
         End Using
         lst.ParentForm.Close()
         Assert.Equal(1, shown)
+    End Sub
+
+    <Fact>
+    Public Sub CompanyLicenseReport_FilteredByADocumentTypeShowsTheLicenceWithSuchADocumentAndItsNumber()
+        Dim companyId = PublicMdl.CurrentUser.CurrentCompany.CompanyId
+        Dim typeId = NewDocType("Commercial license " & Tag(), "hrCompanyLicense")
+        Dim docNo As String = "CR-" & Tag()
+        Dim licenceId As Integer
+        Using s As New WCFReference.WCFServiceProvider
+            licenceId = s.channel.CompanyLicenseSave(New Model.HR.CompanyLicense With {.LicenseId = -1, .CompanyId = companyId, .LicenseNo = "L" & Tag(), .ExpiryDate = Today.AddDays(20)}, PublicMdl.CurrentUser.UserId)
+            s.channel.CompanyLicenseSave(New Model.HR.CompanyLicense With {.LicenseId = -1, .CompanyId = companyId, .LicenseNo = "L" & Tag(), .ExpiryDate = Today.AddDays(20)}, PublicMdl.CurrentUser.UserId)
+            s.channel.DocumentSaveList(New List(Of Document) From {New Document With {.DocId = -1, .DocName = "certificate", .DocNo = docNo, .DocTypeId = typeId}},
+                                       "", -1, companyId, "hrCompanyLicense", licenceId, "", Nothing, PublicMdl.CurrentUser.UserId)
+        End Using
+        Lookups.ClearCache()
+        Dim frm = CType(OpenFromDrawer("CompanyLicenseReportFrm"), CompanyLicenseReportFrm)
+        Assert.Contains(typeId, CType(frm.ddlDoctype.Properties.DataSource, List(Of Lookup)).Select(Function(x) x.LookupId))
+        frm.ddlDoctype.EditValue = typeId
+        frm.btnRefresh.PerformClick()
+        Dim rows = CType(frm.grdData.DataSource, List(Of Model.HR.CompanyLicense))
+        frm.Close()
+        Assert.Equal(licenceId, rows.Single().LicenseId)
+        Assert.Equal(docNo, rows.Single().DocNo)
     End Sub
 
     <Fact>

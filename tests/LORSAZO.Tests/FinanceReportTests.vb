@@ -144,6 +144,20 @@ Public Class FinanceReportTests
             plans.btnNew.PerformClick()
             Assert.Empty(w.Errors)
         End Using
+        ' Reopened, the plan shows its item with its figure, and its actual view the item too.
+        Dim planned As Object = Nothing, actual As Integer
+        Using w As New DialogWatcher With {.Handler = Sub(f)
+                                                          Dim planFrm = CType(f, BusinessPlanFrm)
+                                                          planned = planFrm.trvData.GetNodeList().Single(Function(n) CStr(n.GetValue("ItemName")) = "North" AndAlso CInt(n.GetValue("RowType")) = BusinessPlanItemRowType.Sales).GetValue("col2027_7")
+                                                          planFrm.tabMain.SelectedTabPage = planFrm.tabActual
+                                                          planFrm.btnRefresh.PerformClick()
+                                                          actual = planFrm.BusinessPlanActualCtrl21.trvData.GetNodeList().Where(Function(n) CStr(n.GetValue("ItemName")) = "North").Count()
+                                                          planFrm.Close()
+                                                      End Sub}
+            Ui.DoubleClickRow(plans.grdView, "PlanName", d.DimensionName)
+        End Using
+        Assert.Equal(200D, CDec(planned))
+        Assert.Equal(2, actual)
         plans.ParentForm.Close()
         Dim bp = CType(Ui.OpenFromDrawer("BusinessPlanReportFrm"), BusinessPlanReportFrm)
         bp.dtpFromMonth.DateTime = #7/1/2027#

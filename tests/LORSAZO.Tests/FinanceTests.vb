@@ -179,28 +179,32 @@ Public Class FinanceTests
                                                           Dim frm = CType(f, DimensionFrm)
                                                           frm.txtDimensionName.Text = name
                                                           frm.chkIsActive.Checked = True
+                                                          frm.btnAddParent.PerformClick()
+                                                          frm.btnAddParent.PerformClick()
+                                                          frm.trvValues.Nodes(0).SetValue("Value", "Alpha")
+                                                          frm.trvValues.Nodes(1).SetValue("Value", "Beta")
                                                           frm.DetailsBarCtl1.btnSaveClose.PerformClick()
                                                       End Sub}
             lst.btnNew.PerformClick()
         End Using
         Dim id As Integer = CInt(lst.grdView.GetRowCellValue(Ui.FocusRow(lst.grdView, "DimensionName", name), "DimensionId"))
+        Dim shown As New List(Of String)
         Using w As New DialogWatcher With {.Handler = Sub(f)
                                                           Dim frm = CType(f, DimensionFrm)
-                                                          frm.btnAddParent.PerformClick()
-                                                          frm.trvValues.Nodes(0).SetValue("Value", "Alpha")
-                                                          frm.DetailsBarCtl1.btnSaveClose.PerformClick()
+                                                          shown.AddRange(frm.trvValues.Nodes.Select(Function(n) CStr(n.GetValue("Value"))))
+                                                          frm.Close()
                                                       End Sub}
             Ui.DoubleClickRow(lst.grdView, "DimensionId", id)
         End Using
         lst.ParentForm.Close()
+        Assert.Equal({"Alpha", "Beta"}, shown.ToArray())
         Dim values As List(Of FDimensionValue)
         Using s As New WCFReference.WCFServiceProvider
             values = s.channel.DimensionValueList(id, True).ToList()
         End Using
-        Assert.Equal("Alpha", values.Single().Value)
-        Assert.True(values.Single().DimensionValueId > 0)
+        Assert.All(values, Sub(x) Assert.True(x.DimensionValueId > 0))
         ' A posted line allocated to the value shows it in the dimension's column, which drills down to the value's statement.
-        Dim valueId = values.Single().DimensionValueId
+        Dim valueId = values.Single(Function(x) x.Value = "Alpha").DimensionValueId
         Dim v As New Voucher With {.VhrId = -1, .CompanyId = PublicMdl.CurrentUser.CurrentCompany.CompanyId, .VhrTypeId = 1, .VhrDate = Today, .IsPosted = True}
         v.VhrItems.Add(New VoucherItem With {.AccountTypeId = 2, .RefId = 7, .AccountName = "Cash", .Debit = 60D, .LCDebit = 60D, .Dimensions = New List(Of ObjectDimension) From {New ObjectDimension With {.DimensionId = id, .ValueId = valueId, .ValueText = "Alpha"}}})
         v.VhrItems.Add(New VoucherItem With {.AccountTypeId = 2, .RefId = 8, .AccountName = "Capital", .Credit = 60D, .LCCredit = 60D})

@@ -41,7 +41,7 @@ Public Class InventoryTests
     End Function
 
     ''' <summary>Stock items as a stock transaction leaves them (free, one unit each unless told).</summary>
-    Private Shared Sub Receive(ProductId As Integer, WarehouseId As Integer, Count As Integer, UnitCost As Decimal, TransDate As Date, Optional ExpiryDate As Date = Nothing)
+    Private Shared Sub Receive(ProductId As Integer, WarehouseId As Integer, Count As Integer, UnitCost As Decimal, TransDate As Date, Optional ExpiryDate As Date? = Nothing)
         Dim items As New List(Of Item)
         For i As Integer = 1 To Count
             items.Add(New Item With {.ItemId = -1, .ProductId = ProductId, .WarehouseId = WarehouseId, .Quantity = 1, .UnitCostFromTrans = UnitCost, .StatusId = 1,
@@ -360,15 +360,15 @@ Public Class InventoryTests
                                                               pick.btnSelect.PerformClick()
                                                               Return
                                                           ElseIf TypeOf f Is StockItemsFrm Then
-                                                              ' The receipt's items, one a unit; a serial another product holds is refused.
+                                                              ' The receipt's items, one a unit; a serial another product holds is refused, one with no expiry date is not.
                                                               Dim items = CType(f, StockItemsFrm)
                                                               Assert.Equal("5", items.lblCount.Text)
-                                                              For Each r In {0, 1}
+                                                              For Each r In {0, 1, 2}
                                                                   items.grdvData.SetRowCellValue(r, "SerialNo", If(r = 0, taken, Unique("SN")))
-                                                                  items.grdvData.SetRowCellValue(r, "ExpiryDate", Today.AddYears(1))
+                                                                  If r < 2 Then items.grdvData.SetRowCellValue(r, "ExpiryDate", Today.AddYears(1))
                                                               Next
                                                               items.btnSave.PerformClick()
-                                                              errors = {0, 1}.Select(Function(r) CType(items.grdvData.GetRow(r), Item).HasError).ToArray()
+                                                              errors = {0, 1, 2}.Select(Function(r) CType(items.grdvData.GetRow(r), Item).HasError).ToArray()
                                                               f.Close()
                                                               Return
                                                           End If
@@ -384,7 +384,7 @@ Public Class InventoryTests
                                                       End Sub}
             lst.btnNew.PerformClick()
         End Using
-        Assert.Equal({True, False}, errors)
+        Assert.Equal({True, False, False}, errors)
         Assert.True(Ui.FocusRow(lst.grdView, "WarehouseId", warehouseId) >= 0)
         lst.ParentForm.Close()
         Using s As New WCFServiceProvider

@@ -262,6 +262,10 @@ Public Class InvoiceTests
             Assert.Equal(1, sig.StatusId)
             Assert.False(String.IsNullOrEmpty(sig.SignatureGUID))
         End Using
+        ' Reopened while the request waits, the invoice shows no signature yet.
+        Dim image As Object = 0
+        OpenInvoice("SalesInvoice", Sub(frm) image = frm.SignatureCtrl1.picSignature.Image, id)
+        Assert.Null(image)
     End Sub
 
 End Class
