@@ -1,16 +1,19 @@
 ' Stand-in for the PACI civil-ID card reader library (a device that can't be had here): one reader, whose card is the
 ' plain file CivilIdCard.txt in the working folder, a line per field of the card (CIVIL-NO=..., CARD-SERIAL-NO=...,
 ' English_Name_Full=..., Arabic_Name_Full=..., BIRTH-DATE=..., CARD-EXPIRY-DATE=..., APPLICATION-VERSION=...). No file
-' means no card in the reader. It raises no card events: a card is read when asked for.
+' means no card in the reader. The reader looks for the card whenever it is asked for its readers or a civil ID: a card
+' file that has come raises CardConnectionEvent, one that has gone CardDisconnectionEvent.
 Namespace PACICardLibrary
     Public Class PACMAN
         Public Const CardFile As String = "CivilIdCard.txt"
+        Private _cardIn As Boolean
 
         Public Event CardConnectionEvent(ReaderIndex As Integer)
         Public Event CardDisconnectionEvent(ReaderIndex As Integer)
         Public Event ReadersEvent()
 
         Public Function GetReaders(Refresh As Boolean) As String()
+            LookForCard()
             Return {"PACI card reader"}
         End Function
 
@@ -25,7 +28,14 @@ Namespace PACICardLibrary
         End Function
 
         Public Function Civil_ID(ReaderIndex As Integer) As String
+            LookForCard()
             Return GetSpecificData(ReaderIndex, "CIVIL-NO")
         End Function
+
+        Private Sub LookForCard()
+            If IO.File.Exists(CardFile) = _cardIn Then Return
+            _cardIn = Not _cardIn
+            If _cardIn Then RaiseEvent CardConnectionEvent(0) Else RaiseEvent CardDisconnectionEvent(0)
+        End Sub
     End Class
 End Namespace

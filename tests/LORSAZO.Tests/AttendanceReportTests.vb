@@ -175,14 +175,15 @@ Public Class AttendanceReportTests
     End Sub
 
     <Fact>
-    Public Sub CIDReader_ReadsTheCivilIdOfTheCardInTheReader()
-        File.WriteAllLines("CivilIdCard.txt", {"CIVIL-NO=289010112345", "English_Name_Full=Test Holder"})
+    Public Sub CIDReader_ReadsTheCardPutInTheReader()
         Try
             Dim frm = CType(OpenFromDrawer("CIDReaderFrm"), CIDReaderFrm)
             Dim ctl = frm.CidReaderCtrl1
             Assert.Equal(1, ctl.ddlReaders.Properties.Items.Count)
+            File.WriteAllLines("CivilIdCard.txt", {"CIVIL-NO=289010112345", "English_Name_Full=Test Holder"})
             Ui.PressKey(ctl.txtCivilIDNo, Keys.Enter)
             Assert.Equal("289010112345", ctl.txtCivilIDNo.Text)
+            Assert.Contains("Latin Name: Test Holder", ctl.txtLog.Text)
             frm.Close()
         Finally
             File.Delete("CivilIdCard.txt")
