@@ -268,7 +268,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Return Color.FromArgb((CInt(a.R) + b.R * 2) \ 3, (CInt(a.G) + b.G * 2) \ 3, (CInt(a.B) + b.B * 2) \ 3)
         End Function
 
-        ' Group rows span the row; band captions sit over their columns; indicator text from CustomDrawRowIndicator.
+        ' Group rows span the row; band captions sit over their columns; indicator text from CustomDrawRowIndicator; pictures.
         Private Sub CellPainting(sender As Object, e As DataGridViewCellPaintingEventArgs)
             If e.RowIndex = -1 AndAlso e.ColumnIndex >= 0 Then
                 PaintBandedHeader(e)
@@ -287,6 +287,17 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 End If
                 Return
             End If
+            Using picture = If(TypeOf e.Value Is Byte(), Repository.RepositoryItemPictureEdit.ToImage(e.Value), Nothing)
+                If picture IsNot Nothing Then
+                    ' A Byte() cell shows the picture it holds, shrunk to fit the cell and centred.
+                    e.Paint(e.ClipBounds, DataGridViewPaintParts.All And Not DataGridViewPaintParts.ContentForeground)
+                    Dim scale = Math.Min(1.0, Math.Min((e.CellBounds.Width - 4) / picture.Width, (e.CellBounds.Height - 4) / picture.Height))
+                    Dim w = CInt(picture.Width * scale), ht = CInt(picture.Height * scale)
+                    e.Graphics.DrawImage(picture, e.CellBounds.Left + (e.CellBounds.Width - w) \ 2, e.CellBounds.Top + (e.CellBounds.Height - ht) \ 2, w, ht)
+                    e.Handled = True
+                    Return
+                End If
+            End Using
             If Not _view.IsGroupRow(h) Then Return
             Dim rowRect = _grid.GetRowDisplayRectangle(e.RowIndex, True)
             Dim area = New Rectangle(_grid.RowHeadersWidth * If(_grid.RowHeadersVisible, 1, 0), rowRect.Top, _grid.ClientSize.Width, rowRect.Height - 1)
