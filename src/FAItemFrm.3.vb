@@ -523,11 +523,13 @@ Partial Public Class FAItemFrm
     End Sub
 
     Private Sub btnGenerateAcqVhr_Click(sender As Object, e As EventArgs) Handles btnGenerateAcqVhr.Click
-        ' Debits the assets account with the cost; the credit line names the vendor and waits for its account.
+        ' Debits the assets account with the cost and credits the vendor picked (a vendor line); with none picked the
+        ' credit line names the vendor and waits for its account.
         Dim cost As Decimal = txtQuantity.Value * txtUnitCost.Value
         qbAcqVhr.EditValue = GenerateVhr(dtpPurchaseDate.DateTime, "FA Acquisition: " & txtName.Text, {
             New VoucherItem With {.AccountId = -2, .Debit = cost},
-            New VoucherItem With {.AccountId = -1, .Description = If(qbVendor.QBText <> "", qbVendor.QBText, txtVendorName.Text), .Credit = cost}}, qbAcqVhr.EditValue)
+            New VoucherItem With {.AccountId = -1, .AccountTypeId = If(qbVendor.EditValue > 0, 5, 0), .RefId = qbVendor.EditValue, .AccountName = qbVendor.QBText,
+                                  .Description = If(qbVendor.QBText <> "", qbVendor.QBText, txtVendorName.Text), .Credit = cost}}, qbAcqVhr.EditValue)
     End Sub
 
     Private Sub btnGenerateDisposalVhr_Click(sender As Object, e As EventArgs) Handles btnGenerateDisposalVhr.Click
@@ -544,7 +546,8 @@ Partial Public Class FAItemFrm
 
     ''' <summary>
     ''' Saves a voucher of the lines that carry an amount and returns its id (VhrId when none is saved). AccountId -2,
-    ''' -3 and -4 stand for the posting profile's assets, debit and credit accounts; -1 is left for the user to choose.
+    ''' -3 and -4 stand for the posting profile's assets, debit and credit accounts; -1 is left for the user to choose,
+    ''' unless the line is a party's (AccountTypeId), which posts to the party's account.
     ''' </summary>
     Private Function GenerateVhr(VhrDate As Date, Note As String, Lines As VoucherItem(), VhrId As Integer) As Integer
         Try
@@ -559,13 +562,15 @@ Partial Public Class FAItemFrm
             End If
             Dim vhr As New Voucher With {.CompanyId = CurrentUser.CurrentCompany.CompanyId, .VhrDate = VhrDate, .Note = Note, .VhrTypeId = 1,
                                          .SourceName = "fnFAItem", .SourceId = _RecordId, .VhrItems = New System.ComponentModel.BindingList(Of VoucherItem)}
-            For Each l In Lines.Where(Function(x) x.Debit <> 0 OrElse x.Credit <> 0)
-                l.AccountId = Choose(-l.AccountId, -1, profile.AssetsAccountId, profile.DbAccountId, profile.CrAccountId)
-                l.LCDebit = l.Debit : l.LCCredit = l.Credit
-                If l.Description = "" Then l.Description = Note
-                vhr.VhrItems.Add(l)
-            Next
             Using client = New WCFServiceProvider
+                For Each l In Lines.Where(Function(x) x.Debit <> 0 OrElse x.Credit <> 0)
+                    l.AccountId = Choose(-l.AccountId, -1, profile.AssetsAccountId, profile.DbAccountId, profile.CrAccountId)
+                    Dim a = If(l.AccountTypeId > 0, client.Channel.AccountInfo(l.AccountTypeId, l.RefId), Nothing)
+                    If a IsNot Nothing Then l.AccountId = a.AccountId : l.AccountNo = a.AccountNo : l.GLAccountName = a.AccountName
+                    l.LCDebit = l.Debit : l.LCCredit = l.Credit
+                    If l.Description = "" Then l.Description = Note
+                    vhr.VhrItems.Add(l)
+                Next
                 Return client.Channel.VhrSave(vhr)
             End Using
         Catch ex As Exception

@@ -205,7 +205,17 @@ Partial Friend Class ListHelper
             bar.ListName = e.ListType.ToString
             bar.IsDeleted = e.IsDeleted
         End If
-        Return frm.ShowDialog()
+        Dim Result As DialogResult = frm.ShowDialog()
+        ' A period's closing on OK: the server closes the period into the chosen account.
+        If Result = DialogResult.OK AndAlso TypeOf frm Is PeriodicClosingFrm Then
+            Try
+                Using s As New WCFReference.WCFServiceProvider
+                    s.channel.PeriodicClosing(CType(frm, PeriodicClosingFrm).FiscalPeriodId, CType(frm, PeriodicClosingFrm).qbAccountNo.EditValue)
+                End Using
+            Catch ex As Exception : SMessage.Show(ex, "")
+            End Try
+        End If
+        Return Result
     End Function
 
     ''' <summary>

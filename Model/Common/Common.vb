@@ -668,6 +668,7 @@ Namespace Model.Common
         <DataMember> Public Property VendorNo As String
         <DataMember> Public Property VendorName As String
         <DataMember> Public Property IsActive As Boolean
+        <DataMember> Public Property AccountId As Integer
     End Class
 
     <DataContract>

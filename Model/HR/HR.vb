@@ -149,6 +149,7 @@ Namespace Model.HR
 
     <DataContract>
     Public Class Employee
+        <DataMember> Public Property AccountId As Integer
         <DataMember> Public Property ActivateDailyContract As Boolean
         <DataMember> Public Property AddressLine1 As String
         <DataMember> Public Property AddressLine2 As String

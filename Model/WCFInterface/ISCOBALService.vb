@@ -652,6 +652,8 @@ Namespace WCFInterface
         <OperationContract>
         Function PayrollUnPostAll(ByVal CompanyId As Integer, ByVal WKYear As Integer, ByVal WKMonth As Integer, ByVal UserId As Integer) As Integer
         <OperationContract>
+        Sub PeriodicClosing(ByVal FiscalPeriodId As Integer, ByVal AccountId As Integer)
+        <OperationContract>
         Function PermissionList(ByVal ModuleId As Integer, ByVal WithDeleted As Boolean) As List(Of LORSAZO.Model.Utility.Permission)
         <OperationContract>
         Function PermissionRow(ByVal Id As Integer) As LORSAZO.Model.Utility.Permission

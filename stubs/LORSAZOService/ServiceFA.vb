@@ -140,8 +140,8 @@ Partial Public Class Service
         For Each g In FADueRows(CompanyId, PeriodicId, Year, Month).GroupBy(Function(x) profile.PostProfileItems.FirstOrDefault(Function(p) Not p.IsDeleted AndAlso p.ItemId = Choose(profile.PostProfileLevelId, x.Key.ItemId, x.Key.CategoryId, x.Key.LocationId, x.Key.ItemTypeId)))
             If g.Key Is Nothing Then Throw New FaultException("No FA posting profile line covers " & g.First().Key.ItemName)
             Dim amount = g.Sum(Function(x) x.Value.DeprcExpense)
-            res.Add(New VoucherItem With {.AccountId = g.Key.DbAccountId, .RefId = g.Key.DbAccountId, .AccountName = g.Key.DbAccountName, .Debit = amount, .LCDebit = amount, .Description = note})
-            res.Add(New VoucherItem With {.AccountId = g.Key.CrAccountId, .RefId = g.Key.CrAccountId, .AccountName = g.Key.CrAccountName, .Credit = amount, .LCCredit = amount, .Description = note})
+            res.Add(AccountLine(g.Key.DbAccountId, amount, note))
+            res.Add(AccountLine(g.Key.CrAccountId, -amount, note))
         Next
         Return res
     End Function

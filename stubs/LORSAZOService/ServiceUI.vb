@@ -8,8 +8,9 @@ Partial Public Class Service
 
 #Region "Record names"
 
-    ''' <summary>The name of a record: its "...Name" member named after the class or its last words (TableName of a LogTable), else its first "...Name" member, else its first text.</summary>
+    ''' <summary>The name of a record: a voucher's number; its "...Name" member named after the class or its last words (TableName of a LogTable), else its first "...Name" member, else its first text.</summary>
     Private Shared Function RecordName(rec As Object) As String
+        If TypeOf rec Is Finance.Voucher Then Return CType(rec, Finance.Voucher).VhrNo
         Dim texts = Store.ScalarMembers(rec.GetType()).Where(Function(m) m.PropertyType Is GetType(String)).ToList()
         Dim p = If(If(texts.FirstOrDefault(Function(x) x.Name.EndsWith("Name") AndAlso rec.GetType().Name.EndsWith(x.Name.Substring(0, x.Name.Length - 4))), texts.FirstOrDefault(Function(x) x.Name.EndsWith("Name"))), texts.FirstOrDefault())
         Return If(p Is Nothing, "", CStr(p.GetValue(rec)))

@@ -30,6 +30,35 @@ Partial Public Class Service
     End Function
 
     ''' <summary>
+    ''' Closes a fiscal period: a posted "CLOSING" voucher on its last day moves the balance that the posted vouchers of
+    ''' the period leave on each income and expense account to the closing account, and the period becomes Closed.
+    ''' </summary>
+    Public Sub PeriodicClosing(FiscalPeriodId As Integer, AccountId As Integer) Implements ISCOBALService.PeriodicClosing
+        Dim p = Store.List(Of FiscalPeriod)(Function(x) x.FiscalPeriodId = FiscalPeriodId).FirstOrDefault()
+        If p Is Nothing Then Throw New FaultException("The fiscal period no longer exists.")
+        Dim accounts = Chart(p.CompanyId)
+        Dim lines = ChartLines({p.CompanyId}, p.CompanyId, p.FromDate, p.ToDate, False).Where(Function(l) CategoryOf(l.Value, accounts) >= 1 AndAlso CategoryOf(l.Value, accounts) <= 5).
+            GroupBy(Function(l) l.Value.AccountId).Select(Function(g) AccountLine(g.Key, g.Sum(Function(l) l.Key.LCCredit - l.Key.LCDebit), "Closing " & p.FiscalPeriodName)).
+            Where(Function(l) l.LCDebit <> 0 OrElse l.LCCredit <> 0).ToList()
+        If lines.Count > 0 Then
+            If Not accounts.ContainsKey(AccountId) Then Throw New FaultException("Choose the account to close the period into.")
+            lines.Add(AccountLine(AccountId, lines.Sum(Function(l) l.LCCredit - l.LCDebit), "Closing " & p.FiscalPeriodName))
+            VhrSave(New Voucher With {.VhrId = -1, .CompanyId = p.CompanyId, .VhrTypeId = 1, .VhrDate = p.ToDate, .IsPosted = True, .Note = "Closing " & p.FiscalPeriodName,
+                                      .SourceName = "CLOSING", .SourceId = p.FiscalPeriodId, .SourceDate = p.ToDate, .VhrItems = New BindingList(Of VoucherItem)(lines)})
+        End If
+        p.StatusId = FiscalPeriodStatusEnum.Closed
+        SaveRecord(p, CallerUserId())
+    End Sub
+
+    ''' <summary>A line on a GL account, with its number and name: a debit of a positive amount, a credit of a negative one.</summary>
+    Private Shared Function AccountLine(AccountId As Integer, Amount As Decimal, Description As String) As VoucherItem
+        Dim a = Store.List(Of Account)(Function(x) x.AccountId = AccountId).FirstOrDefault()
+        Dim l As New VoucherItem With {.AccountId = AccountId, .RefId = AccountId, .Description = Description, .Debit = Math.Max(Amount, 0), .LCDebit = Math.Max(Amount, 0), .Credit = Math.Max(-Amount, 0), .LCCredit = Math.Max(-Amount, 0)}
+        If a IsNot Nothing Then l.AccountName = a.AccountName : l.AccountNo = a.AccountNo : l.GLAccountName = a.AccountName
+        Return l
+    End Function
+
+    ''' <summary>
     ''' A secured voucher is open to the users of the roles that its voucher type's access lists (none listed: everyone).
     ''' </summary>
     Private Shared Function HasVhrAccess(v As Voucher, UserId As Integer) As Boolean

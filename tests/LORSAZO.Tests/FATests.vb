@@ -26,7 +26,7 @@ Public Class FATests
     End Function
 
     <Fact>
-    Public Sub PostProfile_TwoItemLinesSavedThenAnItemsAcquisitionVoucherDebitsItsAssetsAccountAndTheDepreciationIsDated()
+    Public Sub PostProfile_TwoItemLinesSavedThenAnItemsAcquisitionVoucherDebitsItsAssetsAccountAndCreditsItsVendorAndTheDepreciationIsDated()
         Dim truck As Integer = SaveItem(Unique("Truck"), 12000D), desk As Integer = SaveItem(Unique("Desk"), 2400D)
         Dim profileName As String = Unique("By item")
         Dim assetsAccount As Integer
@@ -53,8 +53,10 @@ Public Class FATests
                                                               frm.grdView.FocusedRowHandle = DevExpress.XtraGrid.GridControl.InvalidRowHandle
                                                               frm.grdView.FocusedColumn = frm.colRefName
                                                               PressGridKey(frm.grdView, Keys.F1)
-                                                              frm.grdView.FocusedColumn = frm.colAssetsAccountName
-                                                              PressGridKey(frm.grdView, Keys.F1)
+                                                              For Each c In {frm.colAssetsAccountName, frm.colDbAccountName, frm.colCrAccountName}
+                                                                  frm.grdView.FocusedColumn = c
+                                                                  PressGridKey(frm.grdView, Keys.F1)
+                                                              Next
                                                           Next
                                                           frm.DetailsBarCtl1.btnSaveClose.PerformClick()
                                                       End Sub}
@@ -70,28 +72,37 @@ Public Class FATests
         Assert.Equal({truck, desk}, profile.PostProfileItems.Select(Function(x) x.ItemId).ToArray())
         Assert.All(profile.PostProfileItems, Sub(x) Assert.Equal(assetsAccount, x.AssetsAccountId))
 
-        Dim vhrId As Integer
+        Dim vhrId As Integer, vhrNo As String = ""
         Dim items As ListCtl = CType(OpenFromDrawer("FAItem"), ListFrm).ListCtl1
         Using w As New DialogWatcher With {.Handler = Sub(f)
                                                           Dim frm = CType(f, FAItemFrm)
+                                                          frm.qbVendor.EditValue = 2
                                                           frm.btnGenerateAcqVhr.PerformClick()
                                                           vhrId = CInt(frm.qbAcqVhr.EditValue)
+                                                          vhrNo = frm.qbAcqVhr.QBText
                                                           frm.DetailsBarCtl1.btnSaveClose.PerformClick()
                                                       End Sub}
             Ui.DoubleClickRow(items.grdView, "ItemId", truck)
         End Using
         items.ParentForm.Close()
         Using s As New WCFServiceProvider
-            Dim debit = s.channel.VhrRow(vhrId, PublicMdl.CurrentUser.UserId).VhrItems.Single(Function(x) x.Debit <> 0)
+            Dim v = s.channel.VhrRow(vhrId, PublicMdl.CurrentUser.UserId)
+            Assert.Equal(v.VhrNo, vhrNo)
+            Dim debit = v.VhrItems.Single(Function(x) x.Debit <> 0)
             Assert.Equal(assetsAccount, debit.AccountId)
             Assert.Equal(12000D, debit.Debit)
+            ' The credit is a line of the vendor (Al Noor Equipment) on its payable account.
+            Dim credit = v.VhrItems.Single(Function(x) x.Credit <> 0)
+            Assert.Equal({5, 2, 16}, {credit.AccountTypeId, credit.RefId, credit.AccountId})
             Assert.Equal(vhrId, s.channel.FAItemRow(truck).AcquisitionVhrId)
         End Using
         ' The periodic depreciation posts through the profile, in a voucher dated at the end of the month.
         Dim deprc = CType(OpenFromDrawer("FAPeriodicDeprcFrm"), FAPeriodicDeprcFrm)
         Dim vhrDate As Date
+        Dim deprcLines As List(Of VoucherItem) = Nothing
         Using w As New DialogWatcher With {.Handler = Sub(f)
                                                           vhrDate = CType(f, VoucherFrm).dtpVhrDate.DateTime
+                                                          deprcLines = CType(f, VoucherFrm).Vhr.VhrItems.ToList()
                                                           f.Close()
                                                       End Sub}
             deprc.ddlPostProfile.EditValue = profile.PostProfileId
@@ -99,6 +110,8 @@ Public Class FATests
         End Using
         deprc.Close()
         Assert.Equal(New Date(Today.Year, Today.Month, 1).AddMonths(1).AddDays(-1), vhrDate)
+        ' Its lines carry their G.L accounts' numbers and names.
+        Assert.All(deprcLines, Sub(x) Assert.Equal({"111102", "Petty cash"}, {x.AccountNo, x.GLAccountName}))
         ' The FA transactions list shows the voucher.
         Dim trans As ListCtl = CType(OpenFromDrawer("FATrans"), ListFrm).ListCtl1
         Assert.True(Ui.FocusRow(trans.grdView, "VhrId", vhrId) >= 0)

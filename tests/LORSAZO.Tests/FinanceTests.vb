@@ -295,4 +295,61 @@ Public Class FinanceTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Voucher_AVendorLinePickedByF1TakesTheVendorsGLAccount()
+        OpenVoucher(Sub(frm)
+                        Dim h = NewLine(frm.grdView)
+                        frm.grdView.FocusedRowHandle = h
+                        frm.grdView.SetRowCellValue(h, "AccountTypeId", 5)
+                        frm.grdView.FocusedColumn = frm.colRefName
+                        Ui.PressGridKey(frm.grdView, Keys.F1)
+                        Assert.Equal("Al Noor Equipment", frm.grdView.GetRowCellValue(h, "AccountName"))
+                        Assert.Equal(16, frm.grdView.GetRowCellValue(h, "AccountId"))
+                        Assert.Equal("211101", frm.grdView.GetRowCellValue(h, "AccountNo"))
+                    End Sub, Other:=Sub(f)
+                                        Dim lst = CType(f, ListFrm).ListCtl1
+                                        Ui.FocusRow(lst.grdView, "VendorId", 2)
+                                        lst.btnSelect.PerformClick()
+                                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PeriodicClosing_ClosesThePeriodIntoTheChosenAccountAndRefusesLaterVouchers()
+        ' Sep 2027, a period no other test posts into: a rent expense of 300 paid in cash.
+        Dim company = PublicMdl.CurrentUser.CurrentCompany.CompanyId
+        Dim rent = Function()
+                       Dim v As New Voucher With {.VhrId = -1, .CompanyId = company, .VhrTypeId = 1, .VhrDate = #9/10/2027#, .IsPosted = True}
+                       v.VhrItems.Add(New VoucherItem With {.AccountId = 40, .Debit = 300D, .LCDebit = 300D})
+                       v.VhrItems.Add(New VoucherItem With {.AccountId = 5, .Credit = 300D, .LCCredit = 300D})
+                       Return v
+                   End Function
+        Using s As New WCFReference.WCFServiceProvider
+            s.channel.VhrSave(rent())
+        End Using
+        Dim lst As ListCtl = CType(Ui.OpenFromDrawer("FiscalYear"), ListFrm).ListCtl1
+        Using w As New DialogWatcher With {.Handler = Sub(f)
+                                                          If TypeOf f Is ListFrm Then
+                                                              Dim accounts = CType(f, ListFrm).ListCtl1
+                                                              Ui.FocusRow(accounts.grdView, "AccountNo", "221201")
+                                                              accounts.btnSelect.PerformClick()
+                                                              Return
+                                                          End If
+                                                          Dim frm = CType(f, PeriodicClosingFrm)
+                                                          frm.qbAccountNo.QuickBrowse()
+                                                          frm.btnOK.PerformClick()
+                                                      End Sub}
+            Ui.DoubleClickRow(lst.grdView, "FiscalPeriodName", "Sep 2027")
+        End Using
+        lst.ParentForm.Close()
+        Using s As New WCFReference.WCFServiceProvider
+            Assert.Equal(CInt(FiscalPeriodStatusEnum.Closed), s.channel.FiscalPeriodStatus(company, #9/15/2027#))
+            Dim closing = s.channel.VhrList(company, PublicMdl.CurrentUser.UserId, #9/1/2027#, #9/30/2027#, False).Cast(Of Voucher).Single(Function(v) v.SourceName = "CLOSING")
+            Assert.True(closing.IsPosted)
+            Assert.Equal(2, closing.VhrItems.Count)
+            Assert.Equal(300D, closing.VhrItems.Single(Function(x) x.AccountId = 40).LCCredit)
+            Assert.Equal(300D, closing.VhrItems.Single(Function(x) x.AccountId = 24).LCDebit)
+            Assert.ThrowsAny(Of ServiceModel.FaultException)(Sub() s.channel.VhrSave(rent()))
+        End Using
+    End Sub
+
 End Class
