@@ -20,7 +20,7 @@ Partial Friend Class ListHelper
                 Using svModel As New WCFReference.WCFServiceProvider
                     List = svModel.channel.UserList(e.WithDeleted)
                 End Using
-            Case Model.Common.ListType.BankAccount, Model.Common.ListType.FinBanks, Model.Common.ListType.Banks
+            Case Model.Common.ListType.BankAccount, Model.Common.ListType.FinBanks, Model.Common.ListType.Banks, Model.Common.ListType.Bank
                 Using svModel As New WCFReference.WCFServiceProvider
                     List = svModel.channel.BankAccountList(e.CompanyId, -1, -1, False, e.WithDeleted)
                 End Using
@@ -297,7 +297,7 @@ Partial Friend Class ListHelper
                 Using svModel As New WCFReference.WCFServiceProvider
                     List = svModel.channel.PRProjectList(e.CompanyId, PublicMdl.CurrentUser.UserId, e.WithDeleted)
                 End Using
-            Case Model.Common.ListType.PRJobRole
+            Case Model.Common.ListType.PRJobRole, Model.Common.ListType.lstHRJobRole
                 Using svModel As New WCFReference.WCFServiceProvider
                     ' Param1 is sent between company and WithDeleted, as in the Product list.
                     List = svModel.channel.PRJobRoleList(e.CompanyId, e.Param1, e.WithDeleted)
@@ -724,7 +724,7 @@ Partial Friend Class ListHelper
                 Using svModel As New WCFReference.WCFServiceProvider
                     List = svModel.channel.ProspectList(PublicMdl.CurrentUser.CurrentCompany.CompanyId, e.WithDeleted)
                 End Using
-            Case Model.Common.ListType.Form
+            Case Model.Common.ListType.Form, Model.Common.ListType.AllFormList
                 Using svModel As New WCFReference.WCFServiceProvider
                     List = svModel.channel.FormList(e.WithDeleted)
                 End Using

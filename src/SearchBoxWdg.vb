@@ -36,7 +36,7 @@ Public Class SearchBoxWdg
                 lstFavorites = DataSvc.channel.FormFavoriteList(PublicMdl.CurrentUser.CurrentCompany.CompanyId,
                                                                  PublicMdl.CurrentUser.UserId,
                                                                  PublicMdl.CurrentLanguage.LanguageId,
-                                                                 FavoriteType.Search)
+                                                                 FavoriteType.QuickSearch)
 
             End Using
 

@@ -43,7 +43,7 @@ Public Class Seed
                                .DrawerName = CStr(el.Attribute("Name")), .DrawerNameSingular = CStr(el.Attribute("Singular")), .SmallImageName = CStr(el.Attribute("Image")),
                                .IsActive = True, .SortNo = sortNo, .TypeId = If(code Is Nothing, 0, 1)})
                     If code Is Nothing AndAlso el.Attribute("Parent") Is Nothing Then
-                        For Each lt In {Common.LookupTypeEnum.Module, Common.LookupTypeEnum.Modules, Common.LookupTypeEnum.Utility, Common.LookupTypeEnum.Permission}
+                        For Each lt In {Common.LookupTypeEnum.Module, Common.LookupTypeEnum.Modules, Common.LookupTypeEnum.Utility, Common.LookupTypeEnum.Permission, Common.LookupTypeEnum.DocNumTypeGrp}
                             Store.Save(New LookupValue With {.LookupTypeId = lt, .LookupId = id, .LookupName = CStr(el.Attribute("Name")), .SortNo = id})
                         Next
                     End If

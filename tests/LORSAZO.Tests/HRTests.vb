@@ -316,14 +316,23 @@ Public Class HRTests
     End Sub
 
     <Fact>
-    Public Sub PRProjectJob_ANewProjectKeepsItsJobRole_WhichCountsTheProjectsEmployees()
-        Dim name = Unique("Airport site")
+    Public Sub PRProjectJob_ANewProjectKeepsTheJobRolePickedInItsRow_WhichCountsTheProjectsEmployees()
+        Dim name = Unique("Airport site"), role = Unique("Guard")
+        Dim roleId As Integer
+        Using s As New WCFReference.WCFServiceProvider
+            roleId = s.channel.PRJobRoleSave(New PRJobRole With {.JobRoleId = -1, .JobRoleName = role, .CompanyId = PublicMdl.CurrentUser.CurrentCompany.CompanyId}, PublicMdl.CurrentUser.UserId)
+        End Using
         Dim lst As ListCtl = CType(OpenFromDrawer("PRProject"), ListFrm).ListCtl1
         Using w As New DialogWatcher With {.Handler = Sub(f)
+                                                          If TypeOf f Is ListFrm Then
+                                                              Dim qb = CType(f, ListFrm).ListCtl1
+                                                              If Ui.FocusRow(qb.grdView, "JobRoleName", role) < 0 Then f.Close() : Return
+                                                              qb.btnSelect.PerformClick()
+                                                              Return
+                                                          End If
                                                           Dim frm = CType(f, PRProjectFrm)
                                                           frm.txtName.Text = name
-                                                          Ui.PressGridKey(frm.grdView, Keys.A)
-                                                          frm.grdView.SetRowCellValue(0, "JobRoleId", 1)
+                                                          Ui.PressGridKey(frm.grdView, Keys.F1)
                                                           frm.grdView.SetRowCellValue(0, "MonthlySalary", 450D)
                                                           frm.DetailsBarCtl1.btnSaveClose.PerformClick()
                                                       End Sub}
@@ -333,7 +342,7 @@ Public Class HRTests
         Dim id = CInt(lst.grdView.GetRowCellValue(Ui.FocusRow(lst.grdView, "ProjectName", name), "ProjectId"))
         Using s As New WCFReference.WCFServiceProvider
             s.channel.PREmployeeJobRoleSave(New System.ComponentModel.BindingList(Of PREmployeeJobRole) From {
-                New PREmployeeJobRole With {.EmployeeId = 1, .ProjectId = id, .JobRoleId = 1, .FromDate = Today}}, PublicMdl.CurrentUser.UserId)
+                New PREmployeeJobRole With {.EmployeeId = 1, .ProjectId = id, .JobRoleId = roleId, .FromDate = Today}}, PublicMdl.CurrentUser.UserId)
         End Using
         Dim roles As New List(Of PRProjectJobRole)
         Using w As New DialogWatcher With {.Handler = Sub(f)
@@ -343,7 +352,7 @@ Public Class HRTests
                                                       End Sub}
             Ui.DoubleClickRow(lst.grdView, "ProjectId", id)
         End Using
-        Assert.Equal({1, 450, 1}, {roles.Single().JobRoleId, CInt(roles.Single().MonthlySalary), roles.Single().EmployeesCount})
+        Assert.Equal({roleId, 450, 1}, {roles.Single().JobRoleId, CInt(roles.Single().MonthlySalary), roles.Single().EmployeesCount})
         lst.ParentForm.Close()
     End Sub
 

@@ -42,6 +42,36 @@ Public Class SystemTests
     End Sub
 
     <Fact>
+    Public Sub DrawerBuilder_AnEntryKeepsTheFormPickedInItsFormPickerAndItsType()
+        Dim tl As TreeListCtl = OpenFromDrawer("FormDrawer").Controls.OfType(Of TreeListCtl).First()
+        Dim name = Unique("My areas")
+        Dim picked As String = ""
+        Using w As New DialogWatcher With {.Handler = Sub(f)
+                                                          If TypeOf f Is ListFrm Then
+                                                              Dim qb = CType(f, ListFrm).ListCtl1
+                                                              If Ui.FocusRow(qb.grdView, "FormCode", "Area") < 0 Then f.Close() : Return
+                                                              qb.btnSelect.PerformClick()
+                                                              Return
+                                                          End If
+                                                          Dim frm = CType(f, FormDrawerFrm)
+                                                          frm.qbFormId.QuickBrowse()
+                                                          picked = frm.txtName.Text
+                                                          frm.txtName.Text = name
+                                                          frm.DetailsBarCtl1.btnSaveClose.PerformClick()
+                                                      End Sub}
+            tl.btnNew.PerformClick()
+            Assert.Empty(w.Errors)
+        End Using
+        Dim id = CInt(tl.trvList.GetNodeList().Single(Function(n) CStr(n.GetValue("DrawerName")) = name).GetValue("FormDrawerId"))
+        tl.ParentForm.Close()
+        Assert.Equal("Areas", picked)
+        Using s As New WCFServiceProvider
+            Dim d = s.channel.FormDrawerRow(id)
+            Assert.Equal({121, 1}, {d.FormId, d.TypeId})
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub JobAgent_StatusFollowsStartAndStop()
         Dim lst As ListCtl = CType(OpenFromDrawer("Job"), ListFrm).ListCtl1
         Using w As New DialogWatcher With {.Handler = Sub(f)
