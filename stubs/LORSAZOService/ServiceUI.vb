@@ -133,8 +133,12 @@ Partial Public Class Service
         If src IsNot Nothing Then
             ' A list whose entity has no record class has nothing stored, so no values.
             Dim t = EntityType(src.ListOperation)
-            values = If(t Is Nothing, New List(Of Store.Stored), Store.Records(t)).Where(Function(s) WithDeleted OrElse Not s.Deleted).
-                Select(Function(s) New LookupValue With {.LookupTypeId = LookupTypeId, .LookupId = Convert.ToInt32(If(src.IdMember Is Nothing, s.Key, GetMember(s.Rec, src.IdMember))),
+            Dim recs = If(t Is Nothing, New List(Of Store.Stored), Store.Records(t))
+            ' An image is picked by its place in the client's picture collection (the images not deleted, as ImageList gives them).
+            Dim images = If(t Is GetType(Common.IImage), recs.Where(Function(s) Not s.Deleted).ToList(), Nothing)
+            values = recs.Where(Function(s) WithDeleted OrElse Not s.Deleted).
+                Select(Function(s) New LookupValue With {.LookupTypeId = LookupTypeId, .ImageIndex = If(images Is Nothing, 0, images.IndexOf(s)),
+                                                         .LookupId = If(images IsNot Nothing, images.IndexOf(s), Convert.ToInt32(If(src.IdMember Is Nothing, s.Key, GetMember(s.Rec, src.IdMember)))),
                                                          .LookupName = CStr(If(src.NameMember Is Nothing, RecordName(s.Rec), GetMember(s.Rec, src.NameMember))),
                                                          .ParentId = If(src.ParentMember Is Nothing, 0, Convert.ToInt32(GetMember(s.Rec, src.ParentMember))),
                                                          .RefName = CStr(GetMember(s.Rec, "RefName"))}).ToList()
