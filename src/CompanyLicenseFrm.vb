@@ -274,7 +274,7 @@ Public Class CompanyLicenseFrm
         ' A null or negative governorate id leaves the area list as it is. The list is not
         ' cleared.
         If Not ddlGovernate.EditValue Is Nothing And CInt(ddlGovernate.EditValue) > -1 Then
-            ddlArea.FillLookup(LookupTypeEnum.Area, False, "", True, False, CInt(ddlGovernate.EditValue), -1, "")
+            ddlArea.FillLookup(LookupTypeEnum.Area, False, "", True, False, -1, CInt(ddlGovernate.EditValue), "")
         End If
     End Sub
     

@@ -300,7 +300,7 @@ Partial Public Class EmployeeFrm
     End Sub
 
     Private Sub ddlGovernate_EditValueChanged(sender As Object, e As EventArgs) Handles ddlGovernate.EditValueChanged
-        ddlArea.FillLookup(LookupTypeEnum.Area, False, "", False, True, ddlGovernate.EditValueInt)
+        ddlArea.FillLookup(LookupTypeEnum.Area, False, "", False, True, -1, ddlGovernate.EditValueInt)
     End Sub
 
     Private Sub chkIsSponsored_CheckedChanged(sender As Object, e As EventArgs) Handles chkIsSponsored.CheckedChanged

@@ -456,6 +456,8 @@ Namespace Model.Common
         <DataMember> Public Property ImageIndex As Integer
         <DataMember> Public Property LookupId As Integer
         <DataMember> Public Property LookupName As String
+        <DataMember> Public Property LookupNameAsPath As String
+        <DataMember> Public Property ParentId As Integer
         <DataMember> Public Property SortNo As Integer
     End Class
 

@@ -39,7 +39,10 @@ Public Class LookupValue
     <DataMember> Public Property RefName As String
 End Class
 
-''' <summary>Where a lookup type takes its values from: a list operation and the members that give id, name and parent.</summary>
+''' <summary>
+''' Where a lookup type takes its values from: a list operation and the members that give id, name and parent (which
+''' Param1 picks), and the member that Param2 picks (an area's governorate, beside its country).
+''' </summary>
 <DataContract>
 Public Class LookupSource
     <DataMember> Public Property LookupTypeId As Integer
@@ -47,6 +50,7 @@ Public Class LookupSource
     <DataMember> Public Property IdMember As String
     <DataMember> Public Property NameMember As String
     <DataMember> Public Property ParentMember As String
+    <DataMember> Public Property Param2Member As String
 End Class
 
 ''' <summary>A UI text of one language.</summary>

@@ -125,13 +125,15 @@ Partial Public Class Service
     ''' The values of a lookup type: from the records of its list operation where a LookupSource names one (Countries,
     ''' Areas...), else the stored lookup values of the type; each with its name as a path through its parents.
     ''' </summary>
-    Private Shared Function LookupValues(LookupTypeId As Integer, WithDeleted As Boolean) As List(Of LookupValue)
+    Private Shared Function LookupValues(LookupTypeId As Integer, WithDeleted As Boolean, Optional Param2 As Integer = -1) As List(Of LookupValue)
         Dim src = Store.List(Of LookupSource)(Function(x) x.LookupTypeId = LookupTypeId).FirstOrDefault()
         Dim values As List(Of LookupValue)
         If src IsNot Nothing Then
             ' A list whose entity has no record class has nothing stored, so no values.
             Dim t = EntityType(src.ListOperation)
-            values = If(t Is Nothing, New List(Of Store.Stored), Store.Records(t)).Where(Function(s) WithDeleted OrElse Not s.Deleted).
+            Dim byParam2 = Param2 > 0 AndAlso src.Param2Member IsNot Nothing
+            values = If(t Is Nothing, New List(Of Store.Stored), Store.Records(t)).Where(Function(s) (WithDeleted OrElse Not s.Deleted) AndAlso
+                                                                                             (Not byParam2 OrElse Convert.ToInt32(GetMember(s.Rec, src.Param2Member)) = Param2)).
                 Select(Function(s) New LookupValue With {.LookupTypeId = LookupTypeId, .LookupId = Convert.ToInt32(If(src.IdMember Is Nothing, s.Key, GetMember(s.Rec, src.IdMember))),
                                                          .LookupName = CStr(If(src.NameMember Is Nothing, RecordName(s.Rec), GetMember(s.Rec, src.NameMember))),
                                                          .ParentId = If(src.ParentMember Is Nothing, 0, Convert.ToInt32(GetMember(s.Rec, src.ParentMember)))}).ToList()
@@ -162,11 +164,12 @@ Partial Public Class Service
     End Function
 
     ''' <summary>
-    ''' The values of a lookup type under a parent (Param1) and for a reference name (Param3), when given. Param1 names a
-    ''' parent only for a type whose values have one (a source's ParentMember, or stored values with a parent).
+    ''' The values of a lookup type under a parent (Param1), with a source's Param2Member equal to Param2, and for a
+    ''' reference name (Param3), when given. Param1 names a parent only for a type whose values have one (a source's
+    ''' ParentMember, or stored values with a parent).
     ''' </summary>
     Public Function LookupDataList(LookupTypeId As Integer, Param1 As Integer, Param2 As Integer, Param3 As String) As List(Of Lookup) Implements ISCOBALService.LookupDataList
-        Dim values = LookupValues(LookupTypeId, False)
+        Dim values = LookupValues(LookupTypeId, False, Param2)
         Dim src = Store.List(Of LookupSource)(Function(x) x.LookupTypeId = LookupTypeId).FirstOrDefault()
         Dim byParent = Param1 > 0 AndAlso If(src Is Nothing, values.Any(Function(v) v.ParentId > 0), src.ParentMember IsNot Nothing)
         Return values.Where(Function(v) (Not byParent OrElse v.ParentId = Param1) AndAlso (String.IsNullOrEmpty(Param3) OrElse String.IsNullOrEmpty(v.RefName) OrElse v.RefName = Param3)).

@@ -494,11 +494,15 @@ Public Class InventoryTests
     <Fact>
     Public Sub StockItemsReport_CountsTheSubLocationsOfTheWarehouseOnlyWhenAsked()
         Dim productId As Integer = NewProduct(Unique("Chair"))
-        Dim storeId As Integer = NewWarehouse(Unique("Building"))
-        Dim shelfId As Integer = NewWarehouse(Unique("Shelf"), storeId)
+        Dim building = Unique("Building"), shelf = Unique("Shelf")
+        Dim storeId As Integer = NewWarehouse(building)
+        Dim shelfId As Integer = NewWarehouse(shelf, storeId)
         Receive(productId, storeId, 1, 5D, Today)
         Receive(productId, shelfId, 2, 5D, Today)
         Dim frm = CType(OpenFromDrawer("StockItemsReportFrm"), StockItemsReportFrm)
+        ' The tree picker names a location by its path.
+        frm.ddlWarehouse.EditValue = shelfId
+        Assert.Equal(building & " / " & shelf, frm.ddlWarehouse.Text)
         frm.ddlWarehouse.EditValue = storeId
         frm.chkIncludeChildren.Checked = False
         frm.btnRefresh.PerformClick()

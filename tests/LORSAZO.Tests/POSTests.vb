@@ -230,6 +230,26 @@ Public Class POSTests
     End Sub
 
     <Fact>
+    Public Sub CartLineEdit_ThePickedResourceGoesOnTheLine()
+        Dim frm = OpenPOS(0D)
+        Dim ctl = frm.PosCtrl1
+        Scan(ctl, NewProduct(2D, 3))
+        ' A click on the line's edit button (the cell's editor, then its button).
+        Dim grid = ctl.grdCart.Controls.Cast(Of Control)().SelectMany(Function(c) c.Controls.OfType(Of DataGridView)()).Single()
+        grid.CurrentCell = grid.Rows(0).Cells("colEdit")
+        GetType(DataGridView).GetMethod("OnCellMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid,
+            {New DataGridViewCellMouseEventArgs(grid.CurrentCell.ColumnIndex, 0, 1, 1, New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))})
+        Using w As New DialogWatcher With {.Handler = Sub(f)
+                                                          Dim gal = CType(f, ResourceSelectFrm).galResources.Gallery
+                                                          gal.SetItemCheck(gal.Groups(0).Items.Cast(Of DevExpress.XtraBars.Ribbon.GalleryItem)().Single(Function(i) i.Caption = "Attendant 2"), True)
+                                                      End Sub}
+            ctl.grdvCart.ActiveEditor.Controls.OfType(Of Button)().Single().PerformClick()
+        End Using
+        Assert.Equal("Attendant 2", ctl.grdvCart.GetRowCellValue(0, "ResourceName"))
+        frm.Close()
+    End Sub
+
+    <Fact>
     Public Sub SessionsList_OpensASessionWithItsOpening()
         Dim c = Counter()
         Dim sessionId As Integer

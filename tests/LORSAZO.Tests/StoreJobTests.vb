@@ -253,6 +253,31 @@ Public Class StoreJobTests
     End Sub
 
     <Fact>
+    Public Sub AreaPickers_ALicenceOffersTheAreasOfItsGovernorateAndACompanyThoseOfItsCountry()
+        Dim salmiya = Unique("Salmiya"), sharq = Unique("Sharq"), countryId As Integer
+        Using s As New WCFServiceProvider
+            countryId = s.channel.CountrySave(New Country With {.CountryId = -1, .CountryName = Unique("Kuwait")}, UserId)
+            ' The seeded governorates Capital (1) and Hawalli (2).
+            s.channel.AreaSave(New Area With {.AreaId = -1, .AreaName = salmiya, .CountryId = countryId, .GovernateId = 2}, UserId)
+            s.channel.AreaSave(New Area With {.AreaId = -1, .AreaName = sharq, .CountryId = countryId, .GovernateId = 1}, UserId)
+        End Using
+        Dim offered = Function(ddl As DevExpress.XtraEditors.LookUpEdit) CType(ddl.Properties.DataSource, List(Of Lookup)).Select(Function(l) l.LookupName).ToList()
+        NewFromList("CompanyLicense", Sub(f)
+                                          Dim frm = CType(f, CompanyLicenseFrm)
+                                          frm.ddlGovernate.EditValue = 2
+                                          Assert.Contains(salmiya, offered(frm.ddlArea))
+                                          Assert.DoesNotContain(sharq, offered(frm.ddlArea))
+                                          frm.Close()
+                                      End Sub).ParentForm.Close()
+        NewFromList("Company", Sub(f)
+                                   Dim ctl = CType(f, CompanyFrm).CorporateProfileCtrl1
+                                   ctl.ddlCountry.EditValue = countryId
+                                   Assert.Equal({salmiya, sharq}, offered(ctl.ddlArea))
+                                   f.Close()
+                               End Sub).ParentForm.Close()
+    End Sub
+
+    <Fact>
     Public Sub EmailValidationJob_ListsTheProspectsEmailsAndSavesTheirStatus()
         Dim email = "huda.at." & Guid.NewGuid().ToString("N").Substring(0, 8)
         Dim id As Integer

@@ -54,7 +54,8 @@ Public Module Ui
         Dim node = mdi.trvDrawer.GetNodeList().First(Function(n) CType(mdi.trvDrawer.GetDataRecordByNode(n), utForm).FormCode = FormCode)
         mdi.trvDrawer.FocusedNode = node
         Ui.PressKey(mdi.trvDrawer, Keys.Enter)
-        Return Application.OpenForms.Cast(Of Form).First(Function(f) Not before.Contains(f))
+        ' Not the notifications alert (a plain Form of the stand-in), which the main window's timer may pop up meanwhile.
+        Return Application.OpenForms.Cast(Of Form).First(Function(f) Not before.Contains(f) AndAlso f.GetType() IsNot GetType(Form))
     End Function
 
     ''' <summary>The text of the pages that a report viewer shows.</summary>
