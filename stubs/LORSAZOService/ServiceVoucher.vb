@@ -52,11 +52,21 @@ Partial Public Class Service
 
     ''' <summary>A line on a GL account, with its number and name: a debit of a positive amount, a credit of a negative one.</summary>
     Private Shared Function AccountLine(AccountId As Integer, Amount As Decimal, Description As String) As VoucherItem
-        Dim a = Store.List(Of Account)(Function(x) x.AccountId = AccountId).FirstOrDefault()
         Dim l As New VoucherItem With {.AccountId = AccountId, .RefId = AccountId, .Description = Description, .Debit = Math.Max(Amount, 0), .LCDebit = Math.Max(Amount, 0), .Credit = Math.Max(-Amount, 0), .LCCredit = Math.Max(-Amount, 0)}
-        If a IsNot Nothing Then l.AccountName = a.AccountName : l.AccountNo = a.AccountNo : l.GLAccountName = a.AccountName
+        GLAccount(l)
+        l.AccountName = l.GLAccountName
         Return l
     End Function
+
+    ''' <summary>
+    ''' Fills the line's G.L account column ("number - name"), taking the number and name from the line's account when it
+    ''' came without them.
+    ''' </summary>
+    Private Shared Sub GLAccount(l As VoucherItem)
+        Dim a = If(String.IsNullOrEmpty(l.AccountNo), Store.List(Of Account)(Function(x) x.AccountId = l.AccountId).FirstOrDefault(), Nothing)
+        If a IsNot Nothing Then l.AccountNo = a.AccountNo : l.GLAccountName = a.AccountName
+        l.GLAccountNameFull = If(String.IsNullOrEmpty(l.AccountNo), l.GLAccountName, l.AccountNo & " - " & l.GLAccountName)
+    End Sub
 
     ''' <summary>
     ''' A secured voucher is open to the users of the roles that its voucher type's access lists (none listed: everyone).
@@ -110,7 +120,7 @@ Partial Public Class Service
             i.VhrItemId = nextId
         Next
         For Each i In items
-            i.GLAccountNameFull = If(String.IsNullOrEmpty(i.AccountNo), i.GLAccountName, i.AccountNo & " - " & i.GLAccountName)
+            GLAccount(i)
         Next
         v.VhrItems = New BindingList(Of VoucherItem)(items)
         v.VhrId = CInt(SaveRecord(v, CallerUserId()))

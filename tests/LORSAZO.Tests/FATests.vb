@@ -91,6 +91,7 @@ Public Class FATests
             Dim debit = v.VhrItems.Single(Function(x) x.Debit <> 0)
             Assert.Equal(assetsAccount, debit.AccountId)
             Assert.Equal(12000D, debit.Debit)
+            Assert.Equal("111102 - Petty cash", debit.GLAccountNameFull)
             ' The credit is a line of the vendor (Al Noor Equipment) on its payable account.
             Dim credit = v.VhrItems.Single(Function(x) x.Credit <> 0)
             Assert.Equal({5, 2, 16}, {credit.AccountTypeId, credit.RefId, credit.AccountId})
@@ -99,10 +100,14 @@ Public Class FATests
         ' The periodic depreciation posts through the profile, in a voucher dated at the end of the month.
         Dim deprc = CType(OpenFromDrawer("FAPeriodicDeprcFrm"), FAPeriodicDeprcFrm)
         Dim vhrDate As Date
-        Dim deprcLines As List(Of VoucherItem) = Nothing
+        Dim deprcLines As List(Of VoucherItem) = Nothing, glAccounts As New List(Of String)
         Using w As New DialogWatcher With {.Handler = Sub(f)
-                                                          vhrDate = CType(f, VoucherFrm).dtpVhrDate.DateTime
-                                                          deprcLines = CType(f, VoucherFrm).Vhr.VhrItems.ToList()
+                                                          Dim frm = CType(f, VoucherFrm)
+                                                          vhrDate = frm.dtpVhrDate.DateTime
+                                                          deprcLines = frm.Vhr.VhrItems.ToList()
+                                                          For r As Integer = 0 To frm.grdView.RowCount - 1
+                                                              glAccounts.Add(CStr(frm.grdView.GetRowCellValue(r, frm.colGLAccountNo)))
+                                                          Next
                                                           f.Close()
                                                       End Sub}
             deprc.ddlPostProfile.EditValue = profile.PostProfileId
@@ -110,8 +115,9 @@ Public Class FATests
         End Using
         deprc.Close()
         Assert.Equal(New Date(Today.Year, Today.Month, 1).AddMonths(1).AddDays(-1), vhrDate)
-        ' Its lines carry their G.L accounts' numbers and names.
+        ' Its lines carry their G.L accounts' numbers and names, which the G.L Account column shows before Save.
         Assert.All(deprcLines, Sub(x) Assert.Equal({"111102", "Petty cash"}, {x.AccountNo, x.GLAccountName}))
+        Assert.Equal(Enumerable.Repeat("111102 - Petty cash", deprcLines.Count), glAccounts)
         ' The FA transactions list shows the voucher.
         Dim trans As ListCtl = CType(OpenFromDrawer("FATrans"), ListFrm).ListCtl1
         Assert.True(Ui.FocusRow(trans.grdView, "VhrId", vhrId) >= 0)
