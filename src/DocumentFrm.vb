@@ -8,6 +8,8 @@ Public Class DocumentFrm
     Public RefName As String = ""
     Public RefId As Int32 = -1
     Public FolderId As Int32 = -1
+    ' The documents saved for a record not saved yet (from its Documents tab), which the tab files with the record.
+    Public PendingDocs As New List(Of LORSAZO.Model.DMS.Document)
     Dim DocBLOB As Byte() = Nothing
 
     Sub New()
@@ -106,6 +108,10 @@ Public Class DocumentFrm
             doc.IsChanged = True
 
             doc.FileName = txtFileName.Text
+            If RefId = -1 AndAlso RefName <> "" Then
+                If Not PendingDocs.Contains(doc) Then PendingDocs.Add(doc)
+                Return True
+            End If
             ' The returned ids are the saved documents', so a later save of the form updates this one.
             Using wcfServices As New WCFReference.WCFServiceProvider
                 doc.DocId = CInt(wcfServices.channel.DocumentSaveList(New List(Of LORSAZO.Model.DMS.Document) From {doc}, LORSAZOConfig("RepositoryPath"), CInt(Val(LORSAZOConfig("DMSId", "-1"))), CompanyId, RefName, RefId, "", Nothing, PublicMdl.CurrentUser.UserId))

@@ -1,11 +1,10 @@
 Imports System.ComponentModel
-Imports System.IO
 Imports LORSAZO.Model.DMS
 Imports LORSAZO.WCFReference
 
 ''' <summary>
-''' The documents attached to a record (RefName, RefId). Files added here stay pending until the
-''' form saves the record and calls SaveDocs with its id.
+''' The documents attached to a record (RefName, RefId). Documents added to a record not saved yet stay pending
+''' until the form saves the record and calls SaveDocs with its id.
 ''' </summary>
 Public Class DocumentsCtrl
 
@@ -96,14 +95,22 @@ Public Class DocumentsCtrl
         BindData()
     End Sub
 
+    ''' <summary>
+    ''' The document is given in DocumentFrm: on a stored record the form files it and the list is read again; on a new
+    ''' record the form hands it back pending.
+    ''' </summary>
     Private Sub btnAdd_Click(sender As Object, e As EventArgs) Handles btnAdd.Click
         Try
-            Dim FileName As String = FilesHelper.BrowseAnyFile()
-            If FileName = "" Then Exit Sub
-            Dim bytes As Byte() = DrawingHelper.File2Byte(FileName)
-            AddDocument(New Document With {.DocName = Path.GetFileNameWithoutExtension(FileName), .FileName = Path.GetFileName(FileName),
-                        .FileExt = Path.GetExtension(FileName), .DocBLOB = bytes, .FileSize = bytes.Length, .HasDoc = True,
-                        .IsChanged = True, .CreatedOn = Now, .IssueDate = Today, .ExpiryDate = Today})
+            Dim frm As New DocumentFrm With {.RefName = RefName, .RefId = RefId, .FolderId = FolderId, .CompanyId = CompanyIdOrCurrent(_CompanyId)}
+            frm.ShowDialog()
+            If RefId <> -1 Then
+                If frm._RecordId <> -1 Then BindData()
+            Else
+                For Each doc In frm.PendingDocs
+                    doc.CreatedOn = Now
+                    AddDocument(doc)
+                Next
+            End If
         Catch ex As Exception
             ex.Show()
         End Try

@@ -176,30 +176,50 @@ Public Class DocumentTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Gives a document in the DocumentFrm that a Documents tab's Add opens: the file the watcher chooses, a type, a number
+    ''' and an expiry date in 90 days, with no issue date; then saves and closes it.
+    ''' </summary>
+    Private Shared Sub GiveDocument(frm As DocumentFrm, TypeId As Integer, DocNo As String)
+        frm.txtFileName.Controls.OfType(Of Button).First(Function(b) CType(b.Tag, EditorButton).Tag.Equals(1)).PerformClick()
+        frm.ddlDocType.EditValue = TypeId
+        frm.txtDocNo.Text = DocNo
+        frm.dtpExpiryDate.EditValue = Today.AddDays(90)
+        frm.DetailsBarCtl1.btnSaveClose.PerformClick()
+    End Sub
+
     <Fact>
     Public Sub CompanyLicenseDocuments_AreStoredUnderTheCompanyAndShownOnReopening()
         Dim companyId = PublicMdl.CurrentUser.CurrentCompany.CompanyId
         Using s As New WCFReference.WCFServiceProvider
             s.channel.CompanyLicenseSave(New Model.HR.CompanyLicense With {.LicenseId = -1, .CompanyId = companyId, .LicenseNo = "L" & Tag()}, PublicMdl.CurrentUser.UserId)
         End Using
+        Dim typeId = NewDocType("Chamber certificate " & Tag(), "hrCompanyLicense")
+        Lookups.ClearCache()
         Dim licNo As String = "L" & Tag()
         Dim dir = FolderWith("chamber.txt")
+        Dim pending As Integer = -1
         Dim lst As ListCtl = CType(OpenFromDrawer("CompanyLicense"), ListFrm).ListCtl1
         Using w As New DialogWatcher With {.Choose = Path.Combine(dir, "chamber.txt"), .Handler = Sub(f)
+                                                                                                      If TypeOf f Is DocumentFrm Then GiveDocument(CType(f, DocumentFrm), typeId, "CH-" & licNo) : Return
                                                                                                       Dim frm = CType(f, CompanyLicenseFrm)
                                                                                                       frm.txtLicenseNo.Text = licNo
                                                                                                       frm.XtraTabControl1.SelectedTabPage = frm.tabDocuments
                                                                                                       frm.DocumentsCtrl1.btnAdd.PerformClick()
+                                                                                                      pending = frm.DocumentsCtrl1.grdvDocs.DataRowCount
                                                                                                       frm.DetailsBarCtl1.btnSaveClose.PerformClick()
                                                                                                   End Sub}
             lst.btnNew.PerformClick()
         End Using
+        Assert.Equal(1, pending)
         Dim h As Integer = Ui.FocusRow(lst.grdView, "LicenseNo", licNo)
         Dim id As Integer = CInt(lst.grdView.GetRowCellValue(h, "LicenseId"))
         Assert.NotEqual(companyId, id)
         Using s As New WCFReference.WCFServiceProvider
-            Dim docs = s.channel.DocumentListBulkDownload(-1, PublicMdl.CurrentUser.UserId, "hrCompanyLicense", id.ToString(), -1)
-            Assert.Equal(companyId, docs.Single().CompanyId)
+            Dim doc = s.channel.DocumentListBulkDownload(-1, PublicMdl.CurrentUser.UserId, "", "", typeId).Single()
+            Assert.Equal({"hrCompanyLicense", id.ToString(), companyId.ToString(), "CH-" & licNo, "chamber.txt"}, {doc.RefName, doc.RefId.ToString(), doc.CompanyId.ToString(), doc.DocNo, doc.FileName})
+            Assert.Equal(Today.AddDays(90), doc.ExpiryDate.Value)
+            Assert.Null(doc.IssueDate)
         End Using
         Dim shown As Integer = -1
         Using w As New DialogWatcher With {.Handler = Sub(f)
@@ -217,21 +237,35 @@ Public Class DocumentTests
     Public Sub CompanyLicenseReport_FilteredByADocumentTypeShowsTheLicenceWithSuchADocumentAndItsNumber()
         Dim companyId = PublicMdl.CurrentUser.CurrentCompany.CompanyId
         Dim typeId = NewDocType("Commercial license " & Tag(), "hrCompanyLicense")
+        Lookups.ClearCache()
         Dim docNo As String = "CR-" & Tag()
         Dim licenceId As Integer
         Using s As New WCFReference.WCFServiceProvider
             licenceId = s.channel.CompanyLicenseSave(New Model.HR.CompanyLicense With {.LicenseId = -1, .CompanyId = companyId, .LicenseNo = "L" & Tag(), .ExpiryDate = Today.AddDays(20)}, PublicMdl.CurrentUser.UserId)
             s.channel.CompanyLicenseSave(New Model.HR.CompanyLicense With {.LicenseId = -1, .CompanyId = companyId, .LicenseNo = "L" & Tag(), .ExpiryDate = Today.AddDays(20)}, PublicMdl.CurrentUser.UserId)
-            s.channel.DocumentSaveList(New List(Of Document) From {New Document With {.DocId = -1, .DocName = "certificate", .DocNo = docNo, .DocTypeId = typeId}},
-                                       "", -1, companyId, "hrCompanyLicense", licenceId, "", Nothing, PublicMdl.CurrentUser.UserId)
         End Using
-        Lookups.ClearCache()
-        Dim frm = CType(OpenFromDrawer("CompanyLicenseReportFrm"), CompanyLicenseReportFrm)
-        Assert.Contains(typeId, CType(frm.ddlDoctype.Properties.DataSource, List(Of Lookup)).Select(Function(x) x.LookupId))
-        frm.ddlDoctype.EditValue = typeId
-        frm.btnRefresh.PerformClick()
-        Dim rows = CType(frm.grdData.DataSource, List(Of Model.HR.CompanyLicense))
-        frm.Close()
+        ' The document is given on the stored licence's Documents tab, which lists it at once; the licence is not saved again.
+        Dim dir = FolderWith("certificate.txt")
+        Dim shown As Integer = -1
+        Dim lst As ListCtl = CType(OpenFromDrawer("CompanyLicense"), ListFrm).ListCtl1
+        Using w As New DialogWatcher With {.Choose = Path.Combine(dir, "certificate.txt"), .Handler = Sub(f)
+                                                                                                          If TypeOf f Is DocumentFrm Then GiveDocument(CType(f, DocumentFrm), typeId, docNo) : Return
+                                                                                                          Dim frm = CType(f, CompanyLicenseFrm)
+                                                                                                          frm.XtraTabControl1.SelectedTabPage = frm.tabDocuments
+                                                                                                          frm.DocumentsCtrl1.btnAdd.PerformClick()
+                                                                                                          shown = frm.DocumentsCtrl1.grdvDocs.DataRowCount
+                                                                                                          frm.Close()
+                                                                                                      End Sub}
+            Ui.DoubleClickRow(lst.grdView, "LicenseId", licenceId)
+        End Using
+        lst.ParentForm.Close()
+        Assert.Equal(1, shown)
+        Dim frmRpt = CType(OpenFromDrawer("CompanyLicenseReportFrm"), CompanyLicenseReportFrm)
+        Assert.Contains(typeId, CType(frmRpt.ddlDoctype.Properties.DataSource, List(Of Lookup)).Select(Function(x) x.LookupId))
+        frmRpt.ddlDoctype.EditValue = typeId
+        frmRpt.btnRefresh.PerformClick()
+        Dim rows = CType(frmRpt.grdData.DataSource, List(Of Model.HR.CompanyLicense))
+        frmRpt.Close()
         Assert.Equal(licenceId, rows.Single().LicenseId)
         Assert.Equal(docNo, rows.Single().DocNo)
     End Sub
