@@ -107,7 +107,7 @@ Namespace DevExpress.XtraEditors.Repository
         End Function
     End Class
 
-    ' Items of description, value and image index; the value is the EditValue, the description its text.
+    ' Items of description, value and image index; the value is the EditValue, the description its text beside its picture in SmallImages.
     Public Class RepositoryItemImageComboBox
         Inherits RepositoryItemButtonEdit
         Public Sub New()
@@ -122,6 +122,14 @@ Namespace DevExpress.XtraEditors.Repository
         Public Overrides Function GetDisplayText(value As Object) As String
             Dim i = Items.IndexOfValue(value)
             Return If(i < 0, If(RepositoryItem.IsNullValue(value), NullText, ListData.Text(value)), Items(i).Description)
+        End Function
+
+        ' The picture of SmallImages (an SvgImageCollection or an ImageCollection) at an image index; Nothing when there is none.
+        Friend Function ItemImage(index As Integer) As Image
+            Dim svgs = TryCast(SmallImages, SvgImageCollection)
+            If svgs IsNot Nothing Then Return If(index >= 0 AndAlso index < svgs.Count, svgs(index).Render(svgs.ImageSize), Nothing)
+            Dim imgs = TryCast(SmallImages, ImageCollection)
+            Return If(imgs IsNot Nothing AndAlso index >= 0 AndAlso index < imgs.Images.Count, imgs.Images(index), Nothing)
         End Function
 
         Public Overrides Function CreateEditor() As BaseEdit
@@ -227,10 +235,27 @@ Namespace DevExpress.XtraEditors
         Public Event SelectedIndexChanged As EventHandler
 
         Private _lastIndex As Integer = -1
+        ' The chosen item's picture, left of its description.
+        Private ReadOnly _picture As New PictureBox() With {.Dock = DockStyle.Left, .Width = 20, .SizeMode = PictureBoxSizeMode.CenterImage, .Visible = False}
+
+        Public Sub New()
+            Controls.Add(_picture)
+            Box.BringToFront()
+            RefreshDisplay()
+        End Sub
 
         Protected Overrides Function CreateProperties() As RepositoryItem
             Return New RepositoryItemImageComboBox()
         End Function
+
+        Protected Overrides Sub RefreshDisplay()
+            MyBase.RefreshDisplay()
+            If _picture Is Nothing Then Return
+            Dim i = SelectedIndex
+            _picture.Image = If(i < 0, Nothing, Properties.ItemImage(Properties.Items(i).ImageIndex))
+            If _picture.Image IsNot Nothing Then _picture.Width = _picture.Image.Width + 4
+            _picture.Visible = _picture.Image IsNot Nothing
+        End Sub
 
         <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public Shadows ReadOnly Property Properties As RepositoryItemImageComboBox
@@ -287,11 +312,22 @@ Namespace DevExpress.XtraEditors
 
         Protected Overrides Sub OnButtonClick(button As EditorButton)
             If Not IsDropDownButton(button) OrElse Properties.ReadOnly Then Return
-            Dim lb As New ListBox() With {.IntegralHeight = False, .Width = Math.Max(Width, 120), .BorderStyle = BorderStyle.FixedSingle}
-            If Properties.DropDownItemHeight > 0 Then lb.ItemHeight = Properties.DropDownItemHeight
+            ' Each item shows its picture, then its description.
+            Dim images = Properties.Items.Select(Function(it) Properties.ItemImage(it.ImageIndex)).ToList()
+            Dim imageWidth = images.Select(Function(img) If(img Is Nothing, 0, img.Width + 4)).DefaultIfEmpty(0).Max()
+            Dim lb As New ListBox() With {.IntegralHeight = False, .Width = Math.Max(Width, 120), .BorderStyle = BorderStyle.FixedSingle, .DrawMode = DrawMode.OwnerDrawFixed}
+            lb.ItemHeight = Math.Max(If(Properties.DropDownItemHeight > 0, Properties.DropDownItemHeight, lb.ItemHeight), images.Select(Function(img) If(img Is Nothing, 0, img.Height + 2)).DefaultIfEmpty(0).Max())
             For Each it In Properties.Items
                 lb.Items.Add(it)
             Next
+            AddHandler lb.DrawItem, Sub(s, e)
+                                        e.DrawBackground()
+                                        If e.Index < 0 Then Return
+                                        Dim img = images(e.Index)
+                                        If img IsNot Nothing Then e.Graphics.DrawImage(img, e.Bounds.X + 2, e.Bounds.Y + (e.Bounds.Height - img.Height) \ 2, img.Width, img.Height)
+                                        TextRenderer.DrawText(e.Graphics, Properties.Items(e.Index).Description, e.Font, New Rectangle(e.Bounds.X + 2 + imageWidth, e.Bounds.Y, e.Bounds.Width - 2 - imageWidth, e.Bounds.Height), e.ForeColor, TextFormatFlags.VerticalCenter Or TextFormatFlags.Left)
+                                        e.DrawFocusRectangle()
+                                    End Sub
             lb.Height = Math.Min(240, Math.Max(1, Properties.Items.Count) * lb.ItemHeight + 4)
             lb.SelectedIndex = SelectedIndex
             Dim pick = Sub()
