@@ -300,20 +300,23 @@ Public Class FinanceTests
     End Sub
 
     <Fact>
-    Public Sub Voucher_AVendorLinePickedByF1TakesTheVendorsGLAccount()
+    Public Sub Voucher_AVendorOrEmployeeLinePickedByF1TakesTheirGLAccount()
+        Dim idField As String = ""
         OpenVoucher(Sub(frm)
-                        Dim h = NewLine(frm.grdView)
-                        frm.grdView.FocusedRowHandle = h
-                        frm.grdView.SetRowCellValue(h, "AccountTypeId", 5)
-                        frm.grdView.FocusedColumn = frm.colRefName
-                        Ui.PressGridKey(frm.grdView, Keys.F1)
-                        Assert.Equal("Al Noor Equipment", frm.grdView.GetRowCellValue(h, "AccountName"))
-                        Assert.Equal(16, frm.grdView.GetRowCellValue(h, "AccountId"))
-                        Assert.Equal("211101", frm.grdView.GetRowCellValue(h, "AccountNo"))
+                        For Each p In {(5, "VendorId", "Al Noor Equipment"), (2, "EmployeeId", "Second Employee")}
+                            Dim h = NewLine(frm.grdView)
+                            frm.grdView.FocusedRowHandle = h
+                            frm.grdView.SetRowCellValue(h, "AccountTypeId", p.Item1)
+                            frm.grdView.FocusedColumn = frm.colRefName
+                            idField = p.Item2
+                            Ui.PressGridKey(frm.grdView, Keys.F1)
+                            Assert.Equal(p.Item3, frm.grdView.GetRowCellValue(h, "AccountName"))
+                            Assert.Equal(16, frm.grdView.GetRowCellValue(h, "AccountId"))
+                            Assert.Equal("211101", frm.grdView.GetRowCellValue(h, "AccountNo"))
+                        Next
                     End Sub, Other:=Sub(f)
                                         Dim lst = CType(f, ListFrm).ListCtl1
-                                        Ui.FocusRow(lst.grdView, "VendorId", 2)
-                                        lst.btnSelect.PerformClick()
+                                        If Ui.FocusRow(lst.grdView, idField, 2) < 0 Then f.Close() Else lst.btnSelect.PerformClick()
                                     End Sub)
     End Sub
 
