@@ -298,6 +298,17 @@ Namespace DevExpress.XtraGrid.Views.Grid
                     Return
                 End If
             End Using
+            ' An image combo's cell shows its item's picture at the left, its text beside it (not disposed: it may be an ImageCollection's own).
+            Dim combo = TryCast(ColumnAt(e.ColumnIndex)?.ColumnEdit, Repository.RepositoryItemImageComboBox)
+            Dim item = If(combo Is Nothing OrElse Not _view.IsDataRow(h), -1, combo.Items.IndexOfValue(e.Value))
+            Dim img = If(item < 0, Nothing, combo.ItemImage(combo.Items(item).ImageIndex))
+            If img IsNot Nothing Then
+                e.Paint(e.ClipBounds, DataGridViewPaintParts.All And Not DataGridViewPaintParts.ContentForeground)
+                e.Graphics.DrawImage(img, e.CellBounds.Left + 2, e.CellBounds.Top + (e.CellBounds.Height - img.Height) \ 2, img.Width, img.Height)
+                TextRenderer.DrawText(e.Graphics, CStr(e.FormattedValue), e.CellStyle.Font, New Rectangle(e.CellBounds.Left + img.Width + 4, e.CellBounds.Top, e.CellBounds.Width - img.Width - 4, e.CellBounds.Height), e.CellStyle.ForeColor, TextFormatFlags.VerticalCenter Or TextFormatFlags.Left)
+                e.Handled = True
+                Return
+            End If
             If Not _view.IsGroupRow(h) Then Return
             Dim rowRect = _grid.GetRowDisplayRectangle(e.RowIndex, True)
             Dim area = New Rectangle(_grid.RowHeadersWidth * If(_grid.RowHeadersVisible, 1, 0), rowRect.Top, _grid.ClientSize.Width, rowRect.Height - 1)
