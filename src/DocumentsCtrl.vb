@@ -43,10 +43,10 @@ Public Class DocumentsCtrl
     End Property
 
     ''' <summary>
-    ''' -1 means the user's current company.
+    ''' -1, or the 0 that EmployeeFrm's designer sets, means the user's current company.
     ''' </summary>
     Private Function CompanyIdOrCurrent(CompanyId As Integer) As Integer
-        Return If(CompanyId = -1, CurrentUser.CurrentCompany.CompanyId, CompanyId)
+        Return If(CompanyId <= 0, CurrentUser.CurrentCompany.CompanyId, CompanyId)
     End Function
 
     Public Sub BindData()
