@@ -566,7 +566,7 @@ Partial Public Class FAItemFrm
                 For Each l In Lines.Where(Function(x) x.Debit <> 0 OrElse x.Credit <> 0)
                     l.AccountId = Choose(-l.AccountId, -1, profile.AssetsAccountId, profile.DbAccountId, profile.CrAccountId)
                     Dim a = If(l.AccountTypeId > 0, client.Channel.AccountInfo(l.AccountTypeId, l.RefId), Nothing)
-                    If a IsNot Nothing Then l.AccountId = a.AccountId : l.AccountNo = a.AccountNo : l.GLAccountName = a.AccountName
+                    If a IsNot Nothing Then l.AccountId = a.AccountId
                     l.LCDebit = l.Debit : l.LCCredit = l.Credit
                     If l.Description = "" Then l.Description = Note
                     vhr.VhrItems.Add(l)
