@@ -223,6 +223,10 @@ Public Class AdhocFrm
     'Reset form from previous record to new record
     Private Sub Reset()
         _RecordId = -1
+        obj = New Adhoc()
+        grdColumns.DataSource = obj.Columns
+        grdParameters.DataSource = obj.Parameters
+        grdLabels.DataSource = obj.Labels
         txtName.Text = ""
         AccessCtl1.RefId = -1
         Me.Text = Res.GetRes("[New]", "") 'Set caption to New only if _RecordId =-1 
@@ -403,9 +407,9 @@ Public Class AdhocFrm
         Dim fName As String = FilesHelper.SaveDialog(txtName.Text, "xml")
         If fName <> "" Then
             Dim serializer As New System.Xml.Serialization.XmlSerializer(obj.GetType())
-            Dim writer As New System.IO.StreamWriter(fName)
-            serializer.Serialize(writer, obj)
-            writer.Close()
+            Using writer As New System.IO.StreamWriter(fName)
+                serializer.Serialize(writer, obj)
+            End Using
         End If
     End Sub
 
@@ -413,10 +417,15 @@ Public Class AdhocFrm
         Dim fName As String = FilesHelper.BrowseXMLFile()
         If fName <> "" Then
             Dim serializer As New System.Xml.Serialization.XmlSerializer(obj.GetType())
-            Dim reader As New System.IO.StreamReader(fName)
             Dim objNew As New Adhoc
-            objNew = serializer.Deserialize(reader)
-            reader.Close()
+            Try
+                Using reader As New System.IO.StreamReader(fName)
+                    objNew = serializer.Deserialize(reader)
+                End Using
+            Catch ex As Exception
+                SMessage.Show(ex, "")
+                Return
+            End Try
             With objNew
                 txtName.Text = .AdhocName
                 txtDescription.Text = .Description
@@ -456,6 +465,7 @@ Public Class AdhocFrm
                     newparam.CopyPropertiesTo(param)
                 Else
                     newparam.ParameterId = -1
+                    newparam.AdhocId = obj.AdhocId
                     obj.Parameters.Add(newparam)
                 End If
             Next
