@@ -111,6 +111,7 @@ Public Class AppointmentWeekFrm
 
     Private Sub Reset()
         _RecordId = -1
+        BindDataRow()
         txtName.Text = ""
         Me.Text = Res.GetRes("[New]")
     End Sub
@@ -162,7 +163,7 @@ Public Class AppointmentWeekFrm
     ''' saved. This filter only hides them from the grid.
     ''' </summary>
     Private Sub grdvSlots_CustomRowFilter(sender As Object, e As DevExpress.XtraGrid.Views.Base.RowFilterEventArgs) Handles grdvSlots.CustomRowFilter
-        Dim dc As AppointmentSlot = CType(sender, DevExpress.XtraGrid.Views.Grid.GridView).GetRow(e.ListSourceRow)
+        Dim dc As AppointmentSlot = CType(sender, DevExpress.XtraGrid.Views.Grid.GridView).DataController.GetListSourceRow(e.ListSourceRow)
         If dc Is Nothing = False Then
             If dc.IsDeleted Then
                 e.Visible = False

@@ -345,6 +345,19 @@ Namespace DevExpress.XtraGrid.Views.Base
             End Get
         End Property
 
+        ' The rows by their index in the data source, as CustomRowFilter's ListSourceRow counts them.
+        Public ReadOnly Property DataController As New DataControllerRows(Me)
+
+        Public Class DataControllerRows
+            Private ReadOnly _view As ColumnView
+            Friend Sub New(view As ColumnView)
+                _view = view
+            End Sub
+            Public Function GetListSourceRow(listSourceRow As Integer) As Object
+                Return If(listSourceRow >= 0 AndAlso listSourceRow < _view._rows.Count, _view._rows(listSourceRow), Nothing)
+            End Function
+        End Class
+
         Public Function GetRow(rowHandle As Integer) As Object
             Dim i = ListIndex(rowHandle)
             Return If(i < 0, Nothing, _rows(i))
