@@ -175,10 +175,12 @@ Public Class AttributeFrm
 	End Sub
 
 	''' <summary>
-	''' Only the id, name and title are reset. The other fields and obj keep their previous values.
+	''' Only the id, name, title and obj are reset. The other fields keep their previous values.
 	''' </summary>
 	Private Sub Reset()
 		_RecordId = -1
+		Me.obj = New Model.Inventory.Attribute
+		grdLookups.DataSource = Me.obj.lstAttributeLookup
 		txtName.Text = ""
 		Me.Text = PublicMdl.Res.GetRes("[New]", "")
 	End Sub
@@ -188,7 +190,7 @@ Public Class AttributeFrm
 	End Sub
 
 	Private Sub grdView_CustomRowFilter(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Base.RowFilterEventArgs) Handles grdView.CustomRowFilter
-		Dim Item As AttributeLookup = CType(DirectCast(sender, DevExpress.XtraGrid.Views.Grid.GridView).GetRow(e.ListSourceRow), AttributeLookup)
+		Dim Item As AttributeLookup = CType(CType(grdLookups.DataSource, System.Collections.IList)(e.ListSourceRow), AttributeLookup)
 
 		' Deleted rows stay in the bound list and are only hidden here.
 		If Not Item Is Nothing AndAlso Item.IsDeleted Then
