@@ -111,5 +111,6 @@ Public Class AttributeSetFrm
         _RecordId = -1
         txtName.Text = ""
         Me.Text = Res.GetRes("[New]")
+        AssociateCtrl1.LoadData(_RecordId)
     End Sub
 End Class
