@@ -143,6 +143,7 @@ Public Class AttributesCtrl
                 End With
                 tbl.Controls.Add(MemoEdit1, colNumber, rowNumber)
                 MemoEdit1.Dock = DockStyle.Fill
+                tbl.Height += MemoEdit1.Height + 3
 
         End Select
     End Sub
@@ -212,6 +213,26 @@ Public Class AttributesCtrl
     End Sub
 
     Private Sub AddLookupEdit(colNumber As Integer, rowNumber As Integer, ByVal itm As Model.Inventory.Attribute)
+        Select Case itm.AttributeDisplayId
+            Case Model.Inventory.Attribute.attributeDisplayType.radioList
+                Dim rdo = New RadioGroup() With {.Name = "att" & itm.AttributeId.ToString}
+                For Each lkp In itm.lstAttributeLookupValues
+                    rdo.Properties.Items.Add(New DevExpress.XtraEditors.Controls.RadioGroupItem(lkp.LookupId, lkp.LookupName))
+                Next
+                tbl.Controls.Add(rdo, colNumber, rowNumber)
+                rdo.Dock = DockStyle.Fill
+                tbl.Height += rdo.Height + 3
+                Return
+            Case Model.Inventory.Attribute.attributeDisplayType.listBox
+                Dim lstBox = New ListBoxControl() With {.Name = "att" & itm.AttributeId.ToString}
+                lstBox.DataSource = itm.lstAttributeLookupValues
+                lstBox.ValueMember = "LookupId"
+                lstBox.DisplayMember = "LookupName"
+                tbl.Controls.Add(lstBox, colNumber, rowNumber)
+                lstBox.Dock = DockStyle.Fill
+                tbl.Height += lstBox.Height + 3
+                Return
+        End Select
         ' Settings that hide the header and footer and give an empty NullText make a lookup with
         ' no value show blank.
         Dim txt = New LookUpEdit() With {.Name = "att" & itm.AttributeId.ToString, .Text = itm.AttributeName}
@@ -399,6 +420,7 @@ Public Class AttributesCtrl
             lstAttb.AttributeSetId = AttributeSetId
             lstAttb.ProductId = ProductId
             lstAttb.ShowDialog()
+            lstAttb.Dispose()
 
         End If
     End Sub
