@@ -37,7 +37,7 @@ Partial Class AvailableChequesListFrm
         Me.grdData.Location = New System.Drawing.Point(5, 6)
         Me.grdData.MainView = Me.grdvData
         Me.grdData.Name = "grdData"
-        Me.grdData.Size = New System.Drawing.Size(476, 406)
+        Me.grdData.Size = New System.Drawing.Size(476, 354)
         Me.grdData.TabIndex = 0
         Me.grdData.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.grdvData})
         '
@@ -78,6 +78,7 @@ Partial Class AvailableChequesListFrm
         '
         'btnCancel
         '
+        Me.btnCancel.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.btnCancel.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.btnCancel.Location = New System.Drawing.Point(382, 366)
         Me.btnCancel.Name = "btnCancel"
