@@ -193,7 +193,7 @@ Public Class BankLetterFrm
     Private Sub chkAlert_CheckedChanged(sender As Object, e As EventArgs) Handles chkAlert1.CheckedChanged
         ' Clearing the other box first lets its handler restore the full list, and this handler
         ' then sets the final source. The filtered rows keep their serials from the full list.
-        chkAlert2.Checked = False
+        If chkAlert1.Checked Then chkAlert2.Checked = False
         If chkAlert1.Checked Then
             grdBankLetter.DataSource = lst.Where(Function(x) x.MaxMonthlyDeductionApplied).ToList
         Else
@@ -202,7 +202,7 @@ Public Class BankLetterFrm
         grdBankLetter.RefreshDataSource()
     End Sub
     Private Sub chkAlert2_CheckedChanged(sender As Object, e As EventArgs) Handles chkAlert2.CheckedChanged
-        chkAlert1.Checked = False
+        If chkAlert2.Checked Then chkAlert1.Checked = False
         If chkAlert2.Checked Then
             grdBankLetter.DataSource = lst.Where(Function(x) x.IsDischarged).ToList
         Else
