@@ -53,8 +53,8 @@ Public Class BaseWdg
             ' The old controls are removed from the panel, then disposed, before the replacement
             ' for the current type is created.
             Controls.Clear()
-            If myChart IsNot Nothing Then myChart.Dispose()
-            If myGrid IsNot Nothing Then myGrid.Dispose()
+            If myChart IsNot Nothing Then myChart.Dispose() : myChart = Nothing
+            If myGrid IsNot Nothing Then myGrid.Dispose() : myGrid = Nothing
             Select Case DashItem.WidgetTypeId
                 Case WidgetType.Chart
                     LoadChart()
