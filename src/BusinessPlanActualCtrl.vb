@@ -80,7 +80,7 @@ Public Class BusinessPlanActualCtrl2
             'Adding Columns for each Month based on From and To Date
             For M = 0 To TotalMonths
                 ColumnName = "col" & BPMonth.Year.ToString & "_" & BPMonth.Month
-                AddColumn(ColumnName, MonthName(BPMonth.Month, True), "", DevExpress.XtraTreeList.Data.UnboundColumnType.[Integer], 50)
+                AddColumn(ColumnName, MonthName(BPMonth.Month, True), "", DevExpress.XtraTreeList.Data.UnboundColumnType.[Decimal], 50)
                 BPMonth = DateAdd(DateInterval.Month, 1, BPMonth)
             Next
             AddColumn("colTotal", "Total", "RowTotal", DevExpress.XtraTreeList.Data.UnboundColumnType.Bound)
@@ -232,8 +232,8 @@ Public Class BusinessPlanActualCtrl2
             AddRow(rec.ItemName, rec.TypeId, Model.Finance.BusinessPlanItemRowType.Cost, "Cost", rec.PlanItemId, rec.DimensionId, rec.DimensionValueId)
 
             'Copy SubItems
-            Dim CNode As Model.Finance.BusinessPlanItem = lst.Find(Function(x) x.OriginalPlanItemId = rec.OriginalPlanItemId AndAlso x.RowType = Model.Finance.BusinessPlanItemRowType.Cost)
-            Dim SNode As Model.Finance.BusinessPlanItem = lst.Find(Function(x) x.OriginalPlanItemId = rec.OriginalPlanItemId AndAlso x.RowType = Model.Finance.BusinessPlanItemRowType.Sales)
+            Dim CNode As Model.Finance.BusinessPlanItem = lst.Find(Function(x) x.OriginalPlanItemId = rec.PlanItemId AndAlso x.RowType = Model.Finance.BusinessPlanItemRowType.Cost)
+            Dim SNode As Model.Finance.BusinessPlanItem = lst.Find(Function(x) x.OriginalPlanItemId = rec.PlanItemId AndAlso x.RowType = Model.Finance.BusinessPlanItemRowType.Sales)
             ' Every month in rec.SubItems must exist in the generated rows; a month outside
             ' FromDate to ToDate makes Find return Nothing and the assignment throw, which ends
             ' the whole build in the handler of BindData.
@@ -422,16 +422,18 @@ Public Class BusinessPlanActualCtrl2
     End Sub
 
     ''' <summary>
-    ''' Only types 1 and 2 get a profit row total; it comes from the RowTotal of the first Sales row
-    ''' and the first Cost row of the type, and zero cost gives 0.
+    ''' Only types 1 and 2 get a profit row total; it comes from the summed RowTotal of all Sales rows
+    ''' and all Cost rows of the type, and zero cost gives 0.
     ''' </summary>
     Private Sub CalculateProfits(ByVal TypeId As Integer)
         Dim SNode As Model.Finance.BusinessPlanItem = lst.Find(Function(x) x.TypeId = -1 * TypeId AndAlso x.RowType = Model.Finance.BusinessPlanItemRowType.Sales)
         Dim CNode As Model.Finance.BusinessPlanItem = lst.Find(Function(x) x.TypeId = -1 * TypeId AndAlso x.RowType = Model.Finance.BusinessPlanItemRowType.Cost)
         If SNode IsNot Nothing AndAlso CNode IsNot Nothing Then
+            Dim SalesTotal As Decimal = CDec(lst.Where(Function(x) x.TypeId = -1 * TypeId AndAlso x.RowType = Model.Finance.BusinessPlanItemRowType.Sales).Sum(Function(x) x.RowTotal))
+            Dim CostTotal As Decimal = CDec(lst.Where(Function(x) x.TypeId = -1 * TypeId AndAlso x.RowType = Model.Finance.BusinessPlanItemRowType.Cost).Sum(Function(x) x.RowTotal))
             'RowTotal
-            If CNode.RowTotal <> 0 Then
-                lst.Find(Function(x) x.TypeId = -1 * TypeId And x.RowType = Model.Finance.BusinessPlanItemRowType.ProfitPercentage).RowTotal = Format(((SNode.RowTotal - CNode.RowTotal) / CNode.RowTotal) * 100, "###,##0.##") 'Profit Percentage
+            If CostTotal <> 0 Then
+                lst.Find(Function(x) x.TypeId = -1 * TypeId And x.RowType = Model.Finance.BusinessPlanItemRowType.ProfitPercentage).RowTotal = Format(((SalesTotal - CostTotal) / CostTotal) * 100, "###,##0.##") 'Profit Percentage
             Else
                 lst.Find(Function(x) x.TypeId = -1 * TypeId And x.RowType = Model.Finance.BusinessPlanItemRowType.ProfitPercentage).RowTotal = 0 'Profit Percentage
             End If

@@ -516,6 +516,7 @@ Namespace DevExpress.XtraTreeList
             Dim value As Object = text
             If old IsNot Nothing AndAlso Not TypeOf old Is String Then value = ListData.ConvertTo(If(text = "", Nothing, text), old.GetType())
             If col.UnboundType = Data.UnboundColumnType.Integer AndAlso text <> "" Then value = ListData.ConvertTo(text, GetType(Integer))
+            If col.UnboundType = Data.UnboundColumnType.Decimal AndAlso text <> "" Then value = ListData.ConvertTo(text, GetType(Decimal))
             SetCellValue(n, col, value)
             BeginInvoke(New MethodInvoker(AddressOf RefreshCells))
         End Sub

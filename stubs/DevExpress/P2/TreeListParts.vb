@@ -165,6 +165,7 @@ Namespace DevExpress.XtraTreeList.Data
     Public Enum UnboundColumnType
         Bound
         [Integer]
+        [Decimal]
         [String]
     End Enum
 End Namespace
