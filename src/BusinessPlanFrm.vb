@@ -291,11 +291,11 @@ Public Class BusinessPlanFrm
     End Sub
 
     ''' <summary>
-    ''' Works on RowTotal of the first Sales and Cost rows found for the type. Zero cost gives 0.
+    ''' Works on RowTotal of the TotalSales and TotalCost rows of the type. Zero cost gives 0.
     ''' </summary>
     Private Sub CalculateProfits(ByVal TypeId As Integer)
-        Dim Revenue = lst.Find(Function(x) x.TypeId = -TypeId AndAlso x.RowType = BusinessPlanItemRowType.Sales)
-        Dim Cost = lst.Find(Function(x) x.TypeId = -TypeId AndAlso x.RowType = BusinessPlanItemRowType.Cost)
+        Dim Revenue = lst.Find(Function(x) x.TypeId = -TypeId AndAlso x.RowType = BusinessPlanItemRowType.TotalSales)
+        Dim Cost = lst.Find(Function(x) x.TypeId = -TypeId AndAlso x.RowType = BusinessPlanItemRowType.TotalCost)
         If TypeId <> 3 AndAlso Revenue IsNot Nothing AndAlso Cost IsNot Nothing Then
             If Cost.RowTotal <> 0 Then
                 lst.Find(Function(x) x.TypeId = -TypeId And x.RowType = BusinessPlanItemRowType.Profit).RowTotal = Format(((Revenue.RowTotal - Cost.RowTotal) / Cost.RowTotal) * 100, "###,##0")
@@ -564,6 +564,12 @@ Public Class BusinessPlanFrm
                     ' sent back by Save. Remove does nothing when no such item exists.
                     Dim VoucherRow = obj.Items.Find(Function(x) x.OriginalPlanItemId = -1000)
                     obj.Items.Remove(VoucherRow)
+                    lst.Clear()
+                    For i As Integer = trvData.Columns.Count - 1 To 0 Step -1
+                        If Equals(trvData.Columns(i).Tag, 1) Then trvData.Columns.RemoveAt(i)
+                    Next
+                    VisibleIndex = 3
+                    Loading = True
                     BuildTable()
                     DetailsBarCtl1.RecordInfo = obj.RecordInfo
                     Me.Text = obj.PlanName
