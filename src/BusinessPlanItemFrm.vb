@@ -48,7 +48,7 @@ Public Class BusinessPlanItemFrm
         If AccountId <> -1 Then
             qbAccountNo.EditValue = AccountId
         End If
-        txtItemName.Focus()
+        ActiveControl = txtItemName
         If ItemTypeId <> -1 Then
             rdoType.EditValue = ItemTypeId
         End If
