@@ -4,7 +4,7 @@ Public Class CIDReaderCtrl
 
     ''' <summary>
     ''' This stays Nothing until InitializeReader runs. The Enter handler relies on it, and any
-    ''' exception there is discarded.
+    ''' exception there is shown to the user.
     ''' </summary>
     Private CReader As PACICardLibrary.PACMAN
 
@@ -50,6 +50,12 @@ Public Class CIDReaderCtrl
     Private Sub Paci_ReadersEvent()
         ' inserted or removed
         WriteMsg("Reader inserted or removed")
+        ' The reader list is rebuilt on the UI thread.
+        If ddlReaders.InvokeRequired Then
+            ddlReaders.Invoke(New MethodInvoker(AddressOf GetReaders))
+        Else
+            GetReaders()
+        End If
         ' A reader change may leave the shown number stale, so it is cleared.
         SetCivilIdNo("")
     End Sub
@@ -59,7 +65,7 @@ Public Class CIDReaderCtrl
             WriteMsg(String.Format("Card in reader index: {0} is connected", ReaderIndex))
             WriteMsg(String.Format("App Version: {0}", CReader.GetSpecificData(ReaderIndex, "APPLICATION-VERSION")))
             ' The fields are read one by one. A failure skips the remaining lines, and the
-            ' exception is discarded.
+            ' exception message is written to the log.
             SetCivilIdNo(CReader.GetSpecificData(ReaderIndex, "CIVIL-NO"))
             WriteMsg(String.Format("Civil id: {0}", CReader.GetSpecificData(ReaderIndex, "CIVIL-NO")))
             WriteMsg(String.Format("Serial: {0}", CReader.GetSpecificData(ReaderIndex, "CARD-SERIAL-NO")))
@@ -68,7 +74,7 @@ Public Class CIDReaderCtrl
             WriteMsg(String.Format("DOB: {0}", CReader.GetSpecificData(ReaderIndex, "BIRTH-DATE")))
             WriteMsg(String.Format("Expiry Date: {0}", CReader.GetSpecificData(ReaderIndex, "CARD-EXPIRY-DATE")))
         Catch ex As Exception
-
+            WriteMsg(String.Format("Card read failed: {0}", ex.Message))
         End Try
 
     End Sub
@@ -102,7 +108,7 @@ Public Class CIDReaderCtrl
                 txtCivilIDNo.Text = ""
             End If
         Catch ex As Exception
-
+            SMessage.Show(ex, "")
         End Try
 
     End Sub
