@@ -57,6 +57,9 @@ Public Class ChequeBookFrm
                     Me.Text = obj.BankAccountId.ToString
                 End If
             Else
+                obj = New ChequeBook
+                qbBankAccount.EditValue = -1
+                qbDesign.EditValue = -1
                 Me.Text = Res.GetRes("[New]", "")
             End If
             grdItems.DataSource = obj.BookItems
@@ -164,6 +167,7 @@ Public Class ChequeBookFrm
                                     Me.ProductName, _
                                     System.Windows.Forms.MessageBoxButtons.OK, _
                                     System.Windows.Forms.MessageBoxIcon.Exclamation)
+            Return New List(Of ChequeBookItem)
         End Try
     End Function
 
