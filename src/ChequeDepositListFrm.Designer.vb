@@ -193,7 +193,7 @@ Partial Class ChequeDepositListFrm
         Me.colAmount.FieldName = "Amount"
         Me.colAmount.Name = "colAmount"
         Me.colAmount.OptionsColumn.AllowEdit = False
-        Me.colAmount.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "Balance", "SUM={0:0.##}")})
+        Me.colAmount.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "Amount", "SUM={0:0.##}")})
         Me.colAmount.Visible = True
         Me.colAmount.VisibleIndex = 6
         '
@@ -203,7 +203,7 @@ Partial Class ChequeDepositListFrm
         Me.colLCAmount.FieldName = "LCAmount"
         Me.colLCAmount.Name = "colLCAmount"
         Me.colLCAmount.OptionsColumn.AllowEdit = False
-        Me.colLCAmount.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "LCBalance", "SUM={0:0.##}")})
+        Me.colLCAmount.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "LCAmount", "SUM={0:0.##}")})
         Me.colLCAmount.Visible = True
         Me.colLCAmount.VisibleIndex = 7
         Me.colLCAmount.Width = 112
