@@ -34,11 +34,13 @@ Public Class ChequeDesignFrm
         Try
             ' -1 marks a new design that has not been saved yet.
             If _RecordId <> -1 Then
+                Dim row As ChequeDesign = Nothing
                 Using comp As New WCFServiceProvider()
-                    obj = comp.channel.ChequeDesignRow(_RecordId)
+                    row = comp.channel.ChequeDesignRow(_RecordId)
                 End Using
                 ' If the service returns nothing, the form keeps whatever it showed before.
-                If obj IsNot Nothing Then
+                If row IsNot Nothing Then
+                    obj = row
                     txtDesignName.Text = obj.DesignName
                     ddlDateFormat.Text = obj.DateFormat
                     txtSPText.Text = obj.SPText
