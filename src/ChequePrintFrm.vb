@@ -73,7 +73,7 @@ Public Class ChequePrintFrm
                 Using srv As New WCFReference.WCFServiceProvider
                     obj = srv.channel.ChequePrintRow(_RecordId)
                 End Using
-                ' If no row comes back, the fields keep their previous values.
+                ' If no row comes back, the form is reset to a new record.
                 If Not obj Is Nothing Then
                     rdoLanguage.EditValue = obj.LanguageId
 
@@ -99,6 +99,9 @@ Public Class ChequePrintFrm
                     DetailsBarCtl1.RecordInfo = obj.RecordInfo
                     Text = obj.ItemNo.ToString
 
+                Else
+                    obj = New ChequePrint
+                    Reset()
                 End If
 
             Else
