@@ -51,7 +51,7 @@ Public Class CompanyCloneFrm
     Private Sub grdvEntity_SelectionChanged(sender As Object, e As DevExpress.Data.SelectionChangedEventArgs) Handles grdvEntity.SelectionChanged
         Dim _selection() As Integer = grdvEntity.GetSelectedRows
         For i As Integer = 0 To _selection.Length - 1
-            If CType(grdvEntity.GetRow(_selection(i)), Model.Common.CompanyClone).IsAllowed = False Then
+            If Not grdvEntity.IsGroupRow(_selection(i)) AndAlso CType(grdvEntity.GetRow(_selection(i)), Model.Common.CompanyClone).IsAllowed = False Then
                 grdvEntity.UnselectRow(_selection(i))
             End If
         Next
