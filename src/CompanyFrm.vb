@@ -141,6 +141,7 @@ Public Class CompanyFrm
     End Sub
     Private Sub Reset()
         _RecordId = -1
+        obj = New Model.Common.Company
         DocumentsCtrl1.RefId = -1
         CorporateProfileCtrl1.Reset
         Text = Res.GetRes("[New]", "")
