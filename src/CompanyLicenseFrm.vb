@@ -141,11 +141,13 @@ Public Class CompanyLicenseFrm
                     txtPhone.Text = obj.PhoneNo
                     txtEAddress.Text = obj.ElectronicAddress
                     chkDominatesCompanyLH.Checked = obj.DominatesCompanyLH
-                    ' The photo controls are filled only for records that use a custom logo and
-                    ' letterhead. A null image leaves the control's current photo in place.
+                    ' The photo controls are cleared, then filled only for records that use a custom
+                    ' logo and letterhead.
+                    phLogo.Reset()
+                    phLetterHead.Reset()
                     If obj.DominatesCompanyLH Then
-                        If Not obj.Logo Is Nothing Then phLogo.Photo = obj.Logo
-                        If Not obj.LetterHeadImage Is Nothing Then phLetterHead.Photo = obj.LetterHeadImage
+                        phLogo.Photo = obj.Logo
+                        phLetterHead.Photo = obj.LetterHeadImage
                     End If
 
                     DetailsBarCtl1.RecordInfo = obj.RecordInfo
