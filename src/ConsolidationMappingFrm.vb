@@ -57,6 +57,9 @@ Public Class ConsolidationMappingFrm
         ' -1 means no company is selected. The Designer starts the selector at -1, so the form
         ' opens with an empty right tree.
         If qbSecondaryCompany.EditValue <> -1 Then
+            ' The selector already shows the loaded company, as after switching it back below.
+            If qbSecondaryCompany.EditValue = SecondaryCompanyId Then Exit Sub
+
             If NeedSave = True Then
                 Select Case XtraMessageBox.Show(String.Format("Do you want to save you changes to '{0}'", SecondaryCompanyName), ProductName, MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
                     Case Windows.Forms.DialogResult.No
