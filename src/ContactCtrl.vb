@@ -101,7 +101,7 @@ Public Class ContactCtrl
     End Sub
 
     Private Sub grdView_CustomRowFilter(sender As Object, e As RowFilterEventArgs) Handles grdView.CustomRowFilter
-        Dim Item = CType(sender, DevExpress.XtraGrid.Views.Grid.GridView).GetRow(e.ListSourceRow)
+        Dim Item = CType(sender, DevExpress.XtraGrid.Views.Grid.GridView).DataController.GetListSourceRow(e.ListSourceRow)
         If Not Item Is Nothing Then
             ' Rows flagged IsDeleted stay in lstContacts and are only hidden here, so SaveData
             ' still sends them to the service.
