@@ -103,6 +103,7 @@ Public Class ContractTemplateFrm
 
         err.ClearErrors()
         If txtName.Text = "" Then err.SetError(txtName, Res.GetRes("RequiredField", ""))
+        If txtFileName.Text = "" Then err.SetError(txtFileName, Res.GetRes("RequiredField", ""))
 
         Return Not err.HasErrors
 
@@ -129,6 +130,8 @@ Public Class ContractTemplateFrm
     Private Sub Reset()
         _RecordId = -1
         txtName.Text = ""
+        txtFileName.Text = ""
+        grdContractType.DataSource = Lookups.GetLookupDataList(Model.Common.LookupTypeEnum.ContractType, False, "", True, -1, -1, "")
         Me.Text = Res.GetRes("[New]", "")
     End Sub
 

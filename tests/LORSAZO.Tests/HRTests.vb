@@ -233,7 +233,10 @@ Public Class HRTests
             Assert.Equal("Late", s.channel.ViolationTypeRow(id).TypeName)
             id = NewFromList(Of HRFormTypeFrm)("HRFormType", Sub(f) f.txtTypeName.Text = "Salary certificate", "TypeName", "Salary certificate")
             Assert.Equal("Salary certificate", s.channel.HRFormTypeRow(id).TypeName)
-            id = NewFromList(Of ContractTemplateFrm)("ContractTemplate", Sub(f) f.txtName.Text = "Standard", "TemplateName", "Standard")
+            id = NewFromList(Of ContractTemplateFrm)("ContractTemplate", Sub(f)
+                                                                        f.txtName.Text = "Standard"
+                                                                        f.txtFileName.Text = "hrContractStandardRpt"
+                                                                    End Sub, "TemplateName", "Standard")
             Assert.Equal("Standard", s.channel.ContractTemplateRow(id).TemplateName)
             id = NewFromList(Of JobPostFrm)("JobPost", Sub(f) f.txtJobPostTitle.Text = "Accountant", "JobPostTitle", "Accountant")
             Assert.Equal("Accountant", s.channel.JobPostRow(id, "").JobPostTitle)
