@@ -225,6 +225,11 @@ Public Class CorporateProfileCtrl
         txtBuilding.Text = ""
         txtFloor.Text = ""
         txtOffice.Text = ""
+        txtLOB.Text = ""
+        txtAltLOB.Text = ""
+        txtContactExtension.Text = ""
+        txtFileBoxNo.Text = ""
+        ddlTitle.EditValue = Nothing
         PhotoCtl1.Reset()
     End Sub
 
