@@ -88,6 +88,7 @@ Public Class CountryFrm
         ' save.
         err.ClearErrors()
         If txtISOCode.Text = "" Then err.SetError(txtISOCode, Res.GetRes("RequiredField", ""))
+        If txtUNCode.Text = "" Then err.SetError(txtUNCode, Res.GetRes("RequiredField", ""))
         If txtCountryName.Text = "" Then err.SetError(txtCountryName, Res.GetRes("RequiredField", ""))
 
         Return Not err.HasErrors
