@@ -61,7 +61,7 @@ Public Class DashboardChangeFrm
         ' -1 marks a dashboard that is not saved yet.
         DashboardId = -1
 
-        Dim frm As New DashboardDetailsFrm
+        Using frm As New DashboardDetailsFrm
         If (frm.ShowDialog() = DialogResult.OK) Then
 
             Dim obj As Common.Dashboard = frm.obj
@@ -79,6 +79,7 @@ Public Class DashboardChangeFrm
             myFrm.Show()
             Me.Close()
         End If
+        End Using
     End Sub
     Private Sub OpenDashboard()
         Dim obj = CType(grdvDash.GetFocusedRow(), Common.Dashboard)
