@@ -35,7 +35,7 @@ Public Class DashboardFrm
         FillLookup(ddlPeriod, LookupTypeEnum.Period, , , , "LookupName")
         If DashboardId <> -1 Then
             LoadDashboard()
-            BindData(True)
+            If obj IsNot Nothing Then BindData(True)
         Else
             Me.Text = obj.DashboardName
             wdView.DocumentSpacing = obj.ItemSpacing
@@ -106,7 +106,7 @@ Public Class DashboardFrm
     Private Sub btnNewDashoard_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnNewDashoard.ItemClick
     End Sub
     Private Sub btnModify_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnDashboard.ItemClick
-        Dim f As New DashboardDetailsFrm
+        Using f As New DashboardDetailsFrm
         f.obj = Me.obj
         If f.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             obj = f.obj
@@ -127,6 +127,7 @@ Public Class DashboardFrm
                 End If
             Next
         End If
+        End Using
     End Sub
     Private Sub AddRowsAndColumns()
         ' Only adds entries, starting at the current count. With 2 rows and RowsCount 4, rows 2
@@ -363,6 +364,7 @@ Public Class DashboardFrm
     Private Sub btnRestore_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnRestore.ItemClick
         ' Reverts the widget positions to obj.Layout, which holds only what was last loaded or
         ' saved. Changes to obj.Items made since then are not undone.
+        If obj.Layout Is Nothing Then Exit Sub
         Dim s As New MemoryStream(obj.Layout)
         wdView.RestoreLayoutFromStream(s)
         XtraMessageBox.Show(Res.GetRes("DashboardRestored"), Me.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information)
