@@ -452,7 +452,7 @@ Module DataFormatExtensions
     ''' </summary>
     <System.Runtime.CompilerServices.Extension()> Public Sub FormatAsDate(ByVal Txt As DevExpress.XtraEditors.DateEdit)
         If ServerTimeOffset <> 0 Then
-            If Not IsNothing(Txt.EditValue) Then
+            If Not IsNothing(Txt.EditValue) AndAlso Not IsDBNull(Txt.EditValue) Then
                 Txt.DateTime = Txt.DateTime.AddHours(ServerTimeOffset)
             Else
                 Txt.DateTime = Today.AddHours(ServerTimeOffset)
