@@ -104,6 +104,10 @@ Public Class DefaultValueFrm
             err.SetError(txtDefaultValue, Res.GetRes("RequiredField", ""))
         End If
 
+        If ddlType.EditValue Is Nothing OrElse IsDBNull(ddlType.EditValue) OrElse ddlType.EditValue.ToString() = "" Then
+            err.SetError(ddlType, Res.GetRes("RequiredField", ""))
+        End If
+
         Return Not err.HasErrors
     End Function
 
