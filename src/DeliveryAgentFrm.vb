@@ -63,7 +63,7 @@ Public Class DeliveryAgentFrm
                     oRow = prx.channel.DeliveryAgentRow(_RecordId)
                 End Using
 
-                ' If the service returns nothing, the fields keep their previous values.
+                ' If the service returns nothing, the form is cleared back to new mode.
                 If oRow IsNot Nothing Then
                     txtName.Text = oRow.AgentName
                     qbUsername.EditValue = oRow.UserId
@@ -71,6 +71,8 @@ Public Class DeliveryAgentFrm
                     chkIsActive.Checked = oRow.IsActive
                     DetailsBarCtl1.RecordInfo = oRow.RecordInfo
                     Me.Text = oRow.AgentName
+                Else
+                    Reset()
                 End If
             Else
                 'New Mode
@@ -157,6 +159,7 @@ Public Class DeliveryAgentFrm
         ' -1 is the same empty value the designer gives this field.
         qbUsername.EditValue = -1
         Me.Text = Res.GetRes("[New]", "")
+        AssociateCtrl1.LoadData(_RecordId)
     End Sub
 
 End Class
