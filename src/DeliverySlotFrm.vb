@@ -49,10 +49,10 @@ Public Class DeliverySlotFrm
                 ' If no row comes back, the fields keep whatever they showed before.
                 If Not row Is Nothing Then
 
-                    txtName.Text = row.SlotName
-
                     dtpFrom.SetTime(row.FromTime)
                     dtpTo.SetTime(row.ToTime)
+
+                    txtName.Text = row.SlotName
 
                     DetailsBarCtl1.RecordInfo = row.RecordInfo
 
