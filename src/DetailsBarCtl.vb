@@ -202,7 +202,9 @@ Public Class DetailsBarCtl
     ''' Clears the audit tooltip after Save &amp; New, because the form then holds a new record.
     ''' </summary>
     Private Sub Reset()
-        btnRecordInfo.SuperTip = Nothing
+        SetTooltipProperty(0, "")
+        SetTooltipProperty(2, "")
+        SetTooltipProperty(3, "")
     End Sub
     ''' <summary>
     ''' Nothing is ignored. A non-null value also replaces RecordId.
@@ -418,7 +420,7 @@ Public Class DetailsBarCtl
         Return RecId
     End Function
     ''' <summary>
-    ''' The grid keeps a single selected row. The tree only marks the node as selected.
+    ''' The grid keeps a single selected row. The tree focuses the node and marks it as selected.
     ''' </summary>
     Private Sub SetFocus(RowHandle As Integer)
         If DType = DetailsType.ListView Then
@@ -426,6 +428,7 @@ Public Class DetailsBarCtl
             CurrentListControl.grdView.ClearSelection()
             CurrentListControl.grdView.SelectRow(RowHandle)
         Else
+            CurrentTreeListControl.trvList.FocusedNode = CurrentTreeListControl.trvList.FindNodeByKeyID(RowHandle)
             CurrentTreeListControl.trvList.FindNodeByKeyID(RowHandle).Selected = True
         End If
         ForwardBackwardEnabled()
