@@ -77,12 +77,13 @@ Public Class DimensionDetailedFrm
             End Using
 
             ' Group rows (GSortNo 2) get their Sales and Expenses re-summed from their direct
-            ' children, the rows whose ParentId equals the group's DimensionValueId. Profit keeps
-            ' the value returned by the service.
+            ' children, the rows whose ParentId equals the group's DimensionValueId. Profit is
+            ' recomputed from the re-summed Sales and Expenses.
             For Each item In oData
                 If item.GSortNo = 2 Then
                     item.Sales = oData.Where(Function(x) x.ParentId = item.DimensionValueId).Sum(Function(x) x.Sales)
                     item.Expenses = oData.Where(Function(x) x.ParentId = item.DimensionValueId).Sum(Function(x) x.Expenses)
+                    item.Profit = item.Sales - item.Expenses
                     ' The "%" format multiplies by 100, so a Profit of 250 on Sales of 1000 shows
                     ' as "25 %". The ratio is left unset when Sales is 0, so there is no division
                     ' by zero.
