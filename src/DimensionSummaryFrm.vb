@@ -154,7 +154,7 @@ Public Class DimensionSummaryFrm
         ' which IsNumeric rejects. For example, id 12 gives "Dim12" and the numeric key 12, while
         ' id -1 gives "Dim_1" and the key "_1".
         Dim fld As String = itm.DimensionValueId.ToString.Replace("-", "_")
-        Dim col As New TreeListColumn With {.Name = "colDim" & fld, .FieldName = "Dim" & fld, .Caption = itm.Value, .UnboundType = DevExpress.XtraTreeList.Data.UnboundColumnType.Bound, .Visible = True}
+        Dim col As New TreeListColumn With {.Name = "colDim" & fld, .FieldName = "Dim" & fld, .Caption = itm.Value, .UnboundType = DevExpress.XtraTreeList.Data.UnboundColumnType.Object, .Visible = True}
         col.AppearanceCell.TextOptions.HAlignment = HorzAlignment.Far
         col.OptionsColumn.AllowEdit = False
         If itm.DimensionValueId = -1 OrElse itm.DimensionValueId = -2 Then

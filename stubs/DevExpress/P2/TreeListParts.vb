@@ -167,6 +167,7 @@ Namespace DevExpress.XtraTreeList.Data
         [Integer]
         [Decimal]
         [String]
+        [Object]
     End Enum
 End Namespace
 
