@@ -71,6 +71,7 @@ Public Class DimensionsCtrl
             End Using
             For Each dim_ As Model.Finance.ObjectDimension In DimensionValues
                 Dim dimen = al.FirstOrDefault(Function(x) x.DimensionId = dim_.DimensionId)
+                If dimen Is Nothing Then Continue For
                 dimen.ValueId = dim_.ValueId
                 dimen.ValueText = dim_.ValueText
                 dimen.PercValue = dim_.PercValue
