@@ -39,6 +39,7 @@ Public Class DocumentsDownloadFrm
             End Using
             txtDocumentsCount.Text = String.Format("{0} document found.", lstDocs.Count)
         Catch ex As Exception
+            lstDocs = Nothing
             SMessage.Show(ex, "")
         End Try
     End Sub
