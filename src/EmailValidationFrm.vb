@@ -71,6 +71,10 @@ Public Class EmailValidationFrm
 
             ProgressFinish()
 
+            btnStart.Enabled = True
+            btnStop.Enabled = False
+            btnSave.Enabled = True
+
             DevExpress.XtraEditors.XtraMessageBox.Show(String.Format("({0}) emails validated successfully.", lstData.Where(Function(x) x.IsValidated).Count), ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information)
 
         Catch ex As Exception
@@ -90,7 +94,7 @@ Public Class EmailValidationFrm
         Try
             btnStart.Enabled = True
             btnStop.Enabled = False
-            ' This is the only place that enables Save.
+            ' Save is enabled here and when the validation loop ends.
             btnSave.Enabled = True
             StopValidation = True
 
