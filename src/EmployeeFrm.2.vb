@@ -294,11 +294,13 @@ Partial Public Class EmployeeFrm
                 Text = Res.GetRes("[New]", "")
             End If
             ' The collection grids are bound for both new and existing records.
-            grdChildren.DataSource = obj.Children
-            grdContract.DataSource = obj.Contracts
-            grdCustody.DataSource = obj.Custodies
-            grdMGRPAllowance.DataSource = obj.MGRPAllowances
-            grdHold.DataSource = obj.EmployeeHolds
+            If Not obj Is Nothing Then
+                grdChildren.DataSource = obj.Children
+                grdContract.DataSource = obj.Contracts
+                grdCustody.DataSource = obj.Custodies
+                grdMGRPAllowance.DataSource = obj.MGRPAllowances
+                grdHold.DataSource = obj.EmployeeHolds
+            End If
             ' For a new record the job role control receives -1.
             PREmployeeJobRoleCtl1.ReferId = _RecordId
             PREmployeeJobRoleCtl1.BindData()
