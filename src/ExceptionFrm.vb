@@ -63,9 +63,10 @@ Public Class ExceptionFrm
 
     Private Sub btnInnerException_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInnerException.Click
         ' Each click opens a new dialog one level deeper. Extra info is not carried down to it.
-        Dim frm As New ExceptionFrm
-        frm.ex = Me.ex.InnerException
-        frm.ShowDialog()
+        Using frm As New ExceptionFrm
+            frm.ex = Me.ex.InnerException
+            frm.ShowDialog()
+        End Using
     End Sub
 
     Private Sub btnCaptureShare_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnCaptureShare.Click
@@ -76,7 +77,7 @@ Public Class ExceptionFrm
 
     Private Function PrintScreen() As String
         Dim DirectoryPath As String = "printscreen"
-        Me.ClearDirectoryFiles(DirectoryPath)
+        Me.ClearDirectoryFiles(System.IO.Path.Combine(Application.StartupPath, DirectoryPath))
         '
         Dim btm As New Bitmap(My.Computer.Screen.Bounds.Width, My.Computer.Screen.Bounds.Height)
         Dim grphcs As Graphics = Graphics.FromImage(btm)
@@ -84,10 +85,12 @@ Public Class ExceptionFrm
         ' The position is restored straight after.
         Me.Top += 3000
         grphcs.CopyFromScreen(New Point(0, 0), Point.Empty, btm.Size)
+        grphcs.Dispose()
         Me.Top -= 3000
         '
         Dim fileName As String = $"{Application.StartupPath}\{DirectoryPath}\{Format(Now, "ddMMMyy_hh_mm_tt")}.png"
         btm.Save(fileName, System.Drawing.Imaging.ImageFormat.Png)
+        btm.Dispose()
         Return fileName
     End Function
 
@@ -127,10 +130,8 @@ Public Class ExceptionFrm
         If msg.Length > 75 Then
             msg = msg.Substring(0, 74) & "..."
         End If
-        Dim subject As String = $"Error: [{msg}]"
+        Dim subject As String = Uri.EscapeDataString($"Error: [{msg}]")
         Dim body As String = Me.BuildEmailBody(Me.txtMessage.Text, Me.txtTrace.Text)
-        ' A raw "&" in the body would start a new mailto parameter and cut the body off.
-        body = body.Replace("&", "")
         Dim eml = String.Format("mailto:{0}?subject={1}&body={2}", "support@company.example", subject, body)
         Process.Start(eml)
     End Sub
@@ -150,7 +151,7 @@ Public Class ExceptionFrm
         sb.Append("=============")
         sb.Append("%0A")
         If PublicMdl.CurrentUser IsNot Nothing Then
-            sb.Append(PublicMdl.CurrentUser.DisplayName)
+            sb.Append(Uri.EscapeDataString(PublicMdl.CurrentUser.DisplayName))
         End If
         sb.Append("%0A")
         sb.Append("%0A")
@@ -159,7 +160,7 @@ Public Class ExceptionFrm
         sb.Append("%0A")
         sb.Append("=============")
         sb.Append("%0A")
-        sb.Append(Message)
+        sb.Append(Uri.EscapeDataString(Message))
         sb.Append("%0A")
         sb.Append("%0A")
 
@@ -167,7 +168,7 @@ Public Class ExceptionFrm
         sb.Append("%0A")
         sb.Append("=============")
         sb.Append("%0A")
-        sb.Append(Trace)
+        sb.Append(Uri.EscapeDataString(Trace))
         '
         Return sb.ToString
     End Function
