@@ -91,10 +91,12 @@ Public Class ExtensionFrm
     Private Function IsValidForm() As Boolean
         err.ClearErrors()
 
-        ' Only the name is checked; an empty name marks both the name and number boxes.
+        ' The name and group are checked; each empty box is marked on its own.
         If txtName.Text = "" Then
             err.SetError(txtName, Res.GetRes("RequiredField", ""))
-            err.SetError(txtExtensionNo, Res.GetRes("RequiredField", ""))
+        End If
+        If txtGroupName.Text = "" Then
+            err.SetError(txtGroupName, Res.GetRes("RequiredField", ""))
         End If
         Return Not err.HasErrors
     End Function
