@@ -90,7 +90,7 @@ Partial Class FAAcquisitionFrm
         Me.QBrowseFieldCtrl1.Name = "QBrowseFieldCtrl1"
         Me.QBrowseFieldCtrl1.QBEnabled = True
         Me.QBrowseFieldCtrl1.QBText = ""
-        Me.QBrowseFieldCtrl1.QBType = LORSAZO.Model.Common.ListType.Location
+        Me.QBrowseFieldCtrl1.QBType = LORSAZO.Model.Common.ListType.Vendor
         Me.QBrowseFieldCtrl1.EditValue = -1
         Me.QBrowseFieldCtrl1.QBView = QuickBrowseView.ListView
         Me.QBrowseFieldCtrl1.Size = New System.Drawing.Size(242, 20)
@@ -135,6 +135,7 @@ Partial Class FAAcquisitionFrm
         'colItemNo
         '
         Me.colItemNo.Caption = "Item #"
+        Me.colItemNo.FieldName = "ItemNo"
         Me.colItemNo.Name = "colItemNo"
         Me.colItemNo.Visible = True
         Me.colItemNo.VisibleIndex = 1
