@@ -27,8 +27,8 @@ Public Class FACategoryFrm
         Try
             DetailsBarCtl1.CurrentTreeListControl = tlControl
             DetailsBarCtl1.LoadControl(_RecordId)
-            ' _ParentId must be set before Load. The parent is applied only here, and BindDataRow
-            ' never changes it.
+            ' _ParentId must be set before Load. The parent is applied here, and BindDataRow
+            ' replaces it with the loaded record's parent.
             qbParent.EditValue = _ParentId
             txtName.SetReqField()
         Catch ex As Exception
@@ -48,6 +48,7 @@ Public Class FACategoryFrm
                 If Not obj Is Nothing Then
                     With obj
                         txtName.Text = .CategoryName
+                        qbParent.EditValue = .ParentId
                         chkIsActive.Checked = .IsActive
                         DetailsBarCtl1.RecordInfo = .RecordInfo
                         Me.Text =   obj.CategoryName
