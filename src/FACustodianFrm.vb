@@ -270,6 +270,31 @@ Public Class FACustodianFrm
         _RecordId = -1
         txtName.Text = ""
         txtAltName.Text = ""
+        txtTag.Text = ""
+        txtNote.Text = ""
+        ddlIdType.FillLookup(Model.Common.LookupTypeEnum.Id)
+        txtIdNumber.Text = ""
+        dtpIdExpiryDate.EditValue = Nothing
+        txtPassportNo.Text = ""
+        dtpPassportIssueDate.EditValue = Nothing
+        dtpPassportExpiryDate.EditValue = Nothing
+        ddlPassportType.FillLookup(Model.Common.LookupTypeEnum.Passport)
+        rdoGender.FillLookup(Model.Common.LookupTypeEnum.Gender)
+        dtpDOB.EditValue = Today.AddYears(-18)
+        txtPOB.Text = ""
+        ddlNationality.EditValue = PublicMdl.CurrentUser.CurrentCompany.CountryId
+        txtMobileNo.Text = ""
+        txtAltMobileNo.Text = ""
+        txtEmail.Text = ""
+        txtAddressLine1.Text = ""
+        dtpContractStartDate.EditValue = Today
+        dtpContractEndDate.EditValue = Today.AddMonths(6)
+        ddlStatus.FillLookup(Model.Common.LookupTypeEnum.CustodianStatus, False, True, "", True, -1, -1, "")
+        QBVendor.EditValue = -1
+        lstFACustody = Nothing
+        grdFACustody.DataSource = Nothing
+        DocumentsCtrl1.RefId = _RecordId
+        DocumentsCtrl1.BindData()
         Me.Text = PublicMdl.Res.GetRes("[New]")
     End Sub
 
