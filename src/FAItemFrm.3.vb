@@ -209,6 +209,7 @@ Partial Public Class FAItemFrm
 
             Using client = New WCFServiceProvider
                 _RecordId = client.Channel.FAItemSave(obj, CurrentUser.UserId)
+                obj.ItemNo = client.Channel.FAItemRow(_RecordId).ItemNo
             End Using
 
             'Document
@@ -335,6 +336,11 @@ Partial Public Class FAItemFrm
         txtTotal.EditValue = 0
         txtUnitCost.EditValue = 0
         txtVendorRefNo.EditValue = ""
+        obj.ItemNo = Nothing
+        txtItemNo.Text = ""
+        obj.Custodies.Clear()
+        grdCustody.DataSource = obj.Custodies
+        grdCustody.RefreshDataSource()
         obj.ItemDeprc.Clear()
         grdItemDeprc.DataSource = obj.ItemDeprc
         grdItemDeprc.RefreshDataSource()
@@ -349,7 +355,7 @@ Partial Public Class FAItemFrm
 
         ' Replaces any existing schedule, including amounts edited in the grid.
         obj.ItemDeprc.Clear()
-        obj.ItemDeprc = DeprecCalculation(ddlDeprcMethod.EditValue, txtDeprcStartValue.EditValue, txtSalvageValue.EditValue, txtLifespan.EditValue, dtpDeprcStartDate.EditValue, rdoDeprcTerm.EditValue)
+        obj.ItemDeprc = If(DeprecCalculation(ddlDeprcMethod.EditValue, txtDeprcStartValue.EditValue, txtSalvageValue.EditValue, txtLifespan.EditValue, dtpDeprcStartDate.EditValue, rdoDeprcTerm.EditValue), New List(Of FAItemDeprc)())
 
         grdItemDeprc.DataSource = obj.ItemDeprc
         grdItemDeprc.RefreshDataSource()
@@ -361,6 +367,8 @@ Partial Public Class FAItemFrm
         Try
 
             Dim list As New List(Of FAItemDeprc)()
+
+            If DeprcTerm <= 0 Then Throw New ArgumentOutOfRangeException("DeprcTerm")
 
             Dim deprcExpense As Decimal = 0, cumulDeprc As Decimal = 0
 
