@@ -123,7 +123,7 @@ Public Class FAPeriodicDeprcFrm
                 vhr.VhrDate = New Date(CDate(dtpDeprcPeriod.EditValue).Year, CDate(dtpDeprcPeriod.EditValue).Month, 1).AddMonths(1).AddDays(-1)
                 vhr.SourceName = "fnFATrans"
                 vhr.VhrItems = lstVoucherItems
-                Dim vhrFrm As New VoucherFrm()
+                Using vhrFrm As New VoucherFrm()
 
                 vhrFrm.DialogVoucher = True
                 vhrFrm.Vhr = vhr
@@ -140,6 +140,7 @@ Public Class FAPeriodicDeprcFrm
                     grdItemDeprc.DataSource = Nothing
                     XtraMessageBox.Show(Res.GetRes("DeprecPostedToGL"), Me.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information)
                 End If
+                End Using
             Else
                 XtraMessageBox.Show(Res.GetRes("NoDeprcForThisPeriod"), Me.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Warning)
             End If
