@@ -68,6 +68,13 @@ Public Class FAPostProfileFrm
                     ddlPostProfileLevel.EditValue = obj.PostProfileLevelId
                     DetailsBarCtl1.RecordInfo = obj.RecordInfo
                     Me.Text = obj.PostProfileName
+                Else
+                    ' The record was not found; the form continues as a new profile.
+                    obj = New FAPostProfile()
+                    _RecordId = -1
+                    txtName.Text = ""
+                    ddlPostProfileLevel.EditValue = Nothing
+                    Me.Text = Res.GetRes("[New]")
                 End If
             Else
                 Me.Text = Res.GetRes("[New]")
@@ -118,6 +125,7 @@ Public Class FAPostProfileFrm
     Private Function IsValidForm() As Boolean
         err.ClearErrors()
         If txtName.Text = "" Then err.SetError(txtName, Res.GetRes("RequiredField"))
+        If ddlPostProfileLevel.EditValue Is Nothing OrElse IsDBNull(ddlPostProfileLevel.EditValue) Then err.SetError(ddlPostProfileLevel, Res.GetRes("RequiredField"))
 
         Return Not err.HasErrors
     End Function
