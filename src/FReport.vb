@@ -88,9 +88,9 @@ Public Class FReport
                     ' ShowPrepared.
                     F.IsCustomized = True
                     F.Show()
-                ' Both PrintToPrinter and PrintDirectly end up here and show the print dialog.
+                ' Both PrintToPrinter and PrintDirectly end up here; only PrintToPrinter shows the print dialog.
                 Case Else
-                    rpt.PrintSettings.ShowDialog = True
+                    rpt.PrintSettings.ShowDialog = (dest <> ReportDestination.PrintDirectly)
                     rpt.Print()
             End Select
         Catch ex As Exception
