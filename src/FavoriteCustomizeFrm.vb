@@ -44,6 +44,7 @@ Public Class FavoriteCustomizeFrm
         btnMoveDown.Enabled = False
         btnMoveUp.Enabled = False
         Dim info As DevExpress.XtraNavBar.NavBarHitInfo = NavBarControl1.CalcHitInfo(e.Location)
+        If info.Group Is Nothing Then Return
         ' Remove, move and size changes later reload whichever group was last right-clicked.
         FocusedNavBarGroup = info.Group
         ' The check handlers are detached while the checks are set to match the group, so showing
