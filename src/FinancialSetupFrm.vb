@@ -149,7 +149,7 @@ Public Class FinancialSetupFrm
 
     Private Sub grdView_CustomRowFilter(sender As Object, e As DevExpress.XtraGrid.Views.Base.RowFilterEventArgs) Handles grdView.CustomRowFilter
 
-        Dim row As PaymentPostSetup = CType(DirectCast(sender, GridView).GetRow(e.ListSourceRow), PaymentPostSetup)
+        Dim row As PaymentPostSetup = CType(DirectCast(sender, GridView).DataController.GetListSourceRow(e.ListSourceRow), PaymentPostSetup)
 
         If row IsNot Nothing Then
             ' Deleted rows stay in lstPP with IsDeleted set and are only hidden here. Save sends
