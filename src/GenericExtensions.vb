@@ -21,6 +21,7 @@ Module GenericExtensions
 
             'If not nothing and of the same type, the properties match
             If Not DestProperty Is Nothing _
+               AndAlso DestProperty.CanWrite _
                AndAlso DestProperty.PropertyType Is SourceProperty.PropertyType Then
 
                 'copy the value
