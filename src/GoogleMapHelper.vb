@@ -18,6 +18,9 @@ Public Class GoogleMapHelper
 
     Private Shared Function GetGoogleMapLink(Latitude As Double, Longitude As Double, ZoomLevel As Integer, MapType As String) As String
         ' For example, zoom 18 at 40.5, -3.7 gives the query z=18&t=m&q=40.5,-3.7.
-        Return String.Format("http://maps.google.com/maps?z={0}&t=m&q={1},{2}", ZoomLevel, Latitude, Longitude)
+        Dim mapCode As String = "m"
+        If String.Equals(MapType, "satellite", StringComparison.OrdinalIgnoreCase) Then mapCode = "k"
+        If String.Equals(MapType, "hybrid", StringComparison.OrdinalIgnoreCase) Then mapCode = "h"
+        Return String.Format(System.Globalization.CultureInfo.InvariantCulture, "http://maps.google.com/maps?z={0}&t={1}&q={2},{3}", ZoomLevel, mapCode, Latitude, Longitude)
     End Function
 End Class
