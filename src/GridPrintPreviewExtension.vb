@@ -68,7 +68,7 @@ Module GridPrintPreviewExtension
         If Not Adhoc.Labels Is Nothing AndAlso Adhoc.Labels.Count > 0 Then
             Dim pf As New PageFooterBand
             pf.HeightF = 0
-            pf.PrintOn = PrintOnPages.LastPage
+            pf.PrintOn = PrintOnPages.NotWithReportFooter
             myReport.Bands.Add(pf)
 
             Dim rf As New ReportFooterBand

@@ -14,6 +14,7 @@ Namespace DevExpress.XtraReports.UI
     Public Enum PrintOnPages
         AllPages
         LastPage
+        NotWithReportFooter
     End Enum
 
     Public Class XRControl
@@ -210,7 +211,7 @@ Namespace DevExpress.XtraReports.UI
             Dim left = Margins.Left, width = size.Width - Margins.Left - Margins.Right
             Dim header = Bands.OfType(Of PageHeaderBand)().FirstOrDefault()
             Dim footer = Bands.OfType(Of PageFooterBand)().FirstOrDefault()
-            Dim everyPageFooter = If(footer IsNot Nothing AndAlso footer.PrintOn = PrintOnPages.AllPages, footer.ContentHeight(), 0)
+            Dim everyPageFooter = If(footer IsNot Nothing AndAlso footer.PrintOn <> PrintOnPages.LastPage, footer.ContentHeight(), 0)
             Dim bottom = size.Height - Margins.Bottom - everyPageFooter
             Dim page As PrintPage = Nothing
             Dim y As Single
@@ -266,15 +267,18 @@ Namespace DevExpress.XtraReports.UI
                     Next
                 Next
             Next
+            Dim reportFooterPage As PrintPage = Nothing
             For Each rf In Bands.OfType(Of ReportFooterBand)()
                 If y + rf.ContentHeight() > bottom Then newPage()
                 place(rf)
+                reportFooterPage = page
             Next
             If footer IsNot Nothing Then
                 Dim fh = footer.ContentHeight()
                 If footer.PrintOn = PrintOnPages.LastPage AndAlso y + fh > size.Height - Margins.Bottom Then newPage()
                 For Each p In pages
                     If footer.PrintOn = PrintOnPages.LastPage AndAlso p IsNot pages.Last() Then Continue For
+                    If footer.PrintOn = PrintOnPages.NotWithReportFooter AndAlso p Is reportFooterPage Then Continue For
                     page = p
                     y = size.Height - Margins.Bottom - fh
                     place(footer)
