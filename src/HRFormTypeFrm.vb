@@ -34,8 +34,7 @@ Public Class HRFormTypeFrm
 
                     data = channel.channel.HRFormTypeRow(_RecordId)
                 End Using
-                ' When the service returns Nothing, the controls keep the values of the record
-                ' shown before.
+                ' When the service returns Nothing, the controls and the title are cleared.
                 If Not data Is Nothing Then
                     txtAltTypeName.Text = data.AltTypeName
                     txtGroupName.Text = data.GroupName
@@ -52,11 +51,24 @@ Public Class HRFormTypeFrm
 
                     DetailsBarCtl1.RecordInfo = data.RecordInfo
                     Me.Text = data.TypeName
+                Else
+                    txtAltTypeName.Text = String.Empty
+                    txtGroupName.Text = String.Empty
+                    txtGroupSortNo.Value = 0
+                    txtReportName.Text = String.Empty
+                    txtSortNo.Value = 0
+                    txtTypeName.Text = String.Empty
+
+                    chkAllowPortalRequest.Checked = False
+                    chkWithLanguage.Checked = False
+                    chkWithSalary.Checked = False
+
+                    Me.Text = String.Empty
                 End If
             Else
                 Me.Text = Res.GetRes("[New]", "")
             End If
-            Me.Text = "Warning Letter" & ": " & Me.Text
+            Me.Text = "HR Form Type" & ": " & Me.Text
         Catch ex As Exception
             SMessage.Show(ex, "")
         End Try
