@@ -7,13 +7,18 @@ Public Module ImageCollectionMdl
     Private SVGImages As SvgImageCollection
 
     ''' <summary>
-    ''' Built once on the first call and shared afterwards. It is stored before filling, so a failed
-    ''' fetch leaves it empty or partial and is not retried.
+    ''' Built once on the first call and shared afterwards. If filling fails it is cleared again,
+    ''' so the next call tries the fetch anew.
     ''' </summary>
     Public Function GetSVGImageCollection() As SvgImageCollection
         If IsNothing(SVGImages) Then
             SVGImages = New SvgImageCollection
-            FillSVGImageCollection()
+            Try
+                FillSVGImageCollection()
+            Catch
+                SVGImages = Nothing
+                Throw
+            End Try
         End If
 
         Return SVGImages
