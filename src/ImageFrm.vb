@@ -42,8 +42,8 @@ Public Class ImageFrm
                 End Using
 
                 If t IsNot Nothing Then
-                    ' This matches the trkSize default of 32.
-                    SvgCtl1.SVGImageSize = 32
+                    ' This matches the current trkSize value.
+                    SvgCtl1.SVGImageSize = trkSize.Value
                     SvgCtl1.SVGBytes = t.SVGImage
                     DetailsBarCtl1.RecordInfo = t.RecordInfo
                 End If
