@@ -68,7 +68,7 @@ Public Class InAdvancePaymentsFrm
             ' cast.
             If grdvPayments.GetFocusedRow Is Nothing OrElse grdvPayments.IsGroupRow(grdvPayments.FocusedRowHandle) = True Then Return
             Dim sel As AdditionDeduction = CType(grdvPayments.GetFocusedRow, AdditionDeduction)
-            Dim frm As New HRPaymentFrm
+            Using frm As New HRPaymentFrm
 
             frm.RefName = sel.RefName
             frm.RefId = sel.RefId
@@ -102,6 +102,7 @@ Public Class InAdvancePaymentsFrm
                 XtraMessageBox.Show(Res.GetRes("PaymentPaidSuccessfully", ""), ProductName, MessageBoxButtons.OK, MessageBoxIcon.Information)
                 btnRefresh_Click(Nothing, Nothing)
             End If
+            End Using
         Catch ex As Exception
             SMessage.Show(ex, "")
         End Try
