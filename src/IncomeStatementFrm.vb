@@ -199,8 +199,9 @@ Public Class IncomeStatementFrm
     Private Sub trvData_DoubleClick(sender As Object, e As EventArgs) Handles trvData.DoubleClick
         If trvData.FocusedNode IsNot Nothing Then
             Dim Rec As LORSAZO.Model.Finance.AccountBalance = CType(trvData.GetDataRecordByNode(trvData.FocusedNode), LORSAZO.Model.Finance.AccountBalance)
-            ' Drill-down to the account statement is offered only for rows whose IsRoot is False.
-            If Rec.IsRoot = False Then
+            ' Drill-down to the account statement is offered only for rows whose IsRoot is False
+            ' and that are not the summary rows (keys -2 and below) built in BindData.
+            If Rec.IsRoot = False AndAlso Rec.AccountId > -2 Then
                 Dim SFrm As New SOAFrm
                 SFrm.AccountTypeId = 0
                 SFrm.RefId = Rec.AccountId
