@@ -58,7 +58,7 @@ Partial Public Class InvoiceFrm
 
             If obj.InvoiceId <> -1 Then
 
-                Dim ifrm As New ItemPickListFrm
+                Using ifrm As New ItemPickListFrm
                 ifrm.InvoiceId = _RecordId
                 ifrm.ObjPickList = obj.ItemPickList
                 ifrm.Text = "Picking List"
@@ -90,6 +90,7 @@ Partial Public Class InvoiceFrm
 
                     End If
                 End If
+                End Using
 
             End If
 
