@@ -36,7 +36,7 @@ Public Class ItemListFrm
             Using wcf As New WCFReference.WCFServiceProvider
                 items = wcf.channel.StockItemsList(-1)
             End Using
-            grdData.DataSource = items
+            grdData.DataSource = items.Where(Function(x) WarehouseId <= 0 OrElse x.WarehouseId = WarehouseId).ToList
             grdvData.ExpandAllGroups()
 
         Catch ex As Exception
