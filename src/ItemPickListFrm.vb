@@ -211,7 +211,7 @@ Public Class ItemPickListFrm
         ' still needed, and after the third pick the product is refused.
         Dim CollectedQty As Integer = lstPickList.Where(Function(x) x.ProductId = ProductId AndAlso Not x.IsDeleted).Count
         Dim RequiredQty As Integer = CollectedProduct.Quantity
-        If CollectedQty = RequiredQty Then
+        If CollectedQty >= RequiredQty Then
             XtraMessageBox.Show($"No more [{ProductNo}] are needed!", Me.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Return False
         End If
