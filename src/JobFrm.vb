@@ -57,6 +57,7 @@ Public Class JobFrm
     Private Sub BindDataRow()
 
         Try
+            IsLoading = True
             If _RecordId <> -1 Then
                 Using WCFServiceProvider As New WCFReference.WCFServiceProvider
                     obj = WCFServiceProvider.channel.JobRow(_RecordId)
@@ -114,9 +115,9 @@ Public Class JobFrm
             obj.OccursAt = dtpOccursAt.GetTime
             obj.WeekDayId = ddlWeekdayId.EditValue
             obj.MonthDay = txtMonthDay.EditValue
-            ' Every save stamps the last run as now and works out the next run from now with the
-            ' schedule just entered.
-            obj.LastSuccessfullRun = Now
+            ' A new job stamps the last run as now; every save works out the next run from now with
+            ' the schedule just entered.
+            If _RecordId = -1 Then obj.LastSuccessfullRun = Now
             obj.NextRun = obj.NextScheduleDateTime(Now)
             obj.IsEnabled = chkIsEnabled.Checked
             obj.ForAdhoc = chkForAdhoc.Checked
