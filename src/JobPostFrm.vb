@@ -136,6 +136,7 @@ Public Class JobPostFrm
     End Sub
     Private Sub Reset()
         _RecordId = -1
+        txtGUID.Text = Guid.NewGuid.ToString.Replace("-", "").Substring(0, 10).ToUpper
         Me.Text = Res.GetRes("[New]", "")
     End Sub
 
