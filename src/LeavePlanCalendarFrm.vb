@@ -41,7 +41,7 @@ Public Class LeavePlanCalendarFrm
         Try
             ' Navigation on the timeline is limited to the chosen From–To range.
             SchedulerControl1.LimitInterval.Start = dtpFrom.DateTime
-            SchedulerControl1.LimitInterval.End = dtpTo.DateTime
+            SchedulerControl1.LimitInterval.End = dtpTo.DateTime.Date.AddDays(1)
             SchedulerControl1.Start = Today
             Using wcfProxy As New WCFReference.WCFServiceProvider
                 lstData = wcfProxy.channel.LeavePlanList(CurrentUser.CurrentCompany.CompanyId,
@@ -88,10 +88,11 @@ Public Class LeavePlanCalendarFrm
     End Sub
 
     Private Sub btnNew_Click(sender As Object, e As EventArgs) Handles btnNew.Click
-        Dim frm As New LeavePlanFrm
-        If frm.ShowDialog = Windows.Forms.DialogResult.OK Then
-            LoadData()
-        End If
+        Using frm As New LeavePlanFrm
+            If frm.ShowDialog = Windows.Forms.DialogResult.OK Then
+                LoadData()
+            End If
+        End Using
 
     End Sub
 
@@ -99,31 +100,33 @@ Public Class LeavePlanCalendarFrm
         Try
             ' Setting Handled keeps the scheduler's built-in appointment form from opening.
             e.Handled = True
-            Dim objRecordId As Integer = -1
+            Dim objRecordId As Integer = 0
             ' The sign of the appointment Id picks the editor. A positive Id is a leave plan, and
             ' a negative Id is a vacation record whose number is the Id negated.
             If CInt(e.Appointment.Id) <> 0 Then objRecordId = CInt(e.Appointment.Id)
 
             If objRecordId > 0 Then
-                Dim frm As New LeavePlanFrm With {._RecordId = objRecordId}
-                ' The timeline reloads after either OK or Ignore; any other result leaves it as it
-                ' is.
-                e.DialogResult = frm.ShowDialog
-                If e.DialogResult = DialogResult.OK Then
-                    LoadData()
-                ElseIf e.DialogResult = DialogResult.Ignore Then
-                    LoadData()
-                End If
+                Using frm As New LeavePlanFrm With {._RecordId = objRecordId}
+                    ' The timeline reloads after either OK or Ignore; any other result leaves it as it
+                    ' is.
+                    e.DialogResult = frm.ShowDialog
+                    If e.DialogResult = DialogResult.OK Then
+                        LoadData()
+                    ElseIf e.DialogResult = DialogResult.Ignore Then
+                        LoadData()
+                    End If
+                End Using
             ElseIf objRecordId < 0 Then
                 ' For example, Id -57 opens vacation record 57.
-                Dim frm As New LeaveFrm With {._RecordId = -objRecordId, .LeaveTypeId = Model.HR.hrLeaveType.hrVacation}
-                frm.DetailsBarCtl1.ListName = "hrVacation"
-                e.DialogResult = frm.ShowDialog
-                If e.DialogResult = DialogResult.OK Then
-                    LoadData()
-                ElseIf e.DialogResult = DialogResult.Ignore Then
-                    LoadData()
-                End If
+                Using frm As New LeaveFrm With {._RecordId = -objRecordId, .LeaveTypeId = Model.HR.hrLeaveType.hrVacation}
+                    frm.DetailsBarCtl1.ListName = "hrVacation"
+                    e.DialogResult = frm.ShowDialog
+                    If e.DialogResult = DialogResult.OK Then
+                        LoadData()
+                    ElseIf e.DialogResult = DialogResult.Ignore Then
+                        LoadData()
+                    End If
+                End Using
             End If
 
         Catch ex As Exception
