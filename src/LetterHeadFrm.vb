@@ -78,7 +78,8 @@ Public Class LetterHeadFrm
                     txtSignatureLeft.Value = LetterHead.SignatureLeft
                     txtSignatureTop.Value = LetterHead.SignatureTop
 
-                    ' Called after all fields are set because it may overwrite the Show flags.
+                    ' Called after all fields are set; IsLoading is True here, so the Show flags stay
+                    ' as loaded.
                     CustomizeControls()
                     DetailsBarCtl1.RecordInfo = LetterHead.RecordInfo
 
@@ -165,7 +166,9 @@ Public Class LetterHeadFrm
 
     Private Sub DetailsCtl1_SelectedRecordChanged(ByVal RecordId As Integer) Handles DetailsBarCtl1.SelectedRecordChanged
         _RecordId = RecordId
+        IsLoading = True
         BindDataRow()
+        IsLoading = False
     End Sub
 
     Private Sub DetailsCtl1_Save(ByRef e As SaveEventArgs) Handles DetailsBarCtl1.Save
@@ -187,13 +190,13 @@ Public Class LetterHeadFrm
 
     End Sub
     ''' <summary>
-    ''' Runs only after the first load; on later record changes it still runs and overrides the
-    ''' loaded Show flags. Type 1 clears and locks the Show boxes, types 2 to 4 tick and unlock all
+    ''' Runs only outside record loads, so it never overrides the loaded Show flags. Type 1
+    ''' clears and locks the Show boxes, types 2 to 4 tick and unlock all
     ''' of them. Any other value, including no selection, leaves the controls as they are.
     ''' </summary>
     Private Sub CustomizeControls()
-        ' BindDataRow sets rdoLetterHeadType during the first load, which raises
-        ' SelectedIndexChanged. This gate keeps that first bind from replacing the stored Show
+        ' BindDataRow sets rdoLetterHeadType during every load, which raises
+        ' SelectedIndexChanged. This gate keeps each bind from replacing the stored Show
         ' flags.
         If Not IsLoading Then
             Dim TypeId As Integer = rdoLetterHeadType.EditValue
