@@ -173,7 +173,7 @@ Module LocalMdl
                 Case "Login"
                     Ret = "Login"
                 Case "ModifiedBy"
-                    Ret = "Modified by: {2} on {3}"
+                    Ret = "Modified by: {0} on {1}"
                 Case "MultiSessionNotAllowed"
                     Ret = "Another session is already opened for {0}.{1}Do you want to terminate other session?"
                 Case "NamedUsersExceeded"
