@@ -49,8 +49,9 @@ Public Class LogFrm
                 Dim prevLog As Model.Common.Log = Nothing
                 ' The row below the focused one supplies the old values, so the comparison depends
                 ' on the grid's grouping and order by RecordId.
-                If grdvLog.GetNextVisibleRow(grdvLog.FocusedRowHandle) <> -1 Then
-                    prevLog = grdvLog.GetRow(grdvLog.GetNextVisibleRow(grdvLog.FocusedRowHandle))
+                Dim nextIndex As Integer = grdvLog.GetNextVisibleRow(grdvLog.GetVisibleIndex(grdvLog.FocusedRowHandle))
+                If nextIndex <> -1 Then
+                    prevLog = grdvLog.GetRow(grdvLog.GetVisibleRowHandle(nextIndex))
                 End If
 
                 Dim XMLSource As String = log.RecordXML
@@ -100,11 +101,12 @@ Public Class LogFrm
     Private Sub grdChildrenTables_DoubleClick(sender As Object, e As System.EventArgs) Handles grdChildrenTables.DoubleClick
         If grdvChildren.GetFocusedRow IsNot Nothing Then
             Dim table As Model.Common.LogTable = grdvChildren.GetFocusedRow
-            Dim frm As New LogFrm
-            frm.TableName = table.TableName
-            ' The child view keeps this RefId and changes only the table.
-            frm.RefId = RefId
-            frm.ShowDialog()
+            Using frm As New LogFrm
+                frm.TableName = table.TableName
+                ' The child view keeps this RefId and changes only the table.
+                frm.RefId = RefId
+                frm.ShowDialog()
+            End Using
         End If
     End Sub
 

@@ -498,7 +498,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return ShownHandles().IndexOf(rowHandle)
         End Function
 
-        Friend Function GetVisibleRowHandle(visibleIndex As Integer) As Integer
+        Public Function GetVisibleRowHandle(visibleIndex As Integer) As Integer
             Dim shown = ShownHandles()
             Return If(visibleIndex >= 0 AndAlso visibleIndex < shown.Count, shown(visibleIndex), GridControl.InvalidRowHandle)
         End Function
