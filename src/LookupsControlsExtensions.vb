@@ -116,10 +116,12 @@ Module LookupsControlsExtensions
 
         Dim LookupList = Lookups.GetLookupDataList(LookupType, WithNone, NoneText, GetCached, Param1, Param2, Param3)
 
-        ' A column is added on every call, so filling the same repository item twice gives it two
-        ' columns. The open tree shows LookupName per node, while the editor text uses
+        ' The column is added only when the repository item does not have it yet, so a refill
+        ' keeps one column. The open tree shows LookupName per node, while the editor text uses
         ' LookupNameAsPath.
-        ddl.TreeList.Columns.Add(New TreeListColumn() With {.FieldName = "LookupName", .Caption = "Lookup Name", .Name = "colLookupName2", .Visible = True})
+        If ddl.TreeList.Columns.ColumnByName("colLookupName2") Is Nothing Then
+            ddl.TreeList.Columns.Add(New TreeListColumn() With {.FieldName = "LookupName", .Caption = "Lookup Name", .Name = "colLookupName2", .Visible = True})
+        End If
 
         With ddl
             .ValueMember = "LookupId"

@@ -409,6 +409,9 @@ Namespace DevExpress.XtraTreeList.Columns
                 Add(c)
             Next
         End Sub
+        Public Function ColumnByName(name As String) As TreeListColumn
+            Return Me.FirstOrDefault(Function(c) c.Name = name)
+        End Function
         Protected Overrides Sub InsertItem(index As Integer, item As TreeListColumn)
             MyBase.InsertItem(index, item)
             item.Owner = _tree
