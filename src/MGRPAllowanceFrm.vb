@@ -90,6 +90,9 @@ Public Class MGRPAllowanceFrm
         If Me.txtName.Text = "" Then
             Me.err.SetError(Me.txtName, Res.GetRes("RequiredField"))
         End If
+        If Me.txtReference.Text = "" Then
+            Me.err.SetError(Me.txtReference, Res.GetRes("RequiredField"))
+        End If
         Return Not Me.err.HasErrors
     End Function
 

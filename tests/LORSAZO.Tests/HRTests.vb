@@ -221,6 +221,7 @@ Public Class HRTests
             Assert.Equal("Driver", s.channel.PositionRow(id).PositionName)
             id = NewFromList(Of MGRPAllowanceFrm)("MgrpAllowance", Sub(f)
                                                                       f.txtName.Text = "Housing"
+                                                                      f.txtReference.Text = "H-1"
                                                                       f.txtAmount.Value = 120
                                                                   End Sub, "AllowanceName", "Housing")
             Assert.Equal(120D, s.channel.MGRPAllowanceRow(id).Amount)
