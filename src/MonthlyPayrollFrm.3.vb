@@ -74,6 +74,7 @@ Partial Public Class MonthlyPayrollFrm
                 btnPostToOutstanding.Enabled = False
                 btnPostToHRPayments.Enabled = False
 
+                dtpWKMonth.Enabled = False
                 lblProgressStatus.Text = Res.GetRes("GeneratingMonthlyPayroll", "")
                 prg.EditValue = 0
                 prg.Visible = True
@@ -100,7 +101,7 @@ Partial Public Class MonthlyPayrollFrm
                         lstPayroll = sv.channel.PayrollGenerate(intCompanyId, intCurrentUserId, intWKYear, intWKMonth, -1)
                         prg.Properties.Maximum = lstPayroll.Count
                     Else
-                        prg.Properties.Maximum = grdvPayroll.SelectedRowsCount
+                        prg.Properties.Maximum = lstPayroll.Where(Function(x) x.IsSelected).Count
                     End If
 
                     For Each objPayroll As Payroll In lstPayroll
@@ -202,6 +203,7 @@ Partial Public Class MonthlyPayrollFrm
             btnUnPostAll.Enabled = True
             btnPostToOutstanding.Enabled = True
             btnPostToHRPayments.Enabled = True
+            dtpWKMonth.Enabled = True
             prg.Visible = False
             lblProgressStatus.Visible = False
         End Try
@@ -345,7 +347,7 @@ Partial Public Class MonthlyPayrollFrm
     Private Sub grdvPayroll_CustomRowFilter(sender As Object, e As RowFilterEventArgs) Handles grdvPayroll.CustomRowFilter
         Dim objPayroll As Payroll
         Dim view As GridView = sender
-        objPayroll = view.GetRow(e.ListSourceRow)
+        objPayroll = lstPayroll(e.ListSourceRow)
         ' Rows not marked deleted are left to the grid's normal filtering.
         If Not objPayroll Is Nothing AndAlso objPayroll.IsDeleted Then
             e.Visible = False
@@ -479,9 +481,9 @@ Partial Public Class MonthlyPayrollFrm
                         End If
                     End If
 
-                    ' Stopping here leaves the month partly written. In full mode the bulk delete
-                    ' has already run, so employees not yet reached have no saved rows.
-                    If StopJob Then Exit Sub
+                    ' Stopping is honoured only in selected mode. In full mode the bulk delete
+                    ' has already run, so the loop goes on until every employee is rewritten.
+                    If StopJob AndAlso blnWithSelected Then Exit Sub
 
                     prg.Position += 1
                     Application.DoEvents()
@@ -522,11 +524,9 @@ Partial Public Class MonthlyPayrollFrm
     Private Function ToDataTable(Of T)(ByVal data As IList(Of T), ColumnsList As String()) As DataTable
         Dim properties As System.ComponentModel.PropertyDescriptorCollection = System.ComponentModel.TypeDescriptor.GetProperties(GetType(T))
         Dim table As New DataTable()
-        For i As Integer = 0 To properties.Count - 1
-            Dim [property] As System.ComponentModel.PropertyDescriptor = properties(i)
-            If ColumnsList.Contains([property].Name) Then
-                table.Columns.Add([property].Name, [property].PropertyType)
-            End If
+        For i As Integer = 0 To ColumnsList.Count - 1
+            Dim [property] As System.ComponentModel.PropertyDescriptor = properties(ColumnsList(i))
+            table.Columns.Add([property].Name, [property].PropertyType)
         Next
         ' One buffer is reused for every row; DataTable.Rows.Add copies the values into the new
         ' row.
