@@ -12,6 +12,8 @@ Public Class MyCellStyleProvider
     Public Property StatusList As List(Of AttendanceStatus)
     Public Property DataSource As List(Of LeaveDay)
 
+    Private _descriptionFont As Font
+
     Protected ReadOnly Property Cells As List(Of LeaveDay)
         Get
             Return DataSource
@@ -30,13 +32,17 @@ Public Class MyCellStyleProvider
             ' Days without an entry keep the default look.
             If ld Is Nothing Then Return
             Dim status As AttendanceStatus = StatusList.FirstOrDefault(Function(x) x.StatusId = ld.StatusId)
+            If status Is Nothing Then Return
             cell.Description = status.StatusCode
             If cell.Description IsNot Nothing Then
                 cell.DescriptionAppearance = New DevExpress.Utils.AppearanceObject
                 ' The stored integer includes alpha; -65536 gives opaque red.
                 cell.DescriptionAppearance.ForeColor = Color.FromArgb(status.ForeColor)
                 cell.DescriptionAppearance.BackColor = Color.FromArgb(status.BackColor)
-                cell.DescriptionAppearance.Font = New Font(cell.Appearance.Font.FontFamily, 8, FontStyle.Bold)
+                If _descriptionFont Is Nothing OrElse Not _descriptionFont.FontFamily.Equals(cell.Appearance.Font.FontFamily) Then
+                    _descriptionFont = New Font(cell.Appearance.Font.FontFamily, 8, FontStyle.Bold)
+                End If
+                cell.DescriptionAppearance.Font = _descriptionFont
             End If
             cell.Appearance.ForeColor = Color.FromArgb(status.ForeColor)
             cell.Appearance.BackColor = Color.FromArgb(status.BackColor)
