@@ -145,7 +145,7 @@ Public Class NotfPlanFrm
     ''' </summary>
     Private Sub grdView_CustomRowFilter(sender As Object, e As DevExpress.XtraGrid.Views.Base.RowFilterEventArgs) Handles grdView.CustomRowFilter
         'hide deleted items
-        Dim cItem As NotfPlanItem = CType(sender, DevExpress.XtraGrid.Views.Grid.GridView).GetRow(e.ListSourceRow)
+        Dim cItem As NotfPlanItem = CType(sender, DevExpress.XtraGrid.Views.Grid.GridView).DataController.GetListSourceRow(e.ListSourceRow)
         If Not cItem Is Nothing Then
 
             If cItem.IsDeleted = True Then
