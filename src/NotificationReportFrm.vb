@@ -73,7 +73,7 @@ Public Class NotificationReportFrm
     End Sub
 
     Private Sub tabControl_Click(sender As Object, e As EventArgs) Handles tabControl.Click
-        Select Case tabControl.SelectedTabPage.Name
+        Select Case If(tabControl.SelectedTabPage Is Nothing, "", tabControl.SelectedTabPage.Name)
             Case tabDocument.Name: PlanId = Model.Common.PlanType.Documents
             Case tabPassportExpiry.Name: PlanId = Model.Common.PlanType.PassportExpiry
             Case tabIdExpiry.Name: PlanId = Model.Common.PlanType.IdExpiry
