@@ -253,7 +253,7 @@ Public Class POSCtrl
 
         ' A matching live line takes the scan as one more unit. Quantity, resource and notes only
         ' apply when a new line is created.
-        Dim Cartitem As Model.POS.InvoiceItem = posCart.Find(Function(x) x.ProductId = Product.ProductId AndAlso x.VariationId = Product.VariationId AndAlso Not x.IsDeleted)
+        Dim Cartitem As Model.POS.InvoiceItem = posCart.Find(Function(x) x.ProductId = Product.ProductId AndAlso x.VariationId = Product.VariationId AndAlso Not x.IsDeleted AndAlso x.ReturnOfInvoiceItemId = ReturnOfInvoiceItemId)
         If Not Cartitem Is Nothing Then
             Cartitem.Quantity += 1
         Else
@@ -292,7 +292,7 @@ Public Class POSCtrl
 
     Private Function GetProductCount(ProductId As Integer) As Decimal
         Dim qty As Integer
-        Dim ProductCart As List(Of Model.POS.InvoiceItem) = posCart.FindAll(Function(x) x.ProductId = ProductId)
+        Dim ProductCart As List(Of Model.POS.InvoiceItem) = posCart.FindAll(Function(x) x.ProductId = ProductId AndAlso Not x.IsDeleted)
         For Each p In ProductCart
             qty += p.Quantity
         Next
@@ -613,6 +613,12 @@ Public Class POSCtrl
                 ' get the grand total.
                 txtDiscount.Value = inv.DiscountAmount
                 qbCustomer.EditValue = inv.CustomerId
+                If inv.TransTypeId = Model.POS.psTransType.SalesReturn Then
+                    RemoveHandler chkIsReturn.CheckedChanged, AddressOf chkIsReturn_CheckedChanged
+                    chkIsReturn.Checked = True
+                    chkIsReturn.Enabled = False
+                    AddHandler chkIsReturn.CheckedChanged, AddressOf chkIsReturn_CheckedChanged
+                End If
                 CalculatTotals()
             End If
 
