@@ -56,11 +56,13 @@ Public Class POSInvoiceFrm
                     obj = svc.channel.POSInvoiceRow(-1, _RecordId)
                     ' A PaymentId of -1 means no payment is linked, so the payment fields stay at
                     ' zero.
+                    pay = Nothing
                     If obj.PaymentId <> -1 Then
                         pay = svc.channel.POSPaymentRow(obj.PaymentId)
                     End If
                     ' The delivery order is fetched only for order type 3, the same value that
                     ' shows the delivery tab, and only when one is linked.
+                    del = Nothing
                     If obj.OrderTypeId = 3 AndAlso obj.DeliveryOrderId <> -1 Then
                         del = svc.channel.DeliveryOrderRow(obj.DeliveryOrderId)
                     End If
@@ -87,6 +89,11 @@ Public Class POSInvoiceFrm
                     txtPaymentTotal.EditValue = CDec(txtPaymentSubTotal.EditValue) - CDec(txtChange.EditValue)
 
                     grdPayments.DataSource = pay.PaymentItems
+                Else
+                    txtChange.Value = 0
+                    txtPaymentSubTotal.EditValue = 0
+                    txtPaymentTotal.EditValue = 0
+                    grdPayments.DataSource = Nothing
                 End If
 
                 If Not del Is Nothing Then
@@ -98,6 +105,15 @@ Public Class POSInvoiceFrm
                     ddlStatus.EditValue = del.DeliveryStatusId
                     txtAddress.Text = del.Address
                     txtNote.Text = del.Note
+                Else
+                    txtArea.Text = ""
+                    txtAgent.Text = ""
+                    txtSlot.Text = ""
+                    dtpOrderDate.EditValue = Nothing
+                    txtOrderNo.Text = ""
+                    ddlStatus.EditValue = Nothing
+                    txtAddress.Text = ""
+                    txtNote.Text = ""
                 End If
 
             Else
