@@ -44,8 +44,11 @@ Public Class POSLocationFrm
                     qbPOSAccountId.EditValue = obj.POSAccountId
                     DetailsBarCtl1.RecordInfo = obj.RecordInfo
                     Text = obj.POSName
+                Else
+                    obj = New POSLocation
                 End If
             Else
+                obj = New POSLocation
                 Text = Res.GetRes("[New]", "")
             End If
             
