@@ -47,7 +47,7 @@ Public Class POSPaymentDetailsFrm
             Else
                 Me.Text = PublicMdl.Res.GetRes("[New]")
             End If
-            grdItems.DataSource = obj.PaymentItems
+            grdItems.DataSource = If(obj Is Nothing, Nothing, obj.PaymentItems)
             If Not obj Is Nothing Then
                 txtTotal.EditValue = obj.PaymentItems.Sum(Function(x As Model.POS.PaymentItem) x.Amount)
                 txtGrandTotal.EditValue = CDec(txtTotal.EditValue) - CDec(txtChange.EditValue)
