@@ -433,7 +433,6 @@ Partial Class POSPaymentFrm
         Me.colPaymentAmount.AppearanceHeader.Font = New System.Drawing.Font("Tahoma", 10.0!)
         Me.colPaymentAmount.AppearanceHeader.Options.UseFont = True
         Me.colPaymentAmount.Caption = "Amount"
-        Me.colPaymentAmount.ColumnEdit = Me.txtNote
         Me.colPaymentAmount.FieldName = "Amount"
         Me.colPaymentAmount.Name = "colPaymentAmount"
         Me.colPaymentAmount.Visible = True
@@ -453,6 +452,7 @@ Partial Class POSPaymentFrm
         Me.colNotes.AppearanceHeader.Font = New System.Drawing.Font("Tahoma", 10.0!)
         Me.colNotes.AppearanceHeader.Options.UseFont = True
         Me.colNotes.Caption = "Notes"
+        Me.colNotes.ColumnEdit = Me.txtNote
         Me.colNotes.FieldName = "Notes"
         Me.colNotes.MinWidth = 15
         Me.colNotes.Name = "colNotes"
