@@ -70,7 +70,7 @@ Public Class POSPaymentFrm
         Try
             If IsValidForm() Then
                 If txtOnAccount.Value > 0 Then
-                    Dim bFlag As Boolean = False
+                    Dim bFlag As Boolean = True
                     If CustomerId = -1 Then
                         bFlag = False
                     End If
@@ -129,6 +129,7 @@ Public Class POSPaymentFrm
                         ' The invoice is saved first so its new id can replace the [New]
                         ' placeholder in the allocations.
                         inv.InvoiceId = svc.channel.POSInvoiceSave(inv, CurrentPOSUser.UserId)
+                        InvoiceId = inv.InvoiceId
                     End If
                     If pym IsNot Nothing Then
                         pym.PaymentId = svc.channel.POSPaymentSave(pym, CurrentPOSUser.UserId)
@@ -201,7 +202,7 @@ Public Class POSPaymentFrm
                 Next
             End Using
         Catch ex As Exception
-            XtraMessageBox.Show(ex.Message, Me.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Throw
         End Try
     End Sub
     Private Sub AllocatePayments()
@@ -235,7 +236,7 @@ Public Class POSPaymentFrm
             Next
             grdPaymentAllocation.RefreshDataSource()
         Catch ex As Exception
-            XtraMessageBox.Show(ex.Message, Me.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Throw
         End Try
     End Sub
     Private Sub txtDue_Click(sender As Object, e As EventArgs) Handles txtDue.Click
