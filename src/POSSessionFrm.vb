@@ -138,7 +138,6 @@ Public Class POSSessionFrm
     ''' This is shared by the Summary button (preview) and the post-close prompt (direct print).
     ''' </summary>
     Private Sub PrintPreview(dest As FReport.ReportDestination)
-        Dim rpt As New FastReport.Report
         Dim rptParams As New List(Of ReportParameter)
         rptParams.Add(New ReportParameter() With {.ParameterName = "PrintedBy", .ParameterValue = CurrentUser.DisplayName})
         rptParams.Add(New ReportParameter() With {.ParameterName = "CompanyId", .ParameterValue = CurrentUser.CurrentCompany.CompanyId.ToString})
