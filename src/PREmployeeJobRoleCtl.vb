@@ -198,7 +198,7 @@ Public Class PREmployeeJobRoleCtl
 
     Private Sub grdView_CustomRowFilter(sender As Object, e As DevExpress.XtraGrid.Views.Base.RowFilterEventArgs) Handles grdView.CustomRowFilter
         Dim view As Views.Grid.GridView = CType(sender, Views.Grid.GridView)
-        Dim row As PREmployeeJobRole = CType(view.GetRow(e.ListSourceRow), PREmployeeJobRole)
+        Dim row As PREmployeeJobRole = CType(view.DataController.GetListSourceRow(e.ListSourceRow), PREmployeeJobRole)
         If Not row Is Nothing Then
             ' Deleted rows stay in the list so the save still sends them; they are only hidden
             ' here.
@@ -229,8 +229,8 @@ Public Class PREmployeeJobRoleCtl
 
     Private Sub grdView_KeyDown(sender As Object, e As KeyEventArgs) Handles grdView.KeyDown
 
-        ' With no focused row, a blank row is added so F1 and Delete have a target.
-        If IsNothing(FocusedRow) Then
+        ' With no focused row, a blank row is added on F1 so the browse has a target.
+        If IsNothing(FocusedRow) AndAlso e.KeyCode = 112 Then
             CType(grdData.DataSource, System.ComponentModel.BindingList(Of PREmployeeJobRole)).Add(New PREmployeeJobRole)
             RefreshFocusedRow()
         End If
