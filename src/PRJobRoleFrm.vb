@@ -134,6 +134,11 @@ Public Class PRJobRoleFrm
         ' Back to -1 so the next save inserts a new role instead of updating the one just saved.
         _RecordId = -1
         txtName.Text = ""
+        ddlJobRoleGroup.EditValue = -1
+        txtDescription.Text = ""
+        txtContractMonthlySalary.EditValue = 0D
+        PREmployeeJobRoleCtl1.ReferId = _RecordId
+        PREmployeeJobRoleCtl1.BindData()
         Text = Res.GetRes("[New]")
     End Sub
 
