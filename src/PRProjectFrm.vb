@@ -111,6 +111,9 @@ Public Class PRProjectFrm
 
                     DetailsBarCtl1.RecordInfo = obj.RecordInfo
                     Me.Text = obj.ProjectName
+                Else
+                    obj = New PRProject
+                    Me.Text = ""
                 End If
             Else
                 obj = New PRProject
@@ -252,7 +255,7 @@ Public Class PRProjectFrm
     Private Sub grdView_CustomRowFilter(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.RowFilterEventArgs) Handles grdView.CustomRowFilter
         ' Deleted job roles stay in the bound list and are only hidden here. They still reach the
         ' service in JobRoles with IsDeleted set, so the grid must not remove them.
-        Dim objItem As PRProjectJobRole = CType(sender, GridView).GetRow(e.ListSourceRow)
+        Dim objItem As PRProjectJobRole = CType(sender, GridView).DataController.GetListSourceRow(e.ListSourceRow)
         If Not objItem Is Nothing AndAlso objItem.IsDeleted Then
             e.Visible = False
             e.Handled = True
