@@ -453,12 +453,14 @@ Public Class PRProjectsSheetFrm
     ''' </summary>
     Private Sub btnPrevMonth_Click(sender As Object, e As EventArgs) Handles btnPrevMonth.Click
         dtpWKMonth.EditValue = CDate(dtpWKMonth.EditValue).AddMonths(-1)
+        If HasChanges Then Exit Sub
         BindCalDay()
         BindCalMonth()
     End Sub
 
     Private Sub btnNexMonth_Click(sender As Object, e As EventArgs) Handles btnNexMonth.Click
         dtpWKMonth.EditValue = CDate(dtpWKMonth.EditValue).AddMonths(1)
+        If HasChanges Then Exit Sub
         BindCalDay()
         BindCalMonth()
     End Sub
@@ -771,14 +773,15 @@ Public Class PRProjectsSheetFrm
     End Sub
 
     ''' <summary>
-    ''' Returns True only when the user picks Cancel, and callers then abort the refresh, close or
-    ''' change. Yes saves first, and No drops the unsaved-changes flag.
+    ''' Returns True when the user picks Cancel or when Yes does not complete the save, and callers
+    ''' then abort the refresh, close or change. Yes saves first, and No drops the unsaved-changes flag.
     ''' </summary>
     Private Function AvoidChanges() As Boolean
         If HasChanges Then
             Select Case XtraMessageBox.Show(String.Format(Res.GetRes("WantToSaveProjectChanges", ""), ddlProject.Text, dtpWKMonth.Text), Me.ProductName, MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
                 Case Windows.Forms.DialogResult.Yes
                     btnSave_Click(Nothing, Nothing)
+                    Return HasChanges
                 Case Windows.Forms.DialogResult.No
                     HasChanges = False
                 Case Windows.Forms.DialogResult.Cancel
