@@ -332,7 +332,7 @@ Public Class PRProjectsSheetTempFrm
     Private Sub grdvCalDay_CustomDrawCell(sender As Object, e As DevExpress.XtraGrid.Views.Base.RowCellCustomDrawEventArgs) Handles grdvCalDay.CustomDrawCell
         ' Contains is case-sensitive. It matches the colatt_N day columns but not colAttTotal.
         If e.Column.Name.Contains("att") Then
-            If e.Column.Name.Contains("att") Then
+            If e.Column.Name.Contains("att") AndAlso e.CellValue IsNot Nothing AndAlso Not IsDBNull(e.CellValue) Then
 
                 Dim status As AttendanceStatus = (From c In lstStatus Where c.StatusId = CInt(e.CellValue)).FirstOrDefault
                 e.Appearance.BackColor = Color.FromArgb(status.BackColor)
@@ -376,12 +376,16 @@ Public Class PRProjectsSheetTempFrm
     ''' loaded.
     ''' </summary>
     Private Sub btnPrevMonth_Click(sender As Object, e As EventArgs) Handles btnPrevMonth.Click
+        Dim oldMonth As Object = dtpWKMonth.EditValue
         dtpWKMonth.EditValue = CDate(dtpWKMonth.EditValue).AddMonths(-1)
+        If Object.Equals(dtpWKMonth.EditValue, oldMonth) Then Return
         BindCalDay()
     End Sub
 
     Private Sub btnNexMonth_Click(sender As Object, e As EventArgs) Handles btnNexMonth.Click
+        Dim oldMonth As Object = dtpWKMonth.EditValue
         dtpWKMonth.EditValue = CDate(dtpWKMonth.EditValue).AddMonths(1)
+        If Object.Equals(dtpWKMonth.EditValue, oldMonth) Then Return
         BindCalDay()
 
     End Sub
@@ -536,8 +540,8 @@ Public Class PRProjectsSheetTempFrm
                         'TO BE ALIGNED WITH THE DEFAULT EXCEL TEMPLATE
                         For i As Integer = 1 To DaysCount
                             ' Days already holding one of these status ids keep their value. Only
-                            ' the other days are overwritten from the sheet.
-                            If Not CInt(rowGrid("Att_" & i.ToString)) = 1 AndAlso
+                            ' the other days, empty ones included, are overwritten from the sheet.
+                            If IsDBNull(rowGrid("Att_" & i.ToString)) OrElse Not CInt(rowGrid("Att_" & i.ToString)) = 1 AndAlso
                                 Not CInt(rowGrid("Att_" & i.ToString)) = 2 AndAlso
                                 Not CInt(rowGrid("Att_" & i.ToString)) = 3 AndAlso
                                 Not CInt(rowGrid("Att_" & i.ToString)) = 4 AndAlso
@@ -621,14 +625,15 @@ Public Class PRProjectsSheetTempFrm
 
     End Sub
     ''' <summary>
-    ''' Returns True only when the user cancels. Yes saves and then lets the action continue, and No
-    ''' discards the changes flag.
+    ''' Returns True when the user cancels, or answers Yes and the save fails. A Yes whose save
+    ''' succeeds lets the action continue, and No discards the changes flag.
     ''' </summary>
     Private Function AvoidChanges() As Boolean
         If HasChanges Then
             Select Case XtraMessageBox.Show(String.Format(Res.GetRes("WantToSaveProjectChanges", ""), ddlProject.Text, dtpWKMonth.Text), Me.ProductName, MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
                 Case Windows.Forms.DialogResult.Yes
                     btnSave_Click(Nothing, Nothing)
+                    If HasChanges Then Return True
                 Case Windows.Forms.DialogResult.No
                     HasChanges = False
                 Case Windows.Forms.DialogResult.Cancel
