@@ -53,7 +53,7 @@ Public Class PRSalesIncentiveFrm
                     txtNote.Text = obj.Note
 
                     dtpIncentiveDate.DateTime = obj.IncentiveDate
-                    If IsDate(obj.WKDate) Then txtWKDate.Text = obj.WKDate.Value.FormatAsDate
+                    If IsDate(obj.WKDate) Then txtWKDate.Text = obj.WKDate.Value.FormatAsDate Else txtWKDate.Text = ""
 
                     grdData.DataSource = obj.SalesIncentiveItems
                     ValidateSalesAgents()
@@ -131,6 +131,12 @@ Public Class PRSalesIncentiveFrm
 
     Private Sub Reset()
         _RecordId = -1
+        obj = New Model.HR.PRSalesIncentive
+        ddlProject.FillLookup(Model.Common.LookupTypeEnum.Projects, False, "", True, True, -1, -1, "")
+        txtNote.Text = ""
+        txtWKDate.Text = ""
+        grdData.DataSource = obj.SalesIncentiveItems
+        ValidateSalesAgents()
         Me.Text = Res.GetRes("[New]", "")
     End Sub
 
@@ -159,6 +165,7 @@ Public Class PRSalesIncentiveFrm
                 btnValidate.Enabled = True
             End If
         Catch ex As Exception
+            grdData.DataSource = obj.SalesIncentiveItems
             SMessage.Show(ex, "")
         End Try
     End Sub
@@ -229,6 +236,7 @@ Public Class PRSalesIncentiveFrm
             ' the full list.
             chkAlert1.Checked = False
         Else
+            chkAlert1.Checked = False
             chkAlert1.Visible = False
         End If
     End Sub
