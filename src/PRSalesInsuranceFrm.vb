@@ -119,6 +119,7 @@ Public Class PRSalesInsuranceFrm
         End Try
     End Sub
     Private Function Save(ByVal WithPost As Boolean) As Boolean
+        Dim postedHere As Boolean = False
         Try
             If Not IsValidForm() Then Return False
 
@@ -132,6 +133,7 @@ Public Class PRSalesInsuranceFrm
                 End If
                 obj.IsPosted = True
                 obj.PostDate = Now()
+                postedHere = True
             End If
 
             obj.CompanyId = CurrentUser.CurrentCompany.CompanyId
@@ -146,6 +148,7 @@ Public Class PRSalesInsuranceFrm
                 ' Keeps the id returned by the service; UnPost sends this id.
                 _RecordId = ws.channel.PRSalesInsuranceSave(obj, CurrentUser.UserId)
             End Using
+            obj.SalesInsuranceId = _RecordId
             Me.DetailsBarCtl1.PostButton = True
             Me.DetailsBarCtl1.UnPostButton = True
             ' Once posted, SetDocStatus disables Calculate so the saved items cannot be
@@ -153,6 +156,7 @@ Public Class PRSalesInsuranceFrm
             Me.SetDocStatus()
             Return True
         Catch ex As Exception
+            If postedHere Then obj.IsPosted = False
             SMessage.Show(ex)
             Return False
         End Try
@@ -204,6 +208,8 @@ Public Class PRSalesInsuranceFrm
     End Sub
     Private Sub Reset()
         _RecordId = -1
+        Me.BindDataRow()
+        Me.SetDocStatus()
         Me.Text = Res.GetRes("[New]")
     End Sub
 
