@@ -269,6 +269,8 @@ Public Class PersonalProfileCtrl
     Public Sub Reset()
         txtAddressLine1.Text = ""
         txtAddressLine2.Text = ""
+        txtAltAddressLine1.Text = ""
+        txtAltAddressLine2.Text = ""
         txtAltIdNumber.Text = ""
         txtAltMobileNo.Text = ""
         txtAltName.Text = ""
