@@ -218,9 +218,11 @@ Partial Public Class PolicyGeneralFrm
             End If
             ' The grids bind straight to obj's lists, so row edits change obj itself rather than a
             ' copy made here. Both the load path and the new-record path reach these lines.
-            grdIndemnity.DataSource = obj.IndemnityPolicy
-            grdResignation.DataSource = obj.ResignationPolicy
-            grdPolicyLeave.DataSource = obj.LeavePolicy
+            If obj IsNot Nothing Then
+                grdIndemnity.DataSource = obj.IndemnityPolicy
+                grdResignation.DataSource = obj.ResignationPolicy
+                grdPolicyLeave.DataSource = obj.LeavePolicy
+            End If
         Catch ex As Exception
             Call SMessage.Show(ex, "")
         End Try
