@@ -136,6 +136,9 @@ Public Class PositionFrm
     Private Sub Reset()
         _RecordId = -1
         txtName.Text = ""
+        txtAltPositionName.Text = ""
+        txtDescription.Text = ""
+        ddlPositionGroup.FillLookup(LookupTypeEnum.PositionGroup)
         Me.Text = PublicMdl.Res.GetRes("[New]")
     End Sub
 
