@@ -341,7 +341,10 @@ Partial Public Class ProductFrm
     ''' </summary>
     Private Sub DetailsCtl1_SelectedRecordChanged(RecordId As Integer) Handles DetailsBarCtl1.SelectedRecordChanged
         _RecordId = RecordId
+        grdMovement.DataSource = Nothing
+        grdOrdersHistory.DataSource = Nothing
         BindDataRow()
+        If tabProduct.SelectedTabPage Is tabMovementHistory Then BindProductMovement()
     End Sub
 
     ''' <summary>
@@ -361,6 +364,15 @@ Partial Public Class ProductFrm
         txtSKU.Text = ""
         txtUPC.Text = ""
         txtShortDescription.Text = ""
+        txtLongDescription.Text = ""
+        txtLength.Value = 0
+        txtWidth.Value = 0
+        txtHeight.Value = 0
+        txtWeight.Value = 0
+        txtFixedCOG.Value = 0
+        obj = New Product
+        grdVariations.DataSource = obj.ProductVariations
+        grdChildren.DataSource = obj.ProductChildren
         PhotoCtl1.Reset()
         Me.Text = PublicMdl.Res.GetRes("[New]")
     End Sub
@@ -388,7 +400,7 @@ Partial Public Class ProductFrm
                     grdMovement.DataSource = UnitMeasures
                     ' Order history is filtered from the same movement result by trans type ids 2,
                     ' 3, 9 and 10, so no second service call is made.
-                    grdOrdersHistory.DataSource = UnitMeasures.Where(Function(x) x.TransTypeId = 2 OrElse x.TransTypeId = 3 OrElse x.TransTypeId = 9 OrElse x.TransTypeId = 10)
+                    grdOrdersHistory.DataSource = UnitMeasures.Where(Function(x) x.TransTypeId = 2 OrElse x.TransTypeId = 3 OrElse x.TransTypeId = 9 OrElse x.TransTypeId = 10).ToList()
                 End Using
             End If
         End If
