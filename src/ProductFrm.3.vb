@@ -203,7 +203,7 @@ Partial Public Class ProductFrm
                             ' edited in code rather than by typing.
                             DetailsBarCtl1.SetMode(DetailsBarCtl.DocMode.Changed)
                             grdvChildren.RefreshData()
-                            RefreshFocusedRow()
+                            RefreshFocusedRowChild()
                         End If
                     End If
                 ElseIf e.KeyCode = Keys.Delete Then
@@ -249,7 +249,7 @@ Partial Public Class ProductFrm
         Try
             ' Labels print only for a product whose id is not -1.
             If Not obj Is Nothing AndAlso obj.ProductId <> -1 Then
-                Dim rpt As New FastReport.Report()
+                Using rpt As New FastReport.Report()
                 Dim Params As List(Of Model.Common.ReportParameter) = New List(Of Model.Common.ReportParameter)
                 Params.Add(New Model.Common.ReportParameter With {.ParameterName = "ProductIds", .ParameterValue = obj.ProductId.ToString})
                 ' Invoice, transaction and count sheet ids are passed as -1, leaving ProductIds as
@@ -262,6 +262,7 @@ Partial Public Class ProductFrm
                 ' Prices on the label use the current company's local currency code.
                 Params.Add(New Model.Common.ReportParameter With {.ParameterName = "CurrencyCode", .ParameterValue = PublicMdl.CurrentUser.CurrentCompany.LCCurrencyCode})
                 FReport.Show(Me.Text, "inProductBarcodeRpt", Params, dest, "")
+                End Using
             End If
         Catch ex As Exception
             SMessage.Show(ex, "")
