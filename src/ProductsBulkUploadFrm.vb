@@ -61,6 +61,8 @@ Public Class ProductsBulkUploadFrm
                 ' Opening a file replaces all rows from the previous file.
                 lst.Clear()
                 grdData.DataSource = Nothing
+                btnSave.Enabled = False
+                grpSave.Visible = False
 
                 For Each row As DataRow In dt.Rows
                     ' The spreadsheet's column order is fixed: SKU comes before UPC here, even
@@ -106,6 +108,7 @@ Public Class ProductsBulkUploadFrm
                 ' The text is cleared on each pass so that validating again does not append the
                 ' same messages twice.
                 fileRow.ErrorText = ""
+                fileRow.HasError = False
                 ' A name that is not in the lookup list comes back as -1, the same value passed as
                 ' the fallback. The check below relies on that.
                 fileRow.ProductTypeId = Lookups.GetLookupId(Model.Common.LookupTypeEnum.ProductType, fileRow.ProductTypeName, True, -1)
