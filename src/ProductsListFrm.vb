@@ -185,7 +185,7 @@ Public Class ProductsListFrm
         Try
 
             If grdView.GetFocusedRow IsNot Nothing AndAlso Not grdView.IsGroupRow(grdView.FocusedRowHandle) Then
-                If btnNew.Visibility = BarItemVisibility.Always Then
+                If btnEdit.Visibility = BarItemVisibility.Always Then
                     Dim id As Integer = grdView.GetFocusedRowCellValue(_ValueMember)
                     If OpenDetailsFormOutOfList(ListType.Product, id) = DialogResult.OK Then BindData(True)
                 End If
@@ -292,7 +292,7 @@ Public Class ProductsListFrm
             Dim txt As DevExpress.XtraEditors.ButtonEdit = sender
             ' A hit clears the box for the next scan. A miss selects the text so the next scan
             ' overwrites it.
-            If QuickSearch(txt.EditValue.ToString) Then
+            If QuickSearch(Convert.ToString(txt.EditValue)) Then
                 txt.EditValue = ""
             Else
                 txt.SelectAll()
@@ -303,7 +303,7 @@ Public Class ProductsListFrm
     End Sub
     Private Sub txtSearch_ButtonClick(sender As Object, e As ButtonPressedEventArgs) Handles txtBarcodeNo.ButtonClick
         Dim txt As DevExpress.XtraEditors.ButtonEdit = sender
-        QuickSearch(txt.EditValue.ToString)
+        QuickSearch(Convert.ToString(txt.EditValue))
         ' The button clears the box whether or not the search matched.
         txt.EditValue = ""
     End Sub
