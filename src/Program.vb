@@ -36,9 +36,10 @@ Module Program
                 UpdatesAvailable = CheckForUpdates()
             Else
                 XtraMessageBox.Show(WCFUrlErr, Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                ' UpdatesAvailable stays False on this path, so once this form closes, the
-                ' saved-credentials step below still runs.
+                ' UpdatesAvailable stays False on this path, but once this form closes, Main ends
+                ' without running the saved-credentials step below.
                 Application.Run(New LoginFrm With {.WrongWCFURL = True})
+                Return
             End If
 
             ' CheckForUpdates returns True only after the updater has started and Application.Exit
