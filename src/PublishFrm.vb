@@ -234,7 +234,7 @@ Public Class PublishFrm
     End Sub
 
     Private Sub grdView_CustomRowFilter(sender As Object, e As DevExpress.XtraGrid.Views.Base.RowFilterEventArgs) Handles grdView.CustomRowFilter
-        Dim row = CType(CType(sender, DevExpress.XtraGrid.Views.Grid.GridView).GetRow(e.ListSourceRow), PublishRecepient)
+        Dim row = CType(obj.Recepients(e.ListSourceRow), PublishRecepient)
         ' Deletion is only a flag: removed rows stay in obj.Recepients with IsChanged set so the
         ' deletion reaches the service on save, and this filter hides them from the grid.
         If Not row Is Nothing AndAlso row.IsDeleted = True Then
@@ -273,15 +273,16 @@ Public Class PublishFrm
 
     Private Sub btnValidateEmails_Click(sender As Object, e As EventArgs) Handles btnValidateEmails.Click
         For Each rec In obj.Recepients
+            If rec.IsDeleted = True Then Continue For
             ' One Email value may hold several addresses separated by ";", and each part is
             ' checked on its own.
-            Dim lst = rec.Email.Split(";"c)
+            Dim lst = If(rec.Email, "").Split(";"c)
             For Each item In lst
                 ' The check stops at the first bad address and copies it to the clipboard so the
                 ' user can find it. Send stays disabled in that case.
                 If Not Expressions.IsEmailFormat(item) Then
                     XtraMessageBox.Show($"Invalid Email Format:{item}", ProductName, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-                    Clipboard.SetText(item)
+                    If item <> "" Then Clipboard.SetText(item)
                     Return
                 End If
             Next
