@@ -61,7 +61,7 @@ Public Class QBrowse
     ''' result gives Nothing.
     ''' </summary>
     Public Shared Function ShowListViewProducts(ByVal TargetId As Model.Inventory.ProductListTargetEnum, WarehouseId As Integer, VendorId As Integer) As List(Of Model.Inventory.Product)
-        Dim frm As New LORSAZO.ProductsListFrm
+        Using frm As New LORSAZO.ProductsListFrm
         frm.WarehouseId = WarehouseId
         frm.TargetId = TargetId
         frm.VendorId = VendorId
@@ -70,5 +70,6 @@ Public Class QBrowse
         Else
             Return Nothing
         End If
+        End Using
     End Function
 End Class
