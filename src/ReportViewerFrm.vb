@@ -23,6 +23,8 @@ Public Class ReportViewerFrm
     Public Property ReportTitle() As String
     Public Property rpt() As FastReport.Report
     Public Property IsCustomized() As Boolean
+    ' True once rpt holds a report that this form fetched itself and must dispose.
+    Private ownsReport As Boolean
 
     Private Sub FReportViewerFrm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
@@ -67,11 +69,18 @@ Public Class ReportViewerFrm
             If ListHelper.OpenDetailsFormOutOfList(ListType.coLetterHead, LetterHeadId) = Windows.Forms.DialogResult.OK Then
                 ' The report is fetched again with the same parameters, so the edited letterhead
                 ' appears.
+                Dim oldRpt As FastReport.Report = rpt
                 rpt = FReport.GetReport(Me.ReportFileName, Me.ReportFolderName, params)
                 ShowReport()
+                If ownsReport AndAlso oldRpt IsNot Nothing Then oldRpt.Dispose()
+                ownsReport = True
             End If
         End If
 
+    End Sub
+
+    Private Sub ReportViewerFrm_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        If ownsReport AndAlso rpt IsNot Nothing Then rpt.Dispose()
     End Sub
 
     Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnCancel.Click
