@@ -82,6 +82,7 @@ Public Class ReturnItemsFrm
                             Else
                                 Call SearchSetFocus()
                             End If
+                            frm.Dispose()
                         End If
 
 
