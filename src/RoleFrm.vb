@@ -147,6 +147,9 @@ Public Class RoleFrm
 
     Private Sub Reset()
         _RecordId = -1
+        txtRoleName.Text = ""
+        ddlRoleType.FillLookup(LookupTypeEnum.Role)
+        chkRequiresComplexPassword.Checked = False
         UserRoleOUCtl1.Reset()
 
         Me.Text = Res.GetRes("[New]")
