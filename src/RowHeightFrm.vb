@@ -11,7 +11,7 @@ Public Class RowHeightFrm
         ' CInt throws if the stored text is not a whole number, so a bad saved value stops the
         ' form from loading.
         txtRowHeight.Value = CInt(Reg.Get(ControlHeight, "-1"))
-        txtIconSize.Value = CInt(Reg.Get("DrawerIconSize", "16"))
+        txtIconSize.Value = CInt(Reg.Get(IconSize, "16"))
         ' The caller must set WithIconSize before the form loads; otherwise icon size is shown but
         ' read-only.
         If Not WithIconSize Then
