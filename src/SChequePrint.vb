@@ -29,7 +29,7 @@ Public Class SChequePrint
             page1.ReportTitle.CreateUniqueName()
             ' The title band spans the whole page, so every text box is placed at absolute
             ' positions on it.
-            page1.ReportTitle.Height = page1.PaperHeight
+            page1.ReportTitle.Height = page1.PaperHeight * FastReport.Utils.Units.Millimeters
             With des
 
                 Dim Text = ""
