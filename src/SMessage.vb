@@ -13,10 +13,11 @@ Public Class SMessage
         ' The failure is logged before the dialog opens, so it is recorded whatever the user
         ' clicks.
         Call ErrorLog(ex)
-        Dim frm As New ExceptionFrm
-        frm.ex = ex
-        frm.ExtraInfo = ExtraInfo
-        frm.ShowDialog()
+        Using frm As New ExceptionFrm
+            frm.ex = ex
+            frm.ExtraInfo = ExtraInfo
+            frm.ShowDialog()
+        End Using
     End Sub
 
     Private Shared Sub ErrorLog(ex As Exception)
