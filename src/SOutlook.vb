@@ -25,6 +25,8 @@ Public Class SOutlook
         item = (CType(oApp.CreateItem(Microsoft.Office.Interop.Outlook.OlItemType.olMailItem), Microsoft.Office.Interop.Outlook.MailItem))
         item.Subject = Subject
         item.To = [To]
+        item.CC = CC
+        item.BCC = BCC
         ' Attached only if the file exists, so a failed write leaves the draft without one.
         If fileName <> "" AndAlso System.IO.File.Exists(fileName) Then
             item.Attachments.Add(fileName, Microsoft.Office.Interop.Outlook.OlAttachmentType.olEmbeddeditem, 1, AttachmentDisplayName)

@@ -29,13 +29,15 @@ Namespace Microsoft.Office.Interop.Outlook
     Public Class MailItem
         Public Property Subject As String = ""
         Public Property [To] As String = ""
+        Public Property CC As String = ""
+        Public Property BCC As String = ""
         Public Property HTMLBody As String = ""
         Public ReadOnly Property Attachments As New Attachments
 
         Public Sub Display()
             Dim frm As New Form With {.Text = Subject, .Width = 600, .Height = 400, .StartPosition = FormStartPosition.CenterScreen}
             frm.Controls.Add(New TextBox With {.Multiline = True, .ReadOnly = True, .Dock = DockStyle.Fill, .ScrollBars = ScrollBars.Both,
-                .Text = "To: " & [To] & vbCrLf & "Subject: " & Subject & vbCrLf & "Attachments: " & String.Join(", ", Attachments) & vbCrLf & vbCrLf & HTMLBody})
+                .Text = "To: " & [To] & vbCrLf & "CC: " & CC & vbCrLf & "BCC: " & BCC & vbCrLf & "Subject: " & Subject & vbCrLf & "Attachments: " & String.Join(", ", Attachments) & vbCrLf & vbCrLf & HTMLBody})
             frm.Show()
         End Sub
     End Class
