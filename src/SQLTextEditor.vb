@@ -47,7 +47,7 @@ Public Class SQLTextEditor
     End Property
     Private Sub SQLTextEditor_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Falls back to 12.0 when nothing is stored under SQLFontSize.
-        SQLFontSize = CSng(Reg.Get("SQLFontSize", "12.0"))
+        SQLFontSize = CSng(Reg.Get("SQLFontSize", "12"))
     End Sub
     Private Sub txtSQLStatement_MouseWheel(sender As Object, e As MouseEventArgs) Handles txtSQLStatement.MouseWheel
         ' Equality, not a flag test: Ctrl held together with Shift or Alt leaves the size alone.
@@ -55,7 +55,7 @@ Public Class SQLTextEditor
             ' Each wheel step changes the size by half a point; a zero Delta shrinks it.
             If e.Delta > 0 Then
                 SQLFontSize += 0.5F
-            Else
+            ElseIf SQLFontSize > 0.5F Then
                 SQLFontSize -= 0.5F
             End If
 
@@ -152,8 +152,8 @@ Public Class SQLTextEditor
 
         Dim startChar As Integer = -1
         Dim finishChar As Integer
-        ' The While test also ends the loop when an unclosed quote has set startChar to length, so
-        ' IndexOf is never given a start index past the end.
+        ' An unclosed quote sets startChar to length - 1, so the next IndexOf starts at length,
+        ' which it accepts, and is never given a start index past the end.
         While startChar < length
             startChar = text.IndexOf(StringStartChar, startChar + 1)
             If startChar = -1 Then
@@ -162,7 +162,7 @@ Public Class SQLTextEditor
 
             finishChar = text.IndexOf(StringStartChar, startChar + 1)
             If finishChar = -1 Then
-                finishChar = length
+                finishChar = length - 1
             End If
 
             ' For 'ab' at index 0 the closing quote is at 3, so the range is 3 - 0 + 1 = 4
