@@ -80,7 +80,10 @@ Public Class SalesContractsDuePaymentsFrm
                 Dim selRows() As Integer = grdvData.GetSelectedRows
                 For iRowIdx As Integer = 0 To selRows.Length - 1
                     Dim irow As Integer = selRows(iRowIdx)
-                    SelectedItems.Add(grdvData.GetRow(irow))
+                    Dim item As Schedule = TryCast(grdvData.GetRow(irow), Schedule)
+                    If item IsNot Nothing Then
+                        SelectedItems.Add(item)
+                    End If
                 Next
                 ' With no checked rows, the dialog stays open with a warning instead of returning
                 ' OK.
