@@ -88,6 +88,7 @@ Partial Class SalesIncentiveByEmployeeFrm
         Me.grdvData.Bands.AddRange(New DevExpress.XtraGrid.Views.BandedGrid.GridBand() {Me.GridBand1, Me.gridBand2, Me.gridBand3})
         Me.grdvData.Columns.AddRange(New DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn() {Me.colProjectName, Me.colJobRole, Me.colIncentiveDate, Me.colWKDate, Me.colNote, Me.colAmount, Me.colIsPaid, Me.colSalesIncentiveNote, Me.colSalesInsuranceNote})
         FormatRule1.ApplyToRow = True
+        FormatRule1.Column = Me.colIsPaid
         FormatRule1.Name = "Format0"
         FormatConditionRuleValue1.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
         FormatConditionRuleValue1.Appearance.ForeColor = System.Drawing.Color.Red
