@@ -95,6 +95,8 @@ Public Class SalesInsuranceDueFrm
                     ' posts to the same payroll month.
                     wcf.channel.PRSalesInsuranceItemPost(selectedIds, dtpPayrollMonth.DateTime.Year, dtpPayrollMonth.DateTime.Month)
                 End Using
+            Else
+                Exit Sub
             End If
             'update info
             CalculateSalesInsurance()
@@ -138,6 +140,8 @@ Public Class SalesInsuranceDueFrm
                     ' lock check above.
                     wcf.channel.PRSalesInsuranceItemUnPost(selectedIds)
                 End Using
+            Else
+                Exit Sub
             End If
             'update info
             CalculateSalesInsurance()
