@@ -162,6 +162,7 @@ Public Class ScheduleCtrl
             Dim Amount As Decimal = 0
             Dim LCAmount As Decimal
             Dim Installments As Integer = CInt(txtInstallments.EditValue)
+            If Installments = 0 Then Return
             Dim StartDate As Date = dtpStartDate.EditValue
             Dim SelectedRows As Integer() = grdView.GetSelectedRows
             ' With no rows checked, every unsettled line is replaced and the total is spread
@@ -171,13 +172,18 @@ Public Class ScheduleCtrl
                     If r.SettledAmount = 0 Then r.IsDeleted = True
                 Next
                 For Each row As Schedule In lstSchedule
-                    If row.SettledAmount = 0 And Not row.IsDeleted Then
-                        Amount += row.SettledAmount
-                        row.IsDeleted = True
+                    If Not row.SettledAmount = 0 And Not row.IsDeleted Then
+                        Amount += row.Amount
                     End If
                 Next
                 Amount = TotalAmount - Amount
             Else
+                For Each ctr As Integer In SelectedRows
+                    If Not DirectCast(grdView.GetRow(ctr), Schedule).SettledAmount = 0 Then
+                        XtraMessageBox.Show(Res.GetRes("SettledRescheduleAlert", ""), Me.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                        Return
+                    End If
+                Next
                 Dim row As Schedule
                 For Each ctr As Integer In SelectedRows
                     row = grdView.GetRow(ctr)
@@ -193,6 +199,7 @@ Public Class ScheduleCtrl
             End If
             ' For example, 1000 over 4 installments gives an Amount of 250. With LCRateTrans 3.75,
             ' LCAmount is 937.5.
+            Dim SpreadAmount As Decimal = Amount
             Amount = Amount / Installments
 
             LCAmount = Amount * LCRateTrans
@@ -204,6 +211,10 @@ Public Class ScheduleCtrl
                     ' the month end and then carries forward, so Jan 31 becomes Feb 28 and then
                     ' Mar 28.
                     StartDate = StartDate.AddMonths(1)
+                    If i = Installments Then
+                        Amount = SpreadAmount - Amount * (Installments - 1)
+                        LCAmount = Amount * LCRateTrans
+                    End If
                     lstSchedule.Add(New Schedule With {.DueDate = StartDate, .PaymentTypeId = 3, .Amount = Amount, .LCAmount = LCAmount})
                 Next
                 grdData.DataSource = lstSchedule
@@ -218,7 +229,7 @@ Public Class ScheduleCtrl
     ''' Deleted lines are hidden rather than removed, so they still reach GetData and the save.
     ''' </summary>
     Private Sub grdView_CustomRowFilter(sender As Object, e As RowFilterEventArgs) Handles grdView.CustomRowFilter
-        Dim row As Schedule = DirectCast(sender, GridView).GetRow(e.ListSourceRow)
+        Dim row As Schedule = DirectCast(sender, GridView).DataController.GetListSourceRow(e.ListSourceRow)
         If row IsNot Nothing AndAlso row.IsDeleted Then
             e.Visible = False
             e.Handled = True
