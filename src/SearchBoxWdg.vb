@@ -98,6 +98,10 @@ Public Class SearchBoxWdg
             If SearchText = "" Then Exit Sub
             ' EditValue is the selected item's FormCode, which is sent to the service and also
             ' picks the list type for the details form.
+            If ddlSearchType.EditValue Is Nothing Then
+                ddlSearchType.Focus()
+                Exit Sub
+            End If
             Dim SearchType As String = ddlSearchType.EditValue.ToString
 
             Using DataSvc As New WCFServiceProvider
@@ -121,7 +125,7 @@ Public Class SearchBoxWdg
                             Exit Sub
                         End If
 
-                        Dim d As New QuickSearchFrm
+                        Using d As New QuickSearchFrm
                         d.lstQuickSearch = lstQSearchResult
                         ' Cancelling the picker opens nothing and puts the cursor back in the
                         ' search box.
@@ -132,6 +136,7 @@ Public Class SearchBoxWdg
                         Else
                             SearchSetFocus()
                         End If
+                        End Using
                 End Select
             End Using
         Catch ex As Exception
