@@ -110,16 +110,20 @@ Public Class SessionsFrm
             If DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(PublicMdl.Res.GetRes("ConfirmKillSessions", ""), SelectedRows), ProductName, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                 Dim CurrSession As USession
                 Using w As New WCFReference.WCFServiceProvider
-                    ' Checked rows on both tabs are ended here, whichever tab is showing, but the
-                    ' count in the confirmation covers only the active tab.
-                    For Each i As Integer In grdView.GetSelectedRows
-                        CurrSession = grdView.GetRow(i)
-                        w.channel.SessionEnd(CurrSession.UserId, False, CurrSession.SessionId, 1)
-                    Next
-                    For Each i As Integer In grdViewCached.GetSelectedRows
-                        CurrSession = grdViewCached.GetRow(i)
-                        w.channel.SessionEnd(CurrSession.UserId, False, CurrSession.SessionId, 1)
-                    Next
+                    ' Only the checked rows on the active tab are ended, matching the count in the
+                    ' confirmation.
+                    If tab.SelectedTabPage.Name = tabDB.Name Then
+                        For Each i As Integer In grdView.GetSelectedRows
+                            CurrSession = grdView.GetRow(i)
+                            w.channel.SessionEnd(CurrSession.UserId, False, CurrSession.SessionId, 1)
+                        Next
+                    End If
+                    If tab.SelectedTabPage.Name = tabCached.Name Then
+                        For Each i As Integer In grdViewCached.GetSelectedRows
+                            CurrSession = grdViewCached.GetRow(i)
+                            w.channel.SessionEnd(CurrSession.UserId, False, CurrSession.SessionId, 1)
+                        Next
+                    End If
                 End Using
             End If
             ' This runs whether or not the user confirmed, so the grids reload after a No as well.
