@@ -10,6 +10,8 @@ Public Class SignatoryFrm
     ''' </summary>
     Public _RecordId As Integer = -1
     Public lControl As ListCtl
+    Private Shared ReadOnly SampleUnderlinedFont As New Font("Arial", 11, FontStyle.Bold Or FontStyle.Underline)
+    Private Shared ReadOnly SampleNormalFont As New Font("Arial", 11, FontStyle.Bold)
 
     Sub New()
         MyBase.New()
@@ -108,6 +110,9 @@ Public Class SignatoryFrm
         ' Cleared first so errors from an earlier attempt do not block this save.
         err.ClearErrors()
         If txtName.Text = "" Then err.SetError(txtName, PublicMdl.Res.GetRes("RequiredField", ""))
+        If txtAltName.Text = "" Then err.SetError(txtAltName, PublicMdl.Res.GetRes("RequiredField", ""))
+        If txtPosition.Text = "" Then err.SetError(txtPosition, PublicMdl.Res.GetRes("RequiredField", ""))
+        If txtAltPosition.Text = "" Then err.SetError(txtAltPosition, PublicMdl.Res.GetRes("RequiredField", ""))
         Return Not err.HasErrors
     End Function
 #End Region
@@ -137,7 +142,7 @@ Public Class SignatoryFrm
         _RecordId = -1
         Me.Text = PublicMdl.Res.GetRes("[New]", "")
     End Sub
-    Private Sub txtName_EditValueChanged(sender As System.Object, e As System.EventArgs) Handles txtName.EditValueChanging, txtAltName.EditValueChanging, txtPosition.EditValueChanging, txtAltPosition.EditValueChanging, chkNameUnderlined.CheckedChanged, chkPositionUnderlined.CheckedChanged, chkIsReversed.CheckedChanged
+    Private Sub txtName_EditValueChanged(sender As System.Object, e As System.EventArgs) Handles txtName.EditValueChanged, txtAltName.EditValueChanged, txtPosition.EditValueChanged, txtAltPosition.EditValueChanged, chkNameUnderlined.CheckedChanged, chkPositionUnderlined.CheckedChanged, chkIsReversed.CheckedChanged
         FormatSample()
     End Sub
     ''' <summary>
@@ -156,8 +161,8 @@ Public Class SignatoryFrm
             samplePosition = samplePosition.Replace(" / ", "")
         End If
 
-        Dim underlinedFont As New Font("Arial", 11, FontStyle.Bold Or FontStyle.Underline)
-        Dim normalFont As New Font("Arial", 11, FontStyle.Bold)
+        Dim underlinedFont As Font = SampleUnderlinedFont
+        Dim normalFont As Font = SampleNormalFont
 
         lblSampleName.Font = normalFont
         lblSamplePosition.Font = normalFont
