@@ -15,6 +15,7 @@ Public Class SignatureCtrl
             If obj IsNot Nothing Then
                 picSignature.Image = Base642Image(obj.SSignature)
             Else
+                picSignature.Image = Nothing
                 ' With no stored signature, keep an empty one bound to the same record.
                 obj = New LORSAZO.Model.Common.Signature() With {.RefName = RefName,
                 .RefId = RefId}
@@ -25,8 +26,9 @@ Public Class SignatureCtrl
     End Sub
 
     Private Sub picSignature_DoubleClick(sender As Object, e As EventArgs) Handles picSignature.DoubleClick
-        Dim frm As New SignatureFrm With {.RefName = RefName,
+        Using frm As New SignatureFrm With {.RefName = RefName,
             .RefId = RefId}
-        frm.ShowDialog()
+            frm.ShowDialog()
+        End Using
     End Sub
 End Class
