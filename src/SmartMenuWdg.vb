@@ -61,10 +61,10 @@ Public Class SmartMenuWdg
 
     Private Sub grdvTile_ItemClick(sender As Object, e As DevExpress.XtraGrid.Views.Tile.TileViewItemClickEventArgs) Handles grdvMenuTile.ItemClick
         If grdvMenuTile.GetFocusedRow() IsNot Nothing Then
-            ' The row cast must match what BindData bound: utForm for SmartMenu, FormFavorite for
-            ' the favourite types.
-            Select Case DashItem.WidgetTypeId
-                Case Model.Common.WidgetType.SmartMenu
+            ' The row cast must match what BindData bound: utForm for SmartMenu and unlisted types,
+            ' FormFavorite for the favourite types.
+            Select Case True
+                Case TypeOf grdvMenuTile.GetFocusedRow() Is Model.Utility.utForm
                     Dim form As Model.Utility.utForm
                     form = grdvMenuTile.GetFocusedRow
                     FormsHelper.OpenForm(form.FormCode, form.FormName)
