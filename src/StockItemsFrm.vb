@@ -130,8 +130,8 @@ Public Class StockItemsFrm
 
     Private Sub SaveData()
         Try
-            ' The server serial and expiry check runs only in FormMode 1. Mode 2 saves without it.
-            If FormMode = 1 Then
+            ' The server serial and expiry check runs only in FormMode 2. Mode 1 saves without it.
+            If FormMode = 2 Then
                 If Not IsValidSerialsAndExpiryDate() Then
                     Exit Sub
                 End If
@@ -161,12 +161,13 @@ Public Class StockItemsFrm
 
             If lstItems IsNot Nothing Then
                 ' With unsaved changes, No cancels the refresh and keeps the edits. Yes saves, and
-                ' SaveData reloads the data itself before the reload below.
+                ' SaveData reloads the data itself after a successful save, so no second reload follows.
                 If lstItems.Exists(Function(x) x.HasChanged) Then
                     'AskToSave
                     If XtraMessageBox.Show("Changes not saved yet! Do you want to save?", Me.ProductName, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                         'Save
                         SaveData()
+                        Exit Sub
                     Else
                         Exit Sub
                     End If

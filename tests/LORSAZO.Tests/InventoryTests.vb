@@ -379,7 +379,7 @@ Public Class InventoryTests
                                                           frm.grdvLines.SetRowCellValue(0, "Quantity", 5D)
                                                           frm.grdvLines.SetRowCellValue(0, "UnitCost", 2D)
                                                           frm.DetailsBarCtl1.btnSave.PerformClick()
-                                                          frm.btnLocations.PerformClick()
+                                                          frm.btnSerials.PerformClick()
                                                           f.Close()
                                                       End Sub}
             lst.btnNew.PerformClick()
