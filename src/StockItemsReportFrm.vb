@@ -102,8 +102,9 @@ Public Class StockItemsReportFrm
         ' Group rows hold no Product, so they are skipped before the cast below.
         If Me.grdvData.GetFocusedRow IsNot Nothing AndAlso Me.grdvData.GetFocusedRow() IsNot Nothing AndAlso Not grdvData.IsGroupRow(grdvData.FocusedRowHandle) Then
             Dim item As Model.Inventory.Product = CType(grdvData.GetRow(grdvData.FocusedRowHandle), Model.Inventory.Product)
-            Dim frm As New StockItemDetailsFrm With {.ItemId = -1, .ProductId = item.ProductId}
-            frm.ShowDialog()
+            Using frm As New StockItemDetailsFrm With {.ItemId = -1, .ProductId = item.ProductId}
+                frm.ShowDialog()
+            End Using
         End If
     End Sub
 
