@@ -6,6 +6,7 @@ Public Class SubAccountFrm
     ''' </summary>
     Public _RecordId As Int32 = -1
     Public lControl As ListCtl
+    Private _DefaultIsActive As Boolean
 
 #Region "Methods Implementation"
 
@@ -13,6 +14,7 @@ Public Class SubAccountFrm
         'This call is required by the designer.
         InitializeComponent()
         'Add any initialization after the InitializeComponent() call.
+        _DefaultIsActive = chkIsActive.Checked
         LocalizeMe()
         Me.SetRTL()
         tabGeneral.SetRTL()
@@ -50,9 +52,9 @@ Public Class SubAccountFrm
                     row = proxy.channel.SubAccountRow(_RecordId)
                 End Using
 
-                ' If the service returns no row, the form keeps whatever values and title it
-                ' already shows.
+                ' If the service returns no row, the form is cleared back to a new record.
                 If row Is Nothing Then
+                    Reset()
                     Exit Sub
                 End If
 
@@ -150,6 +152,9 @@ Public Class SubAccountFrm
     Private Sub Reset()
         _RecordId = -1
         txtName.Text = ""
+        txtSubAccountNo.Text = ""
+        txtAltSubAccountNo.Text = ""
+        chkIsActive.Checked = _DefaultIsActive
         qbAccountId.EditValue = -1
         Me.Text = Res.GetRes("[New]", "")
     End Sub
