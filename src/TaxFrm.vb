@@ -21,7 +21,7 @@ Public Class TaxFrm
         tabGeneral.SetRes("General", "")
 
         lblAccount.SetRes("AccountName", ":")
-        lblCode.SetRes("CashName", ":")
+        lblCode.SetRes("TaxCode", ":")
         chkIsActive.SetRes("Active", "")
     End Sub
 
@@ -73,8 +73,10 @@ Public Class TaxFrm
                 Me.Text = Res.GetRes("[New]", "")
             End If
             ' This runs for new and loaded records alike, binding whatever obj currently holds.
-            DimensionsCtrl1.DimensionValues = obj.Dimensions
-            DimensionsCtrl1.BindData()
+            If obj IsNot Nothing Then
+                DimensionsCtrl1.DimensionValues = obj.Dimensions
+                DimensionsCtrl1.BindData()
+            End If
         Catch ex As Exception : SMessage.Show(ex, "")
         End Try
     End Sub
