@@ -196,6 +196,17 @@ Public Class TicketFrm
 
     Private Sub Reset()
         _RecordId = -1
+        obj = New Ticket
+        grdComments.DataSource = obj.Comments
+        txtTicketNo.Text = ""
+        ' The lookups go back to a new ticket's defaults, their first items.
+        ddlCategory.FillLookup(LookupTypeEnum.TicketCategory, False, "", True, False, -1, -1, "")
+        ddlAssignedTo.EditValue = Nothing
+        ddlProgress.FillLookup(LookupTypeEnum.TicketProgress, False, "", True, True, -1, -1, "")
+        ddlStatus.FillLookup(LookupTypeEnum.TicketStatus, False, True, "", True, -1, -1, "")
+        ddlPriority.EditValue = 2
+        qbReportedBy.EditValue = CurrentUser.UserId
+        dtpReportedOn.EditValue = Now
         txtSubject.Text = ""
         txtDescription.Text = ""
         txtReportedBy.Text = ""
