@@ -3,13 +3,13 @@ Imports LORSAZO.Model.Utility
 Imports LORSAZO.WCFReference
 Module UserPermissions
     ''' <summary>
-    ''' Grants whenever the cache has an entry with this code, whatever that entry's IsAllowed
-    ''' value.
+    ''' Grants when the cache has an entry with this code and that entry's IsAllowed value is
+    ''' true.
     ''' </summary>
     Public Function HasPermission(ByVal usr As UserMini,
                                   ByVal PermissionCode As String) As Boolean
         If LORSAZO.PublicMdl.CachedPermissions.Exists(Function(x) x.PermissionCode = PermissionCode) = True Then
-            Return True
+            Return LORSAZO.PublicMdl.CachedPermissions.Find(Function(x) x.PermissionCode = PermissionCode).IsAllowed
         Else
             Return False
         End If
