@@ -107,6 +107,7 @@ Public Class VhrTypeFrm
 
         If txtVhrTypeCode.Text = "" Then err.SetError(txtVhrTypeCode, Res.GetRes("RequiredField", ""))
         If txtVhrTypeName.Text = "" Then err.SetError(txtVhrTypeName, Res.GetRes("RequiredField", ""))
+        If String.IsNullOrEmpty(Convert.ToString(ddlVhrTypeCategory.EditValue)) Then err.SetError(ddlVhrTypeCategory, Res.GetRes("RequiredField", ""))
 
         Return Not err.HasErrors
     End Function
