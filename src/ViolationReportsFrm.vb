@@ -36,10 +36,10 @@ Public Class ViolationReportsFrm
             ' parameter at all. The fixed yyyy-MM-dd format keeps the value the same under any
             ' culture.
             If dtpFrom.EditValue IsNot Nothing Then
-                reportParameterList.Add(New ReportParameter With {.ParameterName = "FromDate", .ParameterValue = dtpFrom.DateTime.ToString("yyyy-MM-dd")})
+                reportParameterList.Add(New ReportParameter With {.ParameterName = "FromDate", .ParameterValue = dtpFrom.DateTime.ToString("yyyy-MM-dd", System.Globalization.CultureInfo.InvariantCulture)})
             End If
             If dtpTo.EditValue IsNot Nothing Then
-                reportParameterList.Add(New ReportParameter With {.ParameterName = "ToDate", .ParameterValue = dtpTo.DateTime.ToString("yyyy-MM-dd")})
+                reportParameterList.Add(New ReportParameter With {.ParameterName = "ToDate", .ParameterValue = dtpTo.DateTime.ToString("yyyy-MM-dd", System.Globalization.CultureInfo.InvariantCulture)})
             End If
 
             reportParameterList.Add(New ReportParameter With {.ParameterName = "BatchNo", .ParameterValue = txtBatchNo.Text})
