@@ -144,7 +144,7 @@ Public Class ViolationTypeFrm
                 ' instead of -1.
                 _RecordId = ws.channel.ViolationTypeSave(_obj, CurrentUser.UserId)
             End Using
-            grdPenalties.DataSource = _obj.Penalties
+            BindDataRow()
 
             Return True
 
@@ -193,6 +193,9 @@ Public Class ViolationTypeFrm
     Private Sub Reset()
         ' The next save then sends TypeId -1, as for a new record.
         _RecordId = -1
+        BindDataRow()
+        txtName.Text = ""
+        txtAltName.Text = ""
         Me.Text = Res.GetRes("[New]", "")
     End Sub
 
