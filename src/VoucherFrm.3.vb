@@ -100,6 +100,8 @@ Partial Public Class VoucherFrm
 
             If UserPermissions.HasPermission(CurrentUser, "PostVoucher") Then
                 btnPost.Visibility = BarItemVisibility.Always
+            Else
+                btnSavePost.Visibility = BarItemVisibility.Never
             End If
 
             If UserPermissions.HasPermission(CurrentUser, "UnPostVoucher") Then
@@ -119,6 +121,7 @@ Partial Public Class VoucherFrm
                 ' This runs after the PostVoucher check above, so lacking fnVoucher_Modify hides
                 ' Post even when PostVoucher is granted.
                 btnPost.Visibility = BarItemVisibility.Never
+                btnSavePost.Visibility = BarItemVisibility.Never
                 DocumentsCtrl1.DocumentsReadOnly = True
             End If
 
@@ -343,9 +346,10 @@ Partial Public Class VoucherFrm
     End Sub
 
     Private Sub Save(WithClose As Boolean, WithPost As Boolean, AndNew As Boolean)
+        Dim PostFlagged As Boolean = False
         Try
-            ' This counts every item in VhrItems, whether flagged IsDeleted or not.
-            If Vhr.VhrItems.Count < 2 Then
+            ' This counts only the items in VhrItems not flagged IsDeleted.
+            If Vhr.VhrItems.Where(Function(i) Not i.IsDeleted).Count < 2 Then
                 XtraMessageBox.Show(Res.GetRes("AddTwoLineAlert", ""), Me.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 Exit Sub
             End If
@@ -383,6 +387,7 @@ Partial Public Class VoucherFrm
                 If Not IsValidFiscalPeriodStatus(True) Then
                     Exit Sub
                 End If
+                PostFlagged = Vhr.IsPosted
             End If
 
             Vhr.CompanyId = CurrentUser.CurrentCompany.CompanyId
@@ -391,14 +396,15 @@ Partial Public Class VoucherFrm
             Vhr.Note = txtNote.Text
             Vhr.IsSecured = chkIsSecured.Checked
             Vhr.VhrTypeId = ddlVhrType.EditValue
-            ' This runs on every save of a posted voucher, including a plain save of one posted
-            ' earlier, so PostDate moves to the latest save time.
-            If Vhr.IsPosted Then Vhr.PostDate = Now
+            ' This runs only when the voucher is posted by this save, so a plain save of one posted
+            ' earlier keeps its PostDate.
+            If WithPost AndAlso Vhr.IsPosted Then Vhr.PostDate = Now
 
             Using WcfClient As New WCFReference.WCFServiceProvider
                 'Call the save voucher function and pass the current voucher object to save the voucher record
 
                 _VhrId = WcfClient.channel.VhrSave(Vhr)
+                PostFlagged = False
             End Using
 
             txtVhrNo.Text = Vhr.VhrNo
@@ -428,6 +434,7 @@ Partial Public Class VoucherFrm
             End If
 
         Catch ex As Exception
+            If PostFlagged Then Vhr.IsPosted = False
             SMessage.Show(ex, "")
         End Try
 
@@ -440,16 +447,17 @@ Partial Public Class VoucherFrm
     Private Function IsValidADConditions() As Boolean
 
         For Each line In Vhr.VhrItems
+            If line.IsDeleted Then Continue For
 
             Select Case line.ADConditionId
                 Case ADCondition.DimensionMandatory
-                    If line.Dimensions.Count = 0 Then
+                    If line.Dimensions Is Nothing OrElse line.Dimensions.Count = 0 Then
                         XtraMessageBox.Show(String.Format(Res.GetRes("DimensionRequired", ""), line.AccountName), Me.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                         Return False
                     End If
 
                 Case ADCondition.DimensionsNotAllowed
-                    If line.Dimensions.Count > 0 Then
+                    If Not line.Dimensions Is Nothing AndAlso line.Dimensions.Count > 0 Then
                         XtraMessageBox.Show(String.Format(Res.GetRes("DimensionsNotAllowed", ""), line.AccountName), Me.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                         Return False
                     End If
