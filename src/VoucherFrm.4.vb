@@ -11,7 +11,8 @@ Partial Public Class VoucherFrm
             Dim frm As New SODFrm
             frm.DimensionId = DimId
 
-            frm.DimensionValueId = FocusedRow.Dimensions.Find(Function(x) x.DimensionId = DimId).ValueId
+            Dim DimValue = FocusedRow.Dimensions.Find(Function(x) x.DimensionId = DimId)
+            If DimValue IsNot Nothing Then frm.DimensionValueId = DimValue.ValueId
             frm.CurrencyId = -1
             frm.Show()
         Else
@@ -236,7 +237,7 @@ Partial Public Class VoucherFrm
 
     Private Sub grdView_ValidatingEditor(sender As Object, e As DevExpress.XtraEditors.Controls.BaseContainerValidateEditorEventArgs) Handles grdView.ValidatingEditor
         ' Empty text skips the lookup, so the cell can be cleared without a search.
-        If e.Value.ToString = "" Then Exit Sub
+        If e.Value Is Nothing OrElse e.Value.ToString = "" Then Exit Sub
         Using channel As New WCFReference.WCFServiceProvider
             Dim result As Model.Common.QuickSearchResult
             Dim ListT As Model.Common.ListType
@@ -349,6 +350,7 @@ Partial Public Class VoucherFrm
         If view Is Nothing Then Exit Sub
         ' The in-place editor receives its own key events. Routing them to grdView_KeyDown keeps
         ' F1, Ctrl+S and Delete working while a cell is being edited.
+        RemoveHandler view.KeyDown, AddressOf grdView_KeyDown
         AddHandler view.KeyDown, AddressOf grdView_KeyDown
     End Sub
     Private Sub ddlVhrType_KeyDown(sender As Object, e As KeyEventArgs) Handles dtpVhrDate.KeyDown, ddlVhrType.KeyDown
