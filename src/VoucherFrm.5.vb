@@ -184,6 +184,7 @@ Partial Public Class VoucherFrm
             TS.TableName = "fnVhr"
             TS.RefId = VhrId
             TS.ShowDialog()
+            TS.Dispose()
         End If
     End Sub
 #End Region
