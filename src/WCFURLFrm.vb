@@ -27,8 +27,8 @@ Public Class WCFURLFrm
     ''' <remarks></remarks>
     Private Sub btnOK_Click(sender As Object, e As EventArgs) Handles btnOK.Click
         Try
-            ' The URL is saved before it is checked, and a failed check does not undo the save, so
-            ' the stored value may be invalid.
+            ' The URL is saved before it is checked, and a failed check puts the previous value back.
+            Dim previousURL As String = ClientSettings.GetValue("WCFServiceURL")
             ClientSettings.SetValue("WCFServiceURL", txtWCFServiceURL.Text)
             Dim msg As String = ""
             ' The caller receives OK only after the check passes.
@@ -36,6 +36,7 @@ Public Class WCFURLFrm
                 Me.DialogResult = Windows.Forms.DialogResult.OK
                 Me.Close()
             Else
+                ClientSettings.SetValue("WCFServiceURL", previousURL)
                 DevExpress.XtraEditors.XtraMessageBox.Show(String.Format("Invalid service URL!{0}{1}{2}", vbCrLf, vbCrLf, msg), Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End If
 
