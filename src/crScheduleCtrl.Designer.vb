@@ -130,7 +130,7 @@ Partial Class crScheduleCtrl
         Me.colSettledAmount.FieldName = "SettledAmount"
         Me.colSettledAmount.Name = "colSettledAmount"
         Me.colSettledAmount.OptionsColumn.AllowEdit = False
-        Me.colSettledAmount.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "PaidAmount", "SUM={0:0.##}")})
+        Me.colSettledAmount.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "SettledAmount", "SUM={0:0.##}")})
         Me.colSettledAmount.Visible = True
         Me.colSettledAmount.VisibleIndex = 5
         Me.colSettledAmount.Width = 54
