@@ -189,20 +189,21 @@ Public Class crScheduleCtrl
                     End If
                 Next
                 ' This runs after the first loop, so only rows with a settled amount remain; their
-                ' settled sums are kept out of the new spread and the rows are then marked deleted
-                ' too.
+                ' settled sums are kept out of the new spread and the rows are kept, reduced to
+                ' their settled amounts.
                 For Each Item As Model.CRM.Schedule In lstSchedule
                     If Not Item.IsDeleted Then
                         AvgAmount += Item.SettledAmount
-                        Item.IsDeleted = True
+                        Item.Amount = Item.SettledAmount
+                        Item.LCAmount = Item.SettledAmount * LCRateTrans
                     End If
                 Next
                 ' Example: total 1200 with 300 settled leaves 900, which 3 instalments split into
                 ' 300 each at a Perc of 100/3.
                 AvgAmount = TotalAmount - AvgAmount
             Else
-                ' A settled row stops the whole reschedule, but selected rows visited before it
-                ' have already been marked deleted.
+                ' A settled row stops the whole reschedule before any selected row is marked
+                ' deleted.
                 For Each row As Integer In SelecedRows
                     Dim SRow As Model.CRM.Schedule = grdView.GetRow(row)
                     If SRow.SettledAmount <> 0 Then
@@ -211,6 +212,9 @@ Public Class crScheduleCtrl
                     End If
                     AvgAmount = (AvgAmount + SRow.DueAmount)
                     DeletedPerc = DeletedPerc + SRow.Perc
+                Next
+                For Each row As Integer In SelecedRows
+                    Dim SRow As Model.CRM.Schedule = grdView.GetRow(row)
                     SRow.IsDeleted = True
                 Next
             End If
@@ -257,7 +261,7 @@ Public Class crScheduleCtrl
     ''' Deleted rows are hidden but kept in the list so that saving can send them.
     ''' </summary>
     Private Sub grdView_CustomRowFilter(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.RowFilterEventArgs) Handles grdView.CustomRowFilter
-        Dim ls As Model.CRM.Schedule = (DirectCast(sender, DevExpress.XtraGrid.Views.Grid.GridView)).GetRow(e.ListSourceRow)
+        Dim ls As Model.CRM.Schedule = (DirectCast(sender, DevExpress.XtraGrid.Views.Grid.GridView)).DataController.GetListSourceRow(e.ListSourceRow)
         If ls IsNot Nothing AndAlso ls.IsDeleted Then
             e.Visible = False
             e.Handled = True
@@ -308,6 +312,7 @@ Public Class crScheduleCtrl
                 ' Example: 25 (%) of a total of 2000 gives 500. Editing Amount does not update
                 ' Perc.
                 FocusedRow.Amount = FocusedRow.Perc * TotalAmount / 100
+                FocusedRow.LCAmount = FocusedRow.Amount * LCRateTrans
             End If
             RaiseEvent ScheduleDataChanged()
         Catch ex As Exception
