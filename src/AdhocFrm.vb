@@ -241,7 +241,7 @@ Public Class AdhocFrm
 
     Private Sub grdvParameter_CustomRowFilter(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.RowFilterEventArgs) Handles grdvParameters.CustomRowFilter
         'This filter is important to hide records that marked as isdeleted 
-        Dim row As AdhocParameter = CType(sender, GridView).GetRow(e.ListSourceRow)
+        Dim row As AdhocParameter = CType(sender, GridView).DataController.GetListSourceRow(e.ListSourceRow)
         If Not row Is Nothing Then
             If row.IsDeleted = True Then
                 e.Visible = False
@@ -287,7 +287,7 @@ Public Class AdhocFrm
     End Sub
     Private Sub grdvColumns_CustomRowFilter(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.RowFilterEventArgs) Handles grdvColumns.CustomRowFilter
         'This filter is important to hide records that marked as isdeleted 
-        Dim row As AdhocColumn = CType(sender, GridView).GetRow(e.ListSourceRow)
+        Dim row As AdhocColumn = CType(sender, GridView).DataController.GetListSourceRow(e.ListSourceRow)
         If Not row Is Nothing Then
             If row.IsDeleted = True Then
                 e.Visible = False
@@ -363,7 +363,7 @@ Public Class AdhocFrm
     End Sub
     Private Sub grdvLabel_CustomRowFilter(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.RowFilterEventArgs) Handles grdvLabel.CustomRowFilter
         'This filter is important to hide records that marked as isdeleted 
-        Dim row As AdhocLabel = CType(sender, GridView).GetRow(e.ListSourceRow)
+        Dim row As AdhocLabel = CType(sender, GridView).DataController.GetListSourceRow(e.ListSourceRow)
         If Not row Is Nothing Then
             If row.IsDeleted = True Then
                 e.Visible = False

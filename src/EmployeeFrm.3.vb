@@ -568,7 +568,7 @@ Partial Public Class EmployeeFrm
 
     ''' <summary>Rows marked deleted stay in the list until it is saved, hidden.</summary>
     Private Sub grdvRows_CustomRowFilter(sender As Object, e As DevExpress.XtraGrid.Views.Base.RowFilterEventArgs) Handles grdvChildren.CustomRowFilter, grdvContract.CustomRowFilter, grdvCustody.CustomRowFilter
-        Dim row As Object = CType(sender, DevExpress.XtraGrid.Views.Grid.GridView).GetRow(e.ListSourceRow)
+        Dim row As Object = CType(sender, DevExpress.XtraGrid.Views.Grid.GridView).DataController.GetListSourceRow(e.ListSourceRow)
         If row IsNot Nothing AndAlso row.IsDeleted Then
             e.Visible = False
             e.Handled = True

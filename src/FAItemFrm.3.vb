@@ -599,7 +599,7 @@ Partial Public Class FAItemFrm
 
     Private Sub grdvCustody_CustomRowFilter(sender As Object, e As DevExpress.XtraGrid.Views.Base.RowFilterEventArgs) Handles grdvCustody.CustomRowFilter
         ' Rows marked deleted stay in the list (the server drops them on save) but are hidden.
-        Dim row As FAItemCustody = CType(sender, DevExpress.XtraGrid.Views.Grid.GridView).GetRow(e.ListSourceRow)
+        Dim row As FAItemCustody = CType(sender, DevExpress.XtraGrid.Views.Grid.GridView).DataController.GetListSourceRow(e.ListSourceRow)
         If row IsNot Nothing AndAlso row.IsDeleted Then
             e.Visible = False
             e.Handled = True

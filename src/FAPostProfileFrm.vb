@@ -171,7 +171,7 @@ Public Class FAPostProfileFrm
     ''' them.
     ''' </summary>
     Private Sub grdView_CustomRowFilter(sender As Object, e As DevExpress.XtraGrid.Views.Base.RowFilterEventArgs) Handles grdView.CustomRowFilter
-        Dim curItem As FAPostProfileItem = CType(CType(sender, GridView).GetRow(e.ListSourceRow), FAPostProfileItem)
+        Dim curItem As FAPostProfileItem = CType(CType(sender, GridView).DataController.GetListSourceRow(e.ListSourceRow), FAPostProfileItem)
         If curItem IsNot Nothing AndAlso curItem.IsDeleted = True Then
             e.Visible = False
             e.Handled = True

@@ -449,7 +449,7 @@ Partial Public Class InvoiceFrm
 
     ''' <summary>Deleted lines stay in the invoice, hidden, until it is saved.</summary>
     Private Sub grdView_CustomRowFilter(sender As Object, e As RowFilterEventArgs) Handles grdView.CustomRowFilter
-        Dim line = TryCast(CType(sender, GridView).GetRow(e.ListSourceRow), InvoiceItem)
+        Dim line = TryCast(CType(sender, GridView).DataController.GetListSourceRow(e.ListSourceRow), InvoiceItem)
         If line IsNot Nothing AndAlso line.IsDeleted Then
             e.Visible = False
             e.Handled = True

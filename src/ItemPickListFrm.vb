@@ -289,7 +289,7 @@ Public Class ItemPickListFrm
     ''' </summary>
     Private Sub grdvPickList_CustomRowFilter(sender As Object, e As RowFilterEventArgs) Handles grdvPickList.CustomRowFilter
         Dim View As GridView = CType(sender, GridView)
-        Dim ThisItem As ItemPick = CType(View.GetRow(e.ListSourceRow), ItemPick)
+        Dim ThisItem As ItemPick = CType(View.DataController.GetListSourceRow(e.ListSourceRow), ItemPick)
         If ThisItem IsNot Nothing AndAlso ThisItem.IsDeleted Then
             e.Visible = False
             e.Handled = True

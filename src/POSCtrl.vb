@@ -391,7 +391,7 @@ Public Class POSCtrl
     End Sub
 
     Private Sub grdvCart_CustomRowFilter(sender As Object, e As DevExpress.XtraGrid.Views.Base.RowFilterEventArgs) Handles grdvCart.CustomRowFilter
-        Dim item As Model.POS.InvoiceItem = CType(sender, GridView).GetRow(e.ListSourceRow)
+        Dim item As Model.POS.InvoiceItem = CType(sender, GridView).DataController.GetListSourceRow(e.ListSourceRow)
         If item Is Nothing Then Exit Sub
         If item.IsDeleted Then
             e.Visible = False

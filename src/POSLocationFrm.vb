@@ -136,7 +136,7 @@ Public Class POSLocationFrm
     ''' obj.POSCounters and are sent with the record on save.
     ''' </summary>
     Private Sub grdView_CustomRowFilter(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.RowFilterEventArgs) Handles grdView.CustomRowFilter
-        Dim row As POSCounter = CType(CType(sender, DevExpress.XtraGrid.Views.Grid.GridView).GetRow(e.ListSourceRow), POSCounter)
+        Dim row As POSCounter = CType(CType(sender, DevExpress.XtraGrid.Views.Grid.GridView).DataController.GetListSourceRow(e.ListSourceRow), POSCounter)
         If row IsNot Nothing Then
             If row.IsDeleted Then
                 e.Visible = False

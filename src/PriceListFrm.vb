@@ -148,7 +148,7 @@ Public Class PriceListFrm
     Private Sub grdView_CustomRowFilter(sender As Object, e As DevExpress.XtraGrid.Views.Base.RowFilterEventArgs) Handles grdView.CustomRowFilter
         ' Deleted items stay in the bound list with IsDeleted set and are only hidden here, so
         ' they still reach PriceListSave.
-        Dim _detail As PriceListItem = CType(CType(sender, DevExpress.XtraGrid.Views.Grid.GridView).GetRow(e.ListSourceRow), PriceListItem)
+        Dim _detail As PriceListItem = CType(CType(sender, DevExpress.XtraGrid.Views.Grid.GridView).DataController.GetListSourceRow(e.ListSourceRow), PriceListItem)
         If _detail IsNot Nothing AndAlso _detail.IsDeleted Then
             e.Visible = False
             e.Handled = True

@@ -96,7 +96,7 @@ Partial Public Class ProductFrm
     ''' ignores Visible = False.
     ''' </summary>
     Private Sub grdvVariations_CustomRowFilter(sender As Object, e As DevExpress.XtraGrid.Views.Base.RowFilterEventArgs) Handles grdvVariations.CustomRowFilter
-        Dim row As Model.Inventory.ProductVariation = CType(CType(sender, DevExpress.XtraGrid.Views.Grid.GridView).GetRow(e.ListSourceRow), Model.Inventory.ProductVariation)
+        Dim row As Model.Inventory.ProductVariation = CType(CType(sender, DevExpress.XtraGrid.Views.Grid.GridView).DataController.GetListSourceRow(e.ListSourceRow), Model.Inventory.ProductVariation)
         If Not row Is Nothing AndAlso row.IsDeleted Then
             e.Visible = False
             e.Handled = True
@@ -147,7 +147,7 @@ Partial Public Class ProductFrm
     End Sub
 
     Private Sub grdvChildren_CustomRowFilter(sender As Object, e As DevExpress.XtraGrid.Views.Base.RowFilterEventArgs) Handles grdvChildren.CustomRowFilter
-        Dim row As Model.Inventory.ProductChild = CType(CType(sender, DevExpress.XtraGrid.Views.Grid.GridView).GetRow(e.ListSourceRow), Model.Inventory.ProductChild)
+        Dim row As Model.Inventory.ProductChild = CType(CType(sender, DevExpress.XtraGrid.Views.Grid.GridView).DataController.GetListSourceRow(e.ListSourceRow), Model.Inventory.ProductChild)
         If Not row Is Nothing AndAlso row.IsDeleted Then
             e.Visible = False
             e.Handled = True

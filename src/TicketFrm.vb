@@ -266,7 +266,7 @@ Public Class TicketFrm
     ''' </summary>
     Private Sub grdvComments_CustomRowFilter(sender As Object, e As DevExpress.XtraGrid.Views.Base.RowFilterEventArgs) Handles grdvComments.CustomRowFilter
         Dim View As DevExpress.XtraGrid.Views.Grid.GridView = TryCast(sender, DevExpress.XtraGrid.Views.Grid.GridView)
-        Dim TickeComment As TicketComment = View.GetRow(e.ListSourceRow)
+        Dim TickeComment As TicketComment = View.DataController.GetListSourceRow(e.ListSourceRow)
         If TickeComment IsNot Nothing Then
             If TickeComment.IsDeleted Then
                 e.Visible = False

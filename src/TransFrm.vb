@@ -130,7 +130,7 @@ Public Class TransFrm
 
     Private Sub grdvLines_CustomRowFilter(sender As Object, e As DevExpress.XtraGrid.Views.Base.RowFilterEventArgs) Handles grdvLines.CustomRowFilter
         ' A deleted line stays in the list, hidden, and the save leaves it out.
-        Dim row As TransItem = CType(grdvLines.GetRow(e.ListSourceRow), TransItem)
+        Dim row As TransItem = CType(grdvLines.DataController.GetListSourceRow(e.ListSourceRow), TransItem)
         If row IsNot Nothing AndAlso row.IsDeleted Then
             e.Visible = False
             e.Handled = True

@@ -262,7 +262,7 @@ Public Class ViolationTypeFrm
     ''' </summary>
     Private Sub grdView_CustomRowFilter(sender As Object, e As DevExpress.XtraGrid.Views.Base.RowFilterEventArgs) Handles grdvPenalties.CustomRowFilter
         Dim View As DevExpress.XtraGrid.Views.Grid.GridView = sender
-        Dim row As Model.HR.ViolationPenalty = View.GetRow(e.ListSourceRow)
+        Dim row As Model.HR.ViolationPenalty = View.DataController.GetListSourceRow(e.ListSourceRow)
         If row IsNot Nothing Then
             If row.IsDeleted Then
                 e.Visible = False

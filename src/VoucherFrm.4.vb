@@ -61,7 +61,7 @@ Partial Public Class VoucherFrm
     End Sub
 
     Private Sub grdView_CustomRowFilter(sender As Object, e As DevExpress.XtraGrid.Views.Base.RowFilterEventArgs) Handles grdView.CustomRowFilter
-        Dim entry As Model.Finance.VoucherItem = CType(sender, DevExpress.XtraGrid.Views.Grid.GridView).GetRow(e.ListSourceRow)
+        Dim entry As Model.Finance.VoucherItem = CType(sender, DevExpress.XtraGrid.Views.Grid.GridView).DataController.GetListSourceRow(e.ListSourceRow)
         If entry IsNot Nothing Then
             ' Handled is set only for flagged lines, so the grid's own filter still decides the
             ' visibility of every other line.
