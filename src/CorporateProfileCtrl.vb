@@ -138,7 +138,7 @@ Public Class CorporateProfileCtrl
 
     Private Sub GetProfile()
         Try
-            ' Guards against a Nothing assigned through the Profile setter, so the getter never
+            ' Guards against a Nothing assigned through the Profile setter or left by Reset, so the getter never
             ' returns Nothing.
             If IsNothing(_Profile) Then _Profile = New CorporateProfile
 
@@ -230,7 +230,9 @@ Public Class CorporateProfileCtrl
         txtContactExtension.Text = ""
         txtFileBoxNo.Text = ""
         ddlTitle.EditValue = Nothing
+        txtEmail.Text = ""
         PhotoCtl1.Reset()
+        _Profile = Nothing
     End Sub
 
     Private Sub ddlCountry_EditValueChanged(sender As Object, e As EventArgs) Handles ddlCountry.EditValueChanged
