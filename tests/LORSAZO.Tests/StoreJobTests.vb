@@ -253,6 +253,51 @@ Public Class StoreJobTests
     End Sub
 
     <Fact>
+    Public Sub CompanyJob_SaveAndNewFromACompanyGivesTheNextCompanyAGuidOfItsOwn()
+        Dim first = Unique("Third Co"), second = Unique("Fourth Co"), id As Integer
+        Using s As New WCFServiceProvider
+            id = s.channel.CompanyeSave(New Company With {.CompanyId = -1, .LCCurrencyId = 1, .CorporatProfile = New CorporateProfile With {.CorporateName = first, .PhoneNo = "22334455"}}, UserId)
+        End Using
+        Dim lst As ListCtl = CType(OpenFromDrawer("Company"), ListFrm).ListCtl1
+        Using w As New DialogWatcher With {.Handler = Sub(f)
+                                                          Dim frm = CType(f, CompanyFrm)
+                                                          frm.DetailsBarCtl1.btnSaveNew.PerformClick()
+                                                          frm.CorporateProfileCtrl1.txtCorporateName.Text = second
+                                                          frm.CorporateProfileCtrl1.txtPhoneNo.Text = "22334455"
+                                                          frm.DetailsBarCtl1.btnSaveClose.PerformClick()
+                                                      End Sub}
+            Ui.DoubleClickRow(lst.grdView, "CompanyId", id)
+            Assert.Empty(w.Errors)
+        End Using
+        lst.ParentForm.Close()
+        Using s As New WCFServiceProvider
+            Dim c = s.channel.CompanyListByUser(UserId).Single(Function(x) x.CompanyName = second)
+            Assert.NotEqual(s.channel.CompanyRow(id, 1, False, False).PublicGUID, s.channel.CompanyRow(c.CompanyId, 1, False, False).PublicGUID)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DeliveryAgentJob_SaveAndNewStartsTheNextAgentWithoutThePreviousAgentsCustomers()
+        Dim first = Unique("Agent"), second = Unique("Agent")
+        Dim lst = NewFromList("DeliveryAgent", Sub(f)
+                                                   Dim frm = CType(f, DeliveryAgentFrm)
+                                                   frm.txtName.Text = first
+                                                   frm.AssociateCtrl1.lstFrom.SelectedIndex = 0
+                                                   frm.AssociateCtrl1.btnAdd.PerformClick()
+                                                   frm.DetailsBarCtl1.btnSaveNew.PerformClick()
+                                                   frm.txtName.Text = second
+                                                   frm.DetailsBarCtl1.btnSaveClose.PerformClick()
+                                               End Sub)
+        Dim agent = Function(name As String) CInt(lst.grdView.GetRowCellValue(Ui.FocusRow(lst.grdView, "AgentName", name), "AgentId"))
+        Dim firstId = agent(first), secondId = agent(second)
+        lst.ParentForm.Close()
+        Using s As New WCFServiceProvider
+            Assert.Single(s.channel.AssociateList(AssociateType.Customer, firstId, True))
+            Assert.Empty(s.channel.AssociateList(AssociateType.Customer, secondId, True))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub AreaPickers_ALicenceOffersTheAreasOfItsGovernorateAndACompanyThoseOfItsCountry()
         Dim salmiya = Unique("Salmiya"), sharq = Unique("Sharq"), countryId As Integer
         Using s As New WCFServiceProvider
