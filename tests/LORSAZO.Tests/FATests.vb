@@ -124,4 +124,30 @@ Public Class FATests
         trans.ParentForm.Close()
     End Sub
 
+    <Fact>
+    Public Sub FACategoryJob_AChildOpenedFromTheTreeAndRenamedKeepsItsParent()
+        Dim parentId, childId As Integer
+        Using s As New WCFServiceProvider
+            Dim co = PublicMdl.CurrentUser.CurrentCompany.CompanyId
+            parentId = s.channel.FACategorySave(New FACategory With {.CategoryId = -1, .CompanyId = co, .CategoryName = Unique("Vehicles"), .ParentId = -1, .IsActive = True}, PublicMdl.CurrentUser.UserId)
+            childId = s.channel.FACategorySave(New FACategory With {.CategoryId = -1, .CompanyId = co, .CategoryName = Unique("Trucks"), .ParentId = parentId, .IsActive = True}, PublicMdl.CurrentUser.UserId)
+        End Using
+        Dim tl As TreeListCtl = OpenFromDrawer("FACategory").Controls.OfType(Of TreeListCtl).First()
+        Dim name As String = Unique("Lorries")
+        Using w As New DialogWatcher With {.Handler = Sub(f)
+                                                          Dim frm = CType(f, FACategoryFrm)
+                                                          frm.txtName.Text = name
+                                                          frm.DetailsBarCtl1.btnSaveClose.PerformClick()
+                                                      End Sub}
+            tl.trvList.FocusedNode = tl.trvList.FindNodeByKeyID(childId)
+            Ui.PressKey(tl.trvList, Keys.Enter)
+        End Using
+        tl.ParentForm.Close()
+        Using s As New WCFServiceProvider
+            Dim saved = s.channel.FACategoryRow(childId)
+            Assert.Equal(name, saved.CategoryName)
+            Assert.Equal(parentId, saved.ParentId)
+        End Using
+    End Sub
+
 End Class
