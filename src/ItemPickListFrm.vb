@@ -225,7 +225,7 @@ Public Class ItemPickListFrm
         Dim ProductQtyInWarehouse As Integer = lstWarehouse.FirstOrDefault(Function(x) x.ProductId = ProductId AndAlso x.WarehouseId = WarehouseId).Quantity
         ' Picks from one location are capped at that location's stock. With 4 in stock, the fifth
         ' scan there is refused.
-        If CollectedQty = ProductQtyInWarehouse Then
+        If CollectedQty >= ProductQtyInWarehouse Then
             XtraMessageBox.Show($"No more [{ProductNo}] in [{WarehouseNo}] !", Me.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Return False
         End If
