@@ -49,7 +49,7 @@ Public Class FormFrm
                     chkHasAddNew.Checked = _Form.HasAddNew
                     chkHasQuickSearch.Checked = _Form.HasQuickSearch
                     ddlModule.EditValue = _Form.ModuleId
-                    SvgCtl1.SVGImageSize = 32
+                    SvgCtl1.SVGImageSize = trkSize.Value
                     SvgCtl1.SVGBytes = _Form.SVGImage
                     txtDescription.Text = _Form.FormDescription
                     DetailsBarCtl1.RecordInfo = _Form.RecordInfo
