@@ -396,7 +396,7 @@ Public Class DetailsBarCtl
     Public Function GetPrevRowHandle() As Integer
         Dim RecId As Integer
         If DType = DetailsType.ListView Then
-            RecId = CurrentListControl.grdView.GetPrevVisibleRow(CurrentListControl.grdView.FocusedRowHandle)
+            RecId = CurrentListControl.grdView.GetVisibleRowHandle(CurrentListControl.grdView.GetPrevVisibleRow(CurrentListControl.grdView.GetVisibleIndex(CurrentListControl.grdView.FocusedRowHandle)))
         Else
             RecId = CType(CurrentTreeListControl.trvList.FocusedNode.PrevVisibleNode.GetValue(CurrentTreeListControl._ValueMember), Integer)
         End If
@@ -407,7 +407,7 @@ Public Class DetailsBarCtl
     Public Function GetNextRowHandle() As Integer
         Dim RecId As Integer
         If DType = DetailsType.ListView Then
-            RecId = CurrentListControl.grdView.GetNextVisibleRow(CurrentListControl.grdView.FocusedRowHandle)
+            RecId = CurrentListControl.grdView.GetVisibleRowHandle(CurrentListControl.grdView.GetNextVisibleRow(CurrentListControl.grdView.GetVisibleIndex(CurrentListControl.grdView.FocusedRowHandle)))
         Else
             RecId = CType(CurrentTreeListControl.trvList.FocusedNode.NextVisibleNode.GetValue(CurrentTreeListControl._ValueMember), Integer)
         End If
@@ -468,7 +468,7 @@ Public Class DetailsBarCtl
         Try
             Dim PrevRowHandle As Integer = -1
             If DType = DetailsType.ListView Then
-                PrevRowHandle = CurrentListControl.grdView.GetPrevVisibleRow(CurrentListControl.grdView.FocusedRowHandle)
+                PrevRowHandle = CurrentListControl.grdView.GetVisibleRowHandle(CurrentListControl.grdView.GetPrevVisibleRow(CurrentListControl.grdView.GetVisibleIndex(CurrentListControl.grdView.FocusedRowHandle)))
             Else
                 If CurrentTreeListControl.trvList.FocusedNode IsNot Nothing AndAlso CurrentTreeListControl.trvList.FocusedNode.PrevVisibleNode IsNot Nothing Then
                     PrevRowHandle = CType(CurrentTreeListControl.trvList.FocusedNode.PrevVisibleNode.GetValue(CurrentTreeListControl._ValueMember), Integer)
@@ -476,7 +476,7 @@ Public Class DetailsBarCtl
             End If
             Dim NextRowHandle As Integer = -1
             If DType = DetailsType.ListView Then
-                NextRowHandle = CurrentListControl.grdView.GetNextVisibleRow(CurrentListControl.grdView.FocusedRowHandle)
+                NextRowHandle = CurrentListControl.grdView.GetVisibleRowHandle(CurrentListControl.grdView.GetNextVisibleRow(CurrentListControl.grdView.GetVisibleIndex(CurrentListControl.grdView.FocusedRowHandle)))
             Else
                 If CurrentTreeListControl.trvList.FocusedNode IsNot Nothing AndAlso CurrentTreeListControl.trvList.FocusedNode.NextVisibleNode IsNot Nothing Then
                     NextRowHandle = CType(CurrentTreeListControl.trvList.FocusedNode.NextVisibleNode.GetValue(CurrentTreeListControl._ValueMember), Integer)
