@@ -245,6 +245,31 @@ Public Class HRTests
     End Sub
 
     <Fact>
+    Public Sub JobPost_SaveAndNewGivesTheNextPostingItsOwnCode()
+        Dim titles = {Ui.Unique("Accountant"), Ui.Unique("Cashier")}
+        Dim lst As ListCtl = CType(OpenFromDrawer("JobPost"), ListFrm).ListCtl1
+        Using w As New DialogWatcher With {.Handler = Sub(f)
+                                                          Dim frm = CType(f, JobPostFrm)
+                                                          frm.txtJobPostTitle.Text = titles(0)
+                                                          frm.DetailsBarCtl1.btnSaveNew.PerformClick()
+                                                          frm.txtJobPostTitle.Text = titles(1)
+                                                          frm.DetailsBarCtl1.btnSaveClose.PerformClick()
+                                                      End Sub}
+            lst.btnNew.PerformClick()
+        End Using
+        Dim codes As New List(Of String)
+        Using s As New WCFReference.WCFServiceProvider
+            For Each t In titles
+                Dim h As Integer = Ui.FocusRow(lst.grdView, "JobPostTitle", t)
+                Assert.True(h >= 0, t & " is not listed")
+                codes.Add(s.channel.JobPostRow(CInt(lst.grdView.GetRowCellValue(h, "JobPostId")), "").JobPostGUID)
+            Next
+        End Using
+        lst.ParentForm.Close()
+        Assert.NotEqual(codes(0), codes(1))
+    End Sub
+
+    <Fact>
     Public Sub CandidateJob_SavedFromTheListThenConvertedToAnEmployeeOnce()
         Dim ids = NewOUAndPosition()
         Dim idNo As String = Guid.NewGuid().ToString("N").Substring(0, 12)

@@ -88,6 +88,31 @@ Public Class SystemTests
         lst.ParentForm.Close()
     End Sub
 
+    <Fact>
+    Public Sub Job_SavingAStoredJobKeepsItsLastSuccessfulRun()
+        Dim lastRun As New Date(2026, 1, 5, 3, 0, 0)
+        Dim name = Ui.Unique("Backup")
+        Dim id As Integer
+        Using s As New WCFServiceProvider
+            id = s.channel.JobSave(New Model.Utility.Job With {.JobId = -1, .JobCode = name, .JobName = name, .FreqTypeId = 3, .RecursEvery = "1",
+                                   .OccursAt = New TimeSpan(8, 0, 0), .WeekDayId = 1, .LastSuccessfullRun = lastRun}, PublicMdl.CurrentUser.UserId)
+        End Using
+        Dim lst As ListCtl = CType(OpenFromDrawer("Job"), ListFrm).ListCtl1
+        Using w As New DialogWatcher With {.Handler = Sub(f)
+                                                          Dim frm = CType(f, JobFrm)
+                                                          frm.txtJobName.Text = name & " nightly"
+                                                          frm.DetailsBarCtl1.btnSaveClose.PerformClick()
+                                                      End Sub}
+            Ui.DoubleClickRow(lst.grdView, "JobId", id)
+        End Using
+        lst.ParentForm.Close()
+        Using s As New WCFServiceProvider
+            Dim j = s.channel.JobRow(id)
+            Assert.Equal(name & " nightly", j.JobName)
+            Assert.Equal(lastRun, j.LastSuccessfullRun)
+        End Using
+    End Sub
+
     ''' <summary>
     ''' Right-clicks the first point of the navigation bar whose hit the test accepts.
     ''' </summary>
