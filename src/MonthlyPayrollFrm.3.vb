@@ -227,6 +227,7 @@ Partial Public Class MonthlyPayrollFrm
             btnUnPostAll.Enabled = False
             btnPostToOutstanding.Enabled = False
             btnPostToHRPayments.Enabled = False
+            dtpWKMonth.Enabled = False
 
             lblProgressStatus.Text = "Getting monthly payroll..."
             prg.EditValue = 0
@@ -288,6 +289,7 @@ Partial Public Class MonthlyPayrollFrm
             btnUnPostAll.Enabled = True
             btnPostToOutstanding.Enabled = True
             btnPostToHRPayments.Enabled = True
+            dtpWKMonth.Enabled = True
 
             prg.Visible = False
             lblProgressStatus.Visible = False
@@ -393,6 +395,7 @@ Partial Public Class MonthlyPayrollFrm
             btnUnPostAll.Enabled = False
             btnPostToOutstanding.Enabled = False
             btnPostToHRPayments.Enabled = False
+            dtpWKMonth.Enabled = False
 
             Application.DoEvents()
 
@@ -511,6 +514,7 @@ Partial Public Class MonthlyPayrollFrm
             btnUnPostAll.Enabled = True
             btnPostToOutstanding.Enabled = True
             btnPostToHRPayments.Enabled = True
+            dtpWKMonth.Enabled = True
 
             prg.Visible = False
             lblProgressStatus.Visible = False
