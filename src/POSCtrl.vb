@@ -519,7 +519,6 @@ Public Class POSCtrl
 
             If payFrm.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 ' Print invoice
-                Dim rp As New Report
                 Dim ReportParams As New List(Of Model.Common.ReportParameter)
                 ReportParams.Add(New Model.Common.ReportParameter With {.ParameterName = "PrintedBy", .ParameterValue = CurrentPOSUser.DisplayName})
                 ReportParams.Add(New Model.Common.ReportParameter With {.ParameterName = "CompanyId", .ParameterValue = CurrentUser.CurrentCompany.CompanyId.ToString()})

@@ -160,7 +160,6 @@ Public Class POSInvoiceFrm
         PrintPreview(FReport.ReportDestination.PrintPreview)
     End Sub
     Private Sub PrintPreview(dest As FReport.ReportDestination)
-        Dim rpt As New FastReport.Report
         Dim pars As New List(Of ReportParameter)
         pars.Add(New ReportParameter() With {.ParameterName = "PrintedBy", .ParameterValue = CurrentUser.DisplayName})
         pars.Add(New ReportParameter() With {.ParameterName = "CompanyId", .ParameterValue = CurrentUser.CurrentCompany.CompanyId.ToString})
