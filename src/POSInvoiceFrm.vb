@@ -57,13 +57,13 @@ Public Class POSInvoiceFrm
                     ' A PaymentId of -1 means no payment is linked, so the payment fields stay at
                     ' zero.
                     pay = Nothing
-                    If obj.PaymentId <> -1 Then
+                    If obj IsNot Nothing AndAlso obj.PaymentId <> -1 Then
                         pay = svc.channel.POSPaymentRow(obj.PaymentId)
                     End If
                     ' The delivery order is fetched only for order type 3, the same value that
                     ' shows the delivery tab, and only when one is linked.
                     del = Nothing
-                    If obj.OrderTypeId = 3 AndAlso obj.DeliveryOrderId <> -1 Then
+                    If obj IsNot Nothing AndAlso obj.OrderTypeId = 3 AndAlso obj.DeliveryOrderId <> -1 Then
                         del = svc.channel.DeliveryOrderRow(obj.DeliveryOrderId)
                     End If
                 End Using
@@ -120,7 +120,7 @@ Public Class POSInvoiceFrm
                 Me.Text = Res.GetRes("[New]", "")
             End If
 
-            grdItems.DataSource = obj.InvoiceItems
+            grdItems.DataSource = If(obj Is Nothing, Nothing, obj.InvoiceItems)
             If Not obj Is Nothing Then
                 txtSubTotal.EditValue = obj.InvoiceItems.Sum(Function(x) x.LineTotal)
                 ' Net total equals the sum of line totals less the discount, e.g. lines of 12.000
