@@ -468,4 +468,76 @@ Public Class POSTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub HeldReturn_RecalledAndPaidStaysAReturnAndIsRefunded()
+        Dim no = NewProduct(4D, 5)
+        Dim frm = OpenPOS(0D)
+        Dim ctl = frm.PosCtrl1
+        Dim sessionId = CurrentSessionId()
+        Scan(ctl, no)
+        Pay(ctl)
+        Dim sold As POS.Invoice
+        Using s As New WCFServiceProvider
+            sold = s.channel.POSInvoiceList(CompanyId, 1, Today, Today, False).Cast(Of POS.Invoice)().Single(Function(x) x.SessionId = sessionId)
+        End Using
+        Using w As New DialogWatcher With {.Handler = Sub(f)
+                                                          Dim rf = CType(f, ReturnItemsFrm)
+                                                          rf.txtSearch.Text = sold.InvoiceNo
+                                                          rf.btnFind.PerformClick()
+                                                          rf.grdView.SetRowCellValue(0, "ReturnQuantity", 1D)
+                                                          rf.grdView.SelectRow(0)
+                                                          rf.btnOK.PerformClick()
+                                                      End Sub}
+            ctl.chkIsReturn.Checked = True
+        End Using
+        Using w As New DialogWatcher
+            ctl.btnSave.PerformClick()
+        End Using
+        Dim held As POS.Invoice
+        Using s As New WCFServiceProvider
+            held = s.channel.POSInvoicesPending(-1, -1, sessionId).Single()
+        End Using
+        Using w As New DialogWatcher With {.Handler = Sub(f)
+                                                          Dim pf = CType(f, POSInvoicesPendingFrm)
+                                                          Ui.FocusRow(pf.grdvInvoices, "InvoiceId", held.InvoiceId)
+                                                          pf.btnOK.PerformClick()
+                                                      End Sub}
+            ctl.btnPending.PerformClick()
+        End Using
+        Pay(ctl)
+        Using s As New WCFServiceProvider
+            Dim ret = s.channel.POSInvoiceRow(-1, held.InvoiceId)
+            Assert.Equal(POS.psTransType.SalesReturn, ret.TransTypeId)
+            Assert.Equal(POS.psTransType.Refund, s.channel.POSPaymentRow(ret.PaymentId).TransTypeId)
+        End Using
+        frm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub OnAccount_ACustomerPayingPartLeavesTheRestOwed()
+        Dim frm = OpenPOS(0D)
+        Dim ctl = frm.PosCtrl1
+        Dim sessionId = CurrentSessionId()
+        Scan(ctl, NewProduct(5D, 3))
+        ctl.qbCustomer.EditValue = 1
+        Using w As New DialogWatcher With {.Handler = Sub(f)
+                                                          Dim pf = TryCast(f, POSPaymentFrm)
+                                                          ' The question whether the rest stays owed.
+                                                          If pf Is Nothing Then f.DialogResult = DialogResult.Yes : Return
+                                                          pf.grdvCartPayment.SetRowCellValue(Ui.FocusRow(pf.grdvCartPayment, "PaymentMethodId", 1), "Amount", 2D)
+                                                          pf.btnDone.PerformClick()
+                                                          If pf.Visible Then pf.Close() ' refused
+                                                      End Sub}
+            ctl.btnPay.PerformClick()
+        End Using
+        For Each r In Application.OpenForms.OfType(Of ReportViewerFrm)().ToList()
+            r.Close()
+        Next
+        Using s As New WCFServiceProvider
+            Dim inv = s.channel.POSInvoiceList(CompanyId, 1, Today, Today, False).Cast(Of POS.Invoice)().Single(Function(x) x.SessionId = sessionId)
+            Assert.Equal({5D, 3D}, {inv.TotalAmount, inv.RemainingAmount})
+        End Using
+        frm.Close()
+    End Sub
+
 End Class
