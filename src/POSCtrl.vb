@@ -457,7 +457,7 @@ Public Class POSCtrl
         Try
 
             Dim WrItems As New List(Of Inventory.TransItemMini)
-            For Each item In posCart
+            For Each item In posCart.Where(Function(x) Not x.IsDeleted)
                 WrItems.Add(New Inventory.TransItemMini With {.ProductId = item.ProductId, .VariationId = item.VariationId, .Quantity = item.Quantity})
             Next
 
