@@ -132,7 +132,7 @@ Public Class PRItemsFrm
             If IsForSelection Then
                 ' Only check-box selected rows are added. The focused row alone does not count.
                 For Each _rowIndex In grdvData.GetSelectedRows
-                    SelectedItems.Add(grdvData.GetRow(_rowIndex))
+                    If _rowIndex >= 0 Then SelectedItems.Add(grdvData.GetRow(_rowIndex))
                 Next
                 If SelectedItems.Count = 0 Then
                     DevExpress.XtraEditors.XtraMessageBox.Show(Res.GetRes("NoItemsSelected"), ProductName, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
