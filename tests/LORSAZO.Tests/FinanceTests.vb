@@ -141,6 +141,20 @@ Public Class FinanceTests
     End Sub
 
     <Fact>
+    Public Sub Voucher_AUserRefusedPostingHasNeitherPostNorSaveAndPost()
+        Dim post = PublicMdl.CachedPermissions.Single(Function(p) p.PermissionCode = "PostVoucher")
+        post.IsAllowed = False
+        Try
+            OpenVoucher(Sub(frm)
+                            Assert.Equal(DevExpress.XtraBars.BarItemVisibility.Never, frm.btnPost.Visibility)
+                            Assert.Equal(DevExpress.XtraBars.BarItemVisibility.Never, frm.btnSavePost.Visibility)
+                        End Sub)
+        Finally
+            post.IsAllowed = True
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub VhrTypeJob_NumbersItsVouchersAndSecuresThemToItsRoles()
         Dim roleId As Integer
         Using s As New WCFReference.WCFServiceProvider
