@@ -191,8 +191,9 @@ Public Class StockItemsFrm
         If Not grdvData.IsGroupRow(grdvData.FocusedRowHandle) Then
             Dim curRow As Item = grdvData.GetRow(grdvData.FocusedRowHandle)
 
-            Dim frmStockItemDetails As New StockItemDetailsFrm With {.ItemId = curRow.ItemId, .ProductId = curRow.ProductId}
-            frmStockItemDetails.ShowDialog()
+            Using frmStockItemDetails As New StockItemDetailsFrm With {.ItemId = curRow.ItemId, .ProductId = curRow.ProductId}
+                frmStockItemDetails.ShowDialog()
+            End Using
         End If
     End Sub
     Private Sub lnkDownload_Click(sender As Object, e As System.EventArgs) Handles lnkDownload.Click
