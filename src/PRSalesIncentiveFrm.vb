@@ -96,6 +96,7 @@ Public Class PRSalesIncentiveFrm
                 ' Keeping the returned id makes later saves refer to the same record.
                 _RecordId = proxy.channel.PRSalesIncentiveSave(obj, CurrentUser.UserId)
             End Using
+            obj.SalesIncentiveId = _RecordId
 
             Return True
 
