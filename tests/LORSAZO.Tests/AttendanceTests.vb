@@ -187,6 +187,25 @@ Public Class AttendanceTests
     End Sub
 
     <Fact>
+    Public Sub DraftSheet_KeepsItsEditWhenTheMonthChangeIsCancelled()
+        Dim ProjectId As Integer = NewProject(New Date(2031, 9, 1))
+        Dim frm = CType(OpenFromDrawer("PRProjectsSheetTempFrm"), PRProjectsSheetTempFrm)
+        frm.ddlProject.EditValue = ProjectId
+        frm.dtpWKMonth.EditValue = New Date(2031, 9, 1)
+        frm.btnRefresh.PerformClick()
+        frm.grdvCalDay.FocusedRowHandle = 0
+        frm.grdvCalDay.SetRowCellValue(0, "att_3", Present)
+        Using w As New DialogWatcher With {.Answer = DialogResult.Cancel}
+            frm.btnNexMonth.PerformClick()
+        End Using
+        Assert.Equal(New Date(2031, 9, 1), frm.dtpWKMonth.DateTime)
+        Assert.Equal(Present, CInt(frm.grdvCalDay.GetRowCellValue(0, "att_3")))
+        Using w As New DialogWatcher With {.Answer = DialogResult.No}
+            frm.Close()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ProjectSheet_OfALockedPayrollMonthCannotBeSaved()
         Dim ProjectId As Integer = NewProject(New Date(2033, 7, 1))
         Using s As New WCFReference.WCFServiceProvider

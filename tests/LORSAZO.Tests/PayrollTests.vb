@@ -198,6 +198,26 @@ Public Class PayrollTests
     End Sub
 
     <Fact>
+    Public Sub SalesInsuranceJob_SavedThenPostedFromTheSameWindowIsPosted()
+        Dim id As Integer = -1
+        Dim lst As ListCtl = CType(OpenFromDrawer("PRSalesInsurance"), ListFrm).ListCtl1
+        Using w As New DialogWatcher With {.Handler = Sub(f)
+                                                          Dim frm = CType(f, PRSalesInsuranceFrm)
+                                                          frm.dtpPayrollMonth.DateTime = New Date(2034, 2, 1)
+                                                          frm.DetailsBarCtl1.btnSave.PerformClick()
+                                                          id = frm._RecordId
+                                                          frm.DetailsBarCtl1.btnPost.PerformClick()
+                                                          If frm.Visible Then frm.Close()
+                                                      End Sub}
+            lst.btnNew.PerformClick()
+        End Using
+        Using s As New WCFServiceProvider
+            Assert.True(s.channel.PRSalesInsuranceRow(id).IsPosted)
+        End Using
+        lst.ParentForm.Close()
+    End Sub
+
+    <Fact>
     Public Sub LeaveJob_PayOpensTheLeavesHRPayment_ProvisionAdjustmentSettlesWithoutOne()
         Dim company = PublicMdl.CurrentUser.CurrentCompany.CompanyId, uid = PublicMdl.CurrentUser.UserId
         Dim name = "On leave " & Tag()
