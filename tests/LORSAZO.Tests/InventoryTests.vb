@@ -282,6 +282,59 @@ Public Class InventoryTests
     End Sub
 
     <Fact>
+    Public Sub AttributeJob_SaveAndNewStartsTheNextAttributeWithoutThePreviousValues()
+        Dim first As String = Unique("Material"), second As String = Unique("Finish")
+        Using w As New DialogWatcher With {.Handler = Sub(f)
+                                                          Dim frm = CType(f, AttributeFrm)
+                                                          frm.txtName.Text = first
+                                                          frm.rdoAttributeType.EditValue = 6
+                                                          frm.ddlAttributeDisplay.EditValue = 5
+                                                          frm.grdView.FocusedRowHandle = DevExpress.XtraGrid.GridControl.InvalidRowHandle
+                                                          PressGridKey(frm.grdView, Keys.Down)
+                                                          frm.grdView.SetRowCellValue(frm.grdView.DataRowCount - 1, "LookupName", "Wool")
+                                                          frm.DetailsBarCtl1.btnSaveNew.PerformClick()
+                                                          frm.txtName.Text = second
+                                                          frm.DetailsBarCtl1.btnSaveClose.PerformClick()
+                                                      End Sub}
+            NewFromList("Attribute")
+            Assert.Empty(w.Errors)
+        End Using
+        Using s As New WCFServiceProvider
+            Dim atts = CType(s.channel.AttributeList(PublicMdl.CurrentUser.CurrentCompany.CompanyId, False), IEnumerable(Of Object)).Cast(Of Attribute).ToList()
+            Assert.Equal({"Wool"}, s.channel.AttributeRow(atts.Single(Function(x) x.AttributeName = first).AttributeId).lstAttributeLookup.Select(Function(x) x.LookupName).ToArray())
+            Assert.Empty(s.channel.AttributeRow(atts.Single(Function(x) x.AttributeName = second).AttributeId).lstAttributeLookup)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ProductAttributes_ARadioListAttributeKeepsThePickedValue()
+        Dim att As New Attribute With {.AttributeId = -1, .AttributeName = Unique("Fit"), .AttributeTypeId = Attribute.attributeType.predifine,
+                                       .AttributeDisplayId = Attribute.attributeDisplayType.radioList, .CompanyId = PublicMdl.CurrentUser.CurrentCompany.CompanyId}
+        att.lstAttributeLookup.Add(New AttributeLookup With {.LookupName = "Slim", .SortNo = 1})
+        att.lstAttributeLookup.Add(New AttributeLookup With {.LookupName = "Loose", .SortNo = 2})
+        Dim productId As Integer
+        Using s As New WCFServiceProvider
+            att.AttributeId = s.channel.AttributeSave(att, PublicMdl.CurrentUser.UserId)
+            Dim setId = s.channel.AttributeSetSave(New AttributeSet With {.AttributeSetId = -1, .AttributeSetName = Unique("Trousers"), .CompanyId = PublicMdl.CurrentUser.CurrentCompany.CompanyId}, PublicMdl.CurrentUser.UserId)
+            s.channel.AssociateSave(AssociateType.Attribute, setId, att.AttributeId.ToString(), PublicMdl.CurrentUser.UserId)
+            productId = s.channel.ProductSave(New Product With {.ProductId = -1, .ProductName = Unique("Jeans"), .SKU = Unique("J"), .UPC = Unique("J-UPC"), .ProductTypeId = 1, .SCMId = 2, .AttributeSetId = setId,
+                                                                .IsActive = True, .CompanyId = PublicMdl.CurrentUser.CurrentCompany.CompanyId}, PublicMdl.CurrentUser.UserId)
+        End Using
+        Using w As New DialogWatcher With {.Handler = Sub(f)
+                                                          Dim frm = CType(f, ProductFrm)
+                                                          Dim editor = CType(Descendants(frm.AttributesCtrl1).Single(Function(c) c.Name = "att" & att.AttributeId), DevExpress.XtraEditors.BaseEdit)
+                                                          editor.EditValue = 2
+                                                          frm.DetailsBarCtl1.btnSaveClose.PerformClick()
+                                                      End Sub}
+            ListHelper.OpenDetailsForm(New ListArgs With {.ListType = ListType.Product, .SelectedRecordId = productId})
+            Assert.Empty(w.Errors)
+        End Using
+        Using s As New WCFServiceProvider
+            Assert.Equal(2, CInt(s.channel.AttributeValueRow(productId).Rows(0)("col" & att.AttributeId)))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub GenerateProducts_EachValueOfTheSetGivesAVariantSavedWithItsValue()
         Dim baseName As String = Unique("Cap")
         Dim att As New Attribute With {.AttributeId = -1, .AttributeName = Unique("Size"), .AttributeTypeId = Attribute.attributeType.predifine,
