@@ -82,6 +82,25 @@ Public Class POSTests
         End Using
     End Function
 
+    ''' <summary>Turns the cart to a return of one of the items that the session's sale holds, and gives that sale.</summary>
+    Private Shared Function ReturnOneOfSale(ctl As POSCtrl, sessionId As Integer) As POS.Invoice
+        Dim sold As POS.Invoice
+        Using s As New WCFServiceProvider
+            sold = s.channel.POSInvoiceList(CompanyId, 1, Today, Today, False).Cast(Of POS.Invoice)().Single(Function(x) x.SessionId = sessionId)
+        End Using
+        Using w As New DialogWatcher With {.Handler = Sub(f)
+                                                          Dim rf = CType(f, ReturnItemsFrm)
+                                                          rf.txtSearch.Text = sold.InvoiceNo
+                                                          rf.btnFind.PerformClick()
+                                                          rf.grdView.SetRowCellValue(0, "ReturnQuantity", 1D)
+                                                          rf.grdView.SelectRow(0)
+                                                          rf.btnOK.PerformClick()
+                                                      End Sub}
+            ctl.chkIsReturn.Checked = True
+        End Using
+        Return sold
+    End Function
+
     ''' <summary>Pays the cart, in cash when Cash is more than 0 (the rest is change), else the whole balance in cash.</summary>
     Private Shared Sub Pay(ctl As POSCtrl, Optional Cash As Decimal = 0)
         Using w As New DialogWatcher With {.Handler = Sub(f)
@@ -316,22 +335,8 @@ Public Class POSTests
         Scan(ctl, no)
         Scan(ctl, no)
         Pay(ctl)
-        Dim sold As POS.Invoice
-        Using s As New WCFServiceProvider
-            sold = s.channel.POSInvoiceList(CompanyId, 1, Today, Today, False).Cast(Of POS.Invoice)().Single(Function(x) x.SessionId = sessionId)
-        End Using
         Assert.Equal(3D, Stock(no))
-
-        Using w As New DialogWatcher With {.Handler = Sub(f)
-                                                          Dim rf = CType(f, ReturnItemsFrm)
-                                                          rf.txtSearch.Text = sold.InvoiceNo
-                                                          rf.btnFind.PerformClick()
-                                                          rf.grdView.SetRowCellValue(0, "ReturnQuantity", 1D)
-                                                          rf.grdView.SelectRow(0)
-                                                          rf.btnOK.PerformClick()
-                                                      End Sub}
-            ctl.chkIsReturn.Checked = True
-        End Using
+        Dim sold = ReturnOneOfSale(ctl, sessionId)
         Assert.Equal(4D, ctl.txtGrandTotal.Value)
         Pay(ctl)
         Using s As New WCFServiceProvider
@@ -476,20 +481,7 @@ Public Class POSTests
         Dim sessionId = CurrentSessionId()
         Scan(ctl, no)
         Pay(ctl)
-        Dim sold As POS.Invoice
-        Using s As New WCFServiceProvider
-            sold = s.channel.POSInvoiceList(CompanyId, 1, Today, Today, False).Cast(Of POS.Invoice)().Single(Function(x) x.SessionId = sessionId)
-        End Using
-        Using w As New DialogWatcher With {.Handler = Sub(f)
-                                                          Dim rf = CType(f, ReturnItemsFrm)
-                                                          rf.txtSearch.Text = sold.InvoiceNo
-                                                          rf.btnFind.PerformClick()
-                                                          rf.grdView.SetRowCellValue(0, "ReturnQuantity", 1D)
-                                                          rf.grdView.SelectRow(0)
-                                                          rf.btnOK.PerformClick()
-                                                      End Sub}
-            ctl.chkIsReturn.Checked = True
-        End Using
+        ReturnOneOfSale(ctl, sessionId)
         Using w As New DialogWatcher
             ctl.btnSave.PerformClick()
         End Using
