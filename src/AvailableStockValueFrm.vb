@@ -35,7 +35,7 @@ Public Class AvailableStockValueFrm
         btnExport.SetRes("ExportToExcel")
     End Sub
 
-    Private Sub StockReportFrm_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub AvailableStockValueFrm_Load(sender As Object, e As EventArgs) Handles Me.Load
         grdvByWarehouse.InitiateGridView
         grdvOverall.InitiateGridView
         colUnitCostFromTrans.FormatAsDecimal(False)

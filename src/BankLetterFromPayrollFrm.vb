@@ -23,7 +23,7 @@ Public Class BankLetterFromPayrollFrm
         btnRefresh.SetRes("Refresh", "")
 
     End Sub
-    Private Sub BankLetterFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub BankLetterFromPayrollFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         dtpWKMonth.FormatAsPayrollMonth
         ' Ten days back means the first ten days of a month default to the previous payroll month.

@@ -13,7 +13,7 @@ Public Class BankLetterInspectionFrm
     ''' <summary>
     ''' lst and lstBankLetter must be assigned before the form loads.
     ''' </summary>
-    Private Sub BankLetterMissedFrm_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub BankLetterInspectionFrm_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ddlContractType.FillLookup(Model.Common.LookupTypeEnum.vContractType, False, True, "", True, -1, -1, "")
 
         lblTotal.Text = String.Format(Res.GetRes("XEmployeesInPayroll", ""), lst.Count)

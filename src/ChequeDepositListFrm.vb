@@ -43,7 +43,7 @@ Public Class ChequeDepositListFrm
         colDocNo.SetRes("ChequeNo", "")
     End Sub
 
-    Private Sub SOAFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub ChequeDepositListFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         InitiateGridView(grdView, -1)
         FillLookup(ddlCurrency, Model.Common.LookupTypeEnum.Currencies, False, "", True, True, -1, -1, "")
         SetReqField(ddlCurrency)

@@ -8,7 +8,7 @@ Public Class DashboardDetailsFrm
     ''' </summary>
     Public obj As Dashboard
 
-    Private Sub DashboardParamFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub DashboardDetailsFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' A new dashboard gets a 6 by 6 grid, spacing 5, owned by the current user.
         If obj Is Nothing Then
             obj = New Dashboard With {

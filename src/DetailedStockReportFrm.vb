@@ -27,7 +27,7 @@ Public Class DetailedStockReportFrm
         colWarehouseName.SetRes("Warehouse", "")
     End Sub
 
-    Private Sub POSProductsCtrl_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub DetailedStockReportFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         grdvProducts.InitiateGridView(-1)
         colAvailable.FormatAsInteger(False)
         FillCategories()

@@ -34,7 +34,7 @@ Public Class DocumentUploadBulkFrm
 
     End Sub
 
-    Private Sub AdditionDeductionBulkFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub DocumentUploadBulkFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         grdvData.InitiateGridView()
         ddlDocType.FillLookup(Model.Common.LookupTypeEnum.DocType, False, "", True, True, -1, -1, "hrEmployee")

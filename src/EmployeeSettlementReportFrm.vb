@@ -20,7 +20,7 @@ Public Class EmployeeSettlementReportFrm
         SetRes(colIdNumber, "IdNo", "")
         SetRes(colIndemnityDays, "IndemnityDays", "")
     End Sub
-    Private Sub EmployeeSettlementFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub EmployeeSettlementReportFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         InitiateGridView(grdView)
         colJoiningDate.FormatAsDate

@@ -14,7 +14,7 @@ Public Class FACountSheetFrm
     ''' </summary>
     Dim lst As List(Of FAItem)
 
-    Private Sub CountSheetFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FACountSheetFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         grdvData.InitiateGridView()
 
         ddlStatus.FillLookup(LookupTypeEnum.FixedAssetCountStatus)

@@ -11,7 +11,7 @@ Public Class InventoryReturnItemsFrm
     Public objTrans As Model.Inventory.Trans
 
 
-    Private Sub ReturnItemsFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub InventoryReturnItemsFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
 
         ' Only these two types set FormCode and captions; any other TransType leaves FormCode

@@ -17,7 +17,7 @@ Public Class LeavesInFutureOrPastFrm
     colToDate.SetRes("To", "")
   End Sub
 
-  Private Sub LeaveConflictFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+  Private Sub LeavesInFutureOrPastFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
     ' Each grid's Status column shows LeaveStatusId as its LookupName through its own lookup.
     ddlStatus.FillLookup(Model.Common.LookupTypeEnum.LeaveStatus, False, "", "", "LookupName")
     ddlStatus2.FillLookup(Model.Common.LookupTypeEnum.LeaveStatus, False, "", "", "LookupName")

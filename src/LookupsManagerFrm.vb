@@ -24,7 +24,7 @@ Public Class LookupsManagerFrm
 
 #Region "Form"
 
-    Private Sub LookupsFrm_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub LookupsManagerFrm_Load(sender As Object, e As EventArgs) Handles Me.Load
         grdvLookupTypes.InitiateGridView(-1)
 
         FillLookupTypes()

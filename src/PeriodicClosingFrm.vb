@@ -21,7 +21,7 @@ Public Class PeriodicClosingFrm
     ''' Values are copied once at load, so set FiscalYearName and FisacalPeriodName before showing
     ''' the form; later changes are not displayed.
     ''' </summary>
-    Private Sub AccountBalanceFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub PeriodicClosingFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         txtFiscalYear.Text = FiscalYearName
         txtFiscalPeriod.Text = FisacalPeriodName
 

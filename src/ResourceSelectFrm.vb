@@ -8,7 +8,7 @@ Public Class ResourceSelectFrm
     Public ResName As String = ""
     Public Notes As String = ""
     Public IsNewItem As Boolean = True
-    Private Sub POSItemFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub ResourceSelectFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         txtNotes.Text = Notes
         If IsNewItem Then
             btnDelete.Visible = False

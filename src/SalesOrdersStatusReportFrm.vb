@@ -7,7 +7,7 @@ Public Class SalesOrdersStatusReportFrm
     Public Property SelectedItems() As List(Of PRTransItem) = New List(Of PRTransItem)
     Public Property IsForSelection() As Boolean = False
 
-    Private Sub StockReportFrm_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub SalesOrdersStatusReportFrm_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         grdvData.InitiateGridView(-1)
         ddlStatus.FillLookup(LookupTypeEnum.TransStatus, False, True, "", True, -1, -1, "")
         colUnitPrice.FormatAsDecimal(False, True, -1)

@@ -2,7 +2,7 @@ Public Class SessionsReportFrm
 
 #Region " Constructor "
 
-    Private Sub SessionsHistoryFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub SessionsReportFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         InitiateGridView(GridView1, -1)
         dtpFrom.FormatAsDate()
         dtpTo.FormatAsDate()
