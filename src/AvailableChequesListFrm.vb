@@ -32,7 +32,7 @@ Public Class AvailableChequesListFrm
         End If
     End Sub
 
-    Private Sub GridControl1_DoubleClick(sender As Object, e As EventArgs) Handles grdData.DoubleClick
+    Private Sub grdData_DoubleClick(sender As Object, e As EventArgs) Handles grdData.DoubleClick
         SelectItem()
     End Sub
 

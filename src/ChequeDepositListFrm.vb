@@ -86,7 +86,7 @@ Public Class ChequeDepositListFrm
         End Try
     End Sub
 
-    Private Sub btnApply_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRefresh.ItemClick
+    Private Sub btnRefresh_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnRefresh.ItemClick
         BindData()
     End Sub
 

@@ -243,7 +243,7 @@ Public Class DocumentUploadBulkFrm
         Me.Close()
     End Sub
 
-    Private Sub GridView1_KeyDown(sender As Object, e As KeyEventArgs) Handles grdvData.KeyDown
+    Private Sub grdvData_KeyDown(sender As Object, e As KeyEventArgs) Handles grdvData.KeyDown
         If e.KeyCode = Keys.Delete Then
             Dim row As Document = grdvData.GetFocusedRow()
             If Not row Is Nothing Then

@@ -91,7 +91,7 @@ Public Class ExceptionsListFrm
         End If
     End Sub
 
-    Private Sub btnFilter_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnRefresh.Click
+    Private Sub btnRefresh_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnRefresh.Click
         BindList()
     End Sub
 End Class

@@ -32,12 +32,12 @@ Public Class LeavesInFutureOrPastFrm
     grdPastLeaves.DataSource = obj.LeavesInPast
   End Sub
 
-  Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnNo.Click
+  Private Sub btnNo_Click(sender As Object, e As EventArgs) Handles btnNo.Click
     DialogResult = DialogResult.No
     Close()
   End Sub
 
-  Private Sub btnOK_Click(sender As Object, e As EventArgs) Handles btnYes.Click
+  Private Sub btnYes_Click(sender As Object, e As EventArgs) Handles btnYes.Click
     DialogResult = DialogResult.Yes
     Close()
   End Sub

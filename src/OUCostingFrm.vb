@@ -51,7 +51,7 @@ Public Class OUCostingFrm
 
 
     End Sub
-    Private Sub chkProjects_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkAll.CheckedChanged
+    Private Sub chkAll_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkAll.CheckedChanged
         ' Unchecking the box also clears any nodes the user checked by hand.
         If chkAll.Checked Then
             trvOU.CheckAll()

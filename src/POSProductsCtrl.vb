@@ -170,7 +170,7 @@ Public Class POSProductsCtrl
 
     End Sub
 
-    Private Sub grdvTile_ItemClick(sender As Object, e As DevExpress.XtraGrid.Views.Tile.TileViewItemClickEventArgs) Handles grdvProductsTile.ItemClick
+    Private Sub grdvProductsTile_ItemClick(sender As Object, e As DevExpress.XtraGrid.Views.Tile.TileViewItemClickEventArgs) Handles grdvProductsTile.ItemClick
         ProductSelect()
     End Sub
 

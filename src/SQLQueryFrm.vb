@@ -67,7 +67,7 @@ Public Class SQLQueryFrm
         End If
     End Sub
 
-    Private Sub gridControl1_ProcessGridKey(sender As Object, e As KeyEventArgs) Handles grdResult.ProcessGridKey
+    Private Sub grdResult_ProcessGridKey(sender As Object, e As KeyEventArgs) Handles grdResult.ProcessGridKey
         ' Ctrl+Shift+C copies with headers, then the option is reset so plain Ctrl+C still copies
         ' without them.
         If e.KeyData = (Keys.C Or Keys.Shift Or Keys.Control) Then

@@ -19,15 +19,15 @@ Public Class SwitchUserFrm
         End If
     End Sub
 
-    Private Sub txtPinCode_EditValueChanged(sender As Object, e As EventArgs) Handles txtPassword.EditValueChanged
+    Private Sub txtPassword_EditValueChanged(sender As Object, e As EventArgs) Handles txtPassword.EditValueChanged
         lblInvalid.Visible = False
         Dim pinCode As String = txtPassword.Text
         If pinCode.Length = 4 Then
             ' Detach first so clearing the box does not re-enter this handler. The box is cleared
             ' before validation so a failed PIN leaves it empty for the next try.
-            RemoveHandler txtPassword.EditValueChanged, AddressOf txtPinCode_EditValueChanged
+            RemoveHandler txtPassword.EditValueChanged, AddressOf txtPassword_EditValueChanged
             txtPassword.Text = ""
-            AddHandler txtPassword.EditValueChanged, AddressOf txtPinCode_EditValueChanged
+            AddHandler txtPassword.EditValueChanged, AddressOf txtPassword_EditValueChanged
             ValidatePinCode(pinCode)
         End If
     End Sub

@@ -78,7 +78,7 @@ Public Class VoucherFindFrm
         Catch ex As Exception : SMessage.Show(ex)
         End Try
     End Sub
-    Private Sub grd_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSelect.Click
+    Private Sub btnSelect_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSelect.Click
         OpenVoucher()
     End Sub
     Private Sub grd_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles grdView.KeyDown
