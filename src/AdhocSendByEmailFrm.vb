@@ -24,8 +24,8 @@ Public Class AdhocSendByEmailFrm
                 End If
             End If
 
-            Dim vObjItem As Email = New Email
-            With vObjItem
+            Dim vEmail As Email = New Email
+            With vEmail
                 .EmailTo = txtTo.Text
                 .Subject = txtSubject.Text
                 .Body = txtHTMLCode.Text
@@ -39,7 +39,7 @@ Public Class AdhocSendByEmailFrm
             ' The provider is disposed after the one call, even when it throws.
             Using vWCFServiceProvider As New WCFReference.WCFServiceProvider
                 Dim vIMainService As ISCOBALService = vWCFServiceProvider.channel
-                vIMainService.SendEmail(vObjItem)
+                vIMainService.SendEmail(vEmail)
             End Using
 
             ' Shown only when SendEmail returns without throwing; any failure goes to SMessage

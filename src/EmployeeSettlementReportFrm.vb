@@ -79,19 +79,19 @@ Public Class EmployeeSettlementReportFrm
     End Sub
 
     Private Sub grpType_SelectedIndexChanged(sender As Object, e As EventArgs) Handles grpType.SelectedIndexChanged
-        Dim aFlag As Boolean
+        Dim showLeaveDays As Boolean
 
         ' Index 0 is Leaves and 1 is Indemnity, in item order; any other index leaves both bands
         ' as they are.
         Select Case grpType.SelectedIndex
             Case 0 ' leaves
-                aFlag = True
-                bndLeaveDays.Visible = aFlag
-                bndIndemnityDays.Visible = Not aFlag
+                showLeaveDays = True
+                bndLeaveDays.Visible = showLeaveDays
+                bndIndemnityDays.Visible = Not showLeaveDays
             Case 1 ' indemnity
-                aFlag = False
-                bndIndemnityDays.Visible = Not aFlag
-                bndLeaveDays.Visible = aFlag
+                showLeaveDays = False
+                bndIndemnityDays.Visible = Not showLeaveDays
+                bndLeaveDays.Visible = showLeaveDays
         End Select
     End Sub
 

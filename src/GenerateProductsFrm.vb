@@ -36,13 +36,13 @@ Public Class GenerateProductsFrm
             AddGridCol(Me.grdvCombinations, "UPC", "UPC", True)
 
             If dta.Rows.Count > 0 Then
-                Dim dta2 As DataRow = dta.Rows(0)
+                Dim firstRow As DataRow = dta.Rows(0)
 
                 ' Each attribute takes four consecutive columns: the fourth is shown in the grid,
                 ' captioned by the second column of the first row. For example, 8 columns gives i
                 ' = 0 and 4 and adds columns 3 and 7.
                 For i As Integer = 0 To dta.Columns.Count - 4 Step 4
-                    AddGridCol(Me.grdvCombinations, dta.Columns(i + 3).ColumnName, dta2(i + 1).ToString, False)
+                    AddGridCol(Me.grdvCombinations, dta.Columns(i + 3).ColumnName, firstRow(i + 1).ToString, False)
                 Next
             End If
 

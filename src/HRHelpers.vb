@@ -8,7 +8,7 @@ Module HRHelpers
     ''' </summary>
     Public Sub EmployeeContractPrint(ContractTemplateId As Integer, EmployeeId As Integer, JobOfferId As Integer, CandidateId As Integer)
         Try
-            Dim CConstent As String = ""
+            Dim CTemplateFileName As String = ""
             Dim CBasicSalaryEn As String = ""
             Dim CBasicSalaryAr As String = ""
             Dim CGrossBasicSalaryEn As String = ""
@@ -16,7 +16,7 @@ Module HRHelpers
 
             Using proxy As New WCFReference.WCFServiceProvider
                 ' This file name is the report FReport.Show opens.
-                CConstent = proxy.channel.ContractTemplateRow(ContractTemplateId).FileName
+                CTemplateFileName = proxy.channel.ContractTemplateRow(ContractTemplateId).FileName
                 Dim mini As LORSAZO.Model.HR.EmployeeMini = proxy.channel.EmployeeContractPrint(EmployeeId, JobOfferId, CandidateId)
                 ' Format gives three decimals with the culture's thousands separator, e.g. 1234.5
                 ' becomes "1,234.500", and zero becomes ".000" because # drops the leading zero.
@@ -40,7 +40,7 @@ Module HRHelpers
             rpt_par_list.Add(New Model.Common.ReportParameter With {.ParameterName = "BasicSalaryAr", .ParameterValue = CBasicSalaryAr})
             rpt_par_list.Add(New Model.Common.ReportParameter With {.ParameterName = "GrossBasicSalaryEn", .ParameterValue = CGrossBasicSalaryEn})
             rpt_par_list.Add(New Model.Common.ReportParameter With {.ParameterName = "GrossBasicSalaryAr", .ParameterValue = CGrossBasicSalaryAr})
-            FReport.Show("Employment Contract", CConstent, rpt_par_list, FReport.ReportDestination.PrintPreview, "")
+            FReport.Show("Employment Contract", CTemplateFileName, rpt_par_list, FReport.ReportDestination.PrintPreview, "")
         Catch ex As Exception
             ' Any failure, including a Nothing result from the service, is shown to the user and
             ' no preview opens.

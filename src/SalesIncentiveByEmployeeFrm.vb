@@ -14,16 +14,16 @@ Public Class SalesIncentiveByEmployeeFrm
     ''' </summary>
     Private Sub BindData()
         Try
-            Dim SindexList As List(Of PRSalesIncentiveItem)
+            Dim lstIncentiveItems As List(Of PRSalesIncentiveItem)
 
             Using client = New WCFServiceProvider()
                 ' qbEmployee.EditValue starts at -1 in the designer, so Refresh before an employee
                 ' is picked sends -1 as the employee.
-                SindexList = client.Channel.PRSalesIncentiveItemByEmployee(CurrentUser.CurrentCompany.CompanyId, qbEmployee.EditValue)
+                lstIncentiveItems = client.Channel.PRSalesIncentiveItemByEmployee(CurrentUser.CurrentCompany.CompanyId, qbEmployee.EditValue)
             End Using
             ' Assigned only after the call succeeds; on an exception the grid keeps the rows from
             ' the previous refresh.
-            grdData.DataSource = SindexList
+            grdData.DataSource = lstIncentiveItems
         Catch ex As Exception
             SMessage.Show(ex, "")
         End Try

@@ -58,13 +58,13 @@ Public Class SwitchUserFrm
 
 #Region "Methods"
     Private Sub ValidatePinCode(ByVal pinCode As String)
-        Dim osc As UserMini
+        Dim posUser As UserMini
         Using sc As New WCFReference.WCFServiceProvider
-            osc = sc.channel.AuthenticatePinCode(pinCode, CurrentUser.CurrentCompany.CompanyId)
+            posUser = sc.channel.AuthenticatePinCode(pinCode, CurrentUser.CurrentCompany.CompanyId)
         End Using
         ' Nothing means the PIN was rejected for this company.
-        If Not (osc Is Nothing) Then
-            CurrentPOSUser = osc
+        If Not (posUser Is Nothing) Then
+            CurrentPOSUser = posUser
             Me.DialogResult = DialogResult.OK
         Else
             lblInvalid.Visible = True
