@@ -43,7 +43,7 @@ Public Class ExpiryReportFrm
 
         Try
 
-            Dim Data As New List(Of Model.Inventory.Item)
+            Dim Data As List(Of Model.Inventory.Item)
 
             Dim iSelectedWarehouseId As Integer = -1
             iSelectedWarehouseId = CInt(ddlWarehouse.EditValue)

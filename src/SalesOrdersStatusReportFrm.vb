@@ -31,7 +31,7 @@ Public Class SalesOrdersStatusReportFrm
     End Sub
     Private Sub BindData()
         Try
-            Dim Items As List(Of SalesOrderItem) = New List(Of SalesOrderItem)
+            Dim Items As List(Of SalesOrderItem)
             ' Rows are fetched for the current user's current company only, and the client is
             ' disposed before binding.
             Using client As New WCFReference.WCFServiceProvider

@@ -18,7 +18,7 @@ Public Class StockReportFrm
 
     Private Sub BindData()
         Try
-            Dim lst As New List(Of Model.Inventory.Item)
+            Dim lst As List(Of Model.Inventory.Item)
             Using Provider As New WCFReference.WCFServiceProvider
                 lst = Provider.channel.StockReport(CurrentUser.CurrentCompany.CompanyId)
             End Using
