@@ -1,4 +1,4 @@
-Imports DevExpress.XtraGrid.Column
+Imports DevExpress.XtraGrid.Columns
 Imports DevExpress.XtraGrid
 Imports DevExpress.XtraEditors
 Imports System.Data.OleDb
