@@ -13,7 +13,7 @@ Partial Public Class AttendanceReportFrm
     ''' Sets up grids, lookups, the default date range and colours before the first refresh; nothing
     ''' is loaded into the grids here.
     ''' </summary>
-    Private Sub LeavesReportFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub AttendanceReportFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         InitiateGridView(grdvAbsense, -1)
         InitiateGridView(grdvDetailed)
         InitiateGridView(grdvPunches, -1)

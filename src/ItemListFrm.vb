@@ -20,7 +20,7 @@ Public Class ItemListFrm
     End Sub
     Property SelectedItem As Model.Inventory.Item
     Property WarehouseId As Integer = -1
-    Private Sub StockReportFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub ItemListFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The status lookup is filled before the first bind.
         ddlStatus.FillLookup(Model.Common.LookupTypeEnum.ItemActionType)
         BindData()

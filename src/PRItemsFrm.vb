@@ -38,7 +38,7 @@ Public Class PRItemsFrm
         colLCUnitPrice.SetRes("UnitPrice")
     End Sub
 
-    Private Sub StockReportFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub PRItemsFrm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         grdvData.InitiateGridView()
         ddlStatus.FillLookup(LookupTypeEnum.PRTRANSITEMSTATUS)
 

@@ -16,7 +16,7 @@ Public Class SalesContractsDuePaymentsFrm
     ''' </summary>
     Public Property IsForSelection As Boolean = True
 
-    Private Sub StockReportFrm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub SalesContractsDuePaymentsFrm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         grdvData.InitiateGridView()
         ' The caption joins the localized text with the company's local currency, e.g. "Amount"
         ' and "EUR" give "Amount (EUR)".
