@@ -190,7 +190,7 @@ Public Class AttributeFrm
 	End Sub
 
 	Private Sub grdView_CustomRowFilter(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Base.RowFilterEventArgs) Handles grdView.CustomRowFilter
-		Dim Item As AttributeLookup = CType(CType(grdLookups.DataSource, System.Collections.IList)(e.ListSourceRow), AttributeLookup)
+		Dim Item As AttributeLookup = CType(DirectCast(sender, DevExpress.XtraGrid.Views.Grid.GridView).DataController.GetListSourceRow(e.ListSourceRow), AttributeLookup)
 
 		' Deleted rows stay in the bound list and are only hidden here.
 		If Not Item Is Nothing AndAlso Item.IsDeleted Then

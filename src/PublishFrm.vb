@@ -234,7 +234,7 @@ Public Class PublishFrm
     End Sub
 
     Private Sub grdView_CustomRowFilter(sender As Object, e As DevExpress.XtraGrid.Views.Base.RowFilterEventArgs) Handles grdView.CustomRowFilter
-        Dim row = CType(obj.Recepients(e.ListSourceRow), PublishRecepient)
+        Dim row = CType(CType(sender, DevExpress.XtraGrid.Views.Grid.GridView).DataController.GetListSourceRow(e.ListSourceRow), PublishRecepient)
         ' Deletion is only a flag: removed rows stay in obj.Recepients with IsChanged set so the
         ' deletion reaches the service on save, and this filter hides them from the grid.
         If Not row Is Nothing AndAlso row.IsDeleted = True Then

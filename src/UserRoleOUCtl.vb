@@ -140,7 +140,7 @@ Public Class UserRoleOUCtl
     End Sub
 
     Private Sub grdView_CustomRowFilter(sender As Object, e As DevExpress.XtraGrid.Views.Base.RowFilterEventArgs) Handles grdView.CustomRowFilter
-        Dim rmenu As UserRoleOU = lst(e.ListSourceRow)
+        Dim rmenu As UserRoleOU = CType(CType(sender, DevExpress.XtraGrid.Views.Grid.GridView).DataController.GetListSourceRow(e.ListSourceRow), UserRoleOU)
 
         ' Deleted rows stay in lst so SaveData still sends them; they are only hidden from view.
         If rmenu IsNot Nothing AndAlso rmenu.IsDeleted Then
