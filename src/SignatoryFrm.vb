@@ -161,19 +161,16 @@ Public Class SignatoryFrm
             samplePosition = samplePosition.Replace(" / ", "")
         End If
 
-        Dim underlinedFont As Font = SampleUnderlinedFont
-        Dim normalFont As Font = SampleNormalFont
-
-        lblSampleName.Font = normalFont
-        lblSamplePosition.Font = normalFont
+        lblSampleName.Font = SampleNormalFont
+        lblSamplePosition.Font = SampleNormalFont
 
         lblSampleName.Text = sampleName
         lblSamplePosition.Text = samplePosition
 
         ' The underline check runs after both labels are reset to the plain font, so unticking a
         ' box removes the underline.
-        If chkNameUnderlined.Checked Then lblSampleName.Font = underlinedFont
-        If chkPositionUnderlined.Checked Then lblSamplePosition.Font = underlinedFont
+        If chkNameUnderlined.Checked Then lblSampleName.Font = SampleUnderlinedFont
+        If chkPositionUnderlined.Checked Then lblSamplePosition.Font = SampleUnderlinedFont
 
         Dim topCasePoint As New Point(0, 0)
         Dim lowerCasePoint As New Point(0, 34)
