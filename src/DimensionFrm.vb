@@ -115,6 +115,8 @@ Public Class DimensionFrm
                 ' -1.
                 _RecordId = client.channel.DimensionSave(obj,CurrentUser.UserId)
             End Using
+            ' Reloaded so the values carry their saved keys instead of the negative placeholders.
+            BindDataRow
             Return True
         Catch ex As Exception
             ex.Show("")
