@@ -157,7 +157,11 @@ Public Class DimensionFrm
     Private Sub Reset()
         'Reset Header
         _RecordId = -1
+        obj = New FDimension
+        trvValues.DataSource = obj.DimensionValues
         txtDimensionName.Text = ""
+        chkIsActive.Checked = True
+        txtSortNo.EditValue = 0
         Me.Text = Res.GetRes("[New]", "")
     End Sub
 
