@@ -236,9 +236,13 @@ Public Class DimensionFrm
                 .DimensionId = _RecordId
                 .AllowAnySelect = True
                 If Not frm.ShowDialog = DialogResult.OK Then Return
-                ' Picking the focused value itself is ignored so a value never becomes its own
-                ' parent.
-                If Not FocusedRow.DimensionValueId = frm.SelectedValue Then
+                ' Picking the focused value itself or one of its descendants is ignored so a value
+                ' never becomes its own ancestor.
+                Dim Parent = obj.DimensionValues.FirstOrDefault(Function(x) x.DimensionValueId = frm.SelectedValue)
+                Do Until Parent Is Nothing OrElse Parent.DimensionValueId = FocusedRow.DimensionValueId
+                    Parent = obj.DimensionValues.FirstOrDefault(Function(x) x.DimensionValueId = Parent.ParentId)
+                Loop
+                If Parent Is Nothing Then
                     FocusedRow.ParentId = frm.SelectedValue
                     trvValues.RefreshDataSource
                 End If
