@@ -241,6 +241,61 @@ Public Class FinanceTests
     End Sub
 
     <Fact>
+    Public Sub DimensionJob_SavingAgainKeepsTheValuesAValueTakesNoDescendantAsParentAndSaveAndNewStartsEmpty()
+        Dim names = {Ui.Unique("Region"), Ui.Unique("Channel")}
+        Dim lst As ListCtl = CType(Ui.OpenFromDrawer("Dimension"), ListFrm).ListCtl1
+        Dim firstId As Integer
+        Dim saved As New List(Of Integer())
+        Using w As New DialogWatcher With {.Handler = Sub(f)
+                                                          If TypeOf f Is DimensionValueFrm Then
+                                                              Dim pick = CType(f, DimensionValueFrm)
+                                                              pick.trvValues.FocusedNode = pick.trvValues.GetNodeList().Single(Function(n) CStr(n.GetValue("Value")) = "Beta")
+                                                              pick.btnOK.PerformClick()
+                                                              Return
+                                                          End If
+                                                          Dim frm = CType(f, DimensionFrm)
+                                                          frm.txtDimensionName.Text = names(0)
+                                                          frm.chkIsActive.Checked = False
+                                                          frm.txtSortNo.EditValue = 5
+                                                          frm.btnAddParent.PerformClick()
+                                                          frm.trvValues.Nodes(0).SetValue("Value", "Alpha")
+                                                          For i = 1 To 2
+                                                              frm.DetailsBarCtl1.btnSave.PerformClick()
+                                                              Using s As New WCFReference.WCFServiceProvider
+                                                                  saved.Add(s.channel.DimensionValueList(frm._RecordId, False).Select(Function(x) x.DimensionValueId).ToArray())
+                                                              End Using
+                                                          Next
+                                                          frm.trvValues.FocusedNode = frm.trvValues.Nodes(0)
+                                                          frm.btnAddChild.PerformClick()
+                                                          frm.trvValues.GetNodeList().Single(Function(n) n.GetValue("Value") Is Nothing).SetValue("Value", "Beta")
+                                                          frm.DetailsBarCtl1.btnSave.PerformClick()
+                                                          ' F1 on Alpha, picking its own child Beta as its parent.
+                                                          frm.trvValues.FocusedNode = frm.trvValues.Nodes(0)
+                                                          Ui.PressKey(frm.trvValues, Keys.F1)
+                                                          firstId = frm._RecordId
+                                                          frm.DetailsBarCtl1.btnSaveNew.PerformClick()
+                                                          frm.txtDimensionName.Text = names(1)
+                                                          frm.btnAddParent.PerformClick()
+                                                          frm.trvValues.GetNodeList().Single(Function(n) n.GetValue("Value") Is Nothing).SetValue("Value", "Gamma")
+                                                          frm.DetailsBarCtl1.btnSaveClose.PerformClick()
+                                                      End Sub}
+            lst.btnNew.PerformClick()
+        End Using
+        Dim secondId As Integer = CInt(lst.grdView.GetRowCellValue(Ui.FocusRow(lst.grdView, "DimensionName", names(1)), "DimensionId"))
+        lst.ParentForm.Close()
+        Assert.Equal(saved(0), saved(1))
+        Using s As New WCFReference.WCFServiceProvider
+            Dim first = s.channel.DimensionValueList(firstId, False)
+            Assert.Equal(-1, first.Single(Function(x) x.Value = "Alpha").ParentId)
+            Assert.Equal(first.Single(Function(x) x.Value = "Alpha").DimensionValueId, first.Single(Function(x) x.Value = "Beta").ParentId)
+            Dim second = s.channel.DimensionRow(secondId)
+            Assert.Equal({"Gamma"}, second.DimensionValues.Select(Function(x) x.Value).ToArray())
+            Assert.True(second.IsActive)
+            Assert.Equal(0, second.SortNo)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub OutstandingInvoices_ListsWhatIsStillDueOnTheInstalmentsAndOpensTheVoucher()
         Dim v As New Voucher With {.VhrId = -1, .CompanyId = PublicMdl.CurrentUser.CurrentCompany.CompanyId, .VhrTypeId = 1, .VhrDate = Today}
         v.VhrItems.Add(New VoucherItem With {.AccountTypeId = 1, .RefId = 42, .AccountName = "Acme", .Debit = 300D, .LCDebit = 300D})
