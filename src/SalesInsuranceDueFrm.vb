@@ -120,10 +120,14 @@ Public Class SalesInsuranceDueFrm
                     Call XtraMessageBox.Show(Res.GetRes("OnlyPaidAmountsCanBeReversed"), ProductName, MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     Exit Sub
                 End If
-                If dtpPayrollMonth.IsPayrollMonthLocked(itm.EmployeeId) Then
-                    Call XtraMessageBox.Show(Res.GetRes("PayrollMonthIsLocked"), ProductName, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                    Exit Sub
-                End If
+                ' The lock is checked on the payroll month the payment was posted to, not the picked one.
+                Dim dtePosted As Date = CDate(itm.PayrollMonthName)
+                Using wcf As New LORSAZO.WCFReference.WCFServiceProvider
+                    If wcf.channel.PayrollMonthRow(-1, itm.EmployeeId, dtePosted.Year, dtePosted.Month).IsLocked Then
+                        Call XtraMessageBox.Show(Res.GetRes("PayrollMonthIsLocked"), ProductName, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                        Exit Sub
+                    End If
+                End Using
             Next
             'let's show confirmation dialog with number of selected employees
             If XtraMessageBox.Show(String.Format("Are you sure to revert back the payment for the selcted {0} employee(s)?",
@@ -136,8 +140,7 @@ Public Class SalesInsuranceDueFrm
             Dim selectedIds As String = grdvData.GetSelectedIds("EmployeeId")
             If selectedIds <> "" Then
                 Using wcf As New LORSAZO.WCFReference.WCFServiceProvider
-                    ' Reversal sends only the employee ids. The picked month is used only for the
-                    ' lock check above.
+                    ' Reversal sends only the employee ids; the picked month is not used.
                     wcf.channel.PRSalesInsuranceItemUnPost(selectedIds)
                 End Using
             Else

@@ -503,6 +503,35 @@ Public Class PayrollTests
     End Sub
 
     <Fact>
+    Public Sub SalesInsuranceDue_RefusesToReverseAPaymentPostedToALockedMonth_WhileThePickerShowsAnother()
+        Dim company = PublicMdl.CurrentUser.CurrentCompany.CompanyId, uid = PublicMdl.CurrentUser.UserId
+        Dim id = NewEmployee("Paid seller " & Tag(), New Date(2020, 1, 1), 0, 1, 1000D)
+        Dim projectName = "Stall " & Tag()
+        Using s As New WCFServiceProvider
+            Dim projectId = s.channel.PRProjectSave(New PRProject With {.ProjectId = -1, .CompanyId = company, .ProjectName = projectName, .IsActive = True, .SalesInsuranceRequired = 500D}, uid)
+            Dim roleId = s.channel.PRJobRoleSave(New PRJobRole With {.JobRoleId = -1, .CompanyId = company, .JobRoleName = "Seller " & Tag()}, uid)
+            s.channel.PREmployeeJobRoleSave(New System.ComponentModel.BindingList(Of PREmployeeJobRole) From {
+                New PREmployeeJobRole With {.EmployeeId = id, .ProjectId = projectId, .JobRoleId = roleId, .FromDate = New Date(2036, 1, 1), .ToDate = New Date(2036, 2, 28)}}, uid)
+            s.channel.PRSalesInsuranceSave(New PRSalesInsurance With {.SalesInsuranceId = -1, .CompanyId = company, .WKYear = 2036, .WKMonth = 1, .IsPosted = True,
+                .SalesInsuranceItems = New List(Of PRSalesInsuranceItem) From {New PRSalesInsuranceItem With {.EmployeeId = id, .ProjectName = projectName, .CurrentMonthPayment = 400D}}}, uid)
+            s.channel.PRSalesInsuranceItemPost(CStr(id), 2036, 4)
+        End Using
+        LockMonth(New Date(2036, 4, 1), id)
+        Dim frm = CType(OpenFromDrawer("SalesInsuranceDueFrm"), SalesInsuranceDueFrm)
+        Using w As New DialogWatcher With {.Answer = DialogResult.Yes}
+            frm.dtpAtDate.DateTime = New Date(2036, 5, 1)
+            frm.chkWithPosted.Checked = True
+            frm.btnCalculate.PerformClick()
+            frm.dtpPayrollMonth.DateTime = New Date(2036, 5, 1)
+            frm.grdvData.SelectRow(Ui.FocusRow(frm.grdvData, "EmployeeId", id))
+            frm.btnUnPost.PerformClick()
+        End Using
+        ' Refused: the payment is still listed as paid.
+        Assert.Contains(CType(frm.grdData.DataSource, List(Of PRSalesInsuranceItem)), Function(x) x.EmployeeId = id AndAlso x.IsPaid)
+        frm.Close()
+    End Sub
+
+    <Fact>
     Public Sub ViolationReports_EachReportTypeIsPreparedByTheServer()
         Dim id = NewEmployee("Warned " & Tag(), New Date(2020, 1, 1), 0, 1, 300D)
         Dim frm = CType(OpenFromDrawer("ViolationReportsFrm"), ViolationReportsFrm)
