@@ -38,6 +38,12 @@ Public Class OrgChartFrm
 
     Protected Sub RelayoutDiagram()
         If DiagramControl1 IsNot Nothing AndAlso IsLoaded = True Then
+            With DiagramControl1.OptionsOrgChartLayout
+                .TipOverDirection = CType(grpTipOverDirection.EditValue, TipOverDirection)
+                .TipOverOffsetMode = CType(grpTipOverOffsetMode.EditValue, TipOverOffsetMode)
+                .TreeAlignment = CType(grpTreeAlignment.EditValue, Alignment)
+                .TreeLevelCount = CInt(txtTreeLevelCount.Value)
+            End With
             DiagramControl1.ApplyOrgChartLayout()
             Application.DoEvents()
         End If
@@ -58,7 +64,7 @@ Public Class OrgChartFrm
         RelayoutDiagram()
     End Sub
 
-    Private Sub txtTreeLevelCount_EditValueChanged(sender As Object, e As EventArgs)
+    Private Sub txtTreeLevelCount_EditValueChanged(sender As Object, e As EventArgs) Handles txtTreeLevelCount.EditValueChanged
         RelayoutDiagram()
     End Sub
 

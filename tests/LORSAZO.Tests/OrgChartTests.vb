@@ -49,4 +49,30 @@ Public Class OrgChartTests
         frm.Close()
     End Sub
 
+    <Fact>
+    Public Sub OrgChart_AChangedLayoutOptionLaysTheChartOutAgainWithIt()
+        Dim companyId = PublicMdl.CurrentUser.CurrentCompany.CompanyId
+        Dim uid = PublicMdl.CurrentUser.UserId
+        Dim board = Ui.Unique("Board"), sales = Ui.Unique("Sales"), audit = Ui.Unique("Audit")
+        Using s As New WCFServiceProvider
+            Dim unit = Function(Name As String, ParentId As Integer) s.channel.OUSave(New OU With {.OUId = -1, .CompanyId = companyId, .OUName = Name, .ParentId = ParentId, .IsActive = True}, uid)
+            Dim top = unit(board, 0)
+            Dim head = Function(OUId As Integer, UserId As Integer, Name As String) New UserRoleOU With {.OUId = OUId, .UserId = UserId, .UserName = Name, .RoleId = 1, .IsHeadOfOU = True}
+            s.channel.UserRoleOUSave(New BindingList(Of UserRoleOU) From {head(top, 601, "Nadia"), head(unit(sales, top), 602, "Karim"), head(unit(audit, top), 603, "Laila")}, uid)
+        End Using
+        FormsHelper.OpenForm("OrgChartFrm", "")
+        Dim frm = PublicMdl.MDIForm.MdiChildren.OfType(Of OrgChartFrm)().Single()
+        frm.btnRefresh.PerformClick()
+        Dim at = Function(Unit As String) frm.DiagramControl1.Items.OfType(Of DiagramContainer)().Single(Function(b) b.Items.OfType(Of DiagramShape)().Any(Function(x) x.Content = Unit)).Position
+        Assert.NotEqual(at(sales).X, at(board).X)
+        ' Near puts the head above its first subordinate instead of above the middle of them.
+        CType(frm.Controls.Find("grpTreeAlignment", True).Single(), DevExpress.XtraEditors.RadioGroup).EditValue = Alignment.Near
+        Assert.Equal(at(sales).X, at(board).X)
+        ' One level: the subordinates tip over into a column instead of standing side by side.
+        CType(frm.Controls.Find("txtTreeLevelCount", True).Single(), DevExpress.XtraEditors.SpinEdit).Value = 1
+        Assert.Equal(at(sales).X, at(audit).X)
+        Assert.True(at(audit).Y > at(sales).Y)
+        frm.Close()
+    End Sub
+
 End Class
