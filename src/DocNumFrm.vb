@@ -43,6 +43,7 @@ Public Class DocNumFrm
                     vDoc = wcfProxy.channel.DocNumRow(_RecordId)
                 End Using
                 If Not vDoc Is Nothing Then
+                    txtDocNumCode.Text = vDoc.DocNumCode
                     txtDigits.EditValue = vDoc.Digits
                     txtPrefix.Text = vDoc.Prefix
                     txtNextNumber.EditValue = vDoc.NextNumber
@@ -71,6 +72,7 @@ Public Class DocNumFrm
 
             ' A record id of -1 marks a new record.
             vDoc.DocNumId = _RecordId
+            vDoc.DocNumCode = txtDocNumCode.Text
             vDoc.Digits = txtDigits.EditValue
             vDoc.Prefix = txtPrefix.Text
             vDoc.NextNumber = txtNextNumber.EditValue

@@ -341,6 +341,7 @@ Namespace Model.Common
     <DataContract>
     Public Class DocNum
         <DataMember> Public Property Digits As Integer
+        <DataMember> Public Property DocNumCode As String
         <DataMember> Public Property DocNumId As Integer
         <DataMember> Public Property NextNumber As Integer
         <DataMember> Public Property Prefix As String

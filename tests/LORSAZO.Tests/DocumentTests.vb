@@ -72,6 +72,7 @@ Public Class DocumentTests
         Dim again As New DocNumFrm With {._RecordId = rows(0).DocNumId}
         again.Show()
         Assert.Equal(prefix & "0008/26", again.txtPreview.Text)
+        Assert.Equal("PO", again.txtDocNumCode.Text)
         again.Close()
     End Sub
 
