@@ -205,11 +205,14 @@ Public Class DocumentUploadBulkFrm
                 For Each doc In lstDocs
                     ' Only rows that passed validation and are still new (DocId -1) are sent, one
                     ' document per call. resultStr is passed back in, so each call receives the
-                    ' previous call's result.
+                    ' previous call's result. The call returns it with the new id added last; that
+                    ' id is kept on the row, so a Save run again after a failed call skips the rows
+                    ' already saved.
                     If Not doc.HasError AndAlso doc.DocId = -1 Then
                         treeList.Clear()
                         treeList.Add(doc)
                         resultStr = proxyWCF.channel.DocumentSaveList(treeList, repositoryPath, DMSId, companyId, doc.RefName, doc.RefId, resultStr, lstTags, CurrentUser.UserId)
+                        doc.DocId = CInt(resultStr.Split(","c).Last())
                     End If
                     prg.Position += 1
                     Application.DoEvents()
