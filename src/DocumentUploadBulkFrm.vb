@@ -251,6 +251,7 @@ Public Class DocumentUploadBulkFrm
             Dim row As Document = grdvData.GetFocusedRow()
             If Not row Is Nothing Then
                 ' Deleting a row does not re-enable Save. Validate must run again.
+                CType(grdData.DataSource, List(Of Document)).Remove(row)
                 lstDocs.Remove(row)
                 grdData.RefreshDataSource()
             End If
@@ -260,9 +261,9 @@ Public Class DocumentUploadBulkFrm
     Private Sub chkShowErrors_CheckedChanged(sender As Object, e As EventArgs) Handles chkShowErrors.CheckedChanged
 
         If chkShowErrors.Checked Then
-            ' The filtered view is built on lstDocs, so a Delete in this view still removes the
-            ' row from the full list.
-            grdData.DataSource = lstDocs.Where(Function(x) x.HasError = True)
+            ' The filtered view is a list of its own, since the grid cannot index a lazy query;
+            ' a Delete in this view removes the row from it and from the full list.
+            grdData.DataSource = lstDocs.Where(Function(x) x.HasError = True).ToList()
         Else
             grdData.DataSource = lstDocs
         End If
