@@ -205,11 +205,14 @@ Public Class DocumentUploadBulkFrm
                 For Each doc In lstDocs
                     ' Only rows that passed validation and are still new (DocId -1) are sent, one
                     ' document per call. resultStr is passed back in, so each call receives the
-                    ' previous call's result.
+                    ' previous call's result. The call returns it with the new id added last; that
+                    ' id is kept on the row, so a Save run again after a failed call skips the rows
+                    ' already saved.
                     If Not doc.HasError AndAlso doc.DocId = -1 Then
                         treeList.Clear()
                         treeList.Add(doc)
                         resultStr = proxyWCF.channel.DocumentSaveList(treeList, repositoryPath, DMSId, companyId, doc.RefName, doc.RefId, resultStr, lstTags, CurrentUser.UserId)
+                        doc.DocId = CInt(resultStr.Split(","c).Last())
                     End If
                     prg.Position += 1
                     Application.DoEvents()
@@ -248,6 +251,7 @@ Public Class DocumentUploadBulkFrm
             Dim row As Document = grdvData.GetFocusedRow()
             If Not row Is Nothing Then
                 ' Deleting a row does not re-enable Save. Validate must run again.
+                CType(grdData.DataSource, List(Of Document)).Remove(row)
                 lstDocs.Remove(row)
                 grdData.RefreshDataSource()
             End If
@@ -257,9 +261,9 @@ Public Class DocumentUploadBulkFrm
     Private Sub chkShowErrors_CheckedChanged(sender As Object, e As EventArgs) Handles chkShowErrors.CheckedChanged
 
         If chkShowErrors.Checked Then
-            ' The filtered view is built on lstDocs, so a Delete in this view still removes the
-            ' row from the full list.
-            grdData.DataSource = lstDocs.Where(Function(x) x.HasError = True)
+            ' The filtered view is a list of its own, since the grid cannot index a lazy query;
+            ' a Delete in this view removes the row from it and from the full list.
+            grdData.DataSource = lstDocs.Where(Function(x) x.HasError = True).ToList()
         Else
             grdData.DataSource = lstDocs
         End If
