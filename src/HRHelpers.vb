@@ -56,8 +56,16 @@ Module HRHelpers
     ''' </summary>
     <System.Runtime.CompilerServices.Extension>
     Public Function IsPayrollMonthLocked(dtp As DevExpress.XtraEditors.DateEdit, EmployeeId As Integer) As Boolean
+        Return dtp.DateTime.IsPayrollMonthLocked(EmployeeId)
+    End Function
+
+    ''' <summary>
+    ''' Whether the month of the date is locked for the employee's payroll.
+    ''' </summary>
+    <System.Runtime.CompilerServices.Extension>
+    Public Function IsPayrollMonthLocked(Month As Date, EmployeeId As Integer) As Boolean
         Using wcf As New WCFReference.WCFServiceProvider
-            Return wcf.channel.PayrollMonthRow(-1, EmployeeId, dtp.DateTime.Year, dtp.DateTime.Month).IsLocked
+            Return wcf.channel.PayrollMonthRow(-1, EmployeeId, Month.Year, Month.Month).IsLocked
         End Using
     End Function
 

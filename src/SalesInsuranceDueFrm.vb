@@ -121,13 +121,10 @@ Public Class SalesInsuranceDueFrm
                     Exit Sub
                 End If
                 ' The lock is checked on the payroll month the payment was posted to, not the picked one.
-                Dim dtePosted As Date = CDate(itm.PayrollMonthName)
-                Using wcf As New LORSAZO.WCFReference.WCFServiceProvider
-                    If wcf.channel.PayrollMonthRow(-1, itm.EmployeeId, dtePosted.Year, dtePosted.Month).IsLocked Then
-                        Call XtraMessageBox.Show(Res.GetRes("PayrollMonthIsLocked"), ProductName, MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                        Exit Sub
-                    End If
-                End Using
+                If CDate(itm.PayrollMonthName).IsPayrollMonthLocked(itm.EmployeeId) Then
+                    Call XtraMessageBox.Show(Res.GetRes("PayrollMonthIsLocked"), ProductName, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                    Exit Sub
+                End If
             Next
             'let's show confirmation dialog with number of selected employees
             If XtraMessageBox.Show(String.Format("Are you sure to revert back the payment for the selcted {0} employee(s)?",
